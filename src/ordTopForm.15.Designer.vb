@@ -1,0 +1,57 @@
+Partial Class ordTopForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox85 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox83 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox82 As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents OStandingLabel As System.Windows.Forms.Label
+    Friend WithEvents partscostLabel As System.Windows.Forms.Label
+    Friend WithEvents TaxTotLabel As System.Windows.Forms.Label
+    Friend WithEvents WordRapCk As System.Windows.Forms.CheckBox
+    Friend WithEvents invnumLabel As System.Windows.Forms.Label
+    Friend WithEvents YesEmailedCk As System.Windows.Forms.CheckBox
+    Friend WithEvents YesPrintedCk As System.Windows.Forms.CheckBox
+    Friend WithEvents TotalsPanel As System.Windows.Forms.Panel
+    Friend WithEvents EditButPanel As System.Windows.Forms.Panel
+    Friend WithEvents ViewButPanel As System.Windows.Forms.Panel
+    Friend WithEvents InvTotLabel As System.Windows.Forms.Label
+    Friend WithEvents PartPaidLabel As System.Windows.Forms.Label
+    Friend WithEvents labCostLabel As System.Windows.Forms.Label
+    Friend WithEvents ExTaxTotLabel As System.Windows.Forms.Label
+    Friend WithEvents partmarkLabel As System.Windows.Forms.Label
+    Friend WithEvents LabMarkLabel As System.Windows.Forms.Label
+    Friend WithEvents LabSellLabel As System.Windows.Forms.Label
+    Friend WithEvents partsellLabel As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents InvDnBut As System.Windows.Forms.Button
+    Friend WithEvents InvUpBut As System.Windows.Forms.Button
+    Friend WithEvents NewBut As System.Windows.Forms.Button
+    Friend WithEvents copyBut As System.Windows.Forms.Button
+    Friend WithEvents invDocVBut As System.Windows.Forms.Button
+    Friend WithEvents loadoldBut As System.Windows.Forms.Button
+    Friend WithEvents EmailBut As System.Windows.Forms.Button
+    Friend WithEvents PayInvBut As System.Windows.Forms.Button
+    Friend WithEvents viewTotBut As System.Windows.Forms.Button
+    Friend WithEvents PartFillBut As System.Windows.Forms.Button
+    Friend WithEvents PrnBut As System.Windows.Forms.Button
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents ReturnBut As System.Windows.Forms.Button
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+End Class

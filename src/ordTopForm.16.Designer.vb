@@ -1,0 +1,53 @@
+Partial Class ordTopForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AccDocBut As System.Windows.Forms.Button
+    Friend WithEvents ServiceBut As System.Windows.Forms.Button
+    Friend WithEvents stock2But As System.Windows.Forms.Button
+    Friend WithEvents wrapBut As System.Windows.Forms.Button
+    Friend WithEvents partpayBut As System.Windows.Forms.Button
+    Friend WithEvents replaceBut As System.Windows.Forms.Button
+    Friend WithEvents emailsaveBut As System.Windows.Forms.Button
+    Friend WithEvents VTotBut As System.Windows.Forms.Button
+    Friend WithEvents InvDocBut As System.Windows.Forms.Button
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents FindOPTPanel As System.Windows.Forms.Panel
+    Friend WithEvents AskPriceCk As System.Windows.Forms.CheckBox
+    Friend WithEvents askQutCk As System.Windows.Forms.CheckBox
+    Friend WithEvents allPartsOpt As System.Windows.Forms.RadioButton
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents SaveBut As System.Windows.Forms.Button
+    Friend WithEvents prnSavBut As System.Windows.Forms.Button
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents SavefindsetBut As System.Windows.Forms.Button
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents stocklabel As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents BOrderLabel As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents binLabel As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents loadStockbookBut As System.Windows.Forms.Button
+    Friend WithEvents ExitStockBut As System.Windows.Forms.Button
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents reloadBut As System.Windows.Forms.Button
+    Friend WithEvents Notepanel As System.Windows.Forms.Panel
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents noteexitBut As System.Windows.Forms.Button
+    Friend WithEvents NotesBox As System.Windows.Forms.TextBox
+    Friend WithEvents showPictBut As System.Windows.Forms.Button
+    Friend WithEvents picturePanel As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicttopPanel As System.Windows.Forms.Panel
+    Friend WithEvents picBut As System.Windows.Forms.Button
+End Class

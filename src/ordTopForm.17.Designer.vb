@@ -1,0 +1,53 @@
+Partial Class ordTopForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents upPicBut As System.Windows.Forms.Button
+    Friend WithEvents maxpicBut As System.Windows.Forms.Button
+    Friend WithEvents dnpicbut As System.Windows.Forms.Button
+    Friend WithEvents exPicbut As System.Windows.Forms.Button
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents spellBut As System.Windows.Forms.Button
+    Friend WithEvents noteBut As System.Windows.Forms.Button
+    Friend WithEvents C1Spell1 As C1.Win.C1Spell.C1Spell
+    Friend WithEvents spellnoteBut As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CEmailBut As System.Windows.Forms.Button
+    Friend WithEvents pay2but As System.Windows.Forms.Button
+    Friend WithEvents listfullCk As System.Windows.Forms.CheckBox
+    Friend WithEvents scanbackCk As System.Windows.Forms.CheckBox
+    Friend WithEvents ReturnCk As System.Windows.Forms.RadioButton
+    Friend WithEvents BkOrderOpt As System.Windows.Forms.RadioButton
+    Friend WithEvents ReOderOpt As System.Windows.Forms.RadioButton
+    Friend WithEvents AllSuppCk As System.Windows.Forms.CheckBox
+    Friend WithEvents TSuppCk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents DateLabel As System.Windows.Forms.Label
+    Friend WithEvents reorderLabel As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents onOrderLabel As System.Windows.Forms.Label
+    Friend WithEvents emailPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents OrPan As System.Windows.Forms.Panel
+    Friend WithEvents BrPan As System.Windows.Forms.Panel
+    Friend WithEvents GrPan As System.Windows.Forms.Panel
+    Friend WithEvents collateCk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents packLabel As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents AllBut As System.Windows.Forms.Button
+    Friend WithEvents SuppCk As System.Windows.Forms.RadioButton
+    Friend WithEvents PAck As System.Windows.Forms.RadioButton
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents HotKeyPanel As System.Windows.Forms.Panel
+    Friend WithEvents b40 As System.Windows.Forms.Button
+    Friend WithEvents b39 As System.Windows.Forms.Button
+    Friend WithEvents b38 As System.Windows.Forms.Button
+    Friend WithEvents b37 As System.Windows.Forms.Button
+    Friend WithEvents b36 As System.Windows.Forms.Button
+    Friend WithEvents b35 As System.Windows.Forms.Button
+    Friend WithEvents b34 As System.Windows.Forms.Button
+    Friend WithEvents b32 As System.Windows.Forms.Button
+    Friend WithEvents b31 As System.Windows.Forms.Button
+    Friend WithEvents b30 As System.Windows.Forms.Button
+End Class

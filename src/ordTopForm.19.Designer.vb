@@ -1,0 +1,55 @@
+Partial Class ordTopForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PEditBut As System.Windows.Forms.Button
+    Friend WithEvents PAddBut As System.Windows.Forms.Button
+    Friend WithEvents salesBut As System.Windows.Forms.Button
+    Friend WithEvents ActLable As System.Windows.Forms.Label
+    Friend WithEvents BarOr As System.Windows.Forms.Panel
+    Friend WithEvents barBr As System.Windows.Forms.Panel
+    Friend WithEvents barGr As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TypeLabel As System.Windows.Forms.Label
+    Friend WithEvents AddressCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents barcodebut As System.Windows.Forms.Button
+    Friend WithEvents contactNumbox As System.Windows.Forms.TextBox
+    Friend WithEvents contactsBut As System.Windows.Forms.Button
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents ScanFindLabel As System.Windows.Forms.Label
+    Friend WithEvents scrollPanel As System.Windows.Forms.Panel
+    Friend WithEvents DnBut As System.Windows.Forms.Button
+    Friend WithEvents PDnBut As System.Windows.Forms.Button
+    Friend WithEvents PUpBut As System.Windows.Forms.Button
+    Friend WithEvents upBut As System.Windows.Forms.Button
+    Friend WithEvents botstklistPanel As System.Windows.Forms.Panel
+    Friend WithEvents emailbox As System.Windows.Forms.Button
+    Friend WithEvents PDABut As System.Windows.Forms.Button
+    Friend WithEvents FileListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents FindwebBut As System.Windows.Forms.Button
+    Friend WithEvents MapBut1 As System.Windows.Forms.Button
+    Friend WithEvents colbut As System.Windows.Forms.Button
+    Friend WithEvents colPanel As System.Windows.Forms.Panel
+    Friend WithEvents colorLable As System.Windows.Forms.Label
+    Friend WithEvents blkbut As System.Windows.Forms.RadioButton
+    Friend WithEvents C8Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C7Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C6Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C5Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C4Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C3Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C2Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents c1Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents C0Ck As System.Windows.Forms.RadioButton
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class ordform
+    Inherits System.Windows.Forms.Form
+
+End Class
