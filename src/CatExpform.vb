@@ -94,9 +94,9 @@ Public Class CatExpform
         listcats.BeginUpdate()
         H = -1
         For I = H + 1 To listcats.Items.Count - 1
-            If Left(Trim(listcats.Items.Item(I).Text) & Space(30), Len(keysfind)) = keysfind Then H = I : J = I : Exit For
+            If Strings.Left(Trim(listcats.Items.Item(I).Text) & Space(30), Len(keysfind)) = keysfind Then H = I : J = I : Exit For
             ' keysfind is upper-cased, so names are compared upper-cased too.
-            If Left(UCase(listcats.Items.Item(I).SubItems.Item(1).Text), Len(keysfind)) = keysfind Then H = I : J = I : Exit For
+            If Strings.Left(UCase(listcats.Items.Item(I).SubItems.Item(1).Text), Len(keysfind)) = keysfind Then H = I : J = I : Exit For
         Next
         ' With no match J stays 0, so the first row is selected.
         listcats.Items.Item(J).Focused = True

@@ -197,7 +197,6 @@ TRYAGAIN:
         IvTopRec0.locktag0 = "0"
         IvTopRec0.doctag0 = "0"
         IvTopRec0.emailIv0 = custrec0.email0 & " "
-        IvTopRec0.spare10 = custrec0.spare20
         IvTopRec0.spare0 = Space(30)
         ' Order lines run from 1 to 80. Each cleared line is also copied to IvListOrig0, so the
         ' new order starts unchanged from its original.
@@ -334,10 +333,10 @@ TRYAGAIN:
         listForm.LoadingLabel.Visible = False
         ' A field whose first character is code 0 counts as unset. The book falls back to
         ' ordprefix0 and then to "A".
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then
             CompSetup0.ordprelist0 = CompSetup0.ordprefix0
         End If
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then
             CompSetup0.ordprelist0 = "A"
             CompSetup0.ordprefix0 = "A"
         End If

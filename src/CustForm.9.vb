@@ -261,10 +261,10 @@ Partial Public Class custForm
                 If custrecnum <> Val(Mid(recentList.Items(0).ToString, 1, 5)) Then
                     ' Entries look like "00042 - name". The five-digit prefix is what
                     ' recentList_SelectedIndexChanged reads back.
-                    recentList.Items.Insert(0, Format(custrecnum, "00000") & " - " & custrec0.name0)
+                    recentList.Items.Insert(0, Strings.Format(custrecnum, "00000") & " - " & custrec0.name0)
                 End If
             Else
-                recentList.Items.Insert(0, Format(custrecnum, "00000") & " - " & custrec0.name0)
+                recentList.Items.Insert(0, Strings.Format(custrecnum, "00000") & " - " & custrec0.name0)
             End If
             ' After one insert there are at most 21 items. Removing index 20 keeps the list at 20.
             If recentList.Items.Count > 20 Then recentList.Items.RemoveAt(20)

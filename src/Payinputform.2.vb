@@ -159,7 +159,7 @@ Partial Public Class Payinputform
             If Val(daybox.Text) = 0 Then
                 daybox.Text = dateday0
             End If
-            If Not Val(daybox.Text) = Day(Now) Then
+            If Not Val(daybox.Text) = DateAndTime.Day(Now) Then
                 daybox.BackColor = System.Drawing.Color.Yellow
             Else : daybox.BackColor = System.Drawing.Color.White
             End If

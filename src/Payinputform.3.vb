@@ -148,11 +148,11 @@ Partial Public Class Payinputform
 
     Private Sub daybox_Leave(sender As Object, e As EventArgs) Handles daybox.Leave
         'This code  makes sure day default correct
-        If Val(daybox.Text) = 0 Then daybox.Text = Format(Day(Now), "#00")
-        If Val(daybox.Text) < 1 Or Val(daybox.Text) > 31 Then daybox.Text = Format(Day(Now), "#00")
+        If Val(daybox.Text) = 0 Then daybox.Text = Format(DateAndTime.Day(Now), "#00")
+        If Val(daybox.Text) < 1 Or Val(daybox.Text) > 31 Then daybox.Text = Format(DateAndTime.Day(Now), "#00")
         daybox.Text = Format(Val(daybox.Text), "#00")
         ' Yellow marks a date that is not today.
-        If Val(daybox.Text) <> Day(Now) Then daybox.BackColor = System.Drawing.Color.Yellow Else daybox.BackColor = System.Drawing.Color.White
+        If Val(daybox.Text) <> DateAndTime.Day(Now) Then daybox.BackColor = System.Drawing.Color.Yellow Else daybox.BackColor = System.Drawing.Color.White
     End Sub
 
     Private Sub MonthBox_Leave(sender As Object, e As EventArgs) Handles MonthBox.Leave

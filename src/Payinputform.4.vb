@@ -219,7 +219,7 @@ loop2b:
 
         ' Each out-of-range date part is replaced by today's part on its own; a day of 31 is not
         ' checked against the month.
-        If Val(daybox.Text) < 1 Or Val(daybox.Text) > 31 Then daybox.Text = Format(Day(Now), "#00")
+        If Val(daybox.Text) < 1 Or Val(daybox.Text) > 31 Then daybox.Text = Format(DateAndTime.Day(Now), "#00")
         If Val(MonthBox.Text) < 1 Or Val(MonthBox.Text) > 12 Then MonthBox.Text = Format(Month(Now), "#00")
         If Val(YearBox.Text) < 1900 Then YearBox.Text = Format(Year(Now), "#0000")
 

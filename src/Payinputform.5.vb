@@ -124,7 +124,7 @@ Partial Public Class Payinputform
             header = "0                 " & "01" & CStr(bank0(banknum).bankcode0 & "   ").Substring(0, 3) & "       " 'bank num
             header = (header & CStr(clearhead & Space(26)).Substring(0, 26) & Format(Val(bank0(banknum).bankuserNo0), "000000") & "PAYMENTS    ")
             ' The date is written as DDMMYY and the line is padded to 120 characters.
-            Me.header = header & Format(Day(Now), "00") & Format(Month(Now), "00") & Year(Now).ToString.Substring(2, 2) & Space(40)
+            Me.header = header & Format(DateAndTime.Day(Now), "00") & Format(Month(Now), "00") & Year(Now).ToString.Substring(2, 2) & Space(40)
 
             records = ""
 
@@ -267,8 +267,8 @@ Partial Public Class Payinputform
     Private Sub invdaybox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles invdaybox.Leave
         ' A blank, zero or out-of-range day falls back to today's day, always written as two
         ' digits.
-        If Val(invdaybox.Text) = 0 Then invdaybox.Text = Format(Day(Now), "#00")
-        If Val(invdaybox.Text) < 1 Or Val(invdaybox.Text) > 31 Then invdaybox.Text = Format(Day(Now), "#00")
+        If Val(invdaybox.Text) = 0 Then invdaybox.Text = Format(DateAndTime.Day(Now), "#00")
+        If Val(invdaybox.Text) < 1 Or Val(invdaybox.Text) > 31 Then invdaybox.Text = Format(DateAndTime.Day(Now), "#00")
         invdaybox.Text = Format(Val(invdaybox.Text), "#00")
     End Sub
 

@@ -28,9 +28,13 @@ Partial Public Class custForm
         CodeLabel.Text = Trim(AllSetup0.OrdCodeName0)
         spareLabel.Text = Trim(AllSetup0.OrdSpareName0)
 
+        ' Refilled on each show with the 50 users, keeping the pick, so item H stays user H + 1.
+        Dim S As Integer = salesCombo.SelectedIndex
+        salesCombo.Items.Clear()
         For I = 1 To 50
             salesCombo.Items.Add(User0(I).userNum0 & " - " & User0(I).username0)
         Next
+        salesCombo.SelectedIndex = S
 
         ' Each of the 20 slots in this computer's recent-supplier file is read once, while the box
         ' holds fewer than two items.

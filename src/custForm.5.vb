@@ -60,10 +60,10 @@ SETPRINTER:
             Dim ddc As New RareFind.DigitalDocumentCreation.Graphics
             Dim pgw As New Printing.PrintGraphicsWrapper(ddc)
             ddc.LicenseKey = "YOUR-LICENSE-KEY"
-            If I = 1 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Word      'DOC
+            If I = 1 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.PDF        'pdf
             If I = 2 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.HTML97    'htm
-            If I = 3 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.JPEG     'jpg
-            If I = 4 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.PDF        'pdf
+            If I = 3 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Word      'DOC
+            If I = 4 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.JPEG     'jpg
             If I = 5 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Excel      'xls
             ddc.SilentMode = False
             ddc.ShowPropertiesDialog = True

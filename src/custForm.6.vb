@@ -297,7 +297,7 @@ RepBeep:
         For I = 1 To custtempendi
             ' Supplier numbers are compared as five zero-padded characters, so typing "42" matches
             ' "00042". Only the last five typed characters count.
-            If Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
+            If Strings.Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
                 custlistnum = I
                 repeat = 0
 

@@ -2,15 +2,18 @@ Partial Public Class custForm
     Inherits System.Windows.Forms.Form
 
     Public Sub finddatasub()
-        Dim m As Integer
-        ' With subfind 0 the find scans the whole supplier list; otherwise it narrows the list
-        ' left by the previous find. m is the last index scanned in either case.
+        Dim m, st As Integer
+        ' With subfind 0 the find scans the whole supplier list from record 2 (record 1 is not a
+        ' supplier); otherwise it narrows the list left by the previous find, which starts at 1.
+        ' m is the last index scanned in either case.
         If subfind = 0 Then
             m = custendi
+            st = 2
             ReDim findaray0(m)
             findaray0 = custaray0
         Else
             m = custtempendi
+            st = 1
             ReDim findaray0(m)
             findaray0 = custtemparay0
         End If
@@ -20,9 +23,9 @@ Partial Public Class custForm
             toplabel.Text = "SELECT SUPPLIER "
             exitbut.Text = "E&xit"
             exitbut.BackColor = Color.Transparent
-            ' The scan starts at index 2, and the filtered list is filled from index 1 up to
-            ' custtempendi, which the buttons read as ListView index + 1.
-            For I = 2 To m
+            ' The filtered list is filled from index 1 up to custtempendi, which the buttons read
+            ' as ListView index + 1.
+            For I = st To m
                 ' A deactivated record is kept unless DeactivateCK is checked. A deActive0 that
                 ' Val reads as 0, blank included, counts as active.
                 If Val(findaray0(I).deActive0) = 0 Or DeactivateCK.Checked = False Then
@@ -39,7 +42,7 @@ Partial Public Class custForm
             toplabel.Text = "FIND MODE"
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.Coral
-            For I = 2 To m
+            For I = st To m
                 If Val(findaray0(I).deActive0) = 0 Or DeactivateCK.Checked = False Then
                     ' FindLett holds the allowed first letters; the name's first character is
                     ' upper-cased before it is looked up there.
@@ -60,7 +63,7 @@ Partial Public Class custForm
             toplabel.Text = "FIND MODE"
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.OrangeRed
-            For I = 2 To m
+            For I = st To m
                 If Val(findaray0(I).deActive0) = 0 Or DeactivateCK.Checked = False Then
                     If Trim(findaray0(I).name0) <> "" And findaray0(I).employTag0 <> "E" Then
                         If InStr(UCase(GetDataStringf(I)), FindText) > 0 Then    'runs a function to check what to compare
@@ -77,7 +80,7 @@ Partial Public Class custForm
             toplabel.Text = "FIND MODE"
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.OrangeRed
-            For I = 2 To m
+            For I = st To m
                 If Val(findaray0(I).deActive0) = 0 Or DeactivateCK.Checked = False Then
                     If InStr(FindLett, UCase(Mid(findaray0(I).name0, 1, 1))) > 0 And findaray0(I).employTag0 <> "E" Then
                         custtempendi = custtempendi + 1
@@ -94,7 +97,7 @@ Partial Public Class custForm
             custtempendi = 0
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.OrangeRed
-            For I = 2 To m
+            For I = st To m
                 If Val(findaray0(I).deActive0) = 0 Or DeactivateCK.Checked = False Then
                     If Trim(findaray0(I).name0) <> "" And findaray0(I).employTag0 <> "E" And Trim(findaray0(I).pointYN0) = "1" Then
                         custtempendi = custtempendi + 1
@@ -439,8 +442,8 @@ Partial Public Class custForm
         listForm.LoadingLabel.Visible = False
         ' The list book prefix falls back to the order prefix when blank or starting with a null
         ' character, and to "A" for both when that is blank too.
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = CompSetup0.ordprefix0
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = "A" : CompSetup0.ordprefix0 = "A"
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = CompSetup0.ordprefix0
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = "A" : CompSetup0.ordprefix0 = "A"
         listForm.bookBox.Text = CompSetup0.ordprelist0
 
         listForm.BookAllCk.Checked = False

@@ -81,14 +81,14 @@ Partial Public Class custInputForm
         ' The state must end the city text, matched case-insensitively on its last 2 or 3
         ' characters after dotclean and Trim.
         Rub = Trim(dotclean(citybox1.Text))
-        If UCase(Right(Rub, 2)) <> "WA" Then
-            If UCase(Right(Rub, 2)) <> "SA" Then
-                If UCase(Right(Rub, 2)) <> "NT" Then
-                    If UCase(Right(Rub, 3)) <> "ACT" Then
-                        If UCase(Right(Rub, 3)) <> "QLD" Then
-                            If UCase(Right(Rub, 3)) <> "NSW" Then
-                                If UCase(Right(Rub, 3)) <> "TAS" Then
-                                    If UCase(Right(Rub, 3)) <> "VIC" Then
+        If UCase(Strings.Right(Rub, 2)) <> "WA" Then
+            If UCase(Strings.Right(Rub, 2)) <> "SA" Then
+                If UCase(Strings.Right(Rub, 2)) <> "NT" Then
+                    If UCase(Strings.Right(Rub, 3)) <> "ACT" Then
+                        If UCase(Strings.Right(Rub, 3)) <> "QLD" Then
+                            If UCase(Strings.Right(Rub, 3)) <> "NSW" Then
+                                If UCase(Strings.Right(Rub, 3)) <> "TAS" Then
+                                    If UCase(Strings.Right(Rub, 3)) <> "VIC" Then
                                         MsgBox("No State was entered at the end of the City Text box" & vbCr & "enter [NSW VIC QLD NT WA SA ACT TAS]", vbCritical)
                                         Ok = 0
                                         Return

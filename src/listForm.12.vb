@@ -341,8 +341,8 @@ Partial Public Class listForm
     Private Sub EnteredBkCk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnteredBkCk.Click
         ' Asc catches a field whose first character is a null; the list falls back to the current
         ' prefix, then to "A".
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = CompSetup0.ordprefix0
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then CompSetup0.ordprelist0 = CompSetup0.ordprefix0
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then
             CompSetup0.ordprelist0 = "A"
             CompSetup0.ordprefix0 = "A"
         End If
@@ -615,6 +615,8 @@ Partial Public Class listForm
 
     Public Sub npaidBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles npaidBut.Click
         InvNumber = 0
+        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
+        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -628,6 +630,8 @@ Partial Public Class listForm
 
     Private Sub paidBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paidBut.Click
         InvNumber = 0
+        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
+        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -640,6 +644,8 @@ Partial Public Class listForm
 
     Public Sub AllBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllBut.Click
         InvNumber = 0
+        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
+        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -649,6 +655,8 @@ Partial Public Class listForm
 
     Private Sub PABut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PABut.Click
         InvNumber = 0
+        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
+        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         PandACk_Click(Nothing, Nothing)
         PayAllCk_Click(Nothing, Nothing)

@@ -416,7 +416,7 @@ Start_to_send:
                 .attachLHeadFile = True
                 .SendOutlookEmail(Trim(EmailForm.Message) & "<BR>", EmailForm.HTMLMessage, EmailForm.To, _
         EmailForm.Subject, .Attachments)
-
+                If .DialogResult = DialogResult.OK Then eSentOkTag = 1 Else eSentOkTag = 0
             End If
         End With
         ' Attachments are cleared so the next order starts with none.

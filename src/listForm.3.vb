@@ -5,12 +5,15 @@ Partial Public Class listForm
         ' Nothing runs when the form is hidden, only when it is shown.
         If Me.Visible = False Then Exit Sub
     
+        ' Users 1 through 50 are listed afresh on every showing, keeping the pick.
+        Dim S As Integer = salesCombo.SelectedIndex
+        salesCombo.Items.Clear()
         I = 1
         Do While I <= 50
-            ' Users 1 through 50 are added on every showing.
             salesCombo.Items.Add(User0(I).userNum0 + " - " + User0(I).username0)
             I = I + 1
         Loop
+        salesCombo.SelectedIndex = S
 
         listPanel.Enabled = True
         totalPanel.Visible = True
@@ -56,10 +59,10 @@ Partial Public Class listForm
 
         ' A list prefix that is blank or starts with a null character falls back to the order
         ' prefix. If that is also empty, both become "A".
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then
             CompSetup0.ordprelist0 = CompSetup0.ordprefix0
         End If
-        If Trim(CompSetup0.ordprelist0) = "" Or Asc(CompSetup0.ordprelist0) = 0 Then
+        If Trim(CompSetup0.ordprelist0) = "" OrElse Asc(CompSetup0.ordprelist0) = 0 Then
             CompSetup0.ordprelist0 = "A"
             CompSetup0.ordprefix0 = "A"
         End If

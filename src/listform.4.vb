@@ -202,7 +202,7 @@ retry:
         End If
         ' Clearing the key stops the ListView's own first-letter search from moving the selection
         ' after this one.
-        e.KeyChar = Chr$(0)
+        e.KeyChar = Chr(0)
         ' IvAray0 is 1-based while list rows are 0-based. This assumes the rows follow IvAray0
         ' order.
         listallindex = listallnum - 1
@@ -362,10 +362,10 @@ start2:
             Dim ddc As New RareFind.DigitalDocumentCreation.Graphics()
             Dim ddcgraphics As New PrintGraphicsWrapper(ddc)
             ddc.LicenseKey = "YOUR-LICENSE-KEY"
-            If I = 1 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Document
+            If I = 1 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.PDF
             If I = 2 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.HTML
-            If I = 3 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Image
-            If I = 4 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.PDF
+            If I = 3 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Document
+            If I = 4 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Image
             If I = 5 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Excel
             ddc.SilentMode = False
             ddc.ShowPropertiesDialog = True

@@ -666,6 +666,14 @@ Module ordModule
         <VBFixedString(50)> Dim userEmail0 As String
         <VBFixedString(4)> Dim userpin0 As String
     End Structure
+    ''' <summary>
+    ''' One record per program of the suite (Orders is 4) in pup.fil: the trial's serial prefix and
+    ''' the day this program first ran as a trial. The widths add to 13 bytes, the value of pupln.
+    ''' </summary>
+    Structure pupfile
+        <VBFixedString(3)> Dim serial0 As String
+        <VBFixedString(10)> Dim startDate0 As String
+    End Structure
     Structure Utilfil
         <VBFixedString(1)> Dim EmgNum0 As String
         <VBFixedString(15)> Dim serialNum0 As String
@@ -1269,7 +1277,7 @@ Module ordModule
         ' Right("0" + ..., 2) pads to two digits, so month 7 becomes "07". todayDate0 ends up as
         ' "MM-YYYY".
         todayDate0 = Right("0" + LTrim(Str(Month(Now))), 2) + "-" + Mid(Str(Year(Now)), 2, 4)
-        dateday0 = Right("0" + LTrim(Str(Day(Now))), 2)
+        dateday0 = Right("0" + LTrim(Str(DateAndTime.Day(Now))), 2)
         datemonth0 = Right("0" + LTrim(Str(Month(Now))), 2)
         datedash0 = "-"
         dateyear0 = Mid(Str(Year(Now)), 2, 4)
@@ -1737,6 +1745,8 @@ L0:
     Public CompSetup0 As CompSetup
     Public priceSetup0 As PriceSetup
     Public Utilfile0 As Utilfil
+    Public pupfile0 As pupfile
+    Public pupln As Integer = 13
     Public pinSetup0 As pinSetup
     Public PartBuild0() As PartBuild
     Public buildendi As Integer

@@ -424,6 +424,12 @@ Done:   If Trim(ivlist0(H).partnum0.PadRight(15) + ivlist0(H).partname0.PadRight
         ' Reached only when no check was cancelled.
         MessageBox.Show("**** SPELL CHECKING FINISHED. ****", "Spelling", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     End Sub
+    Private Sub noteexitBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles noteexitBut.Click
+        ' Only hides the notes panel. Nothing on this form loads the supplier's notes record
+        ' (notes0, SNameNote.bw1) into NotesBox, so saving the box here could overwrite the
+        ' supplier's notes with text that was never loaded from them.
+        Notepanel.Visible = False
+    End Sub
     Private Sub NotesBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesBox.Enter
         ' Checking as you type is attached each time the box is entered.
         Me.C1Spell1.CheckTyping(Me.NotesBox)

@@ -413,6 +413,13 @@ Partial Public Class ordTopForm
         Qtybox(80) = TextBox320
         recvbox(80) = TextBox400
         For I = 1 To 80
+            ' Windows scrolls invBotPanel to the line box that takes focus; Mono does not, so each
+            ' box scrolls itself into view on Enter (for the arrow, Enter and page keys).
+            AddHandler partbox(I).Enter, AddressOf lineBox_Enter
+            AddHandler costbox(I).Enter, AddressOf lineBox_Enter
+            AddHandler taxbox(I).Enter, AddressOf lineBox_Enter
+            AddHandler Qtybox(I).Enter, AddressOf lineBox_Enter
+            AddHandler recvbox(I).Enter, AddressOf lineBox_Enter
         Next I
         ' Slots 1 to 40 hold the b buttons and slots 41 to 44 hold the m buttons. The caption loop
         ' below depends on this split.
@@ -538,6 +545,9 @@ Partial Public Class ordTopForm
         Next
         ' Makes sales months 0 to 12 addressable, which is 13 elements.
         ReDim salefileRec0.salesmonth0(12)
+    End Sub
+    Private Sub lineBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        invBotPanel.ScrollControlIntoView(CType(sender, Control))
     End Sub
     ''' <summary>
     ''' Runs on every show and hide. The work below only happens when the form becomes visible, so

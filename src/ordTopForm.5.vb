@@ -5,7 +5,6 @@ Imports VB = Microsoft.VisualBasic
 Imports EaseWinControl.RareFind
 Imports System.Threading
 Imports System.Drawing.Printing
-Imports Interop.Outlook
 
 
 Partial Public Class ordTopForm
@@ -16,7 +15,7 @@ Partial Public Class ordTopForm
         ' doneok becomes 1 only when the part is placed and a free line follows it. Every early
         ' exit leaves it 0.
         doneok = 0
-        If Qty > 999999 Or Qty = 0 Then MsgBox("Quantity to big! or = 0 " & Qty.ToString & vbCr & part0(partrecnum).partnum0 & " " & part0(partrecnum).partname0, MsgBoxStyle.Critical, "QUANTITY ERROR")
+        If Qty > 999999 Or Qty = 0 Then MsgBox("Quantity to big! or = 0 " & Qty.ToString & vbCr & part0(partrecnum).partnum0 & " " & part0(partrecnum).partname0, MsgBoxStyle.Critical, "QUANTITY ERROR") : Exit Sub
         partrecnum = 0
         Dim iz As Integer
         For iz = 1 To partarayENDI

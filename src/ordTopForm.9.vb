@@ -1,9 +1,6 @@
 Partial Public Class ordTopForm
     Inherits System.Windows.Forms.Form
 
-    Private partbox() As TextBox, costbox() As TextBox, taxbox() As TextBox,
-    Qtybox() As TextBox, recvbox() As TextBox
-
     Private Sub InvReTotal()
         ' Every total is rebuilt from all 80 rows on each call, so all of them must start at zero.
         subtot = 0 : subtax = 0 : totsell = 0 : totcost = 0 : totTax = 0 : totlabour = 0 : labourcost = 0 : totparts = 0 : Partscost = 0 : PointsTot = 0

@@ -20,6 +20,15 @@ Partial Public Class ordTopForm
     Dim InvMode As Integer = 0
     Dim wt As Integer = 1024
     Dim Ht As Integer = 738
+    ''' <summary>
+    ''' Working-area height of the screen and the centred top of the form, set in the Load handler.
+    ''' </summary>
+    Dim Hgt As Integer
+    Dim topp As Integer
+    ''' <summary>
+    ''' Font chosen on the order list form, applied to the 80 part boxes each time the form is shown.
+    ''' </summary>
+    Dim ordfont As Font
 
     Public Sub New()
         InitializeComponent()

@@ -287,6 +287,7 @@ Partial Public Class ordform
         CodeOpt.Text = "&3 Find in " & AllSetup0.OrdCodeName0
 
         ' Fills the salesperson list from user slots 1 to 50 as "number - name".
+        salesCombo.Items.Clear()
         For I = 1 To 50
             salesCombo.Items.Add(User0(I).userNum0 & " - " & User0(I).username0)
         Next

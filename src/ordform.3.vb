@@ -487,7 +487,7 @@ DelLastInvlabel1:
             monBox.Visible = True : YearBox.Visible = True
             ' An out-of-range month falls back to the current month and is padded to two digits,
             ' so "3" becomes "03".
-            If Val(monBox.Text) < 1 Or Val(monBox.Text) > 31 Then monBox.Text = datemonth0
+            If Val(monBox.Text) < 1 Or Val(monBox.Text) > 12 Then monBox.Text = datemonth0
             ' Years below 1900 are treated as unset and replaced with the current year.
             If Val(YearBox.Text) < 1900 Then YearBox.Text = dateyear0
             monBox.Text = Format(Val(monBox.Text), "00")
@@ -502,7 +502,7 @@ DelLastInvlabel1:
         End If
     End Sub
     Private Sub monBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles monBox.Leave
-        If Val(monBox.Text) < 1 Or Val(monBox.Text) > 31 Then monBox.Text = datemonth0
+        If Val(monBox.Text) < 1 Or Val(monBox.Text) > 12 Then monBox.Text = datemonth0
         monBox.Text = Format(Val(monBox.Text), "00")
     End Sub
     Private Sub YearBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles YearBox.Leave

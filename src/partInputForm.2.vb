@@ -5,7 +5,7 @@ Imports RareFind.DigitalDocumentCreation
 Partial Public Class partInputForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub partinputform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub partinputform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = CurDir() & "\ Orders - " & bizName
 
         mainpanel.Dock = DockStyle.Fill
@@ -13,7 +13,7 @@ Partial Public Class partInputForm
         savenote.Top = 139
         savenote.Left = 191
     End Sub
-    Private Sub partinputform_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub partinputform_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' VisibleChanged also fires when the form is hidden. Only a show should reload the fields
         ' from partrec0.
         If Me.Visible = False Then Exit Sub

@@ -11,7 +11,7 @@ Partial Module rwmod
         Dim num As Integer = 0
         On Error GoTo RETRY
 
-        FileOpen(1, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, Len:=ln)
+        FileOpen(1, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, RecordLength:=ln)
         ' The record count is rounded to a whole number, so 2500 bytes with ln 500 gives 5.
         endi = Format(LOF(1) / ln, "0")
         If typ = 0 Then
@@ -190,7 +190,7 @@ lerror:
 
         On Error GoTo RETRY
         Dim tempPart As Partrec
-        FileOpen(1, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, Len:=ln)
+        FileOpen(1, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, RecordLength:=ln)
         endi = Format(LOF(1) / ln, "0")
         rcnum = 0
         For i = 1 To endi
@@ -265,7 +265,7 @@ RETRY:
 
         ' The locked open only counts the records. Reading is done with a shared stream so other
         ' users are not blocked.
-        FileOpen(2, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, Len:=ln)
+        FileOpen(2, NetPath & openname, OpenMode.Random, , OpenShare.LockReadWrite, RecordLength:=ln)
         endi = Format(LOF(2) / ln, "0")
         If endi = 0 Then
             FileClose(2)

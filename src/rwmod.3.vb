@@ -31,7 +31,7 @@ Partial Module rwmod
 
         On Error GoTo fileErr
         Dim FILE_NAME1 As String = Trim(invLinedata0.FileName0) + ".Pbr" 'parts
-        loadone(FILE_NAME1, 0, CInt(Val(invLinedata0.recordNum0)), 8)
+        loadone(FILE_NAME1, 0, CInt(Val(invLinedata0.recordNum0)), 8, partln)
         If UCase(Trim(CHECKPart0.partnum0)) <> UCase(Trim(invLinedata0.partnum0)) Then
             ' The catalog number also matches when it starts with the line's part number; the
             ' padding keeps a shorter catalog number comparable at that length.
@@ -39,7 +39,7 @@ Partial Module rwmod
                 ' Only unlinked parts are searched for elsewhere in the file; a linked part goes
                 ' on with the record at recordNum.
                 If Val(invLinedata0.linkQty0) = 0 Then
-                    findpartinFile(invLinedata0, FILE_NAME1, partFound)
+                    findpartinFile(invLinedata0, FILE_NAME1, partFound, partln)
                     If partFound = 0 Then
                         MsgBox(UCase(Trim(invLinedata0.partnum0)) + vbCr + " Part Number has been changed in stock to " + vbCr + UCase(Trim(CHECKPart0.partnum0)) + vbCr + "Stock was not updated", MsgBoxStyle.Critical, "Stock changed")
                         ' A blank file name makes later calls for this line exit at the first
@@ -204,7 +204,7 @@ nochange:
         End If
         ' The changed record is saved back to the record number it was loaded from.
         partrec0 = CHECKPart0
-        saveone(FILE_NAME1, 0, CInt(Val(invLinedata0.recordNum0)), 1)
+        saveone(FILE_NAME1, 0, CInt(Val(invLinedata0.recordNum0)), 1, partln)
         If partShowtag = 1 Then
             partShowtag = 0
             If Not Val(Trim(pinSetup0.pinChangeSk0)) = 0 Then
@@ -217,7 +217,7 @@ nochange:
             partrecnum = CInt(Val(invLinedata0.recordNum0))
             FILENAME = Trim(invLinedata0.FileName0)
             ' Reloaded after saving so the form shows the adjusted values.
-            loadone(FILENAME + ".Pbr", partarayENDI, partrecnum, 1)
+            loadone(FILENAME + ".Pbr", partarayENDI, partrecnum, 1, partln)
             partnew = 0
             setToQut = 0
             partInputForm.PartBox.Enabled = False

@@ -301,7 +301,7 @@ L0:
             If Mid(linedat, 7, 1) = "P" And OrdInc = 0 Then Continue For
             If Mid(linedat, 7, 1) = "N" And OrdInc = 0 Then Continue For
             If staff > 0 Then
-                If staff <> CInt(Val(Mid(linedat, 474, 2))) Then Continue For
+                If staff <> CInt(Val(Mid(linedat, 514, 2))) Then Continue For
             End If
             linefind = ""
             If Trim(findtext) <> "" And typefind > 0 Then
@@ -314,18 +314,21 @@ L0:
             End If
 
             B = Mid(linedat, 7, 1)
-            totsell = CDec(Val(Mid(linedat, 449, 11)))
-            PartPaid = CDec(Val(Mid(linedat, 460, 10)))
+            ' Returns (R) and credits (C) come off the totals, as the order list counts them.
+            Dim sign As Integer = 1
+            If B = "R" Or B = "C" Then sign = -1
+            totsell = sign * CDec(Val(Mid(linedat, 449, 11)))
+            PartPaid = sign * CDec(Val(Mid(linedat, 460, 10)))
             ' These totals only add and are never reset here, so the caller must zero them before
             ' a run.
-            totlabour = totlabour + CDec(Val(Mid(linedat, 470, 10)))
-            totTax = totTax + CDec(Val(Mid(linedat, 480, 10)))
-            ProfitXTaxTot = ProfitXTaxTot + CDec(Val(Mid(linedat, 490, 10)))
+            totlabour = totlabour + sign * CDec(Val(Mid(linedat, 470, 10)))
+            totTax = totTax + sign * CDec(Val(Mid(linedat, 480, 10)))
+            ProfitXTaxTot = ProfitXTaxTot + sign * CDec(Val(Mid(linedat, 490, 10)))
             listtot = listtot + totsell
             If B = "P" Or B = "C" Then listpaid = listpaid + totsell
-            ' N and R records count only the part paid, and the rest goes to listNPaid. Sale 100
-            ' with 30 paid adds 30 and 70.
-            If B = "N" Or B = "R" Then listpaid = listpaid + PartPaid : listNPaid = (listNPaid + totsell) - PartPaid
+            ' N, D and R records count only the part paid, and the rest goes to listNPaid. Sale
+            ' 100 with 30 paid adds 30 and 70.
+            If B = "N" Or B = "D" Or B = "R" Then listpaid = listpaid + PartPaid : listNPaid = (listNPaid + totsell) - PartPaid
         Next i
         reader = Nothing
         If Not IsNothing(fread) Then fread.Close()

@@ -213,7 +213,7 @@ prefindok:
 			IvAray0(ivcount).spare20 = Mid(dat, 601, 10)
 			IvAray0(ivcount).spare0 = Mid(dat, 611, 30)
 			
-			' R and C reverse the totals. C comes off sublistpaid, R off the paid and unpaid sums.
+			' R and C reverse the totals. C comes off listpaid, R off the paid and unpaid sums.
 			' Q is left out. P counts in full as paid. Other statuses split, e.g. total 100 with
 			' 40 part-paid adds 40 paid and 60 unpaid.
 			If IvAray0(ivcount).Stat0 = "R" Or IvAray0(ivcount).Stat0 = "C" Then
@@ -222,7 +222,7 @@ prefindok:
 				
 				
 				If IvAray0(ivcount).Stat0 = "C" Then
-					sublistpaid = sublistpaid - CDec(Val(IvAray0(ivcount).invTotal0))
+					listpaid = listpaid - CDec(Val(IvAray0(ivcount).invTotal0))
 				Else
 					listpaid = listpaid - CDec(Val(IvAray0(ivcount).PartPaid0))
 					listNPaid = listNPaid - CDec(Val(IvAray0(ivcount).invTotal0) - Val(IvAray0(ivcount).PartPaid0))

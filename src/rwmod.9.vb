@@ -7,6 +7,7 @@ Partial Module rwmod
         On Error GoTo errorp 'prevents program from aborting with IO save error 
 
         ReDim data(5000, fields)
+        dataendi = 0
 
         Dim retrys As Integer = 0
         Dim finfo As New System.IO.FileInfo(openname)

@@ -175,6 +175,7 @@ On Error GoTo there
 
         If typ = 13 Then FileGet(1, contactaray0.cLine0, rcnum)
         If typ = 14 Then FileGet(1, custbank0, rcnum)
+        If typ = 16 Then FileGet(1, docmanform.Docrec0, rcnum)
         If typ = 20 Then FileGet(1, IvTopRec0, rcnum)
 
         If typ = 21 Then FileGet(1, IvBot10.line0, rcnum)

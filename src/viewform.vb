@@ -133,11 +133,11 @@ Public Class viewform
         mgraph = New RareFind.DigitalDocumentCreation.Graphics
         mWrapper = New PrintGraphicsWrapper(mgraph)
         mgraph.LicenseKey = "YOUR-LICENSE-KEY"
-        If I = 1 Then mgraph.SelectedFormat = DocumentFormats.Word
+        If I = 1 Then mgraph.SelectedFormat = DocumentFormats.PDF
         If I = 2 Then mgraph.SelectedFormat = DocumentFormats.HTML
-        If I = 3 Then mgraph.SelectedFormat = DocumentFormats.Excel
-        If I = 4 Then mgraph.SelectedFormat = DocumentFormats.PDF
-        If I = 5 Then mgraph.SelectedFormat = DocumentFormats.Image
+        If I = 3 Then mgraph.SelectedFormat = DocumentFormats.Word
+        If I = 4 Then mgraph.SelectedFormat = DocumentFormats.Image
+        If I = 5 Then mgraph.SelectedFormat = DocumentFormats.Excel
         mgraph.SilentMode = False
         mgraph.ShowPropertiesDialog = True
         ' From here to the end of the sub, errors are skipped. A Kill on an already empty folder
@@ -188,8 +188,8 @@ Public Class viewform
         PointsTotal = 0
         TaxTotal = 0
         ivlin = 0
-        ' Export scales the alignment offsets by 3.935 while printing uses 3.78. An offset of 10
-        ' gives 39.35 here and 37.8 on paper.
+        ' The alignment offsets are set in millimetres: x 3.935 gives hundredths of an inch, so an
+        ' offset of 10 gives 39.35.
         alinex = Val(CompSetup0.LEFTaline0) * 3.935
         aliney = Val(CompSetup0.TOPaline0) * 3.935
         mgraph.BeginDoc()
@@ -224,8 +224,10 @@ Public Class viewform
     ''' </summary>
     Private Sub PrintReportBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printreportbut.Click
         Dim L As Integer
-        alinex = Val(CompSetup0.LEFTaline0) * 3.78
-        aliney = Val(CompSetup0.TOPaline0) * 3.78
+        alinex = Val(CompSetup0.LEFTaline0) * 3.935
+        aliney = Val(CompSetup0.TOPaline0) * 3.935
+        ' The sales graph prints in colour, or in black with hatched bars on a printer without colour.
+        If Not PrintPreviewControl1.Document.PrinterSettings.SupportsColor Then grafstyle = 1
         If doctype < 4 Or doctype > 9 Then
             For L = 1 To copys
                 J = 0
@@ -248,6 +250,7 @@ Public Class viewform
             Gtot = 0
             PrintPreviewControl1.Document.Print()
         End If
+        grafstyle = 0
         My.Application.DoEvents()
         Activate()
 

@@ -1,0 +1,72 @@
+' Shared test helpers: a working folder of its own for each test, and an answerer for the
+' modal dialogs (MsgBox, ShowDialog) that a test's own call opens.
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestHelpers
+
+    ' Makes a new empty folder, makes it the current folder (the program's data folder is
+    ' CurDir) and returns it.
+    Public Function NewWorkFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ordtest-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        Return dir
+    End Function
+
+    ' Lets queued window messages (Load, Shown, timers) run for a while.
+    Public Sub Pump(Optional ByVal ms As Integer = 200)
+        Dim stopAt As Date = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < stopAt
+    End Sub
+
+End Module
+
+' Answers modal dialogs while it lives: a message box gets the next button of the queue (else
+' OK / Yes); any other modal form is handed to OnForm, which must close it. Texts holds what
+' each message box said.
+Public Class Answerer
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Public OnForm As Action(Of Form)
+    Private ReadOnly answers As New Queue(Of String)
+    Private WithEvents tick As New Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray buttons() As String)
+        For Each b In buttons
+            answers.Enqueue(b)
+        Next
+        tick.Start()
+    End Sub
+
+    Private Sub tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tick.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Not f.Modal Then Continue For
+            Dim textField As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If textField Is Nothing Then
+                If OnForm IsNot Nothing Then OnForm(f)
+                Continue For
+            End If
+            Texts.Add(CStr(textField.GetValue(f)))
+            Dim wanted As String = If(answers.Count > 0, answers.Dequeue(), "")
+            Dim buttons = f.Controls.OfType(Of Button)().ToList()
+            Dim pick = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = wanted)
+            If pick Is Nothing Then pick = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK")
+            If pick Is Nothing Then pick = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+            If pick Is Nothing Then pick = buttons.First()
+            pick.PerformClick()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tick.Stop()
+        tick.Dispose()
+    End Sub
+
+End Class
