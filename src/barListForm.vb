@@ -66,10 +66,10 @@ Public Class barListForm
         barList.VirtualListSize = barENDI
         If barENDI > 1 Then rwmod.ArraySort(bartemp0, sort, 1, barENDI)
 
-        ' Selects the row whose part number equals partrecnum; with no match listnum ends as 1,
+        ' Selects the row whose record number equals partrecnum; with no match listnum ends as 1,
         ' the first row.
         For I = 1 To barENDI
-            If partrecnum = Val(bartemp0(I).partnum0) Then
+            If partrecnum = Val(bartemp0(I).recordNum0) Then
                 listnum = I
                 Exit For
             Else

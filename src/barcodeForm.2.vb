@@ -28,7 +28,7 @@ Partial Public Class barcodeForm
         ' a stored value a control rejects leaves that control unchanged.
         On Error Resume Next
         Dim sfile As String = "StkSetup" & computer & ".fil"
-        loadone(sfile, 0, 1, Len(priceSetup0), compsetupln)
+        loadone(sfile, 0, 1, 27, priceSetupln)
         ' Set even if the read failed, so later showings never read the file again.
         settingsLoaded = 1
         ' Val of blank or non-numeric text is 0, which selects the first symbology.

@@ -49,7 +49,7 @@ Partial Public Class barcodeForm
         End If
 
 
-        DescripionLabel.Width = 3.935 * (Val(WidthBox.Text) - Val(leftMarginBox.Text) - Val(leftMarginBox.Text))
+        DescripionLabel.Width = 3.935 * (Val(WidthBox.Text) - Val(leftMarginBox.Text) - Val(RightMarginBox.Text))
         DescripionLabel.Height = Val(DescriptionCombo.Text) * 3
         If Val(barHeightBox.Text) < 2 Or Val(barHeightBox.Text) > 15 Then barHeightBox.Text = "8"
         ' For example, a height of 8 gives CInt(8 * 3.935 * 13) = 409.
@@ -240,7 +240,8 @@ Partial Public Class barcodeForm
     ''' inside setsetings write back to these same controls and so call it again; each reset value
     ''' must pass its own check, or the calls never settle.
     ''' </summary>
-    Private Sub BarWidthBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BNameUpDown.ValueChanged, barcodeUpDown.ValueChanged, PriceUpDown.ValueChanged, DescriptionUpDown.ValueChanged, catlogCk.CheckedChanged, bnoteCk.CheckedChanged, bNameCk.CheckedChanged, PriceCk.CheckedChanged, DescripCk.CheckedChanged, priceRightJustCk.CheckedChanged, extaxCk.CheckedChanged, addchecksumCk.CheckedChanged, LeftpageBox.Leave, pagealineBox.Leave, leftMarginBox.Leave, RightMarginBox.Leave, pagelenBox.Leave, VgapBox.Leave, WidthBox.Leave, NumColumnsBox.Leave, noteFontcombo.Leave, noteFontcombo.SelectedIndexChanged, barHeightBox.Leave, NoteUpDown.ValueChanged, bNameCombo.Leave, bNameCombo.SelectedIndexChanged, PriceCombo.Leave, PriceCombo.SelectedIndexChanged, DescriptionCombo.Leave, DescriptionCombo.SelectedIndexChanged, BarWidthBox.Leave, BarWidthBox.TextChanged
+    Private Sub BarWidthBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BNameUpDown.ValueChanged, barcodeUpDown.ValueChanged, PriceUpDown.ValueChanged, DescriptionUpDown.ValueChanged, catlogCk.CheckedChanged, bnoteCk.CheckedChanged, bNameCk.CheckedChanged, PriceCk.CheckedChanged, DescripCk.CheckedChanged, priceRightJustCk.CheckedChanged, extaxCk.CheckedChanged, addchecksumCk.CheckedChanged, LeftpageBox.Leave, pagealineBox.Leave, leftMarginBox.Leave, RightMarginBox.Leave, pagelenBox.Leave, VgapBox.Leave, WidthBox.Leave, NumColumnsBox.Leave, noteFontcombo.Leave, noteFontcombo.SelectedIndexChanged, barHeightBox.Leave, NoteUpDown.ValueChanged, bNameCombo.Leave, bNameCombo.SelectedIndexChanged, PriceCombo.Leave, PriceCombo.SelectedIndexChanged, DescriptionCombo.Leave, DescriptionCombo.SelectedIndexChanged, BarWidthBox.Leave, BarWidthBox.TextChanged, _
+    binCk.CheckedChanged, noteBox.Leave, noteBox.TextChanged, BNameUpDown.Leave, DescripCk.Leave, DescriptionUpDown.Leave, NoteUpDown.Leave, PriceCk.Leave, PriceUpDown.Leave, addchecksumCk.Leave, bNameCk.Leave, barcodeUpDown.Leave, bnoteCk.Leave, catlogCk.Leave, extaxCk.Leave, priceRightJustCk.Leave, showboxCk.Leave
         setsetings()
     End Sub
 
@@ -311,7 +312,8 @@ Partial Public Class barcodeForm
         loadfile()
     End Sub
 
-    Private Sub newexitbut_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Symbology.MouseEnter, ComboBox_Symbology.Enter, LeftpageBox.MouseEnter, LeftpageBox.Enter, pagealineBox.MouseEnter, pagealineBox.Enter, NumColumnsBox.MouseEnter, NumColumnsBox.Enter, BarWidthBox.MouseEnter, BarWidthBox.Enter, VgapBox.MouseEnter, VgapBox.Enter, amountBox.MouseEnter, StartRowBox.MouseEnter, StartRowBox.Enter, newexitbut.Enter, newexitbut.MouseEnter, AddToPrintBut.MouseEnter, AddToPrintBut.Enter, PrintBut.MouseEnter, PrintBut.Enter, stickerPanel.MouseEnter, PriceCk.MouseEnter, DescripCk.MouseEnter, bNameCk.MouseEnter, WidthBox.MouseEnter, WidthBox.Enter, SaveBut.Enter, SaveBut.MouseEnter, barHeightBox.MouseEnter, barHeightBox.Enter, BNameUpDown.Move, PriceUpDown.Move, DescriptionUpDown.Move, bNameCombo.MouseEnter, bNameCombo.Enter, PriceCombo.MouseEnter, PriceCombo.Enter, DescriptionCombo.MouseEnter, DescriptionCombo.Enter, barcodeUpDown.Move, priceRightJustCk.MouseEnter, helpBut.MouseEnter, helpBut.Enter, tmaxbut.MouseEnter, tmaxbut.Enter, texitbut.MouseEnter, texitbut.Enter, Tminbut.MouseEnter, Tminbut.Enter, addchecksumCk.MouseEnter, loadlastsaveBut.MouseEnter, loadlastsaveBut.Enter, seqPartNumBox.MouseEnter, seqPartNumBox.Enter, SeqDescripBox.MouseEnter, SeqPriceBox.MouseEnter, SeqPriceBox.Enter, seqcountbox.MouseEnter, addseqBut.MouseEnter, addseqBut.Enter, clearBut.MouseEnter, clearBut.Enter, showboxCk.MouseEnter, leftMarginBox.MouseEnter, leftMarginBox.Enter, RightMarginBox.MouseEnter, RightMarginBox.Enter, pendingLabel.MouseEnter, pagelenBox.MouseEnter, pagelenBox.Enter, extaxCk.MouseEnter, noteBox.MouseEnter, noteBox.Enter, NoteUpDown.Move, noteFontcombo.MouseEnter, noteFontcombo.Enter, bnoteCk.MouseEnter, catlogCk.MouseEnter
+    Private Sub newexitbut_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Symbology.MouseEnter, ComboBox_Symbology.Enter, LeftpageBox.MouseEnter, LeftpageBox.Enter, pagealineBox.MouseEnter, pagealineBox.Enter, NumColumnsBox.MouseEnter, NumColumnsBox.Enter, BarWidthBox.MouseEnter, BarWidthBox.Enter, VgapBox.MouseEnter, VgapBox.Enter, amountBox.MouseEnter, StartRowBox.MouseEnter, StartRowBox.Enter, newexitbut.Enter, newexitbut.MouseEnter, AddToPrintBut.MouseEnter, AddToPrintBut.Enter, PrintBut.MouseEnter, PrintBut.Enter, stickerPanel.MouseEnter, PriceCk.MouseEnter, DescripCk.MouseEnter, bNameCk.MouseEnter, WidthBox.MouseEnter, WidthBox.Enter, SaveBut.Enter, SaveBut.MouseEnter, barHeightBox.MouseEnter, barHeightBox.Enter, BNameUpDown.Move, PriceUpDown.Move, DescriptionUpDown.Move, bNameCombo.MouseEnter, bNameCombo.Enter, PriceCombo.MouseEnter, PriceCombo.Enter, DescriptionCombo.MouseEnter, DescriptionCombo.Enter, barcodeUpDown.Move, priceRightJustCk.MouseEnter, helpBut.MouseEnter, helpBut.Enter, tmaxbut.MouseEnter, tmaxbut.Enter, texitbut.MouseEnter, texitbut.Enter, Tminbut.MouseEnter, Tminbut.Enter, addchecksumCk.MouseEnter, loadlastsaveBut.MouseEnter, loadlastsaveBut.Enter, seqPartNumBox.MouseEnter, seqPartNumBox.Enter, SeqDescripBox.MouseEnter, SeqPriceBox.MouseEnter, SeqPriceBox.Enter, seqcountbox.MouseEnter, addseqBut.MouseEnter, addseqBut.Enter, clearBut.MouseEnter, clearBut.Enter, showboxCk.MouseEnter, leftMarginBox.MouseEnter, leftMarginBox.Enter, RightMarginBox.MouseEnter, RightMarginBox.Enter, pendingLabel.MouseEnter, pagelenBox.MouseEnter, pagelenBox.Enter, extaxCk.MouseEnter, noteBox.MouseEnter, noteBox.Enter, NoteUpDown.Move, noteFontcombo.MouseEnter, noteFontcombo.Enter, bnoteCk.MouseEnter, catlogCk.MouseEnter, _
+    Button1.MouseEnter, Label9.MouseEnter, Label15.MouseEnter, Label16.MouseEnter, Label17.MouseEnter, BNameUpDown.Enter, DescripCk.Enter, DescriptionUpDown.Enter, NoteUpDown.Enter, PriceCk.Enter, PriceUpDown.Enter, SeqDescripBox.Enter, addchecksumCk.Enter, bNameCk.Enter, barcodeUpDown.Enter, bnoteCk.Enter, catlogCk.Enter, extaxCk.Enter, priceRightJustCk.Enter, showboxCk.Enter
         ' The help text comes from the Tag of the control under the mouse or with focus; it is
         ' read late-bound.
         helpbox.Text = sender.tag
@@ -374,8 +376,17 @@ Partial Public Class barcodeForm
     End Sub
 
     Public Sub AddToPrintBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToPrintBut.Click
-        If Val(amountBox.Text) < 1 Or Val(amountBox.Text) > 1000 Then
+        ' The copies are each selected row's quantity (Stock0), so their total is checked.
+        Dim amount As Integer = 0
+        For Each J In barListForm.barList.SelectedIndices
+            amount += Val(bartemp0(J + 1).Stock0)
+        Next
+        If amount < 1 Or amount > 1000 Then
             MsgBox("Number of stickers to print is 0 OR > 1000", vbCritical)
+            Exit Sub
+        End If
+        If stickercount + amount > 1000 Then
+            MsgBox("Number of stickers is over 1000 Do a print to clear print list", vbCritical)
             Exit Sub
         End If
         If priceSetup0.soundoff0 <> "1" Then
@@ -388,8 +399,7 @@ Partial Public Class barcodeForm
         For Each J In barListForm.barList.SelectedIndices
 
 
-            ' List indices start at 0 while bartemp0 starts at 1, hence J + 1. The number of
-            ' copies comes from each selected item's Stock0, not from amountBox.
+            ' List indices start at 0 while bartemp0 starts at 1, hence J + 1.
             For I = 1 To Val(bartemp0(J + 1).Stock0)
                 stickercount += 1
                 barcode0(stickercount).Bpartnum0 = Trim(bartemp0(J + 1).partnum0)
@@ -437,6 +447,39 @@ Partial Public Class barcodeForm
 
     Private Sub seqcountbox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles seqcountbox.Enter
         seqcountbox.BackColor = Color.White
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The chosen printer is kept as the sticker printer and saved with the layout; the
+        ' printer of the other printing is put back.
+        Dim Ostring As String = listForm.PrintDocument1.PrinterSettings.PrinterName
+        If PrinterSetup(listForm.PrintDocument1, True, False, System.Drawing.Printing.PaperKind.A4, 1) > 0 Then
+            priceSetup0.docketName0 = listForm.PrintDocument1.PrinterSettings.PrinterName
+            SaveBut_Click(sender, e)
+        End If
+        listForm.PrintDocument1.PrinterSettings.PrinterName = Ostring
+    End Sub
+
+    Private Sub barcodeForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyData = Keys.Escape Then
+            texitbut_Click(0, e)
+            e.SuppressKeyPress = True
+        End If
+        If e.KeyData = Keys.F1 Then
+            helpBut_Click(0, e)
+            e.SuppressKeyPress = True
+        End If
+    End Sub
+
+    Private Sub BarWidthBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BarWidthBox.KeyDown, ComboBox_Symbology.KeyDown, LeftpageBox.KeyDown, pagealineBox.KeyDown, NumColumnsBox.KeyDown, VgapBox.KeyDown, WidthBox.KeyDown, barHeightBox.KeyDown, _
+    leftMarginBox.KeyDown, RightMarginBox.KeyDown, pagelenBox.KeyDown, StartRowBox.KeyDown, amountBox.KeyDown, noteBox.KeyDown, noteFontcombo.KeyDown, bNameCombo.KeyDown, PriceCombo.KeyDown, DescriptionCombo.KeyDown, _
+    NoteUpDown.KeyDown, BNameUpDown.KeyDown, barcodeUpDown.KeyDown, PriceUpDown.KeyDown, DescriptionUpDown.KeyDown, bnoteCk.KeyDown, catlogCk.KeyDown, bNameCk.KeyDown, PriceCk.KeyDown, DescripCk.KeyDown, _
+    priceRightJustCk.KeyDown, addchecksumCk.KeyDown, extaxCk.KeyDown, showboxCk.KeyDown, seqPartNumBox.KeyDown, SeqDescripBox.KeyDown, SeqPriceBox.KeyDown, seqcountbox.KeyDown
+        ' Enter moves on in tab order; leaving the box updates the preview.
+        If e.KeyData = Keys.Enter Then
+            Me.SelectNextControl(sender, True, True, True, True)
+            e.SuppressKeyPress = True
+        End If
     End Sub
 
 

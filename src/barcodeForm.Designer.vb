@@ -147,7 +147,7 @@ Partial Class barcodeForm
         '
         Me.ComboBox_Symbology.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox_Symbology.ItemHeight = 15
-        Me.ComboBox_Symbology.Items.AddRange(New Object() {"CODE 128", "Code 39 FULL ASCII", "Code 39", "UPC-A", "EAN 13", "EAN 8", "UPC-E", "Code 93", "UCC/EAN 128", "INDUSTRIAL 2 OF 5", "INTERLEAVED 2 OF 5", "CODE  11" & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9), "CODABAR"})
+        Me.ComboBox_Symbology.Items.AddRange(New Object() {"Code 39", "Code 11", "CODABAR", "Code 93", "CODE 128", "CODE 128 A", "CODE 128 B", "CODE 128 C", "UPC-A", "UPC-E", "EAN 13", "EAN 8", "HIBC"})
         Me.ComboBox_Symbology.Location = New System.Drawing.Point(24, 24)
         Me.ComboBox_Symbology.Name = "ComboBox_Symbology"
         Me.ComboBox_Symbology.Size = New System.Drawing.Size(132, 23)

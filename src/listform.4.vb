@@ -264,8 +264,9 @@ start2:
         utilform.Width = 239
         utilform.ShowDialog()
         Me.BringToFront()
-        ' This is read after the dialog, so any paper chosen there applies.
-        pagelenth = PrintDocument1.DefaultPageSettings.PaperSize.Height
+        ' This is read after the dialog, so any paper chosen there applies. With no printer
+        ' installed there is no paper to read and pagelenth keeps its A4 length for an export.
+        pagelenth = PaperLength(PrintDocument1)
         ' K comes from the utilform dialog, and 0 means nothing was chosen.
         If K = 0 Then Exit Sub
         If K = 1 Then

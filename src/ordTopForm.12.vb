@@ -42,6 +42,13 @@ Partial Public Class ordTopForm
         Beep()
         If InvMode = 0 Then editBut_Click(sender, e) : Exit Sub
     End Sub
+    ''' <summary>
+    ''' A click on the header in View mode starts editing, as a click on the form does; in Edit mode
+    ''' the click is left to the box.
+    ''' </summary>
+    Private Sub EditTopPanel_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AgeBox.MouseClick, CityBox.MouseClick, CodeBox.MouseClick, CrDateBox.MouseClick, DayBox.MouseClick, EditTopPanel.MouseClick, FaxBox.MouseClick, FilledCk.MouseClick, MobBox.MouseClick, MonBox.MouseClick, OrdBox.MouseClick, OrdCk.MouseClick, PDABut.MouseClick, PhBox.MouseClick, PostBox.MouseClick, RetDoneCk.MouseClick, ReturnCk.MouseClick, STaxBox.MouseClick, SpareBox.MouseClick, StaffBox.MouseClick, TermBox.MouseClick, YearBox.MouseClick, YesEmailedCk.MouseClick, YesPrintedCk.MouseClick, addBox.MouseClick, contactBox.MouseClick, firstBox.MouseClick, jobBox.MouseClick, namebox.MouseClick
+        If InvMode = 0 Then InvTopForm_MouseClick(sender, e)
+    End Sub
 
     '==========
     '==========

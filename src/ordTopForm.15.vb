@@ -232,7 +232,7 @@ shite1:
         End If
     End Sub
     Private Sub costcol_Mouseclick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        TextBox81.MouseClick, TextBox120.MouseClick, TextBox101.MouseClick, TextBox102.MouseClick, TextBox103.MouseClick, TextBox104.MouseClick, _
+        TextBox121.MouseClick, TextBox122.MouseClick, TextBox123.MouseClick, TextBox124.MouseClick, TextBox125.MouseClick, TextBox126.MouseClick, TextBox127.MouseClick, TextBox128.MouseClick, TextBox129.MouseClick, TextBox130.MouseClick, TextBox131.MouseClick, TextBox132.MouseClick, TextBox133.MouseClick, TextBox134.MouseClick, TextBox135.MouseClick, TextBox136.MouseClick, TextBox137.MouseClick, TextBox138.MouseClick, TextBox139.MouseClick, TextBox140.MouseClick, TextBox81.MouseClick, TextBox120.MouseClick, TextBox101.MouseClick, TextBox102.MouseClick, TextBox103.MouseClick, TextBox104.MouseClick, _
         TextBox105.MouseClick, TextBox106.MouseClick, TextBox107.MouseClick, TextBox108.MouseClick, TextBox109.MouseClick, TextBox110.MouseClick, _
         TextBox111.MouseClick, TextBox112.MouseClick, TextBox113.MouseClick, TextBox114.MouseClick, TextBox115.MouseClick, TextBox116.MouseClick, _
         TextBox117.MouseClick, TextBox118.MouseClick, TextBox119.MouseClick, TextBox141.MouseClick, TextBox142.MouseClick, TextBox143.MouseClick, _
@@ -265,7 +265,7 @@ shite1:
         End If
     End Sub
     Private Sub taxCol_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-        TextBox181.MouseClick, TextBox182.MouseClick, TextBox183.MouseClick, TextBox184.MouseClick, TextBox185.MouseClick, TextBox186.MouseClick, _
+        TextBox161.MouseClick, TextBox181.MouseClick, TextBox182.MouseClick, TextBox183.MouseClick, TextBox184.MouseClick, TextBox185.MouseClick, TextBox186.MouseClick, _
         TextBox187.MouseClick, TextBox188.MouseClick, TextBox189.MouseClick, TextBox190.MouseClick, TextBox191.MouseClick, TextBox192.MouseClick, _
         TextBox193.MouseClick, TextBox194.MouseClick, TextBox195.MouseClick, TextBox196.MouseClick, TextBox197.MouseClick, TextBox198.MouseClick, _
         TextBox199.MouseClick, TextBox200.MouseClick, TextBox201.MouseClick, TextBox202.MouseClick, TextBox203.MouseClick, TextBox204.MouseClick, _
@@ -424,10 +424,21 @@ Done:   If Trim(ivlist0(H).partnum0.PadRight(15) + ivlist0(H).partname0.PadRight
         ' Reached only when no check was cancelled.
         MessageBox.Show("**** SPELL CHECKING FINISHED. ****", "Spelling", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     End Sub
+    ''' <summary>
+    ''' The notes panel shows the order's supplier's notes record (notes0 in SNameNote.bw1), the one
+    ''' the supplier card loads and saves.
+    ''' </summary>
+    Private Sub noteBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles noteBut.Click
+        loadone("SNameNote.bw1", 0, Val(IvTopRec0.Actnum0), 12, 2000)
+        NotesBox.Text = Trim(notes0.TextNotes0)
+        Notepanel.Visible = True
+        Notepanel.BringToFront()
+        NotesBox.Focus()
+    End Sub
     Private Sub noteexitBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles noteexitBut.Click
-        ' Only hides the notes panel. Nothing on this form loads the supplier's notes record
-        ' (notes0, SNameNote.bw1) into NotesBox, so saving the box here could overwrite the
-        ' supplier's notes with text that was never loaded from them.
+        ' Closing keeps the notes in the supplier's record, as the supplier card's save does.
+        notes0.TextNotes0 = Trim(NotesBox.Text) + " "
+        saveone("SNameNote.bw1", 0, Val(IvTopRec0.Actnum0), 12, 2000)
         Notepanel.Visible = False
     End Sub
     Private Sub NotesBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesBox.Enter

@@ -413,6 +413,8 @@ Partial Public Class ordTopForm
         Qtybox(80) = TextBox320
         recvbox(80) = TextBox400
         For I = 1 To 80
+            ' Each line box's Tag is its row number; the grid handlers read the row from sender.Tag.
+            partbox(I).Tag = I : costbox(I).Tag = I : taxbox(I).Tag = I : Qtybox(I).Tag = I : recvbox(I).Tag = I
             ' Windows scrolls invBotPanel to the line box that takes focus; Mono does not, so each
             ' box scrolls itself into view on Enter (for the arrow, Enter and page keys).
             AddHandler partbox(I).Enter, AddressOf lineBox_Enter

@@ -99,10 +99,11 @@ checkline:
         ivlist0(Row).TaxBeforMarkup0 = Trim(partrec0.TaxBeforMarkup0)
 
         ' When the user chooses to list the build items, the main item's line is cleared before
-        ' addBuild runs. Qty is read back from the line first.
+        ' addBuild runs. The module's qty, which addBuild reads, is taken from the line first (the
+        ' parameter Qty hides it here).
         If partrec0.Build0 = "1" Then
             If MsgBox("This part has a Build List do you wish to list Items instead of the Main Build Item.", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Build List") = vbYes Then
-                Qty = Val(ivlist0(Row).Qty0)
+                ordModule.qty = Val(ivlist0(Row).Qty0)
                 cleanInvline(ivlist0(Row))
                 addBuild()
             End If

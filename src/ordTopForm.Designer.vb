@@ -1238,7 +1238,6 @@ Partial Class ordTopForm
         Me.PicttopPanel.Size = New System.Drawing.Size(418, 30)
         Me.PicttopPanel.TabIndex = 1
         Me.PicttopPanel.Controls.Add(Me.Label148)
-        Me.PicttopPanel.Controls.Add(Me.picBut)
         Me.PicttopPanel.Controls.Add(Me.upPicBut)
         Me.PicttopPanel.Controls.Add(Me.dnpicbut)
         Me.PicttopPanel.Controls.Add(Me.maxpicBut)
@@ -1256,12 +1255,12 @@ Partial Class ordTopForm
         '
         'picBut
         '
-        Me.picBut.Location = New System.Drawing.Point(118, 3)
+        Me.picBut.Location = New System.Drawing.Point(870, 170)
         Me.picBut.Name = "picBut"
-        Me.picBut.Size = New System.Drawing.Size(60, 24)
+        Me.picBut.Size = New System.Drawing.Size(134, 24)
         Me.picBut.TabIndex = 1
-        Me.picBut.Tag = "Picture of the selected part"
-        Me.picBut.Text = "Picture"
+        Me.picBut.Tag = "Picture of the part on the current line"
+        Me.picBut.Text = "Part Picture"
         Me.picBut.UseVisualStyleBackColor = True
         '
         'upPicBut
@@ -3768,11 +3767,11 @@ Partial Class ordTopForm
         'Label101
         '
         Me.Label101.BackColor = System.Drawing.Color.Transparent
-        Me.Label101.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label101.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label101.ForeColor = System.Drawing.Color.White
-        Me.Label101.Location = New System.Drawing.Point(576, 2)
+        Me.Label101.Location = New System.Drawing.Point(562, 2)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(56, 18)
+        Me.Label101.Size = New System.Drawing.Size(68, 18)
         Me.Label101.TabIndex = 5
         Me.Label101.Text = "     Quantity"
         Me.Label101.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3780,11 +3779,11 @@ Partial Class ordTopForm
         'Label111
         '
         Me.Label111.BackColor = System.Drawing.Color.Transparent
-        Me.Label111.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label111.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label111.ForeColor = System.Drawing.Color.White
-        Me.Label111.Location = New System.Drawing.Point(634, 2)
+        Me.Label111.Location = New System.Drawing.Point(630, 2)
         Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(40, 18)
+        Me.Label111.Size = New System.Drawing.Size(50, 18)
         Me.Label111.TabIndex = 6
         Me.Label111.Text = " Received"
         Me.Label111.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -3792,10 +3791,10 @@ Partial Class ordTopForm
         'AllBut
         '
         Me.AllBut.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllBut.Location = New System.Drawing.Point(674, 1)
+        Me.AllBut.Location = New System.Drawing.Point(681, 1)
         Me.AllBut.Margin = New System.Windows.Forms.Padding(0)
         Me.AllBut.Name = "AllBut"
-        Me.AllBut.Size = New System.Drawing.Size(38, 20)
+        Me.AllBut.Size = New System.Drawing.Size(32, 20)
         Me.AllBut.TabIndex = 7
         Me.AllBut.Tag = "1st line is edited when clicked in View mode. In Edit mode fills every empty Received box with 'ALL' (all supplied) or '0'."
         Me.AllBut.Text = "ALL"
@@ -4311,7 +4310,6 @@ Partial Class ordTopForm
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(400, 20)
         Me.TextBox1.TabIndex = 1
-        Me.TextBox1.Tag = "1"
         '
         'TextBox81
         '
@@ -4322,7 +4320,6 @@ Partial Class ordTopForm
         Me.TextBox81.Name = "TextBox81"
         Me.TextBox81.Size = New System.Drawing.Size(90, 20)
         Me.TextBox81.TabIndex = 2
-        Me.TextBox81.Tag = "1"
         Me.TextBox81.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox161
@@ -4334,7 +4331,6 @@ Partial Class ordTopForm
         Me.TextBox161.Name = "TextBox161"
         Me.TextBox161.Size = New System.Drawing.Size(50, 20)
         Me.TextBox161.TabIndex = 3
-        Me.TextBox161.Tag = "1"
         Me.TextBox161.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox241
@@ -4346,7 +4342,6 @@ Partial Class ordTopForm
         Me.TextBox241.Name = "TextBox241"
         Me.TextBox241.Size = New System.Drawing.Size(56, 20)
         Me.TextBox241.TabIndex = 4
-        Me.TextBox241.Tag = "1"
         Me.TextBox241.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox321
@@ -4358,7 +4353,6 @@ Partial Class ordTopForm
         Me.TextBox321.Name = "TextBox321"
         Me.TextBox321.Size = New System.Drawing.Size(56, 20)
         Me.TextBox321.TabIndex = 5
-        Me.TextBox321.Tag = "1"
         Me.TextBox321.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label2
@@ -4382,7 +4376,6 @@ Partial Class ordTopForm
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(400, 20)
         Me.TextBox2.TabIndex = 7
-        Me.TextBox2.Tag = "2"
         '
         'TextBox82
         '
@@ -4393,7 +4386,6 @@ Partial Class ordTopForm
         Me.TextBox82.Name = "TextBox82"
         Me.TextBox82.Size = New System.Drawing.Size(90, 20)
         Me.TextBox82.TabIndex = 8
-        Me.TextBox82.Tag = "2"
         Me.TextBox82.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox162
@@ -4405,7 +4397,6 @@ Partial Class ordTopForm
         Me.TextBox162.Name = "TextBox162"
         Me.TextBox162.Size = New System.Drawing.Size(50, 20)
         Me.TextBox162.TabIndex = 9
-        Me.TextBox162.Tag = "2"
         Me.TextBox162.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox242
@@ -4417,7 +4408,6 @@ Partial Class ordTopForm
         Me.TextBox242.Name = "TextBox242"
         Me.TextBox242.Size = New System.Drawing.Size(56, 20)
         Me.TextBox242.TabIndex = 10
-        Me.TextBox242.Tag = "2"
         Me.TextBox242.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox322
@@ -4429,7 +4419,6 @@ Partial Class ordTopForm
         Me.TextBox322.Name = "TextBox322"
         Me.TextBox322.Size = New System.Drawing.Size(56, 20)
         Me.TextBox322.TabIndex = 11
-        Me.TextBox322.Tag = "2"
         Me.TextBox322.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label3
@@ -4453,7 +4442,6 @@ Partial Class ordTopForm
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(400, 20)
         Me.TextBox3.TabIndex = 13
-        Me.TextBox3.Tag = "3"
         '
         'TextBox83
         '
@@ -4464,7 +4452,6 @@ Partial Class ordTopForm
         Me.TextBox83.Name = "TextBox83"
         Me.TextBox83.Size = New System.Drawing.Size(90, 20)
         Me.TextBox83.TabIndex = 14
-        Me.TextBox83.Tag = "3"
         Me.TextBox83.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox163
@@ -4476,7 +4463,6 @@ Partial Class ordTopForm
         Me.TextBox163.Name = "TextBox163"
         Me.TextBox163.Size = New System.Drawing.Size(50, 20)
         Me.TextBox163.TabIndex = 15
-        Me.TextBox163.Tag = "3"
         Me.TextBox163.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox243
@@ -4488,7 +4474,6 @@ Partial Class ordTopForm
         Me.TextBox243.Name = "TextBox243"
         Me.TextBox243.Size = New System.Drawing.Size(56, 20)
         Me.TextBox243.TabIndex = 16
-        Me.TextBox243.Tag = "3"
         Me.TextBox243.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox323
@@ -4500,7 +4485,6 @@ Partial Class ordTopForm
         Me.TextBox323.Name = "TextBox323"
         Me.TextBox323.Size = New System.Drawing.Size(56, 20)
         Me.TextBox323.TabIndex = 17
-        Me.TextBox323.Tag = "3"
         Me.TextBox323.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label4
@@ -4524,7 +4508,6 @@ Partial Class ordTopForm
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(400, 20)
         Me.TextBox4.TabIndex = 19
-        Me.TextBox4.Tag = "4"
         '
         'TextBox84
         '
@@ -4535,7 +4518,6 @@ Partial Class ordTopForm
         Me.TextBox84.Name = "TextBox84"
         Me.TextBox84.Size = New System.Drawing.Size(90, 20)
         Me.TextBox84.TabIndex = 20
-        Me.TextBox84.Tag = "4"
         Me.TextBox84.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox164
@@ -4547,7 +4529,6 @@ Partial Class ordTopForm
         Me.TextBox164.Name = "TextBox164"
         Me.TextBox164.Size = New System.Drawing.Size(50, 20)
         Me.TextBox164.TabIndex = 21
-        Me.TextBox164.Tag = "4"
         Me.TextBox164.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox244
@@ -4559,7 +4540,6 @@ Partial Class ordTopForm
         Me.TextBox244.Name = "TextBox244"
         Me.TextBox244.Size = New System.Drawing.Size(56, 20)
         Me.TextBox244.TabIndex = 22
-        Me.TextBox244.Tag = "4"
         Me.TextBox244.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox324
@@ -4571,7 +4551,6 @@ Partial Class ordTopForm
         Me.TextBox324.Name = "TextBox324"
         Me.TextBox324.Size = New System.Drawing.Size(56, 20)
         Me.TextBox324.TabIndex = 23
-        Me.TextBox324.Tag = "4"
         Me.TextBox324.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label5
@@ -4595,7 +4574,6 @@ Partial Class ordTopForm
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(400, 20)
         Me.TextBox5.TabIndex = 25
-        Me.TextBox5.Tag = "5"
         '
         'TextBox85
         '
@@ -4606,7 +4584,6 @@ Partial Class ordTopForm
         Me.TextBox85.Name = "TextBox85"
         Me.TextBox85.Size = New System.Drawing.Size(90, 20)
         Me.TextBox85.TabIndex = 26
-        Me.TextBox85.Tag = "5"
         Me.TextBox85.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox165
@@ -4618,7 +4595,6 @@ Partial Class ordTopForm
         Me.TextBox165.Name = "TextBox165"
         Me.TextBox165.Size = New System.Drawing.Size(50, 20)
         Me.TextBox165.TabIndex = 27
-        Me.TextBox165.Tag = "5"
         Me.TextBox165.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox245
@@ -4630,7 +4606,6 @@ Partial Class ordTopForm
         Me.TextBox245.Name = "TextBox245"
         Me.TextBox245.Size = New System.Drawing.Size(56, 20)
         Me.TextBox245.TabIndex = 28
-        Me.TextBox245.Tag = "5"
         Me.TextBox245.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox325
@@ -4642,7 +4617,6 @@ Partial Class ordTopForm
         Me.TextBox325.Name = "TextBox325"
         Me.TextBox325.Size = New System.Drawing.Size(56, 20)
         Me.TextBox325.TabIndex = 29
-        Me.TextBox325.Tag = "5"
         Me.TextBox325.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label6
@@ -4666,7 +4640,6 @@ Partial Class ordTopForm
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(400, 20)
         Me.TextBox6.TabIndex = 31
-        Me.TextBox6.Tag = "6"
         '
         'TextBox86
         '
@@ -4677,7 +4650,6 @@ Partial Class ordTopForm
         Me.TextBox86.Name = "TextBox86"
         Me.TextBox86.Size = New System.Drawing.Size(90, 20)
         Me.TextBox86.TabIndex = 32
-        Me.TextBox86.Tag = "6"
         Me.TextBox86.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox166
@@ -4689,7 +4661,6 @@ Partial Class ordTopForm
         Me.TextBox166.Name = "TextBox166"
         Me.TextBox166.Size = New System.Drawing.Size(50, 20)
         Me.TextBox166.TabIndex = 33
-        Me.TextBox166.Tag = "6"
         Me.TextBox166.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox246
@@ -4701,7 +4672,6 @@ Partial Class ordTopForm
         Me.TextBox246.Name = "TextBox246"
         Me.TextBox246.Size = New System.Drawing.Size(56, 20)
         Me.TextBox246.TabIndex = 34
-        Me.TextBox246.Tag = "6"
         Me.TextBox246.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox326
@@ -4713,7 +4683,6 @@ Partial Class ordTopForm
         Me.TextBox326.Name = "TextBox326"
         Me.TextBox326.Size = New System.Drawing.Size(56, 20)
         Me.TextBox326.TabIndex = 35
-        Me.TextBox326.Tag = "6"
         Me.TextBox326.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label7
@@ -4737,7 +4706,6 @@ Partial Class ordTopForm
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(400, 20)
         Me.TextBox7.TabIndex = 37
-        Me.TextBox7.Tag = "7"
         '
         'TextBox87
         '
@@ -4748,7 +4716,6 @@ Partial Class ordTopForm
         Me.TextBox87.Name = "TextBox87"
         Me.TextBox87.Size = New System.Drawing.Size(90, 20)
         Me.TextBox87.TabIndex = 38
-        Me.TextBox87.Tag = "7"
         Me.TextBox87.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox167
@@ -4760,7 +4727,6 @@ Partial Class ordTopForm
         Me.TextBox167.Name = "TextBox167"
         Me.TextBox167.Size = New System.Drawing.Size(50, 20)
         Me.TextBox167.TabIndex = 39
-        Me.TextBox167.Tag = "7"
         Me.TextBox167.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox247
@@ -4772,7 +4738,6 @@ Partial Class ordTopForm
         Me.TextBox247.Name = "TextBox247"
         Me.TextBox247.Size = New System.Drawing.Size(56, 20)
         Me.TextBox247.TabIndex = 40
-        Me.TextBox247.Tag = "7"
         Me.TextBox247.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox327
@@ -4784,7 +4749,6 @@ Partial Class ordTopForm
         Me.TextBox327.Name = "TextBox327"
         Me.TextBox327.Size = New System.Drawing.Size(56, 20)
         Me.TextBox327.TabIndex = 41
-        Me.TextBox327.Tag = "7"
         Me.TextBox327.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label8
@@ -4808,7 +4772,6 @@ Partial Class ordTopForm
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(400, 20)
         Me.TextBox8.TabIndex = 43
-        Me.TextBox8.Tag = "8"
         '
         'TextBox88
         '
@@ -4819,7 +4782,6 @@ Partial Class ordTopForm
         Me.TextBox88.Name = "TextBox88"
         Me.TextBox88.Size = New System.Drawing.Size(90, 20)
         Me.TextBox88.TabIndex = 44
-        Me.TextBox88.Tag = "8"
         Me.TextBox88.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox168
@@ -4831,7 +4793,6 @@ Partial Class ordTopForm
         Me.TextBox168.Name = "TextBox168"
         Me.TextBox168.Size = New System.Drawing.Size(50, 20)
         Me.TextBox168.TabIndex = 45
-        Me.TextBox168.Tag = "8"
         Me.TextBox168.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox248
@@ -4843,7 +4804,6 @@ Partial Class ordTopForm
         Me.TextBox248.Name = "TextBox248"
         Me.TextBox248.Size = New System.Drawing.Size(56, 20)
         Me.TextBox248.TabIndex = 46
-        Me.TextBox248.Tag = "8"
         Me.TextBox248.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox328
@@ -4855,7 +4815,6 @@ Partial Class ordTopForm
         Me.TextBox328.Name = "TextBox328"
         Me.TextBox328.Size = New System.Drawing.Size(56, 20)
         Me.TextBox328.TabIndex = 47
-        Me.TextBox328.Tag = "8"
         Me.TextBox328.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label9
@@ -4879,7 +4838,6 @@ Partial Class ordTopForm
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(400, 20)
         Me.TextBox9.TabIndex = 49
-        Me.TextBox9.Tag = "9"
         '
         'TextBox89
         '
@@ -4890,7 +4848,6 @@ Partial Class ordTopForm
         Me.TextBox89.Name = "TextBox89"
         Me.TextBox89.Size = New System.Drawing.Size(90, 20)
         Me.TextBox89.TabIndex = 50
-        Me.TextBox89.Tag = "9"
         Me.TextBox89.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox169
@@ -4902,7 +4859,6 @@ Partial Class ordTopForm
         Me.TextBox169.Name = "TextBox169"
         Me.TextBox169.Size = New System.Drawing.Size(50, 20)
         Me.TextBox169.TabIndex = 51
-        Me.TextBox169.Tag = "9"
         Me.TextBox169.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox249
@@ -4914,7 +4870,6 @@ Partial Class ordTopForm
         Me.TextBox249.Name = "TextBox249"
         Me.TextBox249.Size = New System.Drawing.Size(56, 20)
         Me.TextBox249.TabIndex = 52
-        Me.TextBox249.Tag = "9"
         Me.TextBox249.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox329
@@ -4926,7 +4881,6 @@ Partial Class ordTopForm
         Me.TextBox329.Name = "TextBox329"
         Me.TextBox329.Size = New System.Drawing.Size(56, 20)
         Me.TextBox329.TabIndex = 53
-        Me.TextBox329.Tag = "9"
         Me.TextBox329.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label10
@@ -4950,7 +4904,6 @@ Partial Class ordTopForm
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(400, 20)
         Me.TextBox10.TabIndex = 55
-        Me.TextBox10.Tag = "10"
         '
         'TextBox90
         '
@@ -4961,7 +4914,6 @@ Partial Class ordTopForm
         Me.TextBox90.Name = "TextBox90"
         Me.TextBox90.Size = New System.Drawing.Size(90, 20)
         Me.TextBox90.TabIndex = 56
-        Me.TextBox90.Tag = "10"
         Me.TextBox90.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox170
@@ -4973,7 +4925,6 @@ Partial Class ordTopForm
         Me.TextBox170.Name = "TextBox170"
         Me.TextBox170.Size = New System.Drawing.Size(50, 20)
         Me.TextBox170.TabIndex = 57
-        Me.TextBox170.Tag = "10"
         Me.TextBox170.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox250
@@ -4985,7 +4936,6 @@ Partial Class ordTopForm
         Me.TextBox250.Name = "TextBox250"
         Me.TextBox250.Size = New System.Drawing.Size(56, 20)
         Me.TextBox250.TabIndex = 58
-        Me.TextBox250.Tag = "10"
         Me.TextBox250.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox330
@@ -4997,7 +4947,6 @@ Partial Class ordTopForm
         Me.TextBox330.Name = "TextBox330"
         Me.TextBox330.Size = New System.Drawing.Size(56, 20)
         Me.TextBox330.TabIndex = 59
-        Me.TextBox330.Tag = "10"
         Me.TextBox330.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label11
@@ -5021,7 +4970,6 @@ Partial Class ordTopForm
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(400, 20)
         Me.TextBox11.TabIndex = 61
-        Me.TextBox11.Tag = "11"
         '
         'TextBox91
         '
@@ -5032,7 +4980,6 @@ Partial Class ordTopForm
         Me.TextBox91.Name = "TextBox91"
         Me.TextBox91.Size = New System.Drawing.Size(90, 20)
         Me.TextBox91.TabIndex = 62
-        Me.TextBox91.Tag = "11"
         Me.TextBox91.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox171
@@ -5044,7 +4991,6 @@ Partial Class ordTopForm
         Me.TextBox171.Name = "TextBox171"
         Me.TextBox171.Size = New System.Drawing.Size(50, 20)
         Me.TextBox171.TabIndex = 63
-        Me.TextBox171.Tag = "11"
         Me.TextBox171.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox251
@@ -5056,7 +5002,6 @@ Partial Class ordTopForm
         Me.TextBox251.Name = "TextBox251"
         Me.TextBox251.Size = New System.Drawing.Size(56, 20)
         Me.TextBox251.TabIndex = 64
-        Me.TextBox251.Tag = "11"
         Me.TextBox251.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox331
@@ -5068,7 +5013,6 @@ Partial Class ordTopForm
         Me.TextBox331.Name = "TextBox331"
         Me.TextBox331.Size = New System.Drawing.Size(56, 20)
         Me.TextBox331.TabIndex = 65
-        Me.TextBox331.Tag = "11"
         Me.TextBox331.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label12
@@ -5092,7 +5036,6 @@ Partial Class ordTopForm
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(400, 20)
         Me.TextBox12.TabIndex = 67
-        Me.TextBox12.Tag = "12"
         '
         'TextBox92
         '
@@ -5103,7 +5046,6 @@ Partial Class ordTopForm
         Me.TextBox92.Name = "TextBox92"
         Me.TextBox92.Size = New System.Drawing.Size(90, 20)
         Me.TextBox92.TabIndex = 68
-        Me.TextBox92.Tag = "12"
         Me.TextBox92.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox172
@@ -5115,7 +5057,6 @@ Partial Class ordTopForm
         Me.TextBox172.Name = "TextBox172"
         Me.TextBox172.Size = New System.Drawing.Size(50, 20)
         Me.TextBox172.TabIndex = 69
-        Me.TextBox172.Tag = "12"
         Me.TextBox172.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox252
@@ -5127,7 +5068,6 @@ Partial Class ordTopForm
         Me.TextBox252.Name = "TextBox252"
         Me.TextBox252.Size = New System.Drawing.Size(56, 20)
         Me.TextBox252.TabIndex = 70
-        Me.TextBox252.Tag = "12"
         Me.TextBox252.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox332
@@ -5139,7 +5079,6 @@ Partial Class ordTopForm
         Me.TextBox332.Name = "TextBox332"
         Me.TextBox332.Size = New System.Drawing.Size(56, 20)
         Me.TextBox332.TabIndex = 71
-        Me.TextBox332.Tag = "12"
         Me.TextBox332.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label13
@@ -5163,7 +5102,6 @@ Partial Class ordTopForm
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(400, 20)
         Me.TextBox13.TabIndex = 73
-        Me.TextBox13.Tag = "13"
         '
         'TextBox93
         '
@@ -5174,7 +5112,6 @@ Partial Class ordTopForm
         Me.TextBox93.Name = "TextBox93"
         Me.TextBox93.Size = New System.Drawing.Size(90, 20)
         Me.TextBox93.TabIndex = 74
-        Me.TextBox93.Tag = "13"
         Me.TextBox93.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox173
@@ -5186,7 +5123,6 @@ Partial Class ordTopForm
         Me.TextBox173.Name = "TextBox173"
         Me.TextBox173.Size = New System.Drawing.Size(50, 20)
         Me.TextBox173.TabIndex = 75
-        Me.TextBox173.Tag = "13"
         Me.TextBox173.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox253
@@ -5198,7 +5134,6 @@ Partial Class ordTopForm
         Me.TextBox253.Name = "TextBox253"
         Me.TextBox253.Size = New System.Drawing.Size(56, 20)
         Me.TextBox253.TabIndex = 76
-        Me.TextBox253.Tag = "13"
         Me.TextBox253.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox333
@@ -5210,7 +5145,6 @@ Partial Class ordTopForm
         Me.TextBox333.Name = "TextBox333"
         Me.TextBox333.Size = New System.Drawing.Size(56, 20)
         Me.TextBox333.TabIndex = 77
-        Me.TextBox333.Tag = "13"
         Me.TextBox333.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label14
@@ -5234,7 +5168,6 @@ Partial Class ordTopForm
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(400, 20)
         Me.TextBox14.TabIndex = 79
-        Me.TextBox14.Tag = "14"
         '
         'TextBox94
         '
@@ -5245,7 +5178,6 @@ Partial Class ordTopForm
         Me.TextBox94.Name = "TextBox94"
         Me.TextBox94.Size = New System.Drawing.Size(90, 20)
         Me.TextBox94.TabIndex = 80
-        Me.TextBox94.Tag = "14"
         Me.TextBox94.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox174
@@ -5257,7 +5189,6 @@ Partial Class ordTopForm
         Me.TextBox174.Name = "TextBox174"
         Me.TextBox174.Size = New System.Drawing.Size(50, 20)
         Me.TextBox174.TabIndex = 81
-        Me.TextBox174.Tag = "14"
         Me.TextBox174.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox254
@@ -5269,7 +5200,6 @@ Partial Class ordTopForm
         Me.TextBox254.Name = "TextBox254"
         Me.TextBox254.Size = New System.Drawing.Size(56, 20)
         Me.TextBox254.TabIndex = 82
-        Me.TextBox254.Tag = "14"
         Me.TextBox254.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox334
@@ -5281,7 +5211,6 @@ Partial Class ordTopForm
         Me.TextBox334.Name = "TextBox334"
         Me.TextBox334.Size = New System.Drawing.Size(56, 20)
         Me.TextBox334.TabIndex = 83
-        Me.TextBox334.Tag = "14"
         Me.TextBox334.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label15
@@ -5305,7 +5234,6 @@ Partial Class ordTopForm
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(400, 20)
         Me.TextBox15.TabIndex = 85
-        Me.TextBox15.Tag = "15"
         '
         'TextBox95
         '
@@ -5316,7 +5244,6 @@ Partial Class ordTopForm
         Me.TextBox95.Name = "TextBox95"
         Me.TextBox95.Size = New System.Drawing.Size(90, 20)
         Me.TextBox95.TabIndex = 86
-        Me.TextBox95.Tag = "15"
         Me.TextBox95.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox175
@@ -5328,7 +5255,6 @@ Partial Class ordTopForm
         Me.TextBox175.Name = "TextBox175"
         Me.TextBox175.Size = New System.Drawing.Size(50, 20)
         Me.TextBox175.TabIndex = 87
-        Me.TextBox175.Tag = "15"
         Me.TextBox175.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox255
@@ -5340,7 +5266,6 @@ Partial Class ordTopForm
         Me.TextBox255.Name = "TextBox255"
         Me.TextBox255.Size = New System.Drawing.Size(56, 20)
         Me.TextBox255.TabIndex = 88
-        Me.TextBox255.Tag = "15"
         Me.TextBox255.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox335
@@ -5352,7 +5277,6 @@ Partial Class ordTopForm
         Me.TextBox335.Name = "TextBox335"
         Me.TextBox335.Size = New System.Drawing.Size(56, 20)
         Me.TextBox335.TabIndex = 89
-        Me.TextBox335.Tag = "15"
         Me.TextBox335.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label16
@@ -5376,7 +5300,6 @@ Partial Class ordTopForm
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(400, 20)
         Me.TextBox16.TabIndex = 91
-        Me.TextBox16.Tag = "16"
         '
         'TextBox96
         '
@@ -5387,7 +5310,6 @@ Partial Class ordTopForm
         Me.TextBox96.Name = "TextBox96"
         Me.TextBox96.Size = New System.Drawing.Size(90, 20)
         Me.TextBox96.TabIndex = 92
-        Me.TextBox96.Tag = "16"
         Me.TextBox96.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox176
@@ -5399,7 +5321,6 @@ Partial Class ordTopForm
         Me.TextBox176.Name = "TextBox176"
         Me.TextBox176.Size = New System.Drawing.Size(50, 20)
         Me.TextBox176.TabIndex = 93
-        Me.TextBox176.Tag = "16"
         Me.TextBox176.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox256
@@ -5411,7 +5332,6 @@ Partial Class ordTopForm
         Me.TextBox256.Name = "TextBox256"
         Me.TextBox256.Size = New System.Drawing.Size(56, 20)
         Me.TextBox256.TabIndex = 94
-        Me.TextBox256.Tag = "16"
         Me.TextBox256.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox336
@@ -5423,7 +5343,6 @@ Partial Class ordTopForm
         Me.TextBox336.Name = "TextBox336"
         Me.TextBox336.Size = New System.Drawing.Size(56, 20)
         Me.TextBox336.TabIndex = 95
-        Me.TextBox336.Tag = "16"
         Me.TextBox336.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label17
@@ -5447,7 +5366,6 @@ Partial Class ordTopForm
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(400, 20)
         Me.TextBox17.TabIndex = 97
-        Me.TextBox17.Tag = "17"
         '
         'TextBox97
         '
@@ -5458,7 +5376,6 @@ Partial Class ordTopForm
         Me.TextBox97.Name = "TextBox97"
         Me.TextBox97.Size = New System.Drawing.Size(90, 20)
         Me.TextBox97.TabIndex = 98
-        Me.TextBox97.Tag = "17"
         Me.TextBox97.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox177
@@ -5470,7 +5387,6 @@ Partial Class ordTopForm
         Me.TextBox177.Name = "TextBox177"
         Me.TextBox177.Size = New System.Drawing.Size(50, 20)
         Me.TextBox177.TabIndex = 99
-        Me.TextBox177.Tag = "17"
         Me.TextBox177.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox257
@@ -5482,7 +5398,6 @@ Partial Class ordTopForm
         Me.TextBox257.Name = "TextBox257"
         Me.TextBox257.Size = New System.Drawing.Size(56, 20)
         Me.TextBox257.TabIndex = 100
-        Me.TextBox257.Tag = "17"
         Me.TextBox257.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox337
@@ -5494,7 +5409,6 @@ Partial Class ordTopForm
         Me.TextBox337.Name = "TextBox337"
         Me.TextBox337.Size = New System.Drawing.Size(56, 20)
         Me.TextBox337.TabIndex = 101
-        Me.TextBox337.Tag = "17"
         Me.TextBox337.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label18
@@ -5518,7 +5432,6 @@ Partial Class ordTopForm
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(400, 20)
         Me.TextBox18.TabIndex = 103
-        Me.TextBox18.Tag = "18"
         '
         'TextBox98
         '
@@ -5529,7 +5442,6 @@ Partial Class ordTopForm
         Me.TextBox98.Name = "TextBox98"
         Me.TextBox98.Size = New System.Drawing.Size(90, 20)
         Me.TextBox98.TabIndex = 104
-        Me.TextBox98.Tag = "18"
         Me.TextBox98.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox178
@@ -5541,7 +5453,6 @@ Partial Class ordTopForm
         Me.TextBox178.Name = "TextBox178"
         Me.TextBox178.Size = New System.Drawing.Size(50, 20)
         Me.TextBox178.TabIndex = 105
-        Me.TextBox178.Tag = "18"
         Me.TextBox178.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox258
@@ -5553,7 +5464,6 @@ Partial Class ordTopForm
         Me.TextBox258.Name = "TextBox258"
         Me.TextBox258.Size = New System.Drawing.Size(56, 20)
         Me.TextBox258.TabIndex = 106
-        Me.TextBox258.Tag = "18"
         Me.TextBox258.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox338
@@ -5565,7 +5475,6 @@ Partial Class ordTopForm
         Me.TextBox338.Name = "TextBox338"
         Me.TextBox338.Size = New System.Drawing.Size(56, 20)
         Me.TextBox338.TabIndex = 107
-        Me.TextBox338.Tag = "18"
         Me.TextBox338.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label19
@@ -5589,7 +5498,6 @@ Partial Class ordTopForm
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(400, 20)
         Me.TextBox19.TabIndex = 109
-        Me.TextBox19.Tag = "19"
         '
         'TextBox99
         '
@@ -5600,7 +5508,6 @@ Partial Class ordTopForm
         Me.TextBox99.Name = "TextBox99"
         Me.TextBox99.Size = New System.Drawing.Size(90, 20)
         Me.TextBox99.TabIndex = 110
-        Me.TextBox99.Tag = "19"
         Me.TextBox99.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox179
@@ -5612,7 +5519,6 @@ Partial Class ordTopForm
         Me.TextBox179.Name = "TextBox179"
         Me.TextBox179.Size = New System.Drawing.Size(50, 20)
         Me.TextBox179.TabIndex = 111
-        Me.TextBox179.Tag = "19"
         Me.TextBox179.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox259
@@ -5624,7 +5530,6 @@ Partial Class ordTopForm
         Me.TextBox259.Name = "TextBox259"
         Me.TextBox259.Size = New System.Drawing.Size(56, 20)
         Me.TextBox259.TabIndex = 112
-        Me.TextBox259.Tag = "19"
         Me.TextBox259.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox339
@@ -5636,7 +5541,6 @@ Partial Class ordTopForm
         Me.TextBox339.Name = "TextBox339"
         Me.TextBox339.Size = New System.Drawing.Size(56, 20)
         Me.TextBox339.TabIndex = 113
-        Me.TextBox339.Tag = "19"
         Me.TextBox339.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label20
@@ -5660,7 +5564,6 @@ Partial Class ordTopForm
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(400, 20)
         Me.TextBox20.TabIndex = 115
-        Me.TextBox20.Tag = "20"
         '
         'TextBox100
         '
@@ -5671,7 +5574,6 @@ Partial Class ordTopForm
         Me.TextBox100.Name = "TextBox100"
         Me.TextBox100.Size = New System.Drawing.Size(90, 20)
         Me.TextBox100.TabIndex = 116
-        Me.TextBox100.Tag = "20"
         Me.TextBox100.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox180
@@ -5683,7 +5585,6 @@ Partial Class ordTopForm
         Me.TextBox180.Name = "TextBox180"
         Me.TextBox180.Size = New System.Drawing.Size(50, 20)
         Me.TextBox180.TabIndex = 117
-        Me.TextBox180.Tag = "20"
         Me.TextBox180.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox260
@@ -5695,7 +5596,6 @@ Partial Class ordTopForm
         Me.TextBox260.Name = "TextBox260"
         Me.TextBox260.Size = New System.Drawing.Size(56, 20)
         Me.TextBox260.TabIndex = 118
-        Me.TextBox260.Tag = "20"
         Me.TextBox260.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox340
@@ -5707,7 +5607,6 @@ Partial Class ordTopForm
         Me.TextBox340.Name = "TextBox340"
         Me.TextBox340.Size = New System.Drawing.Size(56, 20)
         Me.TextBox340.TabIndex = 119
-        Me.TextBox340.Tag = "20"
         Me.TextBox340.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label21
@@ -5731,7 +5630,6 @@ Partial Class ordTopForm
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(400, 20)
         Me.TextBox21.TabIndex = 121
-        Me.TextBox21.Tag = "21"
         '
         'TextBox101
         '
@@ -5742,7 +5640,6 @@ Partial Class ordTopForm
         Me.TextBox101.Name = "TextBox101"
         Me.TextBox101.Size = New System.Drawing.Size(90, 20)
         Me.TextBox101.TabIndex = 122
-        Me.TextBox101.Tag = "21"
         Me.TextBox101.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox181
@@ -5754,7 +5651,6 @@ Partial Class ordTopForm
         Me.TextBox181.Name = "TextBox181"
         Me.TextBox181.Size = New System.Drawing.Size(50, 20)
         Me.TextBox181.TabIndex = 123
-        Me.TextBox181.Tag = "21"
         Me.TextBox181.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox261
@@ -5766,7 +5662,6 @@ Partial Class ordTopForm
         Me.TextBox261.Name = "TextBox261"
         Me.TextBox261.Size = New System.Drawing.Size(56, 20)
         Me.TextBox261.TabIndex = 124
-        Me.TextBox261.Tag = "21"
         Me.TextBox261.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox341
@@ -5778,7 +5673,6 @@ Partial Class ordTopForm
         Me.TextBox341.Name = "TextBox341"
         Me.TextBox341.Size = New System.Drawing.Size(56, 20)
         Me.TextBox341.TabIndex = 125
-        Me.TextBox341.Tag = "21"
         Me.TextBox341.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label22
@@ -5802,7 +5696,6 @@ Partial Class ordTopForm
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(400, 20)
         Me.TextBox22.TabIndex = 127
-        Me.TextBox22.Tag = "22"
         '
         'TextBox102
         '
@@ -5813,7 +5706,6 @@ Partial Class ordTopForm
         Me.TextBox102.Name = "TextBox102"
         Me.TextBox102.Size = New System.Drawing.Size(90, 20)
         Me.TextBox102.TabIndex = 128
-        Me.TextBox102.Tag = "22"
         Me.TextBox102.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox182
@@ -5825,7 +5717,6 @@ Partial Class ordTopForm
         Me.TextBox182.Name = "TextBox182"
         Me.TextBox182.Size = New System.Drawing.Size(50, 20)
         Me.TextBox182.TabIndex = 129
-        Me.TextBox182.Tag = "22"
         Me.TextBox182.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox262
@@ -5837,7 +5728,6 @@ Partial Class ordTopForm
         Me.TextBox262.Name = "TextBox262"
         Me.TextBox262.Size = New System.Drawing.Size(56, 20)
         Me.TextBox262.TabIndex = 130
-        Me.TextBox262.Tag = "22"
         Me.TextBox262.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox342
@@ -5849,7 +5739,6 @@ Partial Class ordTopForm
         Me.TextBox342.Name = "TextBox342"
         Me.TextBox342.Size = New System.Drawing.Size(56, 20)
         Me.TextBox342.TabIndex = 131
-        Me.TextBox342.Tag = "22"
         Me.TextBox342.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label23
@@ -5873,7 +5762,6 @@ Partial Class ordTopForm
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(400, 20)
         Me.TextBox23.TabIndex = 133
-        Me.TextBox23.Tag = "23"
         '
         'TextBox103
         '
@@ -5884,7 +5772,6 @@ Partial Class ordTopForm
         Me.TextBox103.Name = "TextBox103"
         Me.TextBox103.Size = New System.Drawing.Size(90, 20)
         Me.TextBox103.TabIndex = 134
-        Me.TextBox103.Tag = "23"
         Me.TextBox103.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox183
@@ -5896,7 +5783,6 @@ Partial Class ordTopForm
         Me.TextBox183.Name = "TextBox183"
         Me.TextBox183.Size = New System.Drawing.Size(50, 20)
         Me.TextBox183.TabIndex = 135
-        Me.TextBox183.Tag = "23"
         Me.TextBox183.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox263
@@ -5908,7 +5794,6 @@ Partial Class ordTopForm
         Me.TextBox263.Name = "TextBox263"
         Me.TextBox263.Size = New System.Drawing.Size(56, 20)
         Me.TextBox263.TabIndex = 136
-        Me.TextBox263.Tag = "23"
         Me.TextBox263.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox343
@@ -5920,7 +5805,6 @@ Partial Class ordTopForm
         Me.TextBox343.Name = "TextBox343"
         Me.TextBox343.Size = New System.Drawing.Size(56, 20)
         Me.TextBox343.TabIndex = 137
-        Me.TextBox343.Tag = "23"
         Me.TextBox343.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label24
@@ -5944,7 +5828,6 @@ Partial Class ordTopForm
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(400, 20)
         Me.TextBox24.TabIndex = 139
-        Me.TextBox24.Tag = "24"
         '
         'TextBox104
         '
@@ -5955,7 +5838,6 @@ Partial Class ordTopForm
         Me.TextBox104.Name = "TextBox104"
         Me.TextBox104.Size = New System.Drawing.Size(90, 20)
         Me.TextBox104.TabIndex = 140
-        Me.TextBox104.Tag = "24"
         Me.TextBox104.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox184
@@ -5967,7 +5849,6 @@ Partial Class ordTopForm
         Me.TextBox184.Name = "TextBox184"
         Me.TextBox184.Size = New System.Drawing.Size(50, 20)
         Me.TextBox184.TabIndex = 141
-        Me.TextBox184.Tag = "24"
         Me.TextBox184.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox264
@@ -5979,7 +5860,6 @@ Partial Class ordTopForm
         Me.TextBox264.Name = "TextBox264"
         Me.TextBox264.Size = New System.Drawing.Size(56, 20)
         Me.TextBox264.TabIndex = 142
-        Me.TextBox264.Tag = "24"
         Me.TextBox264.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox344
@@ -5991,7 +5871,6 @@ Partial Class ordTopForm
         Me.TextBox344.Name = "TextBox344"
         Me.TextBox344.Size = New System.Drawing.Size(56, 20)
         Me.TextBox344.TabIndex = 143
-        Me.TextBox344.Tag = "24"
         Me.TextBox344.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label25
@@ -6015,7 +5894,6 @@ Partial Class ordTopForm
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(400, 20)
         Me.TextBox25.TabIndex = 145
-        Me.TextBox25.Tag = "25"
         '
         'TextBox105
         '
@@ -6026,7 +5904,6 @@ Partial Class ordTopForm
         Me.TextBox105.Name = "TextBox105"
         Me.TextBox105.Size = New System.Drawing.Size(90, 20)
         Me.TextBox105.TabIndex = 146
-        Me.TextBox105.Tag = "25"
         Me.TextBox105.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox185
@@ -6038,7 +5915,6 @@ Partial Class ordTopForm
         Me.TextBox185.Name = "TextBox185"
         Me.TextBox185.Size = New System.Drawing.Size(50, 20)
         Me.TextBox185.TabIndex = 147
-        Me.TextBox185.Tag = "25"
         Me.TextBox185.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox265
@@ -6050,7 +5926,6 @@ Partial Class ordTopForm
         Me.TextBox265.Name = "TextBox265"
         Me.TextBox265.Size = New System.Drawing.Size(56, 20)
         Me.TextBox265.TabIndex = 148
-        Me.TextBox265.Tag = "25"
         Me.TextBox265.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox345
@@ -6062,7 +5937,6 @@ Partial Class ordTopForm
         Me.TextBox345.Name = "TextBox345"
         Me.TextBox345.Size = New System.Drawing.Size(56, 20)
         Me.TextBox345.TabIndex = 149
-        Me.TextBox345.Tag = "25"
         Me.TextBox345.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label26
@@ -6086,7 +5960,6 @@ Partial Class ordTopForm
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(400, 20)
         Me.TextBox26.TabIndex = 151
-        Me.TextBox26.Tag = "26"
         '
         'TextBox106
         '
@@ -6097,7 +5970,6 @@ Partial Class ordTopForm
         Me.TextBox106.Name = "TextBox106"
         Me.TextBox106.Size = New System.Drawing.Size(90, 20)
         Me.TextBox106.TabIndex = 152
-        Me.TextBox106.Tag = "26"
         Me.TextBox106.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox186
@@ -6109,7 +5981,6 @@ Partial Class ordTopForm
         Me.TextBox186.Name = "TextBox186"
         Me.TextBox186.Size = New System.Drawing.Size(50, 20)
         Me.TextBox186.TabIndex = 153
-        Me.TextBox186.Tag = "26"
         Me.TextBox186.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox266
@@ -6121,7 +5992,6 @@ Partial Class ordTopForm
         Me.TextBox266.Name = "TextBox266"
         Me.TextBox266.Size = New System.Drawing.Size(56, 20)
         Me.TextBox266.TabIndex = 154
-        Me.TextBox266.Tag = "26"
         Me.TextBox266.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox346
@@ -6133,7 +6003,6 @@ Partial Class ordTopForm
         Me.TextBox346.Name = "TextBox346"
         Me.TextBox346.Size = New System.Drawing.Size(56, 20)
         Me.TextBox346.TabIndex = 155
-        Me.TextBox346.Tag = "26"
         Me.TextBox346.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label27
@@ -6157,7 +6026,6 @@ Partial Class ordTopForm
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(400, 20)
         Me.TextBox27.TabIndex = 157
-        Me.TextBox27.Tag = "27"
         '
         'TextBox107
         '
@@ -6168,7 +6036,6 @@ Partial Class ordTopForm
         Me.TextBox107.Name = "TextBox107"
         Me.TextBox107.Size = New System.Drawing.Size(90, 20)
         Me.TextBox107.TabIndex = 158
-        Me.TextBox107.Tag = "27"
         Me.TextBox107.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox187
@@ -6180,7 +6047,6 @@ Partial Class ordTopForm
         Me.TextBox187.Name = "TextBox187"
         Me.TextBox187.Size = New System.Drawing.Size(50, 20)
         Me.TextBox187.TabIndex = 159
-        Me.TextBox187.Tag = "27"
         Me.TextBox187.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox267
@@ -6192,7 +6058,6 @@ Partial Class ordTopForm
         Me.TextBox267.Name = "TextBox267"
         Me.TextBox267.Size = New System.Drawing.Size(56, 20)
         Me.TextBox267.TabIndex = 160
-        Me.TextBox267.Tag = "27"
         Me.TextBox267.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox347
@@ -6204,7 +6069,6 @@ Partial Class ordTopForm
         Me.TextBox347.Name = "TextBox347"
         Me.TextBox347.Size = New System.Drawing.Size(56, 20)
         Me.TextBox347.TabIndex = 161
-        Me.TextBox347.Tag = "27"
         Me.TextBox347.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label28
@@ -6228,7 +6092,6 @@ Partial Class ordTopForm
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(400, 20)
         Me.TextBox28.TabIndex = 163
-        Me.TextBox28.Tag = "28"
         '
         'TextBox108
         '
@@ -6239,7 +6102,6 @@ Partial Class ordTopForm
         Me.TextBox108.Name = "TextBox108"
         Me.TextBox108.Size = New System.Drawing.Size(90, 20)
         Me.TextBox108.TabIndex = 164
-        Me.TextBox108.Tag = "28"
         Me.TextBox108.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox188
@@ -6251,7 +6113,6 @@ Partial Class ordTopForm
         Me.TextBox188.Name = "TextBox188"
         Me.TextBox188.Size = New System.Drawing.Size(50, 20)
         Me.TextBox188.TabIndex = 165
-        Me.TextBox188.Tag = "28"
         Me.TextBox188.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox268
@@ -6263,7 +6124,6 @@ Partial Class ordTopForm
         Me.TextBox268.Name = "TextBox268"
         Me.TextBox268.Size = New System.Drawing.Size(56, 20)
         Me.TextBox268.TabIndex = 166
-        Me.TextBox268.Tag = "28"
         Me.TextBox268.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox348
@@ -6275,7 +6135,6 @@ Partial Class ordTopForm
         Me.TextBox348.Name = "TextBox348"
         Me.TextBox348.Size = New System.Drawing.Size(56, 20)
         Me.TextBox348.TabIndex = 167
-        Me.TextBox348.Tag = "28"
         Me.TextBox348.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label29
@@ -6299,7 +6158,6 @@ Partial Class ordTopForm
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.Size = New System.Drawing.Size(400, 20)
         Me.TextBox29.TabIndex = 169
-        Me.TextBox29.Tag = "29"
         '
         'TextBox109
         '
@@ -6310,7 +6168,6 @@ Partial Class ordTopForm
         Me.TextBox109.Name = "TextBox109"
         Me.TextBox109.Size = New System.Drawing.Size(90, 20)
         Me.TextBox109.TabIndex = 170
-        Me.TextBox109.Tag = "29"
         Me.TextBox109.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox189
@@ -6322,7 +6179,6 @@ Partial Class ordTopForm
         Me.TextBox189.Name = "TextBox189"
         Me.TextBox189.Size = New System.Drawing.Size(50, 20)
         Me.TextBox189.TabIndex = 171
-        Me.TextBox189.Tag = "29"
         Me.TextBox189.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox269
@@ -6334,7 +6190,6 @@ Partial Class ordTopForm
         Me.TextBox269.Name = "TextBox269"
         Me.TextBox269.Size = New System.Drawing.Size(56, 20)
         Me.TextBox269.TabIndex = 172
-        Me.TextBox269.Tag = "29"
         Me.TextBox269.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox349
@@ -6346,7 +6201,6 @@ Partial Class ordTopForm
         Me.TextBox349.Name = "TextBox349"
         Me.TextBox349.Size = New System.Drawing.Size(56, 20)
         Me.TextBox349.TabIndex = 173
-        Me.TextBox349.Tag = "29"
         Me.TextBox349.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label30
@@ -6370,7 +6224,6 @@ Partial Class ordTopForm
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New System.Drawing.Size(400, 20)
         Me.TextBox30.TabIndex = 175
-        Me.TextBox30.Tag = "30"
         '
         'TextBox110
         '
@@ -6381,7 +6234,6 @@ Partial Class ordTopForm
         Me.TextBox110.Name = "TextBox110"
         Me.TextBox110.Size = New System.Drawing.Size(90, 20)
         Me.TextBox110.TabIndex = 176
-        Me.TextBox110.Tag = "30"
         Me.TextBox110.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox190
@@ -6393,7 +6245,6 @@ Partial Class ordTopForm
         Me.TextBox190.Name = "TextBox190"
         Me.TextBox190.Size = New System.Drawing.Size(50, 20)
         Me.TextBox190.TabIndex = 177
-        Me.TextBox190.Tag = "30"
         Me.TextBox190.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox270
@@ -6405,7 +6256,6 @@ Partial Class ordTopForm
         Me.TextBox270.Name = "TextBox270"
         Me.TextBox270.Size = New System.Drawing.Size(56, 20)
         Me.TextBox270.TabIndex = 178
-        Me.TextBox270.Tag = "30"
         Me.TextBox270.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox350
@@ -6417,7 +6267,6 @@ Partial Class ordTopForm
         Me.TextBox350.Name = "TextBox350"
         Me.TextBox350.Size = New System.Drawing.Size(56, 20)
         Me.TextBox350.TabIndex = 179
-        Me.TextBox350.Tag = "30"
         Me.TextBox350.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label31
@@ -6441,7 +6290,6 @@ Partial Class ordTopForm
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.Size = New System.Drawing.Size(400, 20)
         Me.TextBox31.TabIndex = 181
-        Me.TextBox31.Tag = "31"
         '
         'TextBox111
         '
@@ -6452,7 +6300,6 @@ Partial Class ordTopForm
         Me.TextBox111.Name = "TextBox111"
         Me.TextBox111.Size = New System.Drawing.Size(90, 20)
         Me.TextBox111.TabIndex = 182
-        Me.TextBox111.Tag = "31"
         Me.TextBox111.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox191
@@ -6464,7 +6311,6 @@ Partial Class ordTopForm
         Me.TextBox191.Name = "TextBox191"
         Me.TextBox191.Size = New System.Drawing.Size(50, 20)
         Me.TextBox191.TabIndex = 183
-        Me.TextBox191.Tag = "31"
         Me.TextBox191.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox271
@@ -6476,7 +6322,6 @@ Partial Class ordTopForm
         Me.TextBox271.Name = "TextBox271"
         Me.TextBox271.Size = New System.Drawing.Size(56, 20)
         Me.TextBox271.TabIndex = 184
-        Me.TextBox271.Tag = "31"
         Me.TextBox271.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox351
@@ -6488,7 +6333,6 @@ Partial Class ordTopForm
         Me.TextBox351.Name = "TextBox351"
         Me.TextBox351.Size = New System.Drawing.Size(56, 20)
         Me.TextBox351.TabIndex = 185
-        Me.TextBox351.Tag = "31"
         Me.TextBox351.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label32
@@ -6512,7 +6356,6 @@ Partial Class ordTopForm
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(400, 20)
         Me.TextBox32.TabIndex = 187
-        Me.TextBox32.Tag = "32"
         '
         'TextBox112
         '
@@ -6523,7 +6366,6 @@ Partial Class ordTopForm
         Me.TextBox112.Name = "TextBox112"
         Me.TextBox112.Size = New System.Drawing.Size(90, 20)
         Me.TextBox112.TabIndex = 188
-        Me.TextBox112.Tag = "32"
         Me.TextBox112.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox192
@@ -6535,7 +6377,6 @@ Partial Class ordTopForm
         Me.TextBox192.Name = "TextBox192"
         Me.TextBox192.Size = New System.Drawing.Size(50, 20)
         Me.TextBox192.TabIndex = 189
-        Me.TextBox192.Tag = "32"
         Me.TextBox192.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox272
@@ -6547,7 +6388,6 @@ Partial Class ordTopForm
         Me.TextBox272.Name = "TextBox272"
         Me.TextBox272.Size = New System.Drawing.Size(56, 20)
         Me.TextBox272.TabIndex = 190
-        Me.TextBox272.Tag = "32"
         Me.TextBox272.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox352
@@ -6559,7 +6399,6 @@ Partial Class ordTopForm
         Me.TextBox352.Name = "TextBox352"
         Me.TextBox352.Size = New System.Drawing.Size(56, 20)
         Me.TextBox352.TabIndex = 191
-        Me.TextBox352.Tag = "32"
         Me.TextBox352.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label33
@@ -6583,7 +6422,6 @@ Partial Class ordTopForm
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New System.Drawing.Size(400, 20)
         Me.TextBox33.TabIndex = 193
-        Me.TextBox33.Tag = "33"
         '
         'TextBox113
         '
@@ -6594,7 +6432,6 @@ Partial Class ordTopForm
         Me.TextBox113.Name = "TextBox113"
         Me.TextBox113.Size = New System.Drawing.Size(90, 20)
         Me.TextBox113.TabIndex = 194
-        Me.TextBox113.Tag = "33"
         Me.TextBox113.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox193
@@ -6606,7 +6443,6 @@ Partial Class ordTopForm
         Me.TextBox193.Name = "TextBox193"
         Me.TextBox193.Size = New System.Drawing.Size(50, 20)
         Me.TextBox193.TabIndex = 195
-        Me.TextBox193.Tag = "33"
         Me.TextBox193.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox273
@@ -6618,7 +6454,6 @@ Partial Class ordTopForm
         Me.TextBox273.Name = "TextBox273"
         Me.TextBox273.Size = New System.Drawing.Size(56, 20)
         Me.TextBox273.TabIndex = 196
-        Me.TextBox273.Tag = "33"
         Me.TextBox273.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox353
@@ -6630,7 +6465,6 @@ Partial Class ordTopForm
         Me.TextBox353.Name = "TextBox353"
         Me.TextBox353.Size = New System.Drawing.Size(56, 20)
         Me.TextBox353.TabIndex = 197
-        Me.TextBox353.Tag = "33"
         Me.TextBox353.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label34
@@ -6654,7 +6488,6 @@ Partial Class ordTopForm
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New System.Drawing.Size(400, 20)
         Me.TextBox34.TabIndex = 199
-        Me.TextBox34.Tag = "34"
         '
         'TextBox114
         '
@@ -6665,7 +6498,6 @@ Partial Class ordTopForm
         Me.TextBox114.Name = "TextBox114"
         Me.TextBox114.Size = New System.Drawing.Size(90, 20)
         Me.TextBox114.TabIndex = 200
-        Me.TextBox114.Tag = "34"
         Me.TextBox114.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox194
@@ -6677,7 +6509,6 @@ Partial Class ordTopForm
         Me.TextBox194.Name = "TextBox194"
         Me.TextBox194.Size = New System.Drawing.Size(50, 20)
         Me.TextBox194.TabIndex = 201
-        Me.TextBox194.Tag = "34"
         Me.TextBox194.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox274
@@ -6689,7 +6520,6 @@ Partial Class ordTopForm
         Me.TextBox274.Name = "TextBox274"
         Me.TextBox274.Size = New System.Drawing.Size(56, 20)
         Me.TextBox274.TabIndex = 202
-        Me.TextBox274.Tag = "34"
         Me.TextBox274.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox354
@@ -6701,7 +6531,6 @@ Partial Class ordTopForm
         Me.TextBox354.Name = "TextBox354"
         Me.TextBox354.Size = New System.Drawing.Size(56, 20)
         Me.TextBox354.TabIndex = 203
-        Me.TextBox354.Tag = "34"
         Me.TextBox354.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label35
@@ -6725,7 +6554,6 @@ Partial Class ordTopForm
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(400, 20)
         Me.TextBox35.TabIndex = 205
-        Me.TextBox35.Tag = "35"
         '
         'TextBox115
         '
@@ -6736,7 +6564,6 @@ Partial Class ordTopForm
         Me.TextBox115.Name = "TextBox115"
         Me.TextBox115.Size = New System.Drawing.Size(90, 20)
         Me.TextBox115.TabIndex = 206
-        Me.TextBox115.Tag = "35"
         Me.TextBox115.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox195
@@ -6748,7 +6575,6 @@ Partial Class ordTopForm
         Me.TextBox195.Name = "TextBox195"
         Me.TextBox195.Size = New System.Drawing.Size(50, 20)
         Me.TextBox195.TabIndex = 207
-        Me.TextBox195.Tag = "35"
         Me.TextBox195.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox275
@@ -6760,7 +6586,6 @@ Partial Class ordTopForm
         Me.TextBox275.Name = "TextBox275"
         Me.TextBox275.Size = New System.Drawing.Size(56, 20)
         Me.TextBox275.TabIndex = 208
-        Me.TextBox275.Tag = "35"
         Me.TextBox275.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox355
@@ -6772,7 +6597,6 @@ Partial Class ordTopForm
         Me.TextBox355.Name = "TextBox355"
         Me.TextBox355.Size = New System.Drawing.Size(56, 20)
         Me.TextBox355.TabIndex = 209
-        Me.TextBox355.Tag = "35"
         Me.TextBox355.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label36
@@ -6796,7 +6620,6 @@ Partial Class ordTopForm
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New System.Drawing.Size(400, 20)
         Me.TextBox36.TabIndex = 211
-        Me.TextBox36.Tag = "36"
         '
         'TextBox116
         '
@@ -6807,7 +6630,6 @@ Partial Class ordTopForm
         Me.TextBox116.Name = "TextBox116"
         Me.TextBox116.Size = New System.Drawing.Size(90, 20)
         Me.TextBox116.TabIndex = 212
-        Me.TextBox116.Tag = "36"
         Me.TextBox116.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox196
@@ -6819,7 +6641,6 @@ Partial Class ordTopForm
         Me.TextBox196.Name = "TextBox196"
         Me.TextBox196.Size = New System.Drawing.Size(50, 20)
         Me.TextBox196.TabIndex = 213
-        Me.TextBox196.Tag = "36"
         Me.TextBox196.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox276
@@ -6831,7 +6652,6 @@ Partial Class ordTopForm
         Me.TextBox276.Name = "TextBox276"
         Me.TextBox276.Size = New System.Drawing.Size(56, 20)
         Me.TextBox276.TabIndex = 214
-        Me.TextBox276.Tag = "36"
         Me.TextBox276.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox356
@@ -6843,7 +6663,6 @@ Partial Class ordTopForm
         Me.TextBox356.Name = "TextBox356"
         Me.TextBox356.Size = New System.Drawing.Size(56, 20)
         Me.TextBox356.TabIndex = 215
-        Me.TextBox356.Tag = "36"
         Me.TextBox356.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label37
@@ -6867,7 +6686,6 @@ Partial Class ordTopForm
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New System.Drawing.Size(400, 20)
         Me.TextBox37.TabIndex = 217
-        Me.TextBox37.Tag = "37"
         '
         'TextBox117
         '
@@ -6878,7 +6696,6 @@ Partial Class ordTopForm
         Me.TextBox117.Name = "TextBox117"
         Me.TextBox117.Size = New System.Drawing.Size(90, 20)
         Me.TextBox117.TabIndex = 218
-        Me.TextBox117.Tag = "37"
         Me.TextBox117.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox197
@@ -6890,7 +6707,6 @@ Partial Class ordTopForm
         Me.TextBox197.Name = "TextBox197"
         Me.TextBox197.Size = New System.Drawing.Size(50, 20)
         Me.TextBox197.TabIndex = 219
-        Me.TextBox197.Tag = "37"
         Me.TextBox197.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox277
@@ -6902,7 +6718,6 @@ Partial Class ordTopForm
         Me.TextBox277.Name = "TextBox277"
         Me.TextBox277.Size = New System.Drawing.Size(56, 20)
         Me.TextBox277.TabIndex = 220
-        Me.TextBox277.Tag = "37"
         Me.TextBox277.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox357
@@ -6914,7 +6729,6 @@ Partial Class ordTopForm
         Me.TextBox357.Name = "TextBox357"
         Me.TextBox357.Size = New System.Drawing.Size(56, 20)
         Me.TextBox357.TabIndex = 221
-        Me.TextBox357.Tag = "37"
         Me.TextBox357.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label38
@@ -6938,7 +6752,6 @@ Partial Class ordTopForm
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(400, 20)
         Me.TextBox38.TabIndex = 223
-        Me.TextBox38.Tag = "38"
         '
         'TextBox118
         '
@@ -6949,7 +6762,6 @@ Partial Class ordTopForm
         Me.TextBox118.Name = "TextBox118"
         Me.TextBox118.Size = New System.Drawing.Size(90, 20)
         Me.TextBox118.TabIndex = 224
-        Me.TextBox118.Tag = "38"
         Me.TextBox118.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox198
@@ -6961,7 +6773,6 @@ Partial Class ordTopForm
         Me.TextBox198.Name = "TextBox198"
         Me.TextBox198.Size = New System.Drawing.Size(50, 20)
         Me.TextBox198.TabIndex = 225
-        Me.TextBox198.Tag = "38"
         Me.TextBox198.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox278
@@ -6973,7 +6784,6 @@ Partial Class ordTopForm
         Me.TextBox278.Name = "TextBox278"
         Me.TextBox278.Size = New System.Drawing.Size(56, 20)
         Me.TextBox278.TabIndex = 226
-        Me.TextBox278.Tag = "38"
         Me.TextBox278.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox358
@@ -6985,7 +6795,6 @@ Partial Class ordTopForm
         Me.TextBox358.Name = "TextBox358"
         Me.TextBox358.Size = New System.Drawing.Size(56, 20)
         Me.TextBox358.TabIndex = 227
-        Me.TextBox358.Tag = "38"
         Me.TextBox358.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label39
@@ -7009,7 +6818,6 @@ Partial Class ordTopForm
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(400, 20)
         Me.TextBox39.TabIndex = 229
-        Me.TextBox39.Tag = "39"
         '
         'TextBox119
         '
@@ -7020,7 +6828,6 @@ Partial Class ordTopForm
         Me.TextBox119.Name = "TextBox119"
         Me.TextBox119.Size = New System.Drawing.Size(90, 20)
         Me.TextBox119.TabIndex = 230
-        Me.TextBox119.Tag = "39"
         Me.TextBox119.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox199
@@ -7032,7 +6839,6 @@ Partial Class ordTopForm
         Me.TextBox199.Name = "TextBox199"
         Me.TextBox199.Size = New System.Drawing.Size(50, 20)
         Me.TextBox199.TabIndex = 231
-        Me.TextBox199.Tag = "39"
         Me.TextBox199.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox279
@@ -7044,7 +6850,6 @@ Partial Class ordTopForm
         Me.TextBox279.Name = "TextBox279"
         Me.TextBox279.Size = New System.Drawing.Size(56, 20)
         Me.TextBox279.TabIndex = 232
-        Me.TextBox279.Tag = "39"
         Me.TextBox279.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox359
@@ -7056,7 +6861,6 @@ Partial Class ordTopForm
         Me.TextBox359.Name = "TextBox359"
         Me.TextBox359.Size = New System.Drawing.Size(56, 20)
         Me.TextBox359.TabIndex = 233
-        Me.TextBox359.Tag = "39"
         Me.TextBox359.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label40
@@ -7080,7 +6884,6 @@ Partial Class ordTopForm
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.Size = New System.Drawing.Size(400, 20)
         Me.TextBox40.TabIndex = 235
-        Me.TextBox40.Tag = "40"
         '
         'TextBox120
         '
@@ -7091,7 +6894,6 @@ Partial Class ordTopForm
         Me.TextBox120.Name = "TextBox120"
         Me.TextBox120.Size = New System.Drawing.Size(90, 20)
         Me.TextBox120.TabIndex = 236
-        Me.TextBox120.Tag = "40"
         Me.TextBox120.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox200
@@ -7103,7 +6905,6 @@ Partial Class ordTopForm
         Me.TextBox200.Name = "TextBox200"
         Me.TextBox200.Size = New System.Drawing.Size(50, 20)
         Me.TextBox200.TabIndex = 237
-        Me.TextBox200.Tag = "40"
         Me.TextBox200.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox280
@@ -7115,7 +6916,6 @@ Partial Class ordTopForm
         Me.TextBox280.Name = "TextBox280"
         Me.TextBox280.Size = New System.Drawing.Size(56, 20)
         Me.TextBox280.TabIndex = 238
-        Me.TextBox280.Tag = "40"
         Me.TextBox280.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox360
@@ -7127,7 +6927,6 @@ Partial Class ordTopForm
         Me.TextBox360.Name = "TextBox360"
         Me.TextBox360.Size = New System.Drawing.Size(56, 20)
         Me.TextBox360.TabIndex = 239
-        Me.TextBox360.Tag = "40"
         Me.TextBox360.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label41
@@ -7151,7 +6950,6 @@ Partial Class ordTopForm
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(400, 20)
         Me.TextBox41.TabIndex = 241
-        Me.TextBox41.Tag = "41"
         '
         'TextBox121
         '
@@ -7162,7 +6960,6 @@ Partial Class ordTopForm
         Me.TextBox121.Name = "TextBox121"
         Me.TextBox121.Size = New System.Drawing.Size(90, 20)
         Me.TextBox121.TabIndex = 242
-        Me.TextBox121.Tag = "41"
         Me.TextBox121.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox201
@@ -7174,7 +6971,6 @@ Partial Class ordTopForm
         Me.TextBox201.Name = "TextBox201"
         Me.TextBox201.Size = New System.Drawing.Size(50, 20)
         Me.TextBox201.TabIndex = 243
-        Me.TextBox201.Tag = "41"
         Me.TextBox201.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox281
@@ -7186,7 +6982,6 @@ Partial Class ordTopForm
         Me.TextBox281.Name = "TextBox281"
         Me.TextBox281.Size = New System.Drawing.Size(56, 20)
         Me.TextBox281.TabIndex = 244
-        Me.TextBox281.Tag = "41"
         Me.TextBox281.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox361
@@ -7198,7 +6993,6 @@ Partial Class ordTopForm
         Me.TextBox361.Name = "TextBox361"
         Me.TextBox361.Size = New System.Drawing.Size(56, 20)
         Me.TextBox361.TabIndex = 245
-        Me.TextBox361.Tag = "41"
         Me.TextBox361.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label42
@@ -7222,7 +7016,6 @@ Partial Class ordTopForm
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(400, 20)
         Me.TextBox42.TabIndex = 247
-        Me.TextBox42.Tag = "42"
         '
         'TextBox122
         '
@@ -7233,7 +7026,6 @@ Partial Class ordTopForm
         Me.TextBox122.Name = "TextBox122"
         Me.TextBox122.Size = New System.Drawing.Size(90, 20)
         Me.TextBox122.TabIndex = 248
-        Me.TextBox122.Tag = "42"
         Me.TextBox122.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox202
@@ -7245,7 +7037,6 @@ Partial Class ordTopForm
         Me.TextBox202.Name = "TextBox202"
         Me.TextBox202.Size = New System.Drawing.Size(50, 20)
         Me.TextBox202.TabIndex = 249
-        Me.TextBox202.Tag = "42"
         Me.TextBox202.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox282
@@ -7257,7 +7048,6 @@ Partial Class ordTopForm
         Me.TextBox282.Name = "TextBox282"
         Me.TextBox282.Size = New System.Drawing.Size(56, 20)
         Me.TextBox282.TabIndex = 250
-        Me.TextBox282.Tag = "42"
         Me.TextBox282.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox362
@@ -7269,7 +7059,6 @@ Partial Class ordTopForm
         Me.TextBox362.Name = "TextBox362"
         Me.TextBox362.Size = New System.Drawing.Size(56, 20)
         Me.TextBox362.TabIndex = 251
-        Me.TextBox362.Tag = "42"
         Me.TextBox362.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label43
@@ -7293,7 +7082,6 @@ Partial Class ordTopForm
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(400, 20)
         Me.TextBox43.TabIndex = 253
-        Me.TextBox43.Tag = "43"
         '
         'TextBox123
         '
@@ -7304,7 +7092,6 @@ Partial Class ordTopForm
         Me.TextBox123.Name = "TextBox123"
         Me.TextBox123.Size = New System.Drawing.Size(90, 20)
         Me.TextBox123.TabIndex = 254
-        Me.TextBox123.Tag = "43"
         Me.TextBox123.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox203
@@ -7316,7 +7103,6 @@ Partial Class ordTopForm
         Me.TextBox203.Name = "TextBox203"
         Me.TextBox203.Size = New System.Drawing.Size(50, 20)
         Me.TextBox203.TabIndex = 255
-        Me.TextBox203.Tag = "43"
         Me.TextBox203.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox283
@@ -7328,7 +7114,6 @@ Partial Class ordTopForm
         Me.TextBox283.Name = "TextBox283"
         Me.TextBox283.Size = New System.Drawing.Size(56, 20)
         Me.TextBox283.TabIndex = 256
-        Me.TextBox283.Tag = "43"
         Me.TextBox283.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox363
@@ -7340,7 +7125,6 @@ Partial Class ordTopForm
         Me.TextBox363.Name = "TextBox363"
         Me.TextBox363.Size = New System.Drawing.Size(56, 20)
         Me.TextBox363.TabIndex = 257
-        Me.TextBox363.Tag = "43"
         Me.TextBox363.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label44
@@ -7364,7 +7148,6 @@ Partial Class ordTopForm
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox44.Size = New System.Drawing.Size(400, 20)
         Me.TextBox44.TabIndex = 259
-        Me.TextBox44.Tag = "44"
         '
         'TextBox124
         '
@@ -7375,7 +7158,6 @@ Partial Class ordTopForm
         Me.TextBox124.Name = "TextBox124"
         Me.TextBox124.Size = New System.Drawing.Size(90, 20)
         Me.TextBox124.TabIndex = 260
-        Me.TextBox124.Tag = "44"
         Me.TextBox124.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox204
@@ -7387,7 +7169,6 @@ Partial Class ordTopForm
         Me.TextBox204.Name = "TextBox204"
         Me.TextBox204.Size = New System.Drawing.Size(50, 20)
         Me.TextBox204.TabIndex = 261
-        Me.TextBox204.Tag = "44"
         Me.TextBox204.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox284
@@ -7399,7 +7180,6 @@ Partial Class ordTopForm
         Me.TextBox284.Name = "TextBox284"
         Me.TextBox284.Size = New System.Drawing.Size(56, 20)
         Me.TextBox284.TabIndex = 262
-        Me.TextBox284.Tag = "44"
         Me.TextBox284.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox364
@@ -7411,7 +7191,6 @@ Partial Class ordTopForm
         Me.TextBox364.Name = "TextBox364"
         Me.TextBox364.Size = New System.Drawing.Size(56, 20)
         Me.TextBox364.TabIndex = 263
-        Me.TextBox364.Tag = "44"
         Me.TextBox364.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label45
@@ -7435,7 +7214,6 @@ Partial Class ordTopForm
         Me.TextBox45.Name = "TextBox45"
         Me.TextBox45.Size = New System.Drawing.Size(400, 20)
         Me.TextBox45.TabIndex = 265
-        Me.TextBox45.Tag = "45"
         '
         'TextBox125
         '
@@ -7446,7 +7224,6 @@ Partial Class ordTopForm
         Me.TextBox125.Name = "TextBox125"
         Me.TextBox125.Size = New System.Drawing.Size(90, 20)
         Me.TextBox125.TabIndex = 266
-        Me.TextBox125.Tag = "45"
         Me.TextBox125.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox205
@@ -7458,7 +7235,6 @@ Partial Class ordTopForm
         Me.TextBox205.Name = "TextBox205"
         Me.TextBox205.Size = New System.Drawing.Size(50, 20)
         Me.TextBox205.TabIndex = 267
-        Me.TextBox205.Tag = "45"
         Me.TextBox205.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox285
@@ -7470,7 +7246,6 @@ Partial Class ordTopForm
         Me.TextBox285.Name = "TextBox285"
         Me.TextBox285.Size = New System.Drawing.Size(56, 20)
         Me.TextBox285.TabIndex = 268
-        Me.TextBox285.Tag = "45"
         Me.TextBox285.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox365
@@ -7482,7 +7257,6 @@ Partial Class ordTopForm
         Me.TextBox365.Name = "TextBox365"
         Me.TextBox365.Size = New System.Drawing.Size(56, 20)
         Me.TextBox365.TabIndex = 269
-        Me.TextBox365.Tag = "45"
         Me.TextBox365.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label46
@@ -7506,7 +7280,6 @@ Partial Class ordTopForm
         Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.Size = New System.Drawing.Size(400, 20)
         Me.TextBox46.TabIndex = 271
-        Me.TextBox46.Tag = "46"
         '
         'TextBox126
         '
@@ -7517,7 +7290,6 @@ Partial Class ordTopForm
         Me.TextBox126.Name = "TextBox126"
         Me.TextBox126.Size = New System.Drawing.Size(90, 20)
         Me.TextBox126.TabIndex = 272
-        Me.TextBox126.Tag = "46"
         Me.TextBox126.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox206
@@ -7529,7 +7301,6 @@ Partial Class ordTopForm
         Me.TextBox206.Name = "TextBox206"
         Me.TextBox206.Size = New System.Drawing.Size(50, 20)
         Me.TextBox206.TabIndex = 273
-        Me.TextBox206.Tag = "46"
         Me.TextBox206.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox286
@@ -7541,7 +7312,6 @@ Partial Class ordTopForm
         Me.TextBox286.Name = "TextBox286"
         Me.TextBox286.Size = New System.Drawing.Size(56, 20)
         Me.TextBox286.TabIndex = 274
-        Me.TextBox286.Tag = "46"
         Me.TextBox286.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox366
@@ -7553,7 +7323,6 @@ Partial Class ordTopForm
         Me.TextBox366.Name = "TextBox366"
         Me.TextBox366.Size = New System.Drawing.Size(56, 20)
         Me.TextBox366.TabIndex = 275
-        Me.TextBox366.Tag = "46"
         Me.TextBox366.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label47
@@ -7577,7 +7346,6 @@ Partial Class ordTopForm
         Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New System.Drawing.Size(400, 20)
         Me.TextBox47.TabIndex = 277
-        Me.TextBox47.Tag = "47"
         '
         'TextBox127
         '
@@ -7588,7 +7356,6 @@ Partial Class ordTopForm
         Me.TextBox127.Name = "TextBox127"
         Me.TextBox127.Size = New System.Drawing.Size(90, 20)
         Me.TextBox127.TabIndex = 278
-        Me.TextBox127.Tag = "47"
         Me.TextBox127.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox207
@@ -7600,7 +7367,6 @@ Partial Class ordTopForm
         Me.TextBox207.Name = "TextBox207"
         Me.TextBox207.Size = New System.Drawing.Size(50, 20)
         Me.TextBox207.TabIndex = 279
-        Me.TextBox207.Tag = "47"
         Me.TextBox207.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox287
@@ -7612,7 +7378,6 @@ Partial Class ordTopForm
         Me.TextBox287.Name = "TextBox287"
         Me.TextBox287.Size = New System.Drawing.Size(56, 20)
         Me.TextBox287.TabIndex = 280
-        Me.TextBox287.Tag = "47"
         Me.TextBox287.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox367
@@ -7624,7 +7389,6 @@ Partial Class ordTopForm
         Me.TextBox367.Name = "TextBox367"
         Me.TextBox367.Size = New System.Drawing.Size(56, 20)
         Me.TextBox367.TabIndex = 281
-        Me.TextBox367.Tag = "47"
         Me.TextBox367.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label48
@@ -7648,7 +7412,6 @@ Partial Class ordTopForm
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.Size = New System.Drawing.Size(400, 20)
         Me.TextBox48.TabIndex = 283
-        Me.TextBox48.Tag = "48"
         '
         'TextBox128
         '
@@ -7659,7 +7422,6 @@ Partial Class ordTopForm
         Me.TextBox128.Name = "TextBox128"
         Me.TextBox128.Size = New System.Drawing.Size(90, 20)
         Me.TextBox128.TabIndex = 284
-        Me.TextBox128.Tag = "48"
         Me.TextBox128.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox208
@@ -7671,7 +7433,6 @@ Partial Class ordTopForm
         Me.TextBox208.Name = "TextBox208"
         Me.TextBox208.Size = New System.Drawing.Size(50, 20)
         Me.TextBox208.TabIndex = 285
-        Me.TextBox208.Tag = "48"
         Me.TextBox208.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox288
@@ -7683,7 +7444,6 @@ Partial Class ordTopForm
         Me.TextBox288.Name = "TextBox288"
         Me.TextBox288.Size = New System.Drawing.Size(56, 20)
         Me.TextBox288.TabIndex = 286
-        Me.TextBox288.Tag = "48"
         Me.TextBox288.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox368
@@ -7695,7 +7455,6 @@ Partial Class ordTopForm
         Me.TextBox368.Name = "TextBox368"
         Me.TextBox368.Size = New System.Drawing.Size(56, 20)
         Me.TextBox368.TabIndex = 287
-        Me.TextBox368.Tag = "48"
         Me.TextBox368.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label49
@@ -7719,7 +7478,6 @@ Partial Class ordTopForm
         Me.TextBox49.Name = "TextBox49"
         Me.TextBox49.Size = New System.Drawing.Size(400, 20)
         Me.TextBox49.TabIndex = 289
-        Me.TextBox49.Tag = "49"
         '
         'TextBox129
         '
@@ -7730,7 +7488,6 @@ Partial Class ordTopForm
         Me.TextBox129.Name = "TextBox129"
         Me.TextBox129.Size = New System.Drawing.Size(90, 20)
         Me.TextBox129.TabIndex = 290
-        Me.TextBox129.Tag = "49"
         Me.TextBox129.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox209
@@ -7742,7 +7499,6 @@ Partial Class ordTopForm
         Me.TextBox209.Name = "TextBox209"
         Me.TextBox209.Size = New System.Drawing.Size(50, 20)
         Me.TextBox209.TabIndex = 291
-        Me.TextBox209.Tag = "49"
         Me.TextBox209.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox289
@@ -7754,7 +7510,6 @@ Partial Class ordTopForm
         Me.TextBox289.Name = "TextBox289"
         Me.TextBox289.Size = New System.Drawing.Size(56, 20)
         Me.TextBox289.TabIndex = 292
-        Me.TextBox289.Tag = "49"
         Me.TextBox289.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox369
@@ -7766,7 +7521,6 @@ Partial Class ordTopForm
         Me.TextBox369.Name = "TextBox369"
         Me.TextBox369.Size = New System.Drawing.Size(56, 20)
         Me.TextBox369.TabIndex = 293
-        Me.TextBox369.Tag = "49"
         Me.TextBox369.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label50
@@ -7790,7 +7544,6 @@ Partial Class ordTopForm
         Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.Size = New System.Drawing.Size(400, 20)
         Me.TextBox50.TabIndex = 295
-        Me.TextBox50.Tag = "50"
         '
         'TextBox130
         '
@@ -7801,7 +7554,6 @@ Partial Class ordTopForm
         Me.TextBox130.Name = "TextBox130"
         Me.TextBox130.Size = New System.Drawing.Size(90, 20)
         Me.TextBox130.TabIndex = 296
-        Me.TextBox130.Tag = "50"
         Me.TextBox130.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox210
@@ -7813,7 +7565,6 @@ Partial Class ordTopForm
         Me.TextBox210.Name = "TextBox210"
         Me.TextBox210.Size = New System.Drawing.Size(50, 20)
         Me.TextBox210.TabIndex = 297
-        Me.TextBox210.Tag = "50"
         Me.TextBox210.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox290
@@ -7825,7 +7576,6 @@ Partial Class ordTopForm
         Me.TextBox290.Name = "TextBox290"
         Me.TextBox290.Size = New System.Drawing.Size(56, 20)
         Me.TextBox290.TabIndex = 298
-        Me.TextBox290.Tag = "50"
         Me.TextBox290.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox370
@@ -7837,7 +7587,6 @@ Partial Class ordTopForm
         Me.TextBox370.Name = "TextBox370"
         Me.TextBox370.Size = New System.Drawing.Size(56, 20)
         Me.TextBox370.TabIndex = 299
-        Me.TextBox370.Tag = "50"
         Me.TextBox370.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label51
@@ -7861,7 +7610,6 @@ Partial Class ordTopForm
         Me.TextBox51.Name = "TextBox51"
         Me.TextBox51.Size = New System.Drawing.Size(400, 20)
         Me.TextBox51.TabIndex = 301
-        Me.TextBox51.Tag = "51"
         '
         'TextBox131
         '
@@ -7872,7 +7620,6 @@ Partial Class ordTopForm
         Me.TextBox131.Name = "TextBox131"
         Me.TextBox131.Size = New System.Drawing.Size(90, 20)
         Me.TextBox131.TabIndex = 302
-        Me.TextBox131.Tag = "51"
         Me.TextBox131.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox211
@@ -7884,7 +7631,6 @@ Partial Class ordTopForm
         Me.TextBox211.Name = "TextBox211"
         Me.TextBox211.Size = New System.Drawing.Size(50, 20)
         Me.TextBox211.TabIndex = 303
-        Me.TextBox211.Tag = "51"
         Me.TextBox211.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox291
@@ -7896,7 +7642,6 @@ Partial Class ordTopForm
         Me.TextBox291.Name = "TextBox291"
         Me.TextBox291.Size = New System.Drawing.Size(56, 20)
         Me.TextBox291.TabIndex = 304
-        Me.TextBox291.Tag = "51"
         Me.TextBox291.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox371
@@ -7908,7 +7653,6 @@ Partial Class ordTopForm
         Me.TextBox371.Name = "TextBox371"
         Me.TextBox371.Size = New System.Drawing.Size(56, 20)
         Me.TextBox371.TabIndex = 305
-        Me.TextBox371.Tag = "51"
         Me.TextBox371.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label52
@@ -7932,7 +7676,6 @@ Partial Class ordTopForm
         Me.TextBox52.Name = "TextBox52"
         Me.TextBox52.Size = New System.Drawing.Size(400, 20)
         Me.TextBox52.TabIndex = 307
-        Me.TextBox52.Tag = "52"
         '
         'TextBox132
         '
@@ -7943,7 +7686,6 @@ Partial Class ordTopForm
         Me.TextBox132.Name = "TextBox132"
         Me.TextBox132.Size = New System.Drawing.Size(90, 20)
         Me.TextBox132.TabIndex = 308
-        Me.TextBox132.Tag = "52"
         Me.TextBox132.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox212
@@ -7955,7 +7697,6 @@ Partial Class ordTopForm
         Me.TextBox212.Name = "TextBox212"
         Me.TextBox212.Size = New System.Drawing.Size(50, 20)
         Me.TextBox212.TabIndex = 309
-        Me.TextBox212.Tag = "52"
         Me.TextBox212.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox292
@@ -7967,7 +7708,6 @@ Partial Class ordTopForm
         Me.TextBox292.Name = "TextBox292"
         Me.TextBox292.Size = New System.Drawing.Size(56, 20)
         Me.TextBox292.TabIndex = 310
-        Me.TextBox292.Tag = "52"
         Me.TextBox292.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox372
@@ -7979,7 +7719,6 @@ Partial Class ordTopForm
         Me.TextBox372.Name = "TextBox372"
         Me.TextBox372.Size = New System.Drawing.Size(56, 20)
         Me.TextBox372.TabIndex = 311
-        Me.TextBox372.Tag = "52"
         Me.TextBox372.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label53
@@ -8003,7 +7742,6 @@ Partial Class ordTopForm
         Me.TextBox53.Name = "TextBox53"
         Me.TextBox53.Size = New System.Drawing.Size(400, 20)
         Me.TextBox53.TabIndex = 313
-        Me.TextBox53.Tag = "53"
         '
         'TextBox133
         '
@@ -8014,7 +7752,6 @@ Partial Class ordTopForm
         Me.TextBox133.Name = "TextBox133"
         Me.TextBox133.Size = New System.Drawing.Size(90, 20)
         Me.TextBox133.TabIndex = 314
-        Me.TextBox133.Tag = "53"
         Me.TextBox133.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox213
@@ -8026,7 +7763,6 @@ Partial Class ordTopForm
         Me.TextBox213.Name = "TextBox213"
         Me.TextBox213.Size = New System.Drawing.Size(50, 20)
         Me.TextBox213.TabIndex = 315
-        Me.TextBox213.Tag = "53"
         Me.TextBox213.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox293
@@ -8038,7 +7774,6 @@ Partial Class ordTopForm
         Me.TextBox293.Name = "TextBox293"
         Me.TextBox293.Size = New System.Drawing.Size(56, 20)
         Me.TextBox293.TabIndex = 316
-        Me.TextBox293.Tag = "53"
         Me.TextBox293.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox373
@@ -8050,7 +7785,6 @@ Partial Class ordTopForm
         Me.TextBox373.Name = "TextBox373"
         Me.TextBox373.Size = New System.Drawing.Size(56, 20)
         Me.TextBox373.TabIndex = 317
-        Me.TextBox373.Tag = "53"
         Me.TextBox373.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label54
@@ -8074,7 +7808,6 @@ Partial Class ordTopForm
         Me.TextBox54.Name = "TextBox54"
         Me.TextBox54.Size = New System.Drawing.Size(400, 20)
         Me.TextBox54.TabIndex = 319
-        Me.TextBox54.Tag = "54"
         '
         'TextBox134
         '
@@ -8085,7 +7818,6 @@ Partial Class ordTopForm
         Me.TextBox134.Name = "TextBox134"
         Me.TextBox134.Size = New System.Drawing.Size(90, 20)
         Me.TextBox134.TabIndex = 320
-        Me.TextBox134.Tag = "54"
         Me.TextBox134.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox214
@@ -8097,7 +7829,6 @@ Partial Class ordTopForm
         Me.TextBox214.Name = "TextBox214"
         Me.TextBox214.Size = New System.Drawing.Size(50, 20)
         Me.TextBox214.TabIndex = 321
-        Me.TextBox214.Tag = "54"
         Me.TextBox214.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox294
@@ -8109,7 +7840,6 @@ Partial Class ordTopForm
         Me.TextBox294.Name = "TextBox294"
         Me.TextBox294.Size = New System.Drawing.Size(56, 20)
         Me.TextBox294.TabIndex = 322
-        Me.TextBox294.Tag = "54"
         Me.TextBox294.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox374
@@ -8121,7 +7851,6 @@ Partial Class ordTopForm
         Me.TextBox374.Name = "TextBox374"
         Me.TextBox374.Size = New System.Drawing.Size(56, 20)
         Me.TextBox374.TabIndex = 323
-        Me.TextBox374.Tag = "54"
         Me.TextBox374.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label55
@@ -8145,7 +7874,6 @@ Partial Class ordTopForm
         Me.TextBox55.Name = "TextBox55"
         Me.TextBox55.Size = New System.Drawing.Size(400, 20)
         Me.TextBox55.TabIndex = 325
-        Me.TextBox55.Tag = "55"
         '
         'TextBox135
         '
@@ -8156,7 +7884,6 @@ Partial Class ordTopForm
         Me.TextBox135.Name = "TextBox135"
         Me.TextBox135.Size = New System.Drawing.Size(90, 20)
         Me.TextBox135.TabIndex = 326
-        Me.TextBox135.Tag = "55"
         Me.TextBox135.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox215
@@ -8168,7 +7895,6 @@ Partial Class ordTopForm
         Me.TextBox215.Name = "TextBox215"
         Me.TextBox215.Size = New System.Drawing.Size(50, 20)
         Me.TextBox215.TabIndex = 327
-        Me.TextBox215.Tag = "55"
         Me.TextBox215.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox295
@@ -8180,7 +7906,6 @@ Partial Class ordTopForm
         Me.TextBox295.Name = "TextBox295"
         Me.TextBox295.Size = New System.Drawing.Size(56, 20)
         Me.TextBox295.TabIndex = 328
-        Me.TextBox295.Tag = "55"
         Me.TextBox295.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox375
@@ -8192,7 +7917,6 @@ Partial Class ordTopForm
         Me.TextBox375.Name = "TextBox375"
         Me.TextBox375.Size = New System.Drawing.Size(56, 20)
         Me.TextBox375.TabIndex = 329
-        Me.TextBox375.Tag = "55"
         Me.TextBox375.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label56
@@ -8216,7 +7940,6 @@ Partial Class ordTopForm
         Me.TextBox56.Name = "TextBox56"
         Me.TextBox56.Size = New System.Drawing.Size(400, 20)
         Me.TextBox56.TabIndex = 331
-        Me.TextBox56.Tag = "56"
         '
         'TextBox136
         '
@@ -8227,7 +7950,6 @@ Partial Class ordTopForm
         Me.TextBox136.Name = "TextBox136"
         Me.TextBox136.Size = New System.Drawing.Size(90, 20)
         Me.TextBox136.TabIndex = 332
-        Me.TextBox136.Tag = "56"
         Me.TextBox136.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox216
@@ -8239,7 +7961,6 @@ Partial Class ordTopForm
         Me.TextBox216.Name = "TextBox216"
         Me.TextBox216.Size = New System.Drawing.Size(50, 20)
         Me.TextBox216.TabIndex = 333
-        Me.TextBox216.Tag = "56"
         Me.TextBox216.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox296
@@ -8251,7 +7972,6 @@ Partial Class ordTopForm
         Me.TextBox296.Name = "TextBox296"
         Me.TextBox296.Size = New System.Drawing.Size(56, 20)
         Me.TextBox296.TabIndex = 334
-        Me.TextBox296.Tag = "56"
         Me.TextBox296.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox376
@@ -8263,7 +7983,6 @@ Partial Class ordTopForm
         Me.TextBox376.Name = "TextBox376"
         Me.TextBox376.Size = New System.Drawing.Size(56, 20)
         Me.TextBox376.TabIndex = 335
-        Me.TextBox376.Tag = "56"
         Me.TextBox376.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label57
@@ -8287,7 +8006,6 @@ Partial Class ordTopForm
         Me.TextBox57.Name = "TextBox57"
         Me.TextBox57.Size = New System.Drawing.Size(400, 20)
         Me.TextBox57.TabIndex = 337
-        Me.TextBox57.Tag = "57"
         '
         'TextBox137
         '
@@ -8298,7 +8016,6 @@ Partial Class ordTopForm
         Me.TextBox137.Name = "TextBox137"
         Me.TextBox137.Size = New System.Drawing.Size(90, 20)
         Me.TextBox137.TabIndex = 338
-        Me.TextBox137.Tag = "57"
         Me.TextBox137.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox217
@@ -8310,7 +8027,6 @@ Partial Class ordTopForm
         Me.TextBox217.Name = "TextBox217"
         Me.TextBox217.Size = New System.Drawing.Size(50, 20)
         Me.TextBox217.TabIndex = 339
-        Me.TextBox217.Tag = "57"
         Me.TextBox217.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox297
@@ -8322,7 +8038,6 @@ Partial Class ordTopForm
         Me.TextBox297.Name = "TextBox297"
         Me.TextBox297.Size = New System.Drawing.Size(56, 20)
         Me.TextBox297.TabIndex = 340
-        Me.TextBox297.Tag = "57"
         Me.TextBox297.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox377
@@ -8334,7 +8049,6 @@ Partial Class ordTopForm
         Me.TextBox377.Name = "TextBox377"
         Me.TextBox377.Size = New System.Drawing.Size(56, 20)
         Me.TextBox377.TabIndex = 341
-        Me.TextBox377.Tag = "57"
         Me.TextBox377.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label58
@@ -8358,7 +8072,6 @@ Partial Class ordTopForm
         Me.TextBox58.Name = "TextBox58"
         Me.TextBox58.Size = New System.Drawing.Size(400, 20)
         Me.TextBox58.TabIndex = 343
-        Me.TextBox58.Tag = "58"
         '
         'TextBox138
         '
@@ -8369,7 +8082,6 @@ Partial Class ordTopForm
         Me.TextBox138.Name = "TextBox138"
         Me.TextBox138.Size = New System.Drawing.Size(90, 20)
         Me.TextBox138.TabIndex = 344
-        Me.TextBox138.Tag = "58"
         Me.TextBox138.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox218
@@ -8381,7 +8093,6 @@ Partial Class ordTopForm
         Me.TextBox218.Name = "TextBox218"
         Me.TextBox218.Size = New System.Drawing.Size(50, 20)
         Me.TextBox218.TabIndex = 345
-        Me.TextBox218.Tag = "58"
         Me.TextBox218.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox298
@@ -8393,7 +8104,6 @@ Partial Class ordTopForm
         Me.TextBox298.Name = "TextBox298"
         Me.TextBox298.Size = New System.Drawing.Size(56, 20)
         Me.TextBox298.TabIndex = 346
-        Me.TextBox298.Tag = "58"
         Me.TextBox298.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox378
@@ -8405,7 +8115,6 @@ Partial Class ordTopForm
         Me.TextBox378.Name = "TextBox378"
         Me.TextBox378.Size = New System.Drawing.Size(56, 20)
         Me.TextBox378.TabIndex = 347
-        Me.TextBox378.Tag = "58"
         Me.TextBox378.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label59
@@ -8429,7 +8138,6 @@ Partial Class ordTopForm
         Me.TextBox59.Name = "TextBox59"
         Me.TextBox59.Size = New System.Drawing.Size(400, 20)
         Me.TextBox59.TabIndex = 349
-        Me.TextBox59.Tag = "59"
         '
         'TextBox139
         '
@@ -8440,7 +8148,6 @@ Partial Class ordTopForm
         Me.TextBox139.Name = "TextBox139"
         Me.TextBox139.Size = New System.Drawing.Size(90, 20)
         Me.TextBox139.TabIndex = 350
-        Me.TextBox139.Tag = "59"
         Me.TextBox139.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox219
@@ -8452,7 +8159,6 @@ Partial Class ordTopForm
         Me.TextBox219.Name = "TextBox219"
         Me.TextBox219.Size = New System.Drawing.Size(50, 20)
         Me.TextBox219.TabIndex = 351
-        Me.TextBox219.Tag = "59"
         Me.TextBox219.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox299
@@ -8464,7 +8170,6 @@ Partial Class ordTopForm
         Me.TextBox299.Name = "TextBox299"
         Me.TextBox299.Size = New System.Drawing.Size(56, 20)
         Me.TextBox299.TabIndex = 352
-        Me.TextBox299.Tag = "59"
         Me.TextBox299.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox379
@@ -8476,7 +8181,6 @@ Partial Class ordTopForm
         Me.TextBox379.Name = "TextBox379"
         Me.TextBox379.Size = New System.Drawing.Size(56, 20)
         Me.TextBox379.TabIndex = 353
-        Me.TextBox379.Tag = "59"
         Me.TextBox379.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label60
@@ -8500,7 +8204,6 @@ Partial Class ordTopForm
         Me.TextBox60.Name = "TextBox60"
         Me.TextBox60.Size = New System.Drawing.Size(400, 20)
         Me.TextBox60.TabIndex = 355
-        Me.TextBox60.Tag = "60"
         '
         'TextBox140
         '
@@ -8511,7 +8214,6 @@ Partial Class ordTopForm
         Me.TextBox140.Name = "TextBox140"
         Me.TextBox140.Size = New System.Drawing.Size(90, 20)
         Me.TextBox140.TabIndex = 356
-        Me.TextBox140.Tag = "60"
         Me.TextBox140.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox220
@@ -8523,7 +8225,6 @@ Partial Class ordTopForm
         Me.TextBox220.Name = "TextBox220"
         Me.TextBox220.Size = New System.Drawing.Size(50, 20)
         Me.TextBox220.TabIndex = 357
-        Me.TextBox220.Tag = "60"
         Me.TextBox220.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox300
@@ -8535,7 +8236,6 @@ Partial Class ordTopForm
         Me.TextBox300.Name = "TextBox300"
         Me.TextBox300.Size = New System.Drawing.Size(56, 20)
         Me.TextBox300.TabIndex = 358
-        Me.TextBox300.Tag = "60"
         Me.TextBox300.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox380
@@ -8547,7 +8247,6 @@ Partial Class ordTopForm
         Me.TextBox380.Name = "TextBox380"
         Me.TextBox380.Size = New System.Drawing.Size(56, 20)
         Me.TextBox380.TabIndex = 359
-        Me.TextBox380.Tag = "60"
         Me.TextBox380.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label61
@@ -8571,7 +8270,6 @@ Partial Class ordTopForm
         Me.TextBox61.Name = "TextBox61"
         Me.TextBox61.Size = New System.Drawing.Size(400, 20)
         Me.TextBox61.TabIndex = 361
-        Me.TextBox61.Tag = "61"
         '
         'TextBox141
         '
@@ -8582,7 +8280,6 @@ Partial Class ordTopForm
         Me.TextBox141.Name = "TextBox141"
         Me.TextBox141.Size = New System.Drawing.Size(90, 20)
         Me.TextBox141.TabIndex = 362
-        Me.TextBox141.Tag = "61"
         Me.TextBox141.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox221
@@ -8594,7 +8291,6 @@ Partial Class ordTopForm
         Me.TextBox221.Name = "TextBox221"
         Me.TextBox221.Size = New System.Drawing.Size(50, 20)
         Me.TextBox221.TabIndex = 363
-        Me.TextBox221.Tag = "61"
         Me.TextBox221.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox301
@@ -8606,7 +8302,6 @@ Partial Class ordTopForm
         Me.TextBox301.Name = "TextBox301"
         Me.TextBox301.Size = New System.Drawing.Size(56, 20)
         Me.TextBox301.TabIndex = 364
-        Me.TextBox301.Tag = "61"
         Me.TextBox301.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox381
@@ -8618,7 +8313,6 @@ Partial Class ordTopForm
         Me.TextBox381.Name = "TextBox381"
         Me.TextBox381.Size = New System.Drawing.Size(56, 20)
         Me.TextBox381.TabIndex = 365
-        Me.TextBox381.Tag = "61"
         Me.TextBox381.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label62
@@ -8642,7 +8336,6 @@ Partial Class ordTopForm
         Me.TextBox62.Name = "TextBox62"
         Me.TextBox62.Size = New System.Drawing.Size(400, 20)
         Me.TextBox62.TabIndex = 367
-        Me.TextBox62.Tag = "62"
         '
         'TextBox142
         '
@@ -8653,7 +8346,6 @@ Partial Class ordTopForm
         Me.TextBox142.Name = "TextBox142"
         Me.TextBox142.Size = New System.Drawing.Size(90, 20)
         Me.TextBox142.TabIndex = 368
-        Me.TextBox142.Tag = "62"
         Me.TextBox142.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox222
@@ -8665,7 +8357,6 @@ Partial Class ordTopForm
         Me.TextBox222.Name = "TextBox222"
         Me.TextBox222.Size = New System.Drawing.Size(50, 20)
         Me.TextBox222.TabIndex = 369
-        Me.TextBox222.Tag = "62"
         Me.TextBox222.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox302
@@ -8677,7 +8368,6 @@ Partial Class ordTopForm
         Me.TextBox302.Name = "TextBox302"
         Me.TextBox302.Size = New System.Drawing.Size(56, 20)
         Me.TextBox302.TabIndex = 370
-        Me.TextBox302.Tag = "62"
         Me.TextBox302.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox382
@@ -8689,7 +8379,6 @@ Partial Class ordTopForm
         Me.TextBox382.Name = "TextBox382"
         Me.TextBox382.Size = New System.Drawing.Size(56, 20)
         Me.TextBox382.TabIndex = 371
-        Me.TextBox382.Tag = "62"
         Me.TextBox382.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label63
@@ -8713,7 +8402,6 @@ Partial Class ordTopForm
         Me.TextBox63.Name = "TextBox63"
         Me.TextBox63.Size = New System.Drawing.Size(400, 20)
         Me.TextBox63.TabIndex = 373
-        Me.TextBox63.Tag = "63"
         '
         'TextBox143
         '
@@ -8724,7 +8412,6 @@ Partial Class ordTopForm
         Me.TextBox143.Name = "TextBox143"
         Me.TextBox143.Size = New System.Drawing.Size(90, 20)
         Me.TextBox143.TabIndex = 374
-        Me.TextBox143.Tag = "63"
         Me.TextBox143.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox223
@@ -8736,7 +8423,6 @@ Partial Class ordTopForm
         Me.TextBox223.Name = "TextBox223"
         Me.TextBox223.Size = New System.Drawing.Size(50, 20)
         Me.TextBox223.TabIndex = 375
-        Me.TextBox223.Tag = "63"
         Me.TextBox223.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox303
@@ -8748,7 +8434,6 @@ Partial Class ordTopForm
         Me.TextBox303.Name = "TextBox303"
         Me.TextBox303.Size = New System.Drawing.Size(56, 20)
         Me.TextBox303.TabIndex = 376
-        Me.TextBox303.Tag = "63"
         Me.TextBox303.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox383
@@ -8760,7 +8445,6 @@ Partial Class ordTopForm
         Me.TextBox383.Name = "TextBox383"
         Me.TextBox383.Size = New System.Drawing.Size(56, 20)
         Me.TextBox383.TabIndex = 377
-        Me.TextBox383.Tag = "63"
         Me.TextBox383.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label64
@@ -8784,7 +8468,6 @@ Partial Class ordTopForm
         Me.TextBox64.Name = "TextBox64"
         Me.TextBox64.Size = New System.Drawing.Size(400, 20)
         Me.TextBox64.TabIndex = 379
-        Me.TextBox64.Tag = "64"
         '
         'TextBox144
         '
@@ -8795,7 +8478,6 @@ Partial Class ordTopForm
         Me.TextBox144.Name = "TextBox144"
         Me.TextBox144.Size = New System.Drawing.Size(90, 20)
         Me.TextBox144.TabIndex = 380
-        Me.TextBox144.Tag = "64"
         Me.TextBox144.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox224
@@ -8807,7 +8489,6 @@ Partial Class ordTopForm
         Me.TextBox224.Name = "TextBox224"
         Me.TextBox224.Size = New System.Drawing.Size(50, 20)
         Me.TextBox224.TabIndex = 381
-        Me.TextBox224.Tag = "64"
         Me.TextBox224.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox304
@@ -8819,7 +8500,6 @@ Partial Class ordTopForm
         Me.TextBox304.Name = "TextBox304"
         Me.TextBox304.Size = New System.Drawing.Size(56, 20)
         Me.TextBox304.TabIndex = 382
-        Me.TextBox304.Tag = "64"
         Me.TextBox304.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox384
@@ -8831,7 +8511,6 @@ Partial Class ordTopForm
         Me.TextBox384.Name = "TextBox384"
         Me.TextBox384.Size = New System.Drawing.Size(56, 20)
         Me.TextBox384.TabIndex = 383
-        Me.TextBox384.Tag = "64"
         Me.TextBox384.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label65
@@ -8855,7 +8534,6 @@ Partial Class ordTopForm
         Me.TextBox65.Name = "TextBox65"
         Me.TextBox65.Size = New System.Drawing.Size(400, 20)
         Me.TextBox65.TabIndex = 385
-        Me.TextBox65.Tag = "65"
         '
         'TextBox145
         '
@@ -8866,7 +8544,6 @@ Partial Class ordTopForm
         Me.TextBox145.Name = "TextBox145"
         Me.TextBox145.Size = New System.Drawing.Size(90, 20)
         Me.TextBox145.TabIndex = 386
-        Me.TextBox145.Tag = "65"
         Me.TextBox145.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox225
@@ -8878,7 +8555,6 @@ Partial Class ordTopForm
         Me.TextBox225.Name = "TextBox225"
         Me.TextBox225.Size = New System.Drawing.Size(50, 20)
         Me.TextBox225.TabIndex = 387
-        Me.TextBox225.Tag = "65"
         Me.TextBox225.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox305
@@ -8890,7 +8566,6 @@ Partial Class ordTopForm
         Me.TextBox305.Name = "TextBox305"
         Me.TextBox305.Size = New System.Drawing.Size(56, 20)
         Me.TextBox305.TabIndex = 388
-        Me.TextBox305.Tag = "65"
         Me.TextBox305.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox385
@@ -8902,7 +8577,6 @@ Partial Class ordTopForm
         Me.TextBox385.Name = "TextBox385"
         Me.TextBox385.Size = New System.Drawing.Size(56, 20)
         Me.TextBox385.TabIndex = 389
-        Me.TextBox385.Tag = "65"
         Me.TextBox385.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label66
@@ -8926,7 +8600,6 @@ Partial Class ordTopForm
         Me.TextBox66.Name = "TextBox66"
         Me.TextBox66.Size = New System.Drawing.Size(400, 20)
         Me.TextBox66.TabIndex = 391
-        Me.TextBox66.Tag = "66"
         '
         'TextBox146
         '
@@ -8937,7 +8610,6 @@ Partial Class ordTopForm
         Me.TextBox146.Name = "TextBox146"
         Me.TextBox146.Size = New System.Drawing.Size(90, 20)
         Me.TextBox146.TabIndex = 392
-        Me.TextBox146.Tag = "66"
         Me.TextBox146.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox226
@@ -8949,7 +8621,6 @@ Partial Class ordTopForm
         Me.TextBox226.Name = "TextBox226"
         Me.TextBox226.Size = New System.Drawing.Size(50, 20)
         Me.TextBox226.TabIndex = 393
-        Me.TextBox226.Tag = "66"
         Me.TextBox226.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox306
@@ -8961,7 +8632,6 @@ Partial Class ordTopForm
         Me.TextBox306.Name = "TextBox306"
         Me.TextBox306.Size = New System.Drawing.Size(56, 20)
         Me.TextBox306.TabIndex = 394
-        Me.TextBox306.Tag = "66"
         Me.TextBox306.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox386
@@ -8973,7 +8643,6 @@ Partial Class ordTopForm
         Me.TextBox386.Name = "TextBox386"
         Me.TextBox386.Size = New System.Drawing.Size(56, 20)
         Me.TextBox386.TabIndex = 395
-        Me.TextBox386.Tag = "66"
         Me.TextBox386.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label67
@@ -8997,7 +8666,6 @@ Partial Class ordTopForm
         Me.TextBox67.Name = "TextBox67"
         Me.TextBox67.Size = New System.Drawing.Size(400, 20)
         Me.TextBox67.TabIndex = 397
-        Me.TextBox67.Tag = "67"
         '
         'TextBox147
         '
@@ -9008,7 +8676,6 @@ Partial Class ordTopForm
         Me.TextBox147.Name = "TextBox147"
         Me.TextBox147.Size = New System.Drawing.Size(90, 20)
         Me.TextBox147.TabIndex = 398
-        Me.TextBox147.Tag = "67"
         Me.TextBox147.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox227
@@ -9020,7 +8687,6 @@ Partial Class ordTopForm
         Me.TextBox227.Name = "TextBox227"
         Me.TextBox227.Size = New System.Drawing.Size(50, 20)
         Me.TextBox227.TabIndex = 399
-        Me.TextBox227.Tag = "67"
         Me.TextBox227.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox307
@@ -9032,7 +8698,6 @@ Partial Class ordTopForm
         Me.TextBox307.Name = "TextBox307"
         Me.TextBox307.Size = New System.Drawing.Size(56, 20)
         Me.TextBox307.TabIndex = 400
-        Me.TextBox307.Tag = "67"
         Me.TextBox307.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox387
@@ -9044,7 +8709,6 @@ Partial Class ordTopForm
         Me.TextBox387.Name = "TextBox387"
         Me.TextBox387.Size = New System.Drawing.Size(56, 20)
         Me.TextBox387.TabIndex = 401
-        Me.TextBox387.Tag = "67"
         Me.TextBox387.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label68
@@ -9068,7 +8732,6 @@ Partial Class ordTopForm
         Me.TextBox68.Name = "TextBox68"
         Me.TextBox68.Size = New System.Drawing.Size(400, 20)
         Me.TextBox68.TabIndex = 403
-        Me.TextBox68.Tag = "68"
         '
         'TextBox148
         '
@@ -9079,7 +8742,6 @@ Partial Class ordTopForm
         Me.TextBox148.Name = "TextBox148"
         Me.TextBox148.Size = New System.Drawing.Size(90, 20)
         Me.TextBox148.TabIndex = 404
-        Me.TextBox148.Tag = "68"
         Me.TextBox148.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox228
@@ -9091,7 +8753,6 @@ Partial Class ordTopForm
         Me.TextBox228.Name = "TextBox228"
         Me.TextBox228.Size = New System.Drawing.Size(50, 20)
         Me.TextBox228.TabIndex = 405
-        Me.TextBox228.Tag = "68"
         Me.TextBox228.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox308
@@ -9103,7 +8764,6 @@ Partial Class ordTopForm
         Me.TextBox308.Name = "TextBox308"
         Me.TextBox308.Size = New System.Drawing.Size(56, 20)
         Me.TextBox308.TabIndex = 406
-        Me.TextBox308.Tag = "68"
         Me.TextBox308.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox388
@@ -9115,7 +8775,6 @@ Partial Class ordTopForm
         Me.TextBox388.Name = "TextBox388"
         Me.TextBox388.Size = New System.Drawing.Size(56, 20)
         Me.TextBox388.TabIndex = 407
-        Me.TextBox388.Tag = "68"
         Me.TextBox388.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label69
@@ -9139,7 +8798,6 @@ Partial Class ordTopForm
         Me.TextBox69.Name = "TextBox69"
         Me.TextBox69.Size = New System.Drawing.Size(400, 20)
         Me.TextBox69.TabIndex = 409
-        Me.TextBox69.Tag = "69"
         '
         'TextBox149
         '
@@ -9150,7 +8808,6 @@ Partial Class ordTopForm
         Me.TextBox149.Name = "TextBox149"
         Me.TextBox149.Size = New System.Drawing.Size(90, 20)
         Me.TextBox149.TabIndex = 410
-        Me.TextBox149.Tag = "69"
         Me.TextBox149.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox229
@@ -9162,7 +8819,6 @@ Partial Class ordTopForm
         Me.TextBox229.Name = "TextBox229"
         Me.TextBox229.Size = New System.Drawing.Size(50, 20)
         Me.TextBox229.TabIndex = 411
-        Me.TextBox229.Tag = "69"
         Me.TextBox229.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox309
@@ -9174,7 +8830,6 @@ Partial Class ordTopForm
         Me.TextBox309.Name = "TextBox309"
         Me.TextBox309.Size = New System.Drawing.Size(56, 20)
         Me.TextBox309.TabIndex = 412
-        Me.TextBox309.Tag = "69"
         Me.TextBox309.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox389
@@ -9186,7 +8841,6 @@ Partial Class ordTopForm
         Me.TextBox389.Name = "TextBox389"
         Me.TextBox389.Size = New System.Drawing.Size(56, 20)
         Me.TextBox389.TabIndex = 413
-        Me.TextBox389.Tag = "69"
         Me.TextBox389.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label70
@@ -9210,7 +8864,6 @@ Partial Class ordTopForm
         Me.TextBox70.Name = "TextBox70"
         Me.TextBox70.Size = New System.Drawing.Size(400, 20)
         Me.TextBox70.TabIndex = 415
-        Me.TextBox70.Tag = "70"
         '
         'TextBox150
         '
@@ -9221,7 +8874,6 @@ Partial Class ordTopForm
         Me.TextBox150.Name = "TextBox150"
         Me.TextBox150.Size = New System.Drawing.Size(90, 20)
         Me.TextBox150.TabIndex = 416
-        Me.TextBox150.Tag = "70"
         Me.TextBox150.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox230
@@ -9233,7 +8885,6 @@ Partial Class ordTopForm
         Me.TextBox230.Name = "TextBox230"
         Me.TextBox230.Size = New System.Drawing.Size(50, 20)
         Me.TextBox230.TabIndex = 417
-        Me.TextBox230.Tag = "70"
         Me.TextBox230.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox310
@@ -9245,7 +8896,6 @@ Partial Class ordTopForm
         Me.TextBox310.Name = "TextBox310"
         Me.TextBox310.Size = New System.Drawing.Size(56, 20)
         Me.TextBox310.TabIndex = 418
-        Me.TextBox310.Tag = "70"
         Me.TextBox310.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox390
@@ -9257,7 +8907,6 @@ Partial Class ordTopForm
         Me.TextBox390.Name = "TextBox390"
         Me.TextBox390.Size = New System.Drawing.Size(56, 20)
         Me.TextBox390.TabIndex = 419
-        Me.TextBox390.Tag = "70"
         Me.TextBox390.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label71
@@ -9281,7 +8930,6 @@ Partial Class ordTopForm
         Me.TextBox71.Name = "TextBox71"
         Me.TextBox71.Size = New System.Drawing.Size(400, 20)
         Me.TextBox71.TabIndex = 421
-        Me.TextBox71.Tag = "71"
         '
         'TextBox151
         '
@@ -9292,7 +8940,6 @@ Partial Class ordTopForm
         Me.TextBox151.Name = "TextBox151"
         Me.TextBox151.Size = New System.Drawing.Size(90, 20)
         Me.TextBox151.TabIndex = 422
-        Me.TextBox151.Tag = "71"
         Me.TextBox151.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox231
@@ -9304,7 +8951,6 @@ Partial Class ordTopForm
         Me.TextBox231.Name = "TextBox231"
         Me.TextBox231.Size = New System.Drawing.Size(50, 20)
         Me.TextBox231.TabIndex = 423
-        Me.TextBox231.Tag = "71"
         Me.TextBox231.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox311
@@ -9316,7 +8962,6 @@ Partial Class ordTopForm
         Me.TextBox311.Name = "TextBox311"
         Me.TextBox311.Size = New System.Drawing.Size(56, 20)
         Me.TextBox311.TabIndex = 424
-        Me.TextBox311.Tag = "71"
         Me.TextBox311.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox391
@@ -9328,7 +8973,6 @@ Partial Class ordTopForm
         Me.TextBox391.Name = "TextBox391"
         Me.TextBox391.Size = New System.Drawing.Size(56, 20)
         Me.TextBox391.TabIndex = 425
-        Me.TextBox391.Tag = "71"
         Me.TextBox391.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label72
@@ -9352,7 +8996,6 @@ Partial Class ordTopForm
         Me.TextBox72.Name = "TextBox72"
         Me.TextBox72.Size = New System.Drawing.Size(400, 20)
         Me.TextBox72.TabIndex = 427
-        Me.TextBox72.Tag = "72"
         '
         'TextBox152
         '
@@ -9363,7 +9006,6 @@ Partial Class ordTopForm
         Me.TextBox152.Name = "TextBox152"
         Me.TextBox152.Size = New System.Drawing.Size(90, 20)
         Me.TextBox152.TabIndex = 428
-        Me.TextBox152.Tag = "72"
         Me.TextBox152.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox232
@@ -9375,7 +9017,6 @@ Partial Class ordTopForm
         Me.TextBox232.Name = "TextBox232"
         Me.TextBox232.Size = New System.Drawing.Size(50, 20)
         Me.TextBox232.TabIndex = 429
-        Me.TextBox232.Tag = "72"
         Me.TextBox232.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox312
@@ -9387,7 +9028,6 @@ Partial Class ordTopForm
         Me.TextBox312.Name = "TextBox312"
         Me.TextBox312.Size = New System.Drawing.Size(56, 20)
         Me.TextBox312.TabIndex = 430
-        Me.TextBox312.Tag = "72"
         Me.TextBox312.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox392
@@ -9399,7 +9039,6 @@ Partial Class ordTopForm
         Me.TextBox392.Name = "TextBox392"
         Me.TextBox392.Size = New System.Drawing.Size(56, 20)
         Me.TextBox392.TabIndex = 431
-        Me.TextBox392.Tag = "72"
         Me.TextBox392.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label73
@@ -9423,7 +9062,6 @@ Partial Class ordTopForm
         Me.TextBox73.Name = "TextBox73"
         Me.TextBox73.Size = New System.Drawing.Size(400, 20)
         Me.TextBox73.TabIndex = 433
-        Me.TextBox73.Tag = "73"
         '
         'TextBox153
         '
@@ -9434,7 +9072,6 @@ Partial Class ordTopForm
         Me.TextBox153.Name = "TextBox153"
         Me.TextBox153.Size = New System.Drawing.Size(90, 20)
         Me.TextBox153.TabIndex = 434
-        Me.TextBox153.Tag = "73"
         Me.TextBox153.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox233
@@ -9446,7 +9083,6 @@ Partial Class ordTopForm
         Me.TextBox233.Name = "TextBox233"
         Me.TextBox233.Size = New System.Drawing.Size(50, 20)
         Me.TextBox233.TabIndex = 435
-        Me.TextBox233.Tag = "73"
         Me.TextBox233.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox313
@@ -9458,7 +9094,6 @@ Partial Class ordTopForm
         Me.TextBox313.Name = "TextBox313"
         Me.TextBox313.Size = New System.Drawing.Size(56, 20)
         Me.TextBox313.TabIndex = 436
-        Me.TextBox313.Tag = "73"
         Me.TextBox313.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox393
@@ -9470,7 +9105,6 @@ Partial Class ordTopForm
         Me.TextBox393.Name = "TextBox393"
         Me.TextBox393.Size = New System.Drawing.Size(56, 20)
         Me.TextBox393.TabIndex = 437
-        Me.TextBox393.Tag = "73"
         Me.TextBox393.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label74
@@ -9494,7 +9128,6 @@ Partial Class ordTopForm
         Me.TextBox74.Name = "TextBox74"
         Me.TextBox74.Size = New System.Drawing.Size(400, 20)
         Me.TextBox74.TabIndex = 439
-        Me.TextBox74.Tag = "74"
         '
         'TextBox154
         '
@@ -9505,7 +9138,6 @@ Partial Class ordTopForm
         Me.TextBox154.Name = "TextBox154"
         Me.TextBox154.Size = New System.Drawing.Size(90, 20)
         Me.TextBox154.TabIndex = 440
-        Me.TextBox154.Tag = "74"
         Me.TextBox154.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox234
@@ -9517,7 +9149,6 @@ Partial Class ordTopForm
         Me.TextBox234.Name = "TextBox234"
         Me.TextBox234.Size = New System.Drawing.Size(50, 20)
         Me.TextBox234.TabIndex = 441
-        Me.TextBox234.Tag = "74"
         Me.TextBox234.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox314
@@ -9529,7 +9160,6 @@ Partial Class ordTopForm
         Me.TextBox314.Name = "TextBox314"
         Me.TextBox314.Size = New System.Drawing.Size(56, 20)
         Me.TextBox314.TabIndex = 442
-        Me.TextBox314.Tag = "74"
         Me.TextBox314.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox394
@@ -9541,7 +9171,6 @@ Partial Class ordTopForm
         Me.TextBox394.Name = "TextBox394"
         Me.TextBox394.Size = New System.Drawing.Size(56, 20)
         Me.TextBox394.TabIndex = 443
-        Me.TextBox394.Tag = "74"
         Me.TextBox394.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label75
@@ -9565,7 +9194,6 @@ Partial Class ordTopForm
         Me.TextBox75.Name = "TextBox75"
         Me.TextBox75.Size = New System.Drawing.Size(400, 20)
         Me.TextBox75.TabIndex = 445
-        Me.TextBox75.Tag = "75"
         '
         'TextBox155
         '
@@ -9576,7 +9204,6 @@ Partial Class ordTopForm
         Me.TextBox155.Name = "TextBox155"
         Me.TextBox155.Size = New System.Drawing.Size(90, 20)
         Me.TextBox155.TabIndex = 446
-        Me.TextBox155.Tag = "75"
         Me.TextBox155.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox235
@@ -9588,7 +9215,6 @@ Partial Class ordTopForm
         Me.TextBox235.Name = "TextBox235"
         Me.TextBox235.Size = New System.Drawing.Size(50, 20)
         Me.TextBox235.TabIndex = 447
-        Me.TextBox235.Tag = "75"
         Me.TextBox235.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox315
@@ -9600,7 +9226,6 @@ Partial Class ordTopForm
         Me.TextBox315.Name = "TextBox315"
         Me.TextBox315.Size = New System.Drawing.Size(56, 20)
         Me.TextBox315.TabIndex = 448
-        Me.TextBox315.Tag = "75"
         Me.TextBox315.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox395
@@ -9612,7 +9237,6 @@ Partial Class ordTopForm
         Me.TextBox395.Name = "TextBox395"
         Me.TextBox395.Size = New System.Drawing.Size(56, 20)
         Me.TextBox395.TabIndex = 449
-        Me.TextBox395.Tag = "75"
         Me.TextBox395.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label76
@@ -9636,7 +9260,6 @@ Partial Class ordTopForm
         Me.TextBox76.Name = "TextBox76"
         Me.TextBox76.Size = New System.Drawing.Size(400, 20)
         Me.TextBox76.TabIndex = 451
-        Me.TextBox76.Tag = "76"
         '
         'TextBox156
         '
@@ -9647,7 +9270,6 @@ Partial Class ordTopForm
         Me.TextBox156.Name = "TextBox156"
         Me.TextBox156.Size = New System.Drawing.Size(90, 20)
         Me.TextBox156.TabIndex = 452
-        Me.TextBox156.Tag = "76"
         Me.TextBox156.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox236
@@ -9659,7 +9281,6 @@ Partial Class ordTopForm
         Me.TextBox236.Name = "TextBox236"
         Me.TextBox236.Size = New System.Drawing.Size(50, 20)
         Me.TextBox236.TabIndex = 453
-        Me.TextBox236.Tag = "76"
         Me.TextBox236.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox316
@@ -9671,7 +9292,6 @@ Partial Class ordTopForm
         Me.TextBox316.Name = "TextBox316"
         Me.TextBox316.Size = New System.Drawing.Size(56, 20)
         Me.TextBox316.TabIndex = 454
-        Me.TextBox316.Tag = "76"
         Me.TextBox316.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox396
@@ -9683,7 +9303,6 @@ Partial Class ordTopForm
         Me.TextBox396.Name = "TextBox396"
         Me.TextBox396.Size = New System.Drawing.Size(56, 20)
         Me.TextBox396.TabIndex = 455
-        Me.TextBox396.Tag = "76"
         Me.TextBox396.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label77
@@ -9707,7 +9326,6 @@ Partial Class ordTopForm
         Me.TextBox77.Name = "TextBox77"
         Me.TextBox77.Size = New System.Drawing.Size(400, 20)
         Me.TextBox77.TabIndex = 457
-        Me.TextBox77.Tag = "77"
         '
         'TextBox157
         '
@@ -9718,7 +9336,6 @@ Partial Class ordTopForm
         Me.TextBox157.Name = "TextBox157"
         Me.TextBox157.Size = New System.Drawing.Size(90, 20)
         Me.TextBox157.TabIndex = 458
-        Me.TextBox157.Tag = "77"
         Me.TextBox157.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox237
@@ -9730,7 +9347,6 @@ Partial Class ordTopForm
         Me.TextBox237.Name = "TextBox237"
         Me.TextBox237.Size = New System.Drawing.Size(50, 20)
         Me.TextBox237.TabIndex = 459
-        Me.TextBox237.Tag = "77"
         Me.TextBox237.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox317
@@ -9742,7 +9358,6 @@ Partial Class ordTopForm
         Me.TextBox317.Name = "TextBox317"
         Me.TextBox317.Size = New System.Drawing.Size(56, 20)
         Me.TextBox317.TabIndex = 460
-        Me.TextBox317.Tag = "77"
         Me.TextBox317.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox397
@@ -9754,7 +9369,6 @@ Partial Class ordTopForm
         Me.TextBox397.Name = "TextBox397"
         Me.TextBox397.Size = New System.Drawing.Size(56, 20)
         Me.TextBox397.TabIndex = 461
-        Me.TextBox397.Tag = "77"
         Me.TextBox397.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label78
@@ -9778,7 +9392,6 @@ Partial Class ordTopForm
         Me.TextBox78.Name = "TextBox78"
         Me.TextBox78.Size = New System.Drawing.Size(400, 20)
         Me.TextBox78.TabIndex = 463
-        Me.TextBox78.Tag = "78"
         '
         'TextBox158
         '
@@ -9789,7 +9402,6 @@ Partial Class ordTopForm
         Me.TextBox158.Name = "TextBox158"
         Me.TextBox158.Size = New System.Drawing.Size(90, 20)
         Me.TextBox158.TabIndex = 464
-        Me.TextBox158.Tag = "78"
         Me.TextBox158.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox238
@@ -9801,7 +9413,6 @@ Partial Class ordTopForm
         Me.TextBox238.Name = "TextBox238"
         Me.TextBox238.Size = New System.Drawing.Size(50, 20)
         Me.TextBox238.TabIndex = 465
-        Me.TextBox238.Tag = "78"
         Me.TextBox238.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox318
@@ -9813,7 +9424,6 @@ Partial Class ordTopForm
         Me.TextBox318.Name = "TextBox318"
         Me.TextBox318.Size = New System.Drawing.Size(56, 20)
         Me.TextBox318.TabIndex = 466
-        Me.TextBox318.Tag = "78"
         Me.TextBox318.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox398
@@ -9825,7 +9435,6 @@ Partial Class ordTopForm
         Me.TextBox398.Name = "TextBox398"
         Me.TextBox398.Size = New System.Drawing.Size(56, 20)
         Me.TextBox398.TabIndex = 467
-        Me.TextBox398.Tag = "78"
         Me.TextBox398.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label79
@@ -9849,7 +9458,6 @@ Partial Class ordTopForm
         Me.TextBox79.Name = "TextBox79"
         Me.TextBox79.Size = New System.Drawing.Size(400, 20)
         Me.TextBox79.TabIndex = 469
-        Me.TextBox79.Tag = "79"
         '
         'TextBox159
         '
@@ -9860,7 +9468,6 @@ Partial Class ordTopForm
         Me.TextBox159.Name = "TextBox159"
         Me.TextBox159.Size = New System.Drawing.Size(90, 20)
         Me.TextBox159.TabIndex = 470
-        Me.TextBox159.Tag = "79"
         Me.TextBox159.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox239
@@ -9872,7 +9479,6 @@ Partial Class ordTopForm
         Me.TextBox239.Name = "TextBox239"
         Me.TextBox239.Size = New System.Drawing.Size(50, 20)
         Me.TextBox239.TabIndex = 471
-        Me.TextBox239.Tag = "79"
         Me.TextBox239.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox319
@@ -9884,7 +9490,6 @@ Partial Class ordTopForm
         Me.TextBox319.Name = "TextBox319"
         Me.TextBox319.Size = New System.Drawing.Size(56, 20)
         Me.TextBox319.TabIndex = 472
-        Me.TextBox319.Tag = "79"
         Me.TextBox319.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox399
@@ -9896,7 +9501,6 @@ Partial Class ordTopForm
         Me.TextBox399.Name = "TextBox399"
         Me.TextBox399.Size = New System.Drawing.Size(56, 20)
         Me.TextBox399.TabIndex = 473
-        Me.TextBox399.Tag = "79"
         Me.TextBox399.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label80
@@ -9920,7 +9524,6 @@ Partial Class ordTopForm
         Me.TextBox80.Name = "TextBox80"
         Me.TextBox80.Size = New System.Drawing.Size(400, 20)
         Me.TextBox80.TabIndex = 475
-        Me.TextBox80.Tag = "80"
         '
         'TextBox160
         '
@@ -9931,7 +9534,6 @@ Partial Class ordTopForm
         Me.TextBox160.Name = "TextBox160"
         Me.TextBox160.Size = New System.Drawing.Size(90, 20)
         Me.TextBox160.TabIndex = 476
-        Me.TextBox160.Tag = "80"
         Me.TextBox160.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox240
@@ -9943,7 +9545,6 @@ Partial Class ordTopForm
         Me.TextBox240.Name = "TextBox240"
         Me.TextBox240.Size = New System.Drawing.Size(50, 20)
         Me.TextBox240.TabIndex = 477
-        Me.TextBox240.Tag = "80"
         Me.TextBox240.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox320
@@ -9955,7 +9556,6 @@ Partial Class ordTopForm
         Me.TextBox320.Name = "TextBox320"
         Me.TextBox320.Size = New System.Drawing.Size(56, 20)
         Me.TextBox320.TabIndex = 478
-        Me.TextBox320.Tag = "80"
         Me.TextBox320.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox400
@@ -9967,7 +9567,6 @@ Partial Class ordTopForm
         Me.TextBox400.Name = "TextBox400"
         Me.TextBox400.Size = New System.Drawing.Size(56, 20)
         Me.TextBox400.TabIndex = 479
-        Me.TextBox400.Tag = "80"
         Me.TextBox400.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'EditTopPanel
@@ -10032,6 +9631,7 @@ Partial Class ordTopForm
         Me.EditTopPanel.Controls.Add(Me.colbut)
         Me.EditTopPanel.Controls.Add(Me.barcodebut)
         Me.EditTopPanel.Controls.Add(Me.PDABut)
+        Me.EditTopPanel.Controls.Add(Me.picBut)
         '
         'Label87
         '

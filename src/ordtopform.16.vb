@@ -26,7 +26,7 @@ Partial Public Class ordTopForm
         sender.text = BCaseF(sender.text.ToString, 0, 0)
     End Sub
 
-    Private Sub pointTxtBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllBut.MouseEnter
+    Private Sub pointTxtBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllBut.MouseEnter, AccDocBut.MouseEnter, AgeBox.MouseEnter, CEmailBut.MouseEnter, CityBox.MouseEnter, CodeBox.MouseEnter, CrDateBox.MouseEnter, DayBox.MouseEnter, EditButPanel.MouseEnter, EditTopPanel.MouseEnter, EmailBut.MouseEnter, ExitStockBut.MouseEnter, FaxBox.MouseEnter, FilledCk.MouseEnter, FindCk.MouseEnter, FindwebBut.MouseEnter, FormExitBut.MouseEnter, InvDnBut.MouseEnter, InvDocBut.MouseEnter, InvUpBut.MouseEnter, ListSizeLgBut.MouseEnter, ListSizeSmBut.MouseEnter, MapBut1.MouseEnter, Me.MouseEnter, MobBox.MouseEnter, MonBox.MouseEnter, NewBut.MouseEnter, Notepanel.MouseEnter, OkScanBut.MouseEnter, OrdBox.MouseEnter, OrdCk.MouseEnter, PDABut.MouseEnter, PartFillBut.MouseEnter, PayInvBut.MouseEnter, PhBox.MouseEnter, PicttopPanel.MouseEnter, PictureBox1.MouseEnter, PostBox.MouseEnter, PrnBut.MouseEnter, RefindCK.MouseEnter, RetDoneCk.MouseEnter, ReturnBut.MouseEnter, ReturnCk.MouseEnter, STaxBox.MouseEnter, SaveBut.MouseEnter, ScanBox.MouseEnter, ScanCk.MouseEnter, ServiceBut.MouseEnter, SpareBox.MouseEnter, StaffBox.MouseEnter, SuppCk.MouseEnter, TermBox.MouseEnter, Tminbut.MouseEnter, TotalsPanel.MouseEnter, TypeLabel.MouseEnter, VTotBut.MouseEnter, ViewButPanel.MouseEnter, YearBox.MouseEnter, YesEmailedCk.MouseEnter, YesPrintedCk.MouseEnter, addBox.MouseEnter, contactBox.MouseEnter, copyBut.MouseEnter, dnpicbut.MouseEnter, emailbox.MouseEnter, emailsaveBut.MouseEnter, exPicbut.MouseEnter, firstBox.MouseEnter, helpBut.MouseEnter, helpbox.MouseEnter, invDocVBut.MouseEnter, invnumLabel.MouseEnter, jobBox.MouseEnter, loadoldBut.MouseEnter, maxpicBut.MouseEnter, namebox.MouseEnter, noteBut.MouseEnter, partpayBut.MouseEnter, picBut.MouseEnter, prnSavBut.MouseEnter, replaceBut.MouseEnter, spellBut.MouseEnter, stock2But.MouseEnter, texitbut.MouseEnter, tmaxbut.MouseEnter, toplabel.MouseEnter, toppanel.MouseEnter, upPicBut.MouseEnter, viewTotBut.MouseEnter, wrapBut.MouseEnter
         helpbox.Text = sender.tag
     End Sub
 
@@ -454,7 +454,7 @@ Isscan:
         helpbox.Text = sender.tag
     End Sub
 
-    Private Sub StockPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles StockPanel.MouseEnter
+    Private Sub StockPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles StockPanel.MouseEnter, Label109.MouseEnter, Label114.MouseEnter, Label116.MouseEnter, Label118.MouseEnter, Label120.MouseEnter, Label138.MouseEnter, Label90.MouseEnter, fileBox.MouseEnter, loadStockbookBut.MouseEnter, reloadBut.MouseEnter, showPictBut.MouseEnter
         ' Leaving the list area for this panel shrinks the list back in InvMode 2.
         If listfullCk.Checked And InvMode = 2 Then ListSizeSmBut_Click(Nothing, Nothing)
 
@@ -462,7 +462,7 @@ Isscan:
         helpbox.Text = sender.tag
     End Sub
 
-    Private Sub FindOPTPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FindOPTPanel.MouseEnter
+    Private Sub FindOPTPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FindOPTPanel.MouseEnter, AllSuppCk.MouseEnter, AskPriceCk.MouseEnter, BkOrderOpt.MouseEnter, ReOderOpt.MouseEnter, SavefindsetBut.MouseEnter, TSuppCk.MouseEnter, allPartsOpt.MouseEnter, askQutCk.MouseEnter, catalogCk.MouseEnter, descripCk.MouseEnter, groupCk.MouseEnter, hotkeyBut.MouseEnter, hotkeyCk.MouseEnter, listfullCk.MouseEnter, noteCk.MouseEnter, partnumCk.MouseEnter, scanbackCk.MouseEnter
         If listfullCk.Checked And InvMode = 2 Then ListSizeSmBut_Click(Nothing, Nothing)
 
         helpbox.Text = sender.tag

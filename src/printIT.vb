@@ -248,11 +248,17 @@ Namespace Printing
                     paperbin = doc.DefaultPageSettings.PaperSource
                 End Using
             End If
-            Try
-                pagelenth = doc.DefaultPageSettings.PaperSize.Height
-            Catch ex As Exception
-            End Try
+            pagelenth = PaperLength(doc)
             Return copies
+        End Function
+
+        ''' <summary>Height of doc's paper; pagelenth as it is when no printer is installed.</summary>
+        Public Function PaperLength(ByVal doc As PrintDocument) As Integer
+            Try
+                Return doc.DefaultPageSettings.PaperSize.Height
+            Catch ex As Exception
+                Return pagelenth
+            End Try
         End Function
 
     End Module

@@ -21,7 +21,7 @@ Public Class utilform
         Else
             ShowCk.Checked = False
         End If
-        Me.SetTopLevel(True)
+        If Me.Visible Then Me.SetTopLevel(True)
         ' Select the old entry so that new typing replaces it instead of adding to it.
         If inputPanel.Visible = True Then
             TextBox.SelectAll()

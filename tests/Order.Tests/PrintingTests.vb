@@ -5,17 +5,30 @@ Imports System.IO
 ' NetPath\documents\computer<N>\ is checked.
 Public Class PrintingTests
 
-    ' First start in a fresh folder with book A holding one order of three lines (A1).
+    ' First start in a fresh folder with supplier 2 and book A holding one order of three lines
+    ' (A1). Call it inside an Answerer.
     Private Function StartWithOrder() As ordform
         NewWorkFolder()
-        Dim f As New ordform
-        Using New Answerer("Yes")
-            f.Show()
-            Pump(1500)
-        End Using
+        Dim f = Order.My.MyProject.Forms.ordform
+        f.Show()
+        Pump(1500)
+        ' No sounds: under Mono a missing .wav in the data folder ends the process.
+        CompSetup0.Osoundoff0 = "1"
+        ' Supplier 2 (record 1 is never a supplier), saved as custInputForm's OK saves it.
+        ClearcustRecord()
+        custrec0.name0 = "Acme Supplies" : custrec0.add0 = "1 Main St" : custrec0.city0 = "Perth"
+        memo0.TextMemo0 = "-" : notes0.TextNotes0 = " "
+        For Each n In {1, 2}
+            custrec0.custnum0 = Format(n, "00000")
+            saveone("SNamedata.bw3", 0, n, 10, custln)
+            saveone("SNameMemo.bw1", 0, n, 11, 256)
+            saveone("SNameNote.bw1", 0, n, 12, 2000)
+            saveone("SNamebank.bw1", 0, n, 14, 128)
+            saveone("SNamecont.bw1", 0, n, 13, 750)
+        Next
         Pre = "A"
         cleanInvTop(IvTopRec0)
-        IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = "3" : IvTopRec0.Actnum0 = "0"
+        IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = "3" : IvTopRec0.Actnum0 = "2"
         IvTopRec0.name0 = "Acme Supplies" : IvTopRec0.add0 = "1 Main St" : IvTopRec0.city0 = "Perth"
         IvTopRec0.invTotal0 = "72.00"
         For n = 1 To 80
@@ -37,6 +50,7 @@ Public Class PrintingTests
     Private Function ExportAnswer(ByVal format As String) As Action(Of Form)
         Return Sub(d As Form)
                    Dim u = TryCast(d, utilform)
+                   Console.WriteLine("ONFORM " & d.Name)
                    If u Is Nothing Then d.Close() : Return
                    If u.PrintPanel.Visible Then
                        u.Exportbut.PerformClick()
@@ -53,22 +67,153 @@ Public Class PrintingTests
     ' Job 1: the order window's Print button, Export as PDF and as JPEG.
     <Fact>
     Public Sub OrderFromOrderWindowExportsPdfAndJpeg()
-        Dim f = StartWithOrder()
-        InvNumber = 1
-        loadOrder("A", 1)
-        Order.My.MyProject.Forms.ordTopForm.Show()
-        Pump(500)
-        For Each fmt In {"pdfbut", "Jpegbut"}
-            Using ans As New Answerer()
+        Using ans As New Answerer()
+            Dim f = StartWithOrder()
+            InvNumber = 1
+            loadOrder("A", 1)
+            Order.My.MyProject.Forms.ordTopForm.Show()
+            Pump(500)
+            For Each fmt In {"pdfbut", "Jpegbut"}
                 ans.OnForm = ExportAnswer(fmt)
                 Order.My.MyProject.Forms.ordTopForm.PrnBut.PerformClick()
                 Pump(300)
-            End Using
-            Dim files = Directory.GetFiles(ExportFolder())
-            Assert.Equal(1, files.Length)
-        Next
-        Order.My.MyProject.Forms.ordTopForm.Close()
-        f.Close()
+                Dim files = Directory.GetFiles(ExportFolder())
+                Assert.Equal(1, files.Length)
+                If fmt = "pdfbut" Then
+                    Assert.Equal("Page.PDF", Path.GetFileName(files(0)))
+                    Assert.StartsWith("%PDF", File.ReadAllText(files(0)).Substring(0, 4))
+                Else
+                    Assert.Equal("page.JPG", Path.GetFileName(files(0)))
+                    File.Copy(files(0), "/tmp/print-order.jpg", True)
+                End If
+            Next
+            Order.My.MyProject.Forms.ordTopForm.Close()
+            f.Close()
+        End Using
+    End Sub
+
+    ' The one file the export wrote, checked for its format's name.
+    Private Function Exported(ByVal name As String) As String
+        Dim files = Directory.GetFiles(ExportFolder(), Path.GetFileNameWithoutExtension(name) & ".*")
+        Assert.Equal(name, Path.GetFileName(Assert.Single(files)))
+        Return files(0)
+    End Function
+
+    Private Sub Handler(ByVal f As Form, ByVal name As String)
+        f.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    ' Job 2: the order list window's Print button (doctype 4), exported as HTML: a page showing
+    ' the page images.
+    <Fact>
+    Public Sub OrderListPrintExportsHtml()
+        Using ans As New Answerer()
+            Dim f = StartWithOrder()
+            Handler(f, "listAllInvBut_Click")
+            Pump(500)
+            Dim l = Order.My.MyProject.Forms.listForm
+            Assert.Equal(1, l.Listall.Items.Count)
+            ans.OnForm = ExportAnswer("Htmlbut")
+            Handler(l, "printBut_Click")
+            Pump(300)
+            Dim htm = Exported("page.HTM")
+            Assert.Contains("page_1.png", File.ReadAllText(htm))
+            Assert.True(File.Exists(Path.Combine(ExportFolder(), "page_1.png")))
+            l.Close()
+            f.Close()
+        End Using
+    End Sub
+
+    ' Job 3: the supplier window's Print button, one supplier card (Yes) and the supplier list
+    ' (No), exported as Word.
+    <Fact>
+    Public Sub SupplierCardAndListExportAsWord()
+        Using ans As New Answerer("Yes", "No", "Yes", "No", "No", "No", "Yes")
+            Dim f = StartWithOrder()
+            Handler(f, "addbut_Click")
+            Pump(500)
+            Dim c = Order.My.MyProject.Forms.custForm
+            Dim idx = Enumerable.Range(1, c.custlist.VirtualListSize).First(Function(n) custtemparay0(n).name0.Contains("Acme")) - 1
+            c.custlist.Items(idx).Selected = True
+            c.custlist.Items(idx).Focused = True
+            ans.OnForm = ExportAnswer("DocBut")
+            Handler(c, "printBut_Click")
+            Pump(300)
+            Assert.Contains("page_1.png", File.ReadAllText(Exported("page.DOC")))
+            Handler(c, "printBut_Click")
+            Pump(300)
+            Exported("page.DOC")
+            c.Close()
+            f.Close()
+        End Using
+    End Sub
+
+    ' Job 4: the main window's Totals page (doctype 7), exported as Excel.
+    <Fact>
+    Public Sub TotalsPageExportsExcel()
+        Using ans As New Answerer()
+            Dim f = StartWithOrder()
+            f.FromNumBox.Text = "1" : f.toNumBox.Text = "1"
+            Handler(f, "calcubut_Click")
+            Pump(300)
+            ans.OnForm = ExportAnswer("EXCELbut")
+            Handler(f, "printBut_Click")
+            Pump(300)
+            Exported("page.XLS")
+            f.Close()
+        End Using
+    End Sub
+
+    ' Job 1 (preview) and job 5: the order in the preview window, exported from there with each
+    ' format button; each button gives its own format.
+    <Fact>
+    Public Sub PreviewExportsEachFormatButtonAsItsOwnFormat()
+        Using ans As New Answerer()
+            Dim f = StartWithOrder()
+            loadOrder("A", 1)
+            viewtype = 0
+            Directory.CreateDirectory(ExportFolder()) : File.WriteAllText(Path.Combine(ExportFolder(), "x.txt"), "x")
+            Dim v = Order.My.MyProject.Forms.viewform
+            v.Show()
+            Pump(300)
+            For Each b In {"pdfbut:Page.PDF", "Htmlbut:page.HTM", "DocBut:page.DOC", "Jpegbut:page.JPG", "EXCELbut:page.XLS"}
+                ans.OnForm = ExportAnswer(b.Split(":"c)(0))
+                v.pdfbut.PerformClick()
+                Pump(200)
+                For Each t In ans.Texts : Console.WriteLine("MSG " & t) : Next
+                Exported(b.Split(":"c)(1))
+            Next
+            v.Close()
+            f.Close()
+        End Using
+    End Sub
+
+    ' Job 6: the part sales graph (viewtype 8) in the preview window, exported as JPEG.
+    <Fact>
+    Public Sub PartSalesGraphExportsThreeYears()
+        Using ans As New Answerer()
+            Dim f = StartWithOrder()
+            taxyear = "2026"
+            partrec0.partnum0 = "BOLT10" : partrec0.partname0 = "Hex bolt"
+            ReDim salearay0(2)
+            For y = 0 To 2
+                ReDim salearay0(y).salemonth0(12)
+                For m = 1 To 12
+                    salearay0(y).salemonth0(m).SoldEx = (y + 1) * 10 * m
+                    salearay0(y).salemonth0(m).soldQut = m
+                Next
+            Next
+            viewtype = 8 : doctype = 8
+            Dim v = Order.My.MyProject.Forms.viewform
+            v.Show()
+            Pump(300)
+            ans.OnForm = ExportAnswer("Jpegbut")
+            v.pdfbut.PerformClick()
+            Pump(200)
+            File.Copy(Exported("page.JPG"), "/tmp/print-graph.jpg", True)
+            v.Close()
+            f.Close()
+        End Using
     End Sub
 
 End Class

@@ -20,4 +20,15 @@ Public Class StartTests
         End Using
     End Sub
 
+    ' Every window of the program opens its designer (resources included) without an exception.
+    <Fact>
+    Public Sub EveryFormCanBeConstructed()
+        NewWorkFolder()
+        For Each t In GetType(ordform).Assembly.GetTypes().Where(Function(x) GetType(Form).IsAssignableFrom(x) AndAlso Not x.IsAbstract)
+            Using f As Form = CType(Activator.CreateInstance(t), Form)
+                Assert.NotNull(f)
+            End Using
+        Next
+    End Sub
+
 End Class

@@ -63,17 +63,20 @@ Public Class SupplierTests
         End Using
     End Sub
 
+    ' The list is a virtual ListView: rows are reached by index.
     Private Sub SelectRow(ByVal cf As custForm, ByVal name As String)
-        For Each it As ListViewItem In cf.custlist.Items
-            it.Selected = False
-        Next
-        Dim row = cf.custlist.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text.Contains(name))
-        row.Selected = True
-        cf.custlist.FocusedItem = row
+        cf.custlist.SelectedIndices.Clear()
+        Dim n As Integer = Names(cf).IndexOf(name)
+        cf.custlist.Items(n).Selected = True
+        cf.custlist.FocusedItem = cf.custlist.Items(n)
     End Sub
 
     Private Function Names(ByVal cf As custForm) As List(Of String)
-        Return cf.custlist.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text.Trim()).ToList()
+        Dim l As New List(Of String)
+        For n = 0 To cf.custlist.Items.Count - 1
+            l.Add(cf.custlist.Items(n).SubItems(1).Text.Trim())
+        Next
+        Return l
     End Function
 
     ' Job 1: browse, find and sub-find; the sub-find keeps the first of the earlier results.
