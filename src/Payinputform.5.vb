@@ -156,8 +156,8 @@ Partial Public Class Payinputform
         End If
         abaFI = Nothing
         ' Amounts are stored as whole cents, and Fix drops any fraction of a cent. For example,
-        ' 12.345 becomes 1234.
-        clientCount = Fix(Val(amtbox.Text) * 100)
+        ' 12.345 becomes 1234. CDec keeps 4.35 exact, so it gives 435 and not 434.
+        clientCount = Fix(CDec(Val(amtbox.Text)) * 100)
         ' Detail record: "1", a 7-character BSB such as "123-456", a 9-character account, code 53,
         ' the amount in cents over 10 digits, and the account name over 32 characters.
         newrec = "1" & custbank0.BsbAcct0.Substring(0, 7) & (CStr(custbank0.BsbAcct0 & Space(9)).Substring(7, 9)) & " 53" & Format(clientCount, "0000000000") & CStr(xmlclean(custbank0.CustBankActName0) & Space(32)).Substring(0, 32)
@@ -282,7 +282,7 @@ Partial Public Class Payinputform
 
     Private Sub invyearbox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles invyearbox.Leave
         If Val(invyearbox.Text) = 0 Then invyearbox.Text = Format(Year(Now), "#0000")
-        If Val(invyearbox.Text) > 1900 And Val(invyearbox.Text) < 32 Then invyearbox.Text = Format(Year(Now), "#0000")
+        If Val(invyearbox.Text) < 1900 Then invyearbox.Text = Format(Year(Now), "#0000")
         invyearbox.Text = Format(Val(invyearbox.Text), "#0000")
     End Sub
 #End Region

@@ -50,7 +50,7 @@ Partial Public Class ordTopForm
                 partbox(1).Focus() : Exit Sub
             End If
         End If
-        If e.Control = True And e.KeyValue = Keys.B Then
+        If e.Control = True And e.KeyCode = Keys.B Then
             e.SuppressKeyPress = True
             partbox(Row).Text = ""
             cleanInvline(ivlist0(Row))
@@ -60,7 +60,7 @@ Partial Public Class ordTopForm
             ' whatever the recalculation leaves in it.
             partbox(Row).Text = ""
         End If
-        If e.Control = True And e.KeyValue = Keys.G Then
+        If e.Control = True And e.KeyCode = Keys.G Then
             K = Row
             If K = 0 Or K > 80 Then Exit Sub
             J = Val(InputBox("GET FROM LINE " + K.ToString + " TO LINE NUMBER ENTERED ", "Get a Block of Text and send to clipboard"))
@@ -76,7 +76,7 @@ Partial Public Class ordTopForm
             Clipboard.SetText(Trim(Rub) + " ")
         End If
 
-        If e.Control = True And e.KeyValue = Keys.P Then
+        If e.Control = True And e.KeyCode = Keys.P Then
             e.SuppressKeyPress = True
             ' The pasted text is trimmed, so leading and trailing spaces and line breaks are not
             ' pasted.
@@ -144,7 +144,7 @@ Partial Public Class ordTopForm
                 If Row < 80 Then partbox(Row + 1).Focus()
             End If
         End If
-        If e.Control = True And e.KeyValue = Keys.Insert Then
+        If e.Control = True And e.KeyCode = Keys.Insert Then
             e.SuppressKeyPress = True
             editBut.Select()
             If Trim(ivlist0(80).partnum0) <> "" Or Val(ivlist0(80).CurrQtyRecv0) <> 0 Then If MsgBox("Data on line 80 will be lost, Continue? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "INSERT LINE") = MsgBoxResult.No Then Exit Sub
@@ -158,7 +158,7 @@ Partial Public Class ordTopForm
             partbox(Row).Text = ""
             partbox(Row).Select()
         End If
-        If e.Control = True And e.KeyValue = Keys.Delete Then
+        If e.Control = True And e.KeyCode = Keys.Delete Then
             e.SuppressKeyPress = True
             editBut.Select()
             cleanInvline(ivlist0(Row))
@@ -173,14 +173,14 @@ Partial Public Class ordTopForm
             calcBotLine(Row)
             partbox(Row).Select()
         End If
-        If e.Control = True And e.KeyValue = Keys.S Then
+        If e.Control = True And e.KeyCode = Keys.S Then
             e.SuppressKeyPress = True
             If Trim(ivlist0(Row).partnum0) <> "" Or Trim(ivlist0(Row).partname0) <> "" Or Val(ivlist0(Row).cost0) <> 0 Or Val(ivlist0(Row).CurrQtyRecv0) <> 0 Then
                 MsgBox("Line Must Be Blank To Add Parts. ", MsgBoxStyle.Exclamation, "EDIT KEYS") : Exit Sub
             End If
             stockBut_Click(Nothing, Nothing)
         End If
-        If e.Control = True And e.KeyValue = Keys.F Then
+        If e.Control = True And e.KeyCode = Keys.F Then
             e.SuppressKeyPress = True
             If Trim(ivlist0(Row).partnum0) <> "" Or Trim(ivlist0(Row).partname0) <> "" Or Val(ivlist0(Row).cost0) <> 0 Or Val(ivlist0(Row).CurrQtyRecv0) <> 0 Then
                 MsgBox("You can not do this control function on a line that is already used. ", MsgBoxStyle.Exclamation, "EDIT KEYS") : Exit Sub

@@ -74,19 +74,17 @@ Partial Public Class ordTopForm
 
     ''' <summary>
     ''' Shows a picture from NetPath\Pictures in the picture panel, as the part card shows it: a part
-    ''' with no picture shows white.JPG, and a missing file leaves the panel empty.
+    ''' with no picture shows white.JPG, and a missing file leaves the panel empty. The file is read
+    ''' as a stream because its name keeps the program's "\" separators, which on Mono only managed
+    ''' file access maps (MONO_IOMAP), not the image decoder.
     ''' </summary>
     Private Sub showPicture(ByVal pictname As String)
         picturePanel.Visible = True
         picturePanel.BringToFront()
         PictureBox1.Image = Nothing
         On Error Resume Next
-        If Trim(pictname) = "" Then
-            PictureBox1.ImageLocation = NetPath & "white.JPG"
-        Else
-            PictureBox1.ImageLocation = NetPath & "Pictures" & "\" & Trim(pictname)
-        End If
-        PictureBox1.Load()
+        If Trim(pictname) = "" Then pictname = "white.JPG" Else pictname = "Pictures" & "\" & Trim(pictname)
+        PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(NetPath & pictname)))
     End Sub
     ''' <summary>
     ''' Shows the picture of the part on order line pictrow, read from that line's part book.

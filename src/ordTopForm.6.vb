@@ -8,15 +8,16 @@ Partial Public Class ordTopForm
         ' F1 help works in every mode. The keys below depend on InvMode (2, 1 or 0). KeyData tests
         ' include modifiers, so they match only an unmodified key.
         If InvMode = 2 Then
-            ' KeyValue compares the key alone, so Shift with 187 would also match the plain 187
-            ' branch below. This shifted test must stay first so Shift gives Refind and the bare
+            ' KeyCode compares the key alone (on Mono KeyValue also carries the modifiers, so the
+            ' key tests here and in the grid use KeyCode), so Shift with 187 would also match the
+            ' plain 187 branch below. This shifted test must stay first so Shift gives Refind and the bare
             ' key gives Find.
-            If e.KeyValue = 107 Or (e.Shift And e.KeyValue = 187) Then 'keypad +
+            If e.KeyCode = 107 Or (e.Shift And e.KeyCode = 187) Then 'keypad +
                 RefindCK.Checked = True
                 e.SuppressKeyPress = True
                 ScanBox.Select()
                 ScanBox.SelectAll()
-            ElseIf e.KeyValue = 187 Then
+            ElseIf e.KeyCode = 187 Then
                 FindCk.Checked = True
                 e.SuppressKeyPress = True
                 ScanBox.Select()
@@ -41,10 +42,10 @@ Partial Public Class ordTopForm
             ElseIf e.KeyData = Keys.F2 Then
                 Call viewBut_Click(sender, e)
                 e.SuppressKeyPress = True
-            ElseIf e.Control And e.KeyValue = Keys.Down Then
+            ElseIf e.Control And e.KeyCode = Keys.Down Then
                 Call ListSizeLgBut_Click(sender, e)
                 e.SuppressKeyPress = True
-            ElseIf e.Control And e.KeyValue = Keys.Up Then
+            ElseIf e.Control And e.KeyCode = Keys.Up Then
                 Call ListSizeSmBut_Click(sender, e)
                 e.SuppressKeyPress = True
             ElseIf e.KeyData = Keys.Escape Then
@@ -80,10 +81,10 @@ Partial Public Class ordTopForm
             ElseIf e.KeyData = Keys.Escape Then
                 Call FormExitBut_Click(sender, e)
                 e.SuppressKeyPress = True
-            ElseIf e.Control And e.KeyValue = Keys.Right Then
+            ElseIf e.Control And e.KeyCode = Keys.Right Then
                 Call InvUpBut_Click(sender, e)
                 e.SuppressKeyPress = True
-            ElseIf e.Control And e.KeyValue = Keys.Left Then
+            ElseIf e.Control And e.KeyCode = Keys.Left Then
                 Call InvDnBut_Click(sender, e)
                 e.SuppressKeyPress = True
             ElseIf e.KeyData = Keys.PageUp Then

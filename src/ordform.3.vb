@@ -86,9 +86,12 @@ Partial Public Class ordform
         utilform.NoteLabel.Text = "Book Prefix must also be entered"
         utilform.TextBox.Text = Pre & InvEndi.ToString
         utilform.Width = 239
+        Console.WriteLine("DBGA " & Rub)
         utilform.ShowDialog()
+        Console.WriteLine("DBGB " & Rub)
         utilform.NoteLabel.Visible = False
         Activate() : BringToFront()
+        Console.WriteLine("DBGC " & Rub)
 
         If Trim(Rub) = "" Then Exit Sub
         Rub = UCase(Trim(Rub))
@@ -97,8 +100,9 @@ Partial Public Class ordform
         ' Val stops at the first non-digit, so "B12X" gives order 12.
         InvNumber = Val(Mid(Rub, 2, Len(Rub) - 1))
         H = 0
-        D = New FileInfo(NetPath & Pre & "ordtop.iv3")
-        If D.Exists Then Call loadone(Pre & "ordtop.iv3", H, 1, 0, IvTopLn)
+        D = New FileInfo(NetPath & Pre & "Ordtop.iv3")
+        If D.Exists Then Call loadone(Pre & "Ordtop.iv3", H, 1, 0, IvTopLn)
+        Console.WriteLine("DBGX " & D.FullName & " " & D.Exists & " H=" & H & " Inv=" & InvNumber & " Rub=" & Rub)
 
         ' If the book is missing, empty or shorter than the number asked for, the whole entry is
         ' tried as a plain number in the previous book. For example, "57" first means book "5"
@@ -109,7 +113,7 @@ Partial Public Class ordform
             If Val(Rub) > 0 Then
                 Pre = Oldpre
                 InvNumber = Val(Rub)
-                Call loadone(Pre & "ordtop.iv3", H, 1, 0, IvTopLn)
+                Call loadone(Pre & "Ordtop.iv3", H, 1, 0, IvTopLn)
                 If H = 0 Then Pre = Oldpre : InvNumber = oldnum : GoTo Prelabel2
             Else
                 Pre = Oldpre : InvNumber = oldnum

@@ -116,7 +116,8 @@ Partial Public Class ordTopForm
             Next i
             'add freight on delivery
             If frt <> 0 Then
-                If MsgBox("Do you wish to add Freight to parts Cost", 36, "Freight") = vbYes Then
+                ' With no part units received there is nothing to spread the freight over.
+                If subtot <> 0 AndAlso MsgBox("Do you wish to add Freight to parts Cost", 36, "Freight") = vbYes Then
                     ' Turns total freight into an amount per part unit, rounded to cents. Freight
                     ' 20 over 3 units gives 6.67.
                     frt = Val(Format(frt / subtot, "0.00"))
@@ -270,7 +271,7 @@ Partial Public Class ordTopForm
 
         'add freight on delivery
         If frt <> 0 Then
-            If MsgBox("Do you wish to add Freight to Buy price to set parts Cost", 36, "Freight") = vbYes Then
+            If subtot <> 0 AndAlso MsgBox("Do you wish to add Freight to Buy price to set parts Cost", 36, "Freight") = vbYes Then
                 frt = Val(Format(frt / subtot, "0.00"))
             Else
                 frt = 0

@@ -142,6 +142,7 @@ Public Class viewform
         mgraph.ShowPropertiesDialog = True
         ' From here to the end of the sub, errors are skipped. A Kill on an already empty folder
         ' therefore does not stop the export.
+        On Error Resume Next
         If MsgBox("It is recommended to clear all old export files before doing a new Export" & vbCr & vbCr & "Press Yes to Clear Files", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Export") = MsgBoxResult.Yes Then
             Kill(NetPath & "documents\computer" & computer & "\*.*")
         End If

@@ -12,10 +12,16 @@ Public Class BarcodeTests
     ' BOLT10 x 2 and NUT10 x 3, loaded in the order window.
     Private Sub StartWithOrder()
         NewWorkFolder()
-        Using New Answerer("Yes")
+        Using a As New Answerer("Yes")
+            a.OnForm = Sub(d As Form)
+                           Log("start form " & d.Name)
+                       End Sub
             Frm.ordform.Show()
             Pump(1500)
-        End Using
+        Log("main shown")
+        custrec0 = New cust
+        custrec0.name0 = "Acme Supplies" : custrec0.pointBAL0 = "0" : custrec0.LINK0 = "0"
+        saveone("SNamedata.bw3", 0, 2, 10, custln)
         Dim parts() As String = {"BOLT10", "NUT10"}
         For n = 1 To 2
             partrec0 = New Partrec
@@ -26,7 +32,7 @@ Public Class BarcodeTests
         Next
         Pre = "A"
         cleanInvTop(IvTopRec0)
-        IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = "2" : IvTopRec0.Actnum0 = "0" : IvTopRec0.name0 = "Acme Supplies"
+        IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = "2" : IvTopRec0.Actnum0 = "2" : IvTopRec0.name0 = "Acme Supplies"
         For n = 1 To 80
             cleanInvline(ivlist0(n))
         Next
@@ -35,11 +41,16 @@ Public Class BarcodeTests
             ivlist0(n).cost0 = "2.00" : ivlist0(n).tax0 = "10"
             ivlist0(n).FileName0 = "Stock" : ivlist0(n).recordNum0 = CStr(n)
         Next
+        Log("parts saved")
         saveOrder("A", 1)
+        Log("order saved")
         InvNumber = 1
         loadOrder("A", 1)
+        Log("order loaded")
         Frm.ordTopForm.Show()
         Pump(500)
+        For Each t In a.Texts : Log("MSG0 " & t) : Next
+        End Using
     End Sub
 
     Private Sub CloseAll()
@@ -62,10 +73,14 @@ Public Class BarcodeTests
         Log("start")
         StartWithOrder()
         Log("order shown")
+        ' The sounds are played from the data folder (a missing one stops Mono's test host).
+        For Each w In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
+            File.Copy(w, Path.GetFileName(w))
+        Next
         Dim step1 As Integer = 0
         Using ans As New Answerer("Yes", "Yes", "Yes")
             ans.OnForm = Sub(d As Form)
-                             Log("FORM " & d.Name & " step " & step1)
+                             Log("FORM " & d.Name & " step " & step1 & " " & CurDir() & " " & File.Exists("posdone.wav"))
                              Dim b = TryCast(d, barListForm)
                              If b IsNot Nothing Then
                                  If step1 = 0 Then
@@ -75,10 +90,14 @@ Public Class BarcodeTests
                                          Log("ROW " & String.Join("|", b.barList.Items(i).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text)))
                                      Next
                                      b.selectallBut.PerformClick()
-                                     b.PrintBut.PerformClick()
-                                     step1 = 2
-                                     b.setupBut.PerformClick()
-                                     b.Close()
+                                     b.BeginInvoke(Sub()
+                                                       b.PrintBut.PerformClick()
+                                                       Log("quick printed " & stickercount)
+                                                       step1 = 2
+                                                       b.setupBut.PerformClick()
+                                                       Log("setup closed")
+                                                       b.Close()
+                                                   End Sub)
                                  End If
                                  Return
                              End If
@@ -95,7 +114,7 @@ Public Class BarcodeTests
                              If bf IsNot Nothing Then
                                  Shot("setup")
                                  Log("pending " & bf.pendingLabel.Text & " sc=" & stickercount)
-                                 bf.texitbut.PerformClick()
+                                 bf.BeginInvoke(Sub() bf.texitbut.PerformClick())
                                  Return
                              End If
                              d.Close()

@@ -1,59 +1,156 @@
 Imports System.IO
+Imports System.Reflection
 
-' Finalising an order (issue 9): Fill / Part Fill in the order window, the expense category
-' (CatExpform), freight and stock, and Payinputform posting to creditors or to the ledger.
+' Finalising an order (issue 9), from the program's start: a supplier added on the supplier
+' list, a new order typed in the order window and saved (F2), then Finalise Order / Part Fill:
+' the expense category (CatExpform), freight and stock, and Payinputform posting to creditors
+' (credrec.led) or to the ledger (<MM>-<YYYY>.LG3, bank.fil, ABA\BANK-<n>-<reel>.ABA).
 Public Class FillTests
 
-    Private Function Frm() As Order.My.MyProject.MyForms
+    Private Function Forms() As Order.My.MyProject.MyForms
         Return Order.My.MyProject.Forms
     End Function
 
-    ' First start in a fresh folder; supplier 2 "Acme Supplies"; stock book Stock.Pbr with
-    ' BOLT10 and NUT10; order A1 with the given lines (qty, part, cost, tax), status N.
-    Private Sub StartWithOrder(ByVal ParamArray lines()() As String)
+    ' Fresh start; categories 3 "Stock Purchases" and 7 "Bank Fees" (50% personal); parts BOLT10 and NUT10
+    ' (buy 10.00, tax 10) in Stock.Pbr; supplier "Acme Supplies" added on the supplier list,
+    ' then Select and New Order: the order window in Edit mode.
+    Private Function NewOrder() As ordTopForm
         NewWorkFolder()
-        Dim ans As New Answerer("Yes")
-        Frm.ordform.Show()
-        Pump(1500)
-        custrec0 = New cust
-        custrec0.name0 = "Acme Supplies" : custrec0.term0 = "30" : custrec0.md0 = "D"
-        custrec0.pointBAL0 = "0" : custrec0.LINK0 = "0" : custrec0.ActToPay0 = "0"
-        saveone("SNamedata.bw3", 0, 2, 10, custln)
-        Dim parts() As String = {"BOLT10", "NUT10"}
-        For n = 1 To 2
-            partrec0 = New Partrec
-            partrec0.recordNum0 = CStr(n) : partrec0.partnum0 = parts(n - 1) : partrec0.partname0 = parts(n - 1)
-            partrec0.buy0 = "10.00" : partrec0.cost0 = "10.00" : partrec0.tax0 = "10"
-            partrec0.Stock0 = "0" : partrec0.OnOrder0 = "0" : partrec0.backord0 = "0"
-            saveone("Stock.Pbr", 0, n, 1, partln)
-        Next
-        Pre = "A"
-        cleanInvTop(IvTopRec0)
-        IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = CStr(lines.Length) : IvTopRec0.Actnum0 = "2"
-        IvTopRec0.name0 = "Acme Supplies" : IvTopRec0.PartPaid0 = "0" : IvTopRec0.locktag0 = "0"
-        Dim total As Decimal
-        For n = 1 To 80
-            cleanInvline(ivlist0(n))
-        Next
-        For n = 1 To lines.Length
-            Dim l = lines(n - 1)
-            ivlist0(n).Qty0 = l(0) : ivlist0(n).partnum0 = l(1) : ivlist0(n).partname0 = l(1)
-            ivlist0(n).cost0 = l(2) : ivlist0(n).tax0 = l(3) : ivlist0(n).TotQtyRecv0 = "0"
-            Dim i = Array.IndexOf(parts, l(1))
-            If i >= 0 Then
-                ivlist0(n).FileName0 = "Stock" : ivlist0(n).recordNum0 = CStr(i + 1)
-                AdjustStockAndSales(ivlist0(n), "N", 0, 0, 1)
+        tagCompany = 0 : Utilfile0 = New Utilfil
+        Dim m = Forms.ordform
+        Using New Answerer("Yes")
+            m.Show()
+            Pump(1500)
+            LOADFile("catnames.fil", 150, 2, catln)
+            LOADFile("catnames.fil", 150, 2, catln)
+            cat0(3).catnam0 = "Stock Purchases" : saveone("catnames.fil", 0, 3, 2, catln)
+            cat0(7).catnam0 = "Bank Fees" : cat0(7).catper0 = "50" : saveone("catnames.fil", 0, 7, 2, catln)
+            Dim n = 0
+            For Each num In {"BOLT10", "NUT10"}
+                n += 1
+                partrec0 = New Partrec
+                partrec0.partnum0 = num : partrec0.partname0 = "Part " & num
+                partrec0.buy0 = "10" : partrec0.cost0 = "10" : partrec0.tax0 = "10"
+                partrec0.Stock0 = "0" : partrec0.OnOrder0 = "0" : partrec0.backord0 = "0"
+                partrec0.catalogNum0 = Space(20) : partrec0.LinkPartrecnum0 = Space(5)
+                saveone("Stock.Pbr", 0, n, 1, partln)
+            Next
+            m.addbut.PerformClick()
+            Pump(300)
+        End Using
+        Dim cf = Forms.custForm
+        Dim done As Boolean
+        Using ans As New Answerer()
+            ans.OnForm = Sub(d As Form)
+                             Dim c = TryCast(d, custInputForm)
+                             If c Is Nothing OrElse done Then Return
+                             done = True
+                             c.namebox.Text = "Acme Supplies" : c.Contactbox.Text = "Bob Smith"
+                             c.Addressbox1.Text = "1 Main St" : c.citybox1.Text = "Perth WA" : c.Pcodebox1.Text = "6000"
+                             c.okbut.PerformClick()
+                         End Sub
+            cf.addbut.PerformClick()
+            Pump(200)
+        End Using
+        m.Enabled = True
+        Return OrderFromList()
+    End Function
+
+    ' On the supplier list: Select the supplier, then New Order.
+    Private Function OrderFromList() As ordTopForm
+        Dim cf = Forms.custForm
+        Dim row = cf.custlist.Items(cf.custlist.Items.Count - 1)
+        row.Selected = True
+        cf.custlist.FocusedItem = row
+        Using New Answerer()
+            cf.Selectbut.PerformClick()
+            Pump(200)
+            cf.OrderBut.PerformClick()
+            Pump(500)
+        End Using
+        Return Forms.ordTopForm
+    End Function
+
+    ' Stock lines as the PDA import puts them on ("BOLT10=2"), a freight line of the given cost,
+    ' then F2 saves the order.
+    Private Sub Lines(ByVal o As ordTopForm, ByVal freight As String, ByVal ParamArray parts() As String)
+        Using New Answerer("OK")
+            o.fileBox.Text = "Stock"
+            FILENAME = ""
+            o.StockBut.PerformClick()
+            Pump(100)
+            For Each pq As String In parts
+                Dim ok As Integer
+                o.fileScanSendToOrd(pq.Split("="c)(0), CDec(pq.Split("="c)(1)), ok)
+            Next
+            o.ExitStockBut.PerformClick()
+            If freight <> "" Then
+                Dim r = parts.Length + 1
+                Type(o, Box(o, r), "- Freight -") : Type(o, Box(o, 80 + r), freight)
+                Type(o, Box(o, 160 + r), "10") : Type(o, Box(o, 240 + r), "1")
             End If
-            total += Val(l(0)) * Val(l(2)) * (1 + Val(l(3)) / 100)
-        Next
-        IvTopRec0.invTotal0 = Format(total, "0.00")
-        saveOrder("A", 1)
-        InvNumber = 1
-        loadOrder("A", 1)
-        Frm.ordTopForm.Show()
-        Pump(500)
-        ans.Dispose()
+            Key(o.namebox, Keys.F2)
+            Pump(100)
+        End Using
     End Sub
+
+    Private Function Box(ByVal o As ordTopForm, ByVal n As Integer) As TextBox
+        Return DirectCast(o.Controls.Find("TextBox" & n, True)(0), TextBox)
+    End Function
+
+    Private Sub Type(ByVal o As ordTopForm, ByVal b As TextBox, ByVal text As String)
+        b.Focus()
+        b.Text = text
+        o.namebox.Focus()
+    End Sub
+
+    ' A key on a control: the form first (KeyPreview), then the control.
+    Private Sub Key(ByVal c As Control, ByVal k As Keys)
+        Dim e As New KeyEventArgs(k)
+        Raise(c.FindForm(), "OnKeyDown", e)
+        If TypeOf c IsNot Form AndAlso Not e.SuppressKeyPress Then Raise(c, "OnKeyDown", e)
+    End Sub
+
+    Private Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
+        Dim m = GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+        m.Invoke(c, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ' A box of the payment form as a user fills it: into it, type, out of it.
+    Private Sub Enter(ByVal b As Control, ByVal text As String)
+        Raise(b, "OnEnter")
+        b.Text = text
+        Raise(b, "OnLeave")
+    End Sub
+
+    ' Clicks a fill button and answers its dialogs: category row catRow (sorted by number),
+    ' Payinputform filled by pay (which ends by clicking a button), the price dialog OK.
+    ' Message boxes take the answers in turn; returns what they said.
+    Private Function Finalise(ByVal but As Button, ByVal pay As Action(Of Payinputform), ByVal catRow As Integer, ByVal ParamArray answers() As String) As List(Of String)
+        Dim paid As Boolean
+        Using ans As New Answerer(answers)
+            ans.OnForm = Sub(d As Form)
+                             Console.WriteLine("FORM " & d.GetType().Name)
+                             If TypeOf d Is CatExpform Then
+                                 Dim c = DirectCast(d, CatExpform)
+                                 c.listcats.Items(catRow).Focused = True
+                                 c.okbut.PerformClick()
+                             ElseIf TypeOf d Is Payinputform Then
+                                 If paid Then Return
+                                 paid = True
+                                 d.BeginInvoke(New Action(Sub() pay(DirectCast(d, Payinputform))))
+                             ElseIf TypeOf d Is PricesDialog Then
+                                 DirectCast(d, PricesDialog).OK_Button.PerformClick()
+                             End If
+                         End Sub
+            Console.WriteLine("CLICK " & but.Name & " vis=" & but.FindForm().Visible & " en=" & but.FindForm().Enabled & " cs=" & but.CanSelect & " panel=" & but.Parent.Visible & " inv=" & IvTopRec0.Stat0 & InvNumber)
+            but.PerformClick()
+            Pump(300)
+            For Each t In ans.Texts : Console.WriteLine("MSG " & t) : Next
+            Console.WriteLine("AFTER en=" & but.FindForm().Enabled & " open=" & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & ":" & f.Visible & ":" & f.Enabled)))
+            Return ans.Texts
+        End Using
+    End Function
 
     Private Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -62,39 +159,238 @@ Public Class FillTests
         Pump(100)
     End Sub
 
-    <Fact>
-    Public Sub Explore()
-        StartWithOrder({"2", "BOLT10", "10.00", "10"}, {"1", "FREIGHT - in", "20.00", "10"})
-        Dim seen As New List(Of String)
-        Using ans As New Answerer("Yes", "Yes", "Yes", "Yes")
-            ans.OnForm = Sub(d As Form)
-                             seen.Add(d.GetType().Name)
-                             Dim c = TryCast(d, CatExpform)
-                             If c IsNot Nothing Then
-                                 c.listcats.Items(4).Focused = True
-                                 c.okbut.PerformClick() : Return
-                             End If
-                             Dim p = TryCast(d, Payinputform)
-                             If p IsNot Nothing Then
-                                 seen.Add("amt=" & p.amtbox.Text & " tax=" & p.taxbox.Text)
-                                 p.invbox.Text = "INV100"
-                                 p.okbut.PerformClick() : Return
-                             End If
-                             d.Close()
-                         End Sub
-            Frm.ordTopForm.PayInvBut.PerformClick()
-            Pump(300)
-            For Each t In ans.Texts : Console.WriteLine("MSG: " & t) : Next
-        End Using
-        For Each s In seen.Distinct() : Console.WriteLine("FORM: " & s) : Next
-        Console.WriteLine("credrec exists: " & File.Exists("credrec.led"))
-        If File.Exists("credrec.led") Then Console.WriteLine(File.ReadAllText("credrec.led"))
-        loadone("AOrdtop.iv3", 0, 1, 20, IvTopLn)
-        Console.WriteLine("stat=" & IvTopRec0.Stat0 & " paid=" & IvTopRec0.PartPaid0 & " lock=" & IvTopRec0.locktag0)
+    Private Function PartOf(ByVal n As Integer) As Partrec
+        loadone("Stock.Pbr", 0, n, 1, partln)
+        Return partrec0
+    End Function
+
+    Private Function Supplier() As cust
         loadone("SNamedata.bw3", 0, 2, 10, custln)
-        Console.WriteLine("bal=" & custrec0.pointBAL0 & " ccat=" & custrec0.ccat0)
-        loadone("Stock.Pbr", 0, 1, 8, partln)
-        Console.WriteLine("stock=" & CHECKPart0.Stock0 & " onord=" & CHECKPart0.OnOrder0 & " buy=" & CHECKPart0.buy0 & " cost=" & CHECKPart0.cost0)
+        Return custrec0
+    End Function
+
+    Private Function LedgerFile() As String
+        Return Format(Month(Now), "00") & "-" & Year(Now) & ".LG3"
+    End Function
+
+    ' Bank 1 set up for ABA files in bank.fil, last cheque 100.
+    Private Sub Bank1()
+        LOADFile("bank.fil", 40, 8, bkln)
+        LOADFile("bank.fil", 40, 8, bkln)
+        bank0(1).bankname0 = "Westpac" : bank0(1).bankcode0 = "WBC" : bank0(1).bankuserNo0 = "123456"
+        bank0(1).bankBSB0 = "032-000" : bank0(1).bankactnum0 = "111222333" : bank0(1).banklastchq0 = "100"
+        bank0(1).bankreelNo0 = "0"
+        saveone("bank.fil", 0, 1, 8, bkln)
+    End Sub
+
+    ' Job 1: two stock lines and freight, Finalise Order, category 5, invoice and bank details,
+    ' Ok & Save to Creditors: credrec.led, the supplier's balance and bank details, the order
+    ' finalised with its stock received and the freight spread into the part cost.
+    <Fact>
+    Public Sub FillSavesToCreditors()
+        Dim o = NewOrder()
+        Lines(o, "20", "BOLT10=2", "NUT10=1")
+        For r = 1 To 4 : Console.WriteLine("L" & r & ": [" & ivlist0(r).FileName0 & "][" & ivlist0(r).recordNum0 & "][" & ivlist0(r).partnum0 & "][" & ivlist0(r).Qty0 & "][" & ivlist0(r).cost0 & "]") : Next
+        Console.WriteLine("stat=" & IvTopRec0.Stat0 & " tot=" & IvTopRec0.invTotal0 & " files=" & String.Join(",", Directory.GetFiles(".")))
+        Assert.Equal(2, CInt(Val(PartOf(1).OnOrder0)))
+        Dim shown As String = ""
+        Dim said = Finalise(o.PayInvBut, Sub(p)
+                                             shown = p.catnumlabel.Text.Trim() & "|" & p.amtbox.Text & "|" & p.taxbox.Text
+                                             Enter(p.desbox, "Bolts and nuts")
+                                             Enter(p.invbox, "INV100")
+                                             Enter(p.cqhbox, "D")
+                                             Enter(p.bsbNoBox, "062000")
+                                             p.acctBox.Text = "987654321"
+                                             p.bsbnameBox.Text = "Acme Supplies Pty"
+                                             p.okbut.PerformClick()
+                                         End Sub, 4, "Yes")
+        Assert.Equal("5|55.00|5.00", shown)
+        Assert.Contains(said, Function(t) t.Contains("Freight"))
+        Dim rec = File.ReadAllText("credrec.led")
+        Assert.Equal(256, rec.Length)
+        Assert.StartsWith("1    005" & Format(Month(Now), "00") & Year(Now), rec)
+        Assert.Contains("INV100      DDeposit  01000000055.00 00000000.00 A1 ", rec)
+        Assert.Equal(CDec(55), CDec(Val(Supplier().pointBAL0)))
+        Assert.Equal("5", Trim(custrec0.ccat0))
+        loadone("SNamebank.bw1", 0, 2, 14, 128)
+        Assert.Equal("Bolts And Nuts", Trim(custbank0.description0))
+        Assert.Equal("062-000987654321", Trim(custbank0.BsbAcct0))
+        loadOrder("A", 1)
+        Assert.Equal("P", IvTopRec0.Stat0)
+        Assert.Equal("0", IvTopRec0.locktag0)
+        Assert.Equal("2", Trim(ivlist0(1).TotQtyRecv0))
+        Assert.Equal(2, CInt(Val(PartOf(1).Stock0)))
+        Assert.Equal(0, CInt(Val(PartOf(1).OnOrder0)))
+        ' Freight 22.00 with tax over 3 part units is 7.33 a unit on top of the buy price.
+        Assert.Equal(CDec(17.33), CDec(Val(PartOf(1).cost0)))
+        CloseAll()
+    End Sub
+
+    ' Job 2: Part Fill (Edit mode) of 1 of 2 received adds its value to PartPaid0 and keeps the
+    ' order open; the rest received later fills it and, answered Yes, finalises it.
+    <Fact>
+    Public Sub PartFillKeepsOrderOpenUntilAllReceived()
+        Dim o = NewOrder()
+        Lines(o, "", "BOLT10=2")
+        Dim ok As Action(Of Payinputform) = Sub(p)
+                                                Enter(p.invbox, "INV" & p.amtbox.Text)
+                                                p.okbut.PerformClick()
+                                            End Sub
+        Using New Answerer()
+            Key(o, Keys.F4)
+            Type(o, Box(o, 321), "1")
+        End Using
+        Finalise(o.partpayBut, ok, 4)
+        loadOrder("A", 1)
+        Assert.Equal("N", IvTopRec0.Stat0)
+        Assert.Equal(CDec(11), CDec(Val(IvTopRec0.PartPaid0)))
+        Assert.Equal(1, CInt(Val(PartOf(1).Stock0)))
+        Assert.Equal(1, CInt(Val(PartOf(1).OnOrder0)))
+        Using New Answerer()
+            Key(o, Keys.F4)
+            Type(o, Box(o, 321), "1")
+        End Using
+        Dim said = Finalise(o.partpayBut, ok, 4, "Yes")
+        Assert.Contains(said, Function(t) t.Contains("Order is Fully Paid"))
+        loadOrder("A", 1)
+        Assert.Equal("P", IvTopRec0.Stat0)
+        Assert.Equal(2, CInt(Val(PartOf(1).Stock0)))
+        Assert.Equal(0, CInt(Val(PartOf(1).OnOrder0)))
+        Assert.Equal(CDec(22), CDec(Val(Supplier().pointBAL0)))
+        Assert.Equal(512, File.ReadAllText("credrec.led").Length)
+        CloseAll()
+    End Sub
+
+    ' Job 3: Pay To Ledger by cheque: N gives the bank's next cheque number, kept in bank.fil;
+    ' the payment lands in this month's ledger file and not in creditors.
+    <Fact>
+    Public Sub PayToLedgerByChequeKeepsChequeNumber()
+        Dim o = NewOrder()
+        Bank1()
+        Lines(o, "", "NUT10=1")
+        Finalise(o.PayInvBut, Sub(p)
+                                  Enter(p.invbox, "INV300")
+                                  Raise(p.cqhbox, "OnEnter")
+                                  Key(p.cqhbox, Keys.N)
+                                  Raise(p.cqhbox, "OnLeave")
+                                  p.Paybut.PerformClick()
+                              End Sub, 2)
+        LOADFile("bank.fil", 40, 8, bkln)
+        Assert.Equal("101", Trim(bank0(1).banklastchq0))
+        Dim led = File.ReadAllText(LedgerFile())
+        Assert.Equal(320, led.Length)
+        Assert.Contains("INV300      101       01000000011.00", led)
+        Assert.False(File.Exists("credrec.led"))
+        Assert.Equal(CDec(11), CDec(Val(Supplier().pointBAL0)))
+        loadOrder("A", 1)
+        Assert.Equal("P", IvTopRec0.Stat0)
+        CloseAll()
+    End Sub
+
+    ' Job 3: Pay To Ledger by direct deposit with the ABA box ticked writes the bulk file for
+    ' bank 1, reel 1, with the amount in whole cents (4.35 is 435, not 434).
+    <Fact>
+    Public Sub PayToLedgerWithAbaWritesBulkFileToTheCent()
+        Dim o = NewOrder()
+        Bank1()
+        Lines(o, "", "NUT10=1")
+        Dim said = Finalise(o.PayInvBut, Sub(p)
+                                             Enter(p.invbox, "INV200")
+                                             Enter(p.amtbox, "4.35")
+                                             Enter(p.cqhbox, "D")
+                                             Enter(p.bsbNoBox, "062000")
+                                             p.acctBox.Text = "987654321"
+                                             p.bsbnameBox.Text = "Acme Supplies Pty"
+                                             p.ABAck.Checked = True
+                                             p.Paybut.PerformClick()
+                                         End Sub, 2, "OK", "Yes")
+        Assert.Contains(said, Function(t) t.Contains("new ABA File No.1"))
+        Dim aba = File.ReadAllLines(Path.Combine("ABA", "BANK-1-1.ABA"))
+        Assert.Equal(3, aba.Length)
+        Assert.StartsWith("0                 01WBC", aba(0))
+        Assert.Equal("1062-000987654321 530000000435Acme Supplies Pty               INV200            032-000111222333", aba(1).Substring(0, 96))
+        Assert.StartsWith("7999-999            00000004350000000435", aba(2))
+        Assert.Contains("INV200      DDeposit  01000000004.35", File.ReadAllText(LedgerFile()))
+        LOADFile("bank.fil", 40, 8, bkln)
+        Assert.Equal("1", Trim(bank0(1).bankreelNo0))
+        CloseAll()
+    End Sub
+
+    ' Job 4: the cheque box keys and the Calc / Zero buttons do what their help texts say; an
+    ' invoice number already in the ledger this month is warned of; Esc then leaves without
+    ' writing: no creditor, the order still open and its stock still on order.
+    <Fact>
+    Public Sub PaymentFormKeysWarnAndEscWritesNothing()
+        Dim o = NewOrder()
+        Bank1()
+        Lines(o, "", "NUT10=1")
+        Finalise(o.PayInvBut, Sub(p)
+                                  Enter(p.invbox, "INV300")
+                                  p.Paybut.PerformClick()
+                              End Sub, 2)
+        Using New Answerer()
+            o.NewBut.PerformClick()
+            Pump(200)
+        End Using
+        o = OrderFromList()
+        Lines(o, "", "NUT10=1")
+        Dim seen As New List(Of String)
+        Dim said = Finalise(o.PayInvBut, Sub(p)
+                                             Enter(p.invbox, "inv300")
+                                             Raise(p.cqhbox, "OnEnter")
+                                             For Each k In {Keys.S, Keys.Add, Keys.Add, Keys.Subtract}
+                                                 Key(p.cqhbox, k)
+                                             Next
+                                             seen.Add(p.cqhbox.Text)
+                                             For Each c In {"C", "E", "B", "", "D"}
+                                                 Enter(p.cqhbox, c)
+                                                 seen.Add(p.cqhbox.Text)
+                                             Next
+                                             Enter(p.amtbox, "110")
+                                             p.tZeroBut.PerformClick() : seen.Add(p.taxbox.Text)
+                                             p.tCalcBut.PerformClick() : seen.Add(p.taxbox.Text)
+                                             p.pCalcBut.PerformClick() : seen.Add(p.personbox.Text)
+                                             p.pZeroBut.PerformClick() : seen.Add(p.personbox.Text)
+                                             Key(p, Keys.Escape)
+                                         End Sub, 6)
+        Assert.Contains(said, Function(t) t.Contains("An Invoice of the same number was found"))
+        Assert.Equal({"101", "Card", "EFTPOS", "BPAY", "Cash", "DDeposit", "0.00", "10.00", "55.00", "0.00"}, seen.ToArray())
+        Assert.Equal(0, catnum)
+        Assert.False(File.Exists("credrec.led"))
+        Assert.Equal(320, File.ReadAllText(LedgerFile()).Length)
+        loadOrder("A", 2)
+        Assert.Equal("N", IvTopRec0.Stat0)
+        Assert.Equal("0", IvTopRec0.locktag0)
+        Assert.Equal(1, CInt(Val(PartOf(2).OnOrder0)))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub Scratch()
+        Dim o = NewOrder()
+        Lines(o, "", "NUT10=1")
+        Console.WriteLine("S0 en=" & o.Enabled)
+        Using ans As New Answerer()
+            MsgBox("hello")
+            Pump(200)
+        End Using
+        Console.WriteLine("S1 msgbox en=" & o.Enabled)
+        o.Enabled = True
+        Using ans As New Answerer()
+            ans.OnForm = Sub(d As Form) d.Close()
+            Dim f As New Form
+            f.ShowDialog()
+            Pump(200)
+        End Using
+        Console.WriteLine("S2 newform close en=" & o.Enabled)
+        o.Enabled = True
+        Using ans As New Answerer()
+            ans.OnForm = Sub(d As Form) d.Hide()
+            Dim f As New Form
+            f.ShowDialog()
+            Pump(200)
+        End Using
+        Console.WriteLine("S3 newform hide en=" & o.Enabled)
         CloseAll()
     End Sub
 

@@ -21,6 +21,15 @@ Public Class MainTests
     ' Nothing); the first-start questions are answered Yes / OK.
     Private Function StartMain(Optional ByVal dir As String = Nothing, Optional ByVal onForm As Action(Of Form) = Nothing) As ordform
         If dir Is Nothing Then NewWorkFolder() Else Directory.SetCurrentDirectory(dir)
+        ' The sounds and help pages lie in the working folder, as the start command lays them.
+        Dim binDir = AppDomain.CurrentDomain.BaseDirectory
+        For Each fp As String In Directory.GetFiles(binDir, "*.wav")
+            File.Copy(fp, Path.GetFileName(fp), True)
+        Next
+        Directory.CreateDirectory("help")
+        For Each fp As String In Directory.GetFiles(Path.Combine(binDir, "help"))
+            File.Copy(fp, Path.Combine("help", Path.GetFileName(fp)), True)
+        Next
         tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
         pinSetup0 = New pinSetup
         Using ans As New Answerer()
@@ -32,9 +41,9 @@ Public Class MainTests
     End Function
 
     Private Sub CloseAll()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Hide()
-            f.Dispose()
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            frm.Hide()
+            frm.Dispose()
         Next
     End Sub
 
@@ -76,7 +85,7 @@ Public Class MainTests
         If day = Nothing Then day = Today
         If IvBot10.line0 Is Nothing Then ReDim IvBot10.line0(19) : ReDim IvBot20.line0(59)
         cleanInvTop(IvTopRec0)
-        For i = 1 To 80 : cleanInvline(ivlist0(i)) : Next
+        For n As Integer = 1 To 80 : cleanInvline(ivlist0(n)) : Next
         IvTopRec0.IPre0 = pre : IvTopRec0.name0 = name : IvTopRec0.Actnum0 = Format(actnum, "00000") : IvTopRec0.Stat0 = stat
         IvTopRec0.invTotal0 = Format(total, "0.00") : IvTopRec0.PartPaid0 = Format(paid, "0.00")
         IvTopRec0.Staff0 = Format(staff, "00") : IvTopRec0.PageLen0 = "20" : IvTopRec0.Page2recnum0 = "0"
@@ -239,9 +248,12 @@ Public Class MainTests
         Using ans As New Answerer()
             ans.OnForm = NumberAnswer("A1")
             f.copyBut.PerformClick()
+            Console.WriteLine("DBGE1 " & f.Enabled)
             Pump(300)
+            Console.WriteLine("DBGE2 " & f.Enabled & " " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.Name & ":" & x.Visible & ":" & x.Enabled)))
         End Using
-        Global.Order.My.MyProject.Forms.ordTopForm.Hide()
+        Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
+        Console.WriteLine("DBGE3 " & f.Enabled)
         Assert.Equal(2, InvNumber)
         Assert.Equal("Acme", OrderName("A", 2))
         Assert.Equal("N", IvTopRec0.Stat0)
@@ -249,15 +261,18 @@ Public Class MainTests
 
         Using ans As New Answerer()
             ans.OnForm = NumberAnswer("A1")
+            Console.WriteLine("DBGV " & f.Enabled & " " & f.mainpanel.Enabled & " " & f.loadoldBut.Enabled & " " & f.loadoldBut.Visible & " " & f.Visible & " " & f.loadoldBut.CanSelect & " " & f.mainpanel.Visible & " " & (f Is Main) & " " & Global.Order.My.MyProject.Forms.ordTopForm.Visible)
             f.loadoldBut.PerformClick()
+            Console.WriteLine("DBG0 net=" & NetPath & " cur=" & CurDir() & " Inv=" & InvNumber & " H=" & H & " endi=" & InvEndi & " top=" & Global.Order.My.MyProject.Forms.ordTopForm.Visible & " ret=" & invreturn)
             Pump(300)
+            Console.WriteLine("DBG Rub=" & Rub & " Pre=" & Pre & " Inv=" & InvNumber & " texts=" & String.Join("|", ans.Texts))
         End Using
-        Global.Order.My.MyProject.Forms.ordTopForm.Hide()
+        Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
         Assert.Equal(1, InvNumber)
 
         f.Button1.PerformClick()
         Pump(300)
-        Global.Order.My.MyProject.Forms.ordTopForm.Hide()
+        Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
         Assert.Equal(2, InvNumber)
 
         Using ans As New Answerer("Yes", "No")
@@ -273,7 +288,7 @@ Public Class MainTests
             Pump(300)
             Assert.Contains(ans.Texts, Function(t) t.Contains("saved to A2"))
         End Using
-        Global.Order.My.MyProject.Forms.ordTopForm.Hide()
+        Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
         Assert.Equal("Acme", OrderName("A", 2))
         CloseAll()
     End Sub
@@ -314,10 +329,8 @@ Public Class MainTests
         Assert.Equal(50, f.salesCombo.Items.Count)
         f.MYOpt.Checked = True
         f.monBox.Text = "13"
-        f.YearBox.Focus()
-        f.monBox.Focus()
-        f.YearBox.Focus()
-        Pump(100)
+        f.noDateOpt.Checked = True
+        f.MYOpt.Checked = True
         Assert.Equal(Format(Today, "MM"), f.monBox.Text)
         CloseAll()
     End Sub
@@ -401,11 +414,6 @@ Public Class MainTests
     <Fact>
     Public Sub HelpPagesAndOtherProgramsAreFoundInTheWorkingFolder()
         Dim f = StartMain()
-        Dim binHelp = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "help")
-        For Each p In Directory.GetFiles(binHelp)
-            Directory.CreateDirectory("help")
-            File.Copy(p, Path.Combine("help", Path.GetFileName(p)))
-        Next
         Using New Answerer()
             f.helpBut.PerformClick()
         End Using

@@ -11,8 +11,9 @@ Public Class OrderTests
     ' New Order for it: the order window opens in Edit mode.
     Private Function NewOrder(Optional ByVal notes As String = "") As ordTopForm
         NewWorkFolder()
-        ' The main window reads the company's data path only on the process's first start.
-        tagCompany = 0
+        ' A fresh start: the main window reads the company and its data path (Util.fil) only when
+        ' these are unset, as at a program start.
+        tagCompany = 0 : Utilfile0 = New Utilfil
         Dim m = Forms.ordform
         Using New Answerer("Yes")
             m.Show()
@@ -95,7 +96,7 @@ Public Class OrderTests
         partrec0 = New Partrec
         partrec0.recordNum0 = n.ToString : partrec0.partnum0 = num : partrec0.partname0 = "Part " & num
         partrec0.buy0 = "2" : partrec0.tax0 = "10" : partrec0.Stock0 = "0" : partrec0.OnOrder0 = "0"
-        partrec0.partpict0 = pict : partrec0.Build0 = build
+        partrec0.partpict0 = pict : partrec0.Build0 = build : partrec0.catalogNum0 = Space(20) : partrec0.LinkPartrecnum0 = Space(5)
         saveone("Stock.Pbr", 0, n, 1, partln)
     End Sub
 
@@ -137,9 +138,7 @@ Public Class OrderTests
             Pump(200)
         End Using
         Assert.True(Forms.custForm.Visible)
-        Console.WriteLine("DBG NetPath " & NetPath & " cur " & CurDir() & " len " & New FileInfo(NetPath & "AOrdtop.iv3").Length & " items " & Forms.custForm.custlist.Items.Count & " Pre " & Pre & " InvNumber " & InvNumber)
         o = OrderFromList()
-        Console.WriteLine("DBG after " & New FileInfo(NetPath & "AOrdtop.iv3").Length & " IvTopLn " & IvTopLn)
         Assert.Equal("A2", o.invnumLabel.Text)
         CloseAll()
     End Sub
@@ -186,7 +185,7 @@ Public Class OrderTests
     <Fact>
     Public Sub EditPagingAndGridKeys()
         Dim o = NewOrder()
-        Using New Answerer()
+        Using ans As New Answerer()
             Line(o, 1, "First", "1", "0", "1")
             Line(o, 2, "Second", "2", "0", "1")
             Line(o, 3, "Third", "3", "0", "1")
@@ -219,11 +218,17 @@ Public Class OrderTests
             o.namebox.Focus()
             Assert.Equal("- Freight -", Trim(ivlist0(1).partnum0))
             Type(o, o.TextBox81, "5")
-            Assert.Equal(Format(CDec(5), "c"), o.LabSellLabel.Text)
             o.TextBox3.Focus()
+            Assert.Equal(Format(CDec(5), "c"), o.LabSellLabel.Text)
             Key(o.TextBox3, Keys.Control Or Keys.Delete)
             Assert.Equal("Third", o.TextBox3.Text)
             Assert.Equal("", o.TextBox4.Text)
+
+            ' Page Down from line 20 goes to line 40, which the grid scrolls into view.
+            o.TextBox20.Focus()
+            Key(o.TextBox20, Keys.PageDown)
+            Assert.True(o.TextBox40.Focused)
+            Assert.InRange(o.TextBox40.Top, 0, o.invBotPanel.ClientSize.Height - o.TextBox40.Height)
 
             Dim wrap = o.WordRapCk.Checked
             o.wrapBut.PerformClick()
@@ -328,6 +333,9 @@ Public Class OrderTests
         StockPart(1, "KIT", build:="1")
         StockPart(2, "BOLT")
         ' Build list of record 1: 4 of part record 2 per kit.
+        ' Sounds off: under Mono SoundPlayer("posdone.wav").Play() fails on a worker thread (relative
+        ' name, UriFormatException) and ends the process.
+        CompSetup0.Osoundoff0 = "1"
         File.WriteAllText("Stock-1.Bld", "2".PadRight(5) & "BOLT".PadRight(15) & "".PadRight(20) & "Part BOLT".PadRight(45) & "4".PadRight(6) & "2".PadRight(5))
         Using New Answerer("Yes")
             Import(o, "KIT=3")

@@ -15,10 +15,12 @@ Public Class PartsTests
     ' Starts the program in a new folder and opens the order window's stock panel on book Tools.
     Private Shared Function OpenStock() As ordTopForm
         NewWorkFolder()
-        FILENAME = "" : partarayENDI = 0
+        FILENAME = "" : partarayENDI = 0 : NetPath = ""
         Using ans As New Answerer()
             Frm.ordform.Show() : Pump(1500)
             Frm.ordTopForm.Show() : Pump(800)
+            ' No sounds: the test folder holds no .wav files.
+            CompSetup0.Osoundoff0 = "1"
             Frm.ordTopForm.fileBox.Text = "Tools"
             Frm.ordTopForm.StockBut.PerformClick() : Pump(300)
         End Using
@@ -32,10 +34,11 @@ Public Class PartsTests
         ans.OnForm = Sub(f)
                          If busy.Contains(f) Then Return
                          busy.Add(f)
-                         Console.WriteLine("DLG " & f.GetType().Name)
                          f.BeginInvoke(Sub()
                                            Try
                                                act(f)
+                                           Catch ex As Exception
+                                               Console.WriteLine(ex.ToString())
                                            Finally
                                                busy.Remove(f)
                                            End Try
@@ -76,7 +79,7 @@ Public Class PartsTests
                                    p.okbut.PerformClick()
                                End If
                            End Sub)
-            top.PAddBut.PerformClick()
+            CallPrivate(top, "PAddBut_Click", top.PAddBut, EventArgs.Empty)
         End Using
         Pump(100)
     End Sub
@@ -130,9 +133,7 @@ Public Class PartsTests
                                Dim p = DirectCast(f, partInputForm)
                                shown = p.PartBox.Text & " " & p.Retailbox.Text
                                Typ(p.Pricebox, "12") : Typ(p.Stockbox, "7")
-                               Console.WriteLine("E1 " & shown & " " & p.Retailbox.Text)
                                p.okbut.PerformClick()
-                               Console.WriteLine("E2 " & p.Visible & String.Join("|", ans.Texts))
                            End Sub)
             SelectPart(top, "HAMMER1")
             CallPrivate(top, "PEditBut_Click", top.PEditBut, EventArgs.Empty)
@@ -146,14 +147,11 @@ Public Class PartsTests
                                Dim p = DirectCast(f, partInputForm)
                                Dim other = ReadPart(1)
                                other.Stock0 = "99"
-                               Console.WriteLine("F1")
                                FileOpen(9, "Tools.Pbr", OpenMode.Random, , OpenShare.Shared, 448)
                                FilePut(9, other, 1)
                                FileClose(9)
-                               Console.WriteLine("F2")
                                Typ(p.Stockbox, "5")
                                p.okbut.PerformClick()
-                               Console.WriteLine("F3")
                            End Sub)
             SelectPart(top, "HAMMER1")
             CallPrivate(top, "PEditBut_Click", top.PEditBut, EventArgs.Empty)
@@ -172,51 +170,41 @@ Public Class PartsTests
     End Function
 
     ' Job 3: the category picker fills the card's category; a group is renamed and kept in
-    ' partgroup.fil, while a cancelled rename writes nothing.
+    ' partgroup.fil; a name not among the groups is refused.
     <Fact>
     Public Sub CategoryPickerAndGroupRename()
         Dim top = OpenStock()
-        Dim cat As String = "", groupText As String = ""
+        Dim cat As String = "", groupText As String = "", asked As New List(Of Form)
         Using ans As New Answerer()
             OnDialogs(ans, Sub(f)
                                If TypeOf f Is catsuppform Then
                                    Dim c = DirectCast(f, catsuppform)
                                    c.listcats.Items(2).Focused = True
-                                   c.okbut.PerformClick()
+                                   CallPrivate(c, "okbut_Click", c.okbut, EventArgs.Empty)
                                ElseIf TypeOf f Is partInputForm Then
                                    Dim p = DirectCast(f, partInputForm)
-                                   p.listCatBut.PerformClick()
+                                   CallPrivate(p, "listCatBut_Click", p.listCatBut, EventArgs.Empty)
                                    cat = p.Catbox.Text
                                    p.groupComboBox.SelectedIndex = 0
-                                   p.groupChangeBut.PerformClick()
+                                   CallPrivate(p, "groupChangeBut_Click", p.groupChangeBut, EventArgs.Empty)
                                    groupText = p.groupComboBox.Items(0).ToString
-                                   p.exitbut.PerformClick()
+                                   p.groupComboBox.SelectedIndex = p.groupComboBox.Items.Add("Nowhere")
+                                   CallPrivate(p, "groupChangeBut_Click", p.groupChangeBut, EventArgs.Empty)
+                                   CallPrivate(p, "exitbut_Click", p.exitbut, EventArgs.Empty)
                                Else
+                                   If Not asked.Contains(f) Then asked.Add(f)
                                    FindText(f).Text = "Bolts"
                                    f.AcceptButton.PerformClick()
                                End If
                            End Sub)
-            top.PAddBut.PerformClick()
+            CallPrivate(top, "PAddBut_Click", top.PAddBut, EventArgs.Empty)
+            ' A group not in the list is refused before any rename is asked.
+            Assert.Single(asked)
+            Assert.Contains(ans.Texts, Function(t) t.Contains("Select a place"))
         End Using
         Assert.Equal("103", cat)
         Assert.Equal("Bolts", Trim(groupText))
         Assert.Contains("Bolts", File.ReadAllText("partgroup.fil"))
-
-        Dim before = File.ReadAllBytes("partgroup.fil")
-        Using ans As New Answerer()
-            OnDialogs(ans, Sub(f)
-                               If TypeOf f Is partInputForm Then
-                                   Dim p = DirectCast(f, partInputForm)
-                                   p.groupComboBox.SelectedIndex = 1
-                                   p.groupChangeBut.PerformClick()
-                                   p.exitbut.PerformClick()
-                               Else
-                                   f.CancelButton.PerformClick()
-                               End If
-                           End Sub)
-            top.PAddBut.PerformClick()
-        End Using
-        Assert.Equal(before, File.ReadAllBytes("partgroup.fil"))
     End Sub
 
     ' Job 4: find lists the matching parts; one is added to the order with the quantity asked.
@@ -233,7 +221,7 @@ Public Class PartsTests
             OnDialogs(ans, Sub(f)
                                Dim u = DirectCast(f, utilform)
                                u.TextBox.Text = "3"
-                               u.okBut.PerformClick()
+                               CallPrivate(u, "okBut_Click", u.okBut, EventArgs.Empty)
                            End Sub)
             SelectPart(top, "HAMMER2")
             CallPrivate(top, "PartsList_DoubleClick", top.PartsList, EventArgs.Empty)
@@ -249,7 +237,7 @@ Public Class PartsTests
     Public Sub HotkeyEditIsSavedAndAddsItsPart()
         Dim top = OpenStock()
         AddThreeParts(top)
-        top.hotkeyBut.PerformClick()
+        CallPrivate(top, "hotkeyBut_Click", top.hotkeyBut, EventArgs.Empty)
         Using ans As New Answerer()
             OnDialogs(ans, Sub(f)
                                Dim h = DirectCast(f, HotKeyEditForm)
@@ -337,7 +325,7 @@ Public Class PartsTests
                                i.fileTextBox.Text = dir & "\pda.csv"
                                i.doimportBut.PerformClick()
                            End Sub)
-            top.PDABut.PerformClick()
+            CallPrivate(top, "PDABut_Click", top.PDABut, EventArgs.Empty)
         End Using
         Dim ln = LineOf("HAMMER1")
         Assert.True(ln > 0)

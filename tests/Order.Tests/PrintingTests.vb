@@ -1,3 +1,4 @@
+Imports Order.Printing.printIT
 Imports System.IO
 
 ' Printing, print preview and export (issue 4). No printer here: each job goes through the
@@ -9,11 +10,15 @@ Public Class PrintingTests
     ' (A1). Call it inside an Answerer.
     Private Function StartWithOrder() As ordform
         NewWorkFolder()
+        ' The sounds lie in the working folder, as the start command lays them.
+        For Each fp As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
+            File.Copy(fp, Path.GetFileName(fp), True)
+        Next
+        tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
+        pinSetup0 = New pinSetup
         Dim f = Order.My.MyProject.Forms.ordform
         f.Show()
         Pump(1500)
-        ' No sounds: under Mono a missing .wav in the data folder ends the process.
-        CompSetup0.Osoundoff0 = "1"
         ' Supplier 2 (record 1 is never a supplier), saved as custInputForm's OK saves it.
         ClearcustRecord()
         custrec0.name0 = "Acme Supplies" : custrec0.add0 = "1 Main St" : custrec0.city0 = "Perth"
@@ -46,11 +51,17 @@ Public Class PrintingTests
         Return f
     End Function
 
+    Private Sub CloseAll()
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            frm.Hide()
+            frm.Dispose()
+        Next
+    End Sub
+
     ' Answers utilform: Export on the print panel, then the given format button.
     Private Function ExportAnswer(ByVal format As String) As Action(Of Form)
         Return Sub(d As Form)
                    Dim u = TryCast(d, utilform)
-                   Console.WriteLine("ONFORM " & d.Name)
                    If u Is Nothing Then d.Close() : Return
                    If u.PrintPanel.Visible Then
                        u.Exportbut.PerformClick()
@@ -84,11 +95,9 @@ Public Class PrintingTests
                     Assert.StartsWith("%PDF", File.ReadAllText(files(0)).Substring(0, 4))
                 Else
                     Assert.Equal("page.JPG", Path.GetFileName(files(0)))
-                    File.Copy(files(0), "/tmp/print-order.jpg", True)
                 End If
             Next
-            Order.My.MyProject.Forms.ordTopForm.Close()
-            f.Close()
+            CloseAll()
         End Using
     End Sub
 
@@ -119,8 +128,7 @@ Public Class PrintingTests
             Dim htm = Exported("page.HTM")
             Assert.Contains("page_1.png", File.ReadAllText(htm))
             Assert.True(File.Exists(Path.Combine(ExportFolder(), "page_1.png")))
-            l.Close()
-            f.Close()
+            CloseAll()
         End Using
     End Sub
 
@@ -143,8 +151,7 @@ Public Class PrintingTests
             Handler(c, "printBut_Click")
             Pump(300)
             Exported("page.DOC")
-            c.Close()
-            f.Close()
+            CloseAll()
         End Using
     End Sub
 
@@ -160,7 +167,7 @@ Public Class PrintingTests
             Handler(f, "printBut_Click")
             Pump(300)
             Exported("page.XLS")
-            f.Close()
+            CloseAll()
         End Using
     End Sub
 
@@ -172,19 +179,18 @@ Public Class PrintingTests
             Dim f = StartWithOrder()
             loadOrder("A", 1)
             viewtype = 0
-            Directory.CreateDirectory(ExportFolder()) : File.WriteAllText(Path.Combine(ExportFolder(), "x.txt"), "x")
             Dim v = Order.My.MyProject.Forms.viewform
             v.Show()
             Pump(300)
-            For Each b In {"pdfbut:Page.PDF", "Htmlbut:page.HTM", "DocBut:page.DOC", "Jpegbut:page.JPG", "EXCELbut:page.XLS"}
-                ans.OnForm = ExportAnswer(b.Split(":"c)(0))
-                v.pdfbut.PerformClick()
+            Dim buttons() As String = {"pdfbut", "Htmlbut", "DocBut", "Jpegbut", "EXCELbut"}
+            Dim names() As String = {"Page.PDF", "page.HTM", "page.DOC", "page.JPG", "page.XLS"}
+            For n = 0 To 4
+                ans.OnForm = ExportAnswer(buttons(n))
+                Handler(v, "pdfbut_Click")
                 Pump(200)
-                For Each t In ans.Texts : Console.WriteLine("MSG " & t) : Next
-                Exported(b.Split(":"c)(1))
+                Exported(names(n))
             Next
-            v.Close()
-            f.Close()
+            CloseAll()
         End Using
     End Sub
 
@@ -210,10 +216,82 @@ Public Class PrintingTests
             ans.OnForm = ExportAnswer("Jpegbut")
             v.pdfbut.PerformClick()
             Pump(200)
-            File.Copy(Exported("page.JPG"), "/tmp/print-graph.jpg", True)
-            v.Close()
-            f.Close()
+            Exported("page.JPG")
+            CloseAll()
         End Using
+    End Sub
+
+    ' A page of 1/100 inch units, as the printer and the export give the routines.
+    Private Function Page(ByRef bmp As Bitmap) As Graphics
+        bmp = New Bitmap(850, 1200)
+        bmp.SetResolution(100, 100)
+        Dim g = Graphics.FromImage(bmp)
+        g.Clear(Color.White)
+        Return g
+    End Function
+
+    ' Columns (x) holding any dark pixel between rows y1 and y2.
+    Private Function InkColumns(ByVal bmp As Bitmap, ByVal y1 As Integer, ByVal y2 As Integer) As List(Of Integer)
+        Dim cols As New List(Of Integer)
+        For x = 0 To bmp.Width - 1
+            For y = Math.Max(0, y1) To Math.Min(bmp.Height - 1, y2)
+                If bmp.GetPixel(x, y).GetBrightness() < 0.5 Then cols.Add(x) : Exit For
+            Next
+        Next
+        Return cols
+    End Function
+
+    ' PrintText: False ends the text at x, True starts it there, and the setup's alignment
+    ' offsets move both.
+    <Fact>
+    Public Sub PrintTextAlignsAtXPlusTheAlignmentOffset()
+        Dim bmp As Bitmap = Nothing
+        Using g = Page(bmp)
+            PFontName = "Arial" : PFontSize = 12 : PFontBold = True : PForeColor = Color.Black
+            alinex = 40 : aliney = 0
+            PrintText(g, "TOTAL 99.00", 300, 10, False)
+            PrintText(g, "TOTAL 99.00", 300, 60, True)
+            alinex = 0
+        End Using
+        Dim right = InkColumns(bmp, 10, 40)
+        Dim left = InkColumns(bmp, 60, 90)
+        Assert.InRange(right.Max(), 330, 341)
+        Assert.InRange(left.Min(), 340, 346)
+    End Sub
+
+    ' TextLongprint: wraps at word breaks within the width, moves y one line height per line,
+    ' stops after maxLines, and starts lines after the first at indent.
+    <Fact>
+    Public Sub TextLongprintWrapsStopsAtMaxLinesAndIndents()
+        Dim bmp As Bitmap = Nothing
+        Dim y As Single = 100
+        Using g = Page(bmp)
+            PFontName = "Arial" : PFontSize = 10 : PFontBold = False : PForeColor = Color.Black
+            alinex = 0 : aliney = 0
+            TextLongprint(g, "alpha beta gamma delta epsilon zeta eta theta iota kappa lambda mu", 200, 80, y, 2, 20, 180)
+        End Using
+        Assert.Equal(140, y)
+        Assert.Empty(InkColumns(bmp, 142, 400))
+        Assert.InRange(InkColumns(bmp, 100, 114).Min(), 80, 84)
+        Assert.InRange(InkColumns(bmp, 100, 114).Max(), 200, 280)
+        Assert.InRange(InkColumns(bmp, 120, 134).Min(), 180, 184)
+        Assert.InRange(InkColumns(bmp, 120, 134).Max(), 200, 280)
+    End Sub
+
+    ' PrintRectangle kind 4: style 0 rubs out what lies under it (white); style 1 fills in the
+    ' drawing colour, as the sales graph's bars need.
+    <Fact>
+    Public Sub PrintRectangleRubsOutWithStyle0AndFillsWithStyle1()
+        Dim bmp As Bitmap = Nothing
+        Using g = Page(bmp)
+            alinex = 0 : aliney = 0 : PDrawWidth = 1 : PForeColor = Color.Blue
+            PrintLine(g, 0, 50, 400, 50)
+            PrintRectangle(g, 100, 40, 100, 20, 0, 4)
+            PrintRectangle(g, 300, 100, 50, 20, 1, 4)
+        End Using
+        Assert.Equal(Color.White.ToArgb(), bmp.GetPixel(150, 50).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), bmp.GetPixel(50, 50).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), bmp.GetPixel(325, 110).ToArgb())
     End Sub
 
 End Class
