@@ -77,7 +77,8 @@ Public Class CatExpform
     Private Sub exitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitbut.Click
         ' Zero tells the caller the dialog was cancelled.
         catnum = 0
-        Hide()
+        ' Close, not Hide: a dialog ended by Hide leaves the windows it disabled disabled under Mono.
+        Close()
     End Sub
     Private Sub listcats_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles listcats.KeyDown
         If e.Alt Then Exit Sub
@@ -112,7 +113,7 @@ Public Class CatExpform
         listrecnum = Val(expCat0(listindex + 1).catrec0)
         ' The chosen record number goes back to the caller in catnum.
         catnum = listrecnum
-        Hide()
+        Close()
     End Sub
     Private Sub listcats_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles listcats.DoubleClick
         okbut_Click(0, e)

@@ -32,9 +32,9 @@ Partial Public Class Payinputform
         desbox.Focus()
 
         catnum = 0
-        ' The form is only hidden, so its controls keep their values for the next time it is
-        ' shown.
-        Me.Hide()
+        ' Closing a form shown with ShowDialog only hides it, so its controls keep their values for
+        ' the next time it is shown; Hide would leave the windows it disabled disabled under Mono.
+        Me.Close()
 
     End Sub
 

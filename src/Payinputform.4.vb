@@ -172,7 +172,7 @@ loop2b:
         rwmod.saveone("SNamedata.bw3", 0, custrecnum, 10, custln)
         ' Keeps the in-memory customer array in step with the saved record.
         custaray0(custrecnum).pointBAL0 = custrec0.pointBAL0
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
@@ -258,6 +258,6 @@ loop2b:
         abaPanel.Visible = False
         ' The ledger reference is BSB, then a dash, then the account, e.g. "123-456-98765".
         paytoledger(Val(daybox.Text), Val(MonthBox.Text), Val(YearBox.Text), bsbNoBox.Text + "-" + Trim(acctBox.Text), Trim(bsbnameBox.Text))
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -1,20 +1,20 @@
 Public Class PricesDialog
 
     ''' <summary>
-    ''' Hide rather than Close keeps the form undisposed, so its control values stay readable after
-    ''' ShowDialog returns.
+    ''' Close on a form shown with ShowDialog keeps it undisposed, so its control values stay
+    ''' readable after ShowDialog returns (Hide would leave the windows it disabled disabled under Mono).
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' 0 marks plain OK; okShowbut sets 1 for "OK and Show Part".
         partShowtag = 0
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub okShowbut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles okShowbut.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         partShowtag = 1
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub helpBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpBut.Click

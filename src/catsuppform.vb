@@ -29,7 +29,7 @@ Public Class catsuppform
     Private Sub catsuppform_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
 
 
-        ' The form is hidden rather than closed, so data and colours are reloaded every time it is
+        ' A dialog closed after ShowDialog is kept, not disposed, so data and colours are reloaded every time it is
         ' shown.
         If Me.Visible Then
             If catlistType = 0 Then
@@ -176,7 +176,7 @@ Public Class catsuppform
         custnum = 0
         catnum = 0
         listcats.Select()
-        Me.Hide()
+        Me.Close()
     End Sub
 
 
@@ -258,7 +258,7 @@ nextchar:
         End If
 
         listcats.Select()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub listcats_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles listcats.DoubleClick

@@ -61,6 +61,12 @@ Partial Public Class listForm
         PFontItalic = False
         ' The business name is prepared once per page and reused on every sticker.
         Rub = BCaseF(Trim(HEAD0(1).textdata0), 0, 0)
+        ' With no printer installed (an export) the page settings can't be read: the page is portrait.
+        Dim landscape As Boolean
+        Try
+            landscape = PrintDocument1.DefaultPageSettings.Landscape
+        Catch
+        End Try
 
         While J <= stickercount
 
@@ -170,7 +176,7 @@ Partial Public Class listForm
                 PageY = PageY + 1
                 extra = 0
 
-                If PrintDocument1.DefaultPageSettings.Landscape = True Then
+                If landscape Then
                     ' The break happens only if another full row would pass the page length and
                     ' stickers remain. Landscape tests against stkWidth instead of stkHeight.
                     If (N + (stkWidth * 2) > pagelenth + stkPageLenAdj) And (J <= stickercount) Then

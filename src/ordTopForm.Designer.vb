@@ -1255,12 +1255,12 @@ Partial Class ordTopForm
         '
         'picBut
         '
-        Me.picBut.Location = New System.Drawing.Point(870, 170)
+        Me.picBut.Location = New System.Drawing.Point(938, 142)
         Me.picBut.Name = "picBut"
-        Me.picBut.Size = New System.Drawing.Size(134, 24)
+        Me.picBut.Size = New System.Drawing.Size(66, 24)
         Me.picBut.TabIndex = 1
         Me.picBut.Tag = "Picture of the part on the current line"
-        Me.picBut.Text = "Part Picture"
+        Me.picBut.Text = "Picture"
         Me.picBut.UseVisualStyleBackColor = True
         '
         'upPicBut
@@ -10209,7 +10209,7 @@ Partial Class ordTopForm
         Me.PDABut.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(98, Byte), Integer))
         Me.PDABut.Location = New System.Drawing.Point(870, 142)
         Me.PDABut.Name = "PDABut"
-        Me.PDABut.Size = New System.Drawing.Size(134, 24)
+        Me.PDABut.Size = New System.Drawing.Size(66, 24)
         Me.PDABut.TabIndex = 55
         Me.PDABut.Tag = "Import parts from a PDA / scanner file"
         Me.PDABut.Text = "PDA Import"

@@ -86,12 +86,9 @@ Partial Public Class ordform
         utilform.NoteLabel.Text = "Book Prefix must also be entered"
         utilform.TextBox.Text = Pre & InvEndi.ToString
         utilform.Width = 239
-        Console.WriteLine("DBGA " & Rub)
         utilform.ShowDialog()
-        Console.WriteLine("DBGB " & Rub)
         utilform.NoteLabel.Visible = False
         Activate() : BringToFront()
-        Console.WriteLine("DBGC " & Rub)
 
         If Trim(Rub) = "" Then Exit Sub
         Rub = UCase(Trim(Rub))
@@ -102,7 +99,6 @@ Partial Public Class ordform
         H = 0
         D = New FileInfo(NetPath & Pre & "Ordtop.iv3")
         If D.Exists Then Call loadone(Pre & "Ordtop.iv3", H, 1, 0, IvTopLn)
-        Console.WriteLine("DBGX " & D.FullName & " " & D.Exists & " H=" & H & " Inv=" & InvNumber & " Rub=" & Rub)
 
         ' If the book is missing, empty or shorter than the number asked for, the whole entry is
         ' tried as a plain number in the previous book. For example, "57" first means book "5"

@@ -165,9 +165,9 @@ Partial Public Class partInputForm
             End If
         PartBox.Focus()
 
-        ' Only the OK button hides the form. OK-next and OK-copy pass their own sender, so the
+        ' Only the OK button closes the form. OK-next and OK-copy pass their own sender, so the
         ' form stays open.
-        If sender.NAME = "okbut" Then Me.Hide()
+        If sender.NAME = "okbut" Then Me.Close()
 
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class partInputForm
 
     Private Sub exitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitbut.Click
         PartBox.Focus()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub texitbut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles texitbut.Click

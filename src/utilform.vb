@@ -4,6 +4,9 @@ Public Class utilform
         ' Each time the form hides, the optional print buttons are hidden again, so every caller
         ' must re-show the ones it wants before showing the form.
         If Me.Visible = False Then
+            ' Each button ends the dialog with Hide; a DialogResult as well lets Mono enable the
+            ' calling window again.
+            If Me.Modal Then Me.DialogResult = DialogResult.OK
             condPrintbut.Visible = False
             viewbut.Visible = False
             binBut.Visible = False

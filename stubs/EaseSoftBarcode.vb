@@ -176,10 +176,13 @@ Namespace EaseSoftBarcode
             Dim w As Integer = left * 2 + bars.Length * narrow
             Using font As New Font("Arial", fontPx, GraphicsUnit.Pixel)
                 Dim textH As Integer = font.Height
-                Dim bmp As New Bitmap(w, top * 2 + barH + gap + textH)
+                Dim h As Integer = top * 2 + barH + gap + textH
+                ' The program draws Picture into a fixed 232 x 128 (1/100 inch) box, so the code
+                ' sits at the top left of a clear picture of that size and keeps its own size.
+                Dim bmp As New Bitmap(Math.Max(w, CInt(2.32 * dpi)), Math.Max(h, CInt(1.28 * dpi)))
                 bmp.SetResolution(dpi, dpi)
                 Using g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
-                    g.Clear(Color.White)
+                    g.FillRectangle(Brushes.White, 0, 0, w, h)
                     For i As Integer = 0 To bars.Length - 1
                         If bars(i) Then g.FillRectangle(Brushes.Black, left + i * narrow, top, narrow, barH)
                     Next

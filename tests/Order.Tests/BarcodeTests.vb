@@ -1,32 +1,35 @@
 Imports System.IO
 
-' Barcode stickers (issue 8): barListForm from the order window's Barcodes button, barcodeForm's
-' layout, queue and print (listForm.printtype, doctype 15) through the export path.
+' Barcode stickers (issue 8): the order window's Barcodes button (barListForm), the sticker
+' layout window (barcodeForm) and its print (listForm.printtype, doctype 15) through the export
+' path; the exported page is read back with zbarimg (Debian's zbar-tools).
 Public Class BarcodeTests
 
     Private Function Frm() As Order.My.MyProject.MyForms
         Return Order.My.MyProject.Forms
     End Function
 
-    ' First start in a fresh folder; stock book Stock.Pbr with BOLT10 and NUT10; order A1 with
-    ' BOLT10 x 2 and NUT10 x 3, loaded in the order window.
+    ' First start in a fresh folder; supplier 2; stock book Stock.Pbr with BOLT10 (bin B1,
+    ' CAT1, $5) and NUT10 (bin B2, CAT2, $10); order A1 with BOLT10 x 2 and NUT10 x 3 in the
+    ' order window.
     Private Sub StartWithOrder()
         NewWorkFolder()
-        Using a As New Answerer("Yes")
-            a.OnForm = Sub(d As Form)
-                           Log("start form " & d.Name)
-                       End Sub
+        ' The program plays its sounds from the data folder.
+        For Each w In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
+            File.Copy(w, Path.GetFileName(w))
+        Next
+        Using New Answerer("Yes")
             Frm.ordform.Show()
             Pump(1500)
-        Log("main shown")
-        custrec0 = New cust
-        custrec0.name0 = "Acme Supplies" : custrec0.pointBAL0 = "0" : custrec0.LINK0 = "0"
-        saveone("SNamedata.bw3", 0, 2, 10, custln)
+            custrec0 = New cust
+            custrec0.name0 = "Acme Supplies" : custrec0.pointBAL0 = "0" : custrec0.LINK0 = "0"
+            saveone("SNamedata.bw3", 0, 2, 10, custln)
+        End Using
         Dim parts() As String = {"BOLT10", "NUT10"}
         For n = 1 To 2
             partrec0 = New Partrec
-            partrec0.recordNum0 = CStr(n) : partrec0.partnum0 = parts(n - 1) : partrec0.partname0 = parts(n - 1) & " part"
-            partrec0.Retail0 = CStr(5 * n) & ".00" : partrec0.cost0 = "2.00" : partrec0.tax0 = "10"
+            partrec0.partnum0 = parts(n - 1) : partrec0.partname0 = parts(n - 1) & " part"
+            partrec0.Retail0 = CStr(5 * n) : partrec0.cost0 = "2" : partrec0.tax0 = "10"
             partrec0.bin0 = "B" & n : partrec0.catalogNum0 = "CAT" & n : partrec0.Stock0 = "7"
             saveone("Stock.Pbr", 0, n, 1, partln)
         Next
@@ -38,19 +41,14 @@ Public Class BarcodeTests
         Next
         For n = 1 To 2
             ivlist0(n).Qty0 = CStr(n + 1) : ivlist0(n).partnum0 = parts(n - 1) : ivlist0(n).partname0 = parts(n - 1)
-            ivlist0(n).cost0 = "2.00" : ivlist0(n).tax0 = "10"
+            ivlist0(n).cost0 = "2" : ivlist0(n).tax0 = "10"
             ivlist0(n).FileName0 = "Stock" : ivlist0(n).recordNum0 = CStr(n)
         Next
-        Log("parts saved")
         saveOrder("A", 1)
-        Log("order saved")
         InvNumber = 1
         loadOrder("A", 1)
-        Log("order loaded")
         Frm.ordTopForm.Show()
         Pump(500)
-        For Each t In a.Texts : Log("MSG0 " & t) : Next
-        End Using
     End Sub
 
     Private Sub CloseAll()
@@ -60,76 +58,268 @@ Public Class BarcodeTests
         Pump(100)
     End Sub
 
-    Private Sub Log(ByVal t As String)
-        File.AppendAllText("/tmp/bc-log.txt", t & vbLf)
-    End Sub
-
-    Private Sub Shot(ByVal name As String)
-        Process.Start("import", "-window root /tmp/bc-" & name & ".png").WaitForExit()
-    End Sub
-
-    <Fact>
-    Public Sub Explore()
-        Log("start")
-        StartWithOrder()
-        Log("order shown")
-        ' The sounds are played from the data folder (a missing one stops Mono's test host).
-        For Each w In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
-            File.Copy(w, Path.GetFileName(w))
-        Next
-        Dim step1 As Integer = 0
+    ' Clicks the order window's Barcodes button. onList runs on the parts list once it shows,
+    ' then onSetup on the layout window if onList opens it; both are posted, so they may open
+    ' further dialogs. The print dialog is answered Export, then HTML; an InputBox gets answer.
+    ' The list is closed at the end. Returns what the message boxes said.
+    Private Function Barcodes(ByVal onList As Action(Of barListForm), Optional ByVal onSetup As Action(Of barcodeForm) = Nothing, Optional ByVal answer As String = "") As List(Of String)
+        Dim listDone, setupDone As Boolean
         Using ans As New Answerer("Yes", "Yes", "Yes")
             ans.OnForm = Sub(d As Form)
-                             Log("FORM " & d.Name & " step " & step1 & " " & CurDir() & " " & File.Exists("posdone.wav"))
-                             Dim b = TryCast(d, barListForm)
-                             If b IsNot Nothing Then
-                                 If step1 = 0 Then
-                                     step1 = 1
-                                     Shot("list")
-                                     For i = 0 To b.barList.Items.Count - 1
-                                         Log("ROW " & String.Join("|", b.barList.Items(i).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text)))
-                                     Next
-                                     b.selectallBut.PerformClick()
-                                     b.BeginInvoke(Sub()
-                                                       b.PrintBut.PerformClick()
-                                                       Log("quick printed " & stickercount)
-                                                       step1 = 2
-                                                       b.setupBut.PerformClick()
-                                                       Log("setup closed")
-                                                       b.Close()
-                                                   End Sub)
-                                 End If
-                                 Return
+                             If TypeOf d Is barListForm Then
+                                 If listDone Then Return
+                                 listDone = True
+                                 d.BeginInvoke(Sub()
+                                                   onList(CType(d, barListForm))
+                                                   d.Close()
+                                               End Sub)
+                             ElseIf TypeOf d Is barcodeForm Then
+                                 If setupDone Then Return
+                                 setupDone = True
+                                 d.BeginInvoke(Sub()
+                                                   If onSetup IsNot Nothing Then onSetup(CType(d, barcodeForm))
+                                                   CType(d, barcodeForm).texitbut.PerformClick()
+                                               End Sub)
+                             ElseIf TypeOf d Is utilform Then
+                                 Dim u = CType(d, utilform)
+                                 If u.PrintPanel.Visible Then u.Exportbut.PerformClick()
+                                 If u.formatPanel.Visible Then u.Htmlbut.PerformClick()
+                             Else
+                                 File.AppendAllText("/tmp/bc-log.txt", d.GetType().FullName & " " & String.Join(",", d.Controls.Cast(Of Control)().Select(Function(c) c.GetType().Name & ":" & c.Text)) & vbLf)
+                                 Dim box = d.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                 If box IsNot Nothing Then box.Text = answer
+                                 d.AcceptButton.PerformClick()
                              End If
-                             Dim u = TryCast(d, utilform)
-                             If u IsNot Nothing Then
-                                 If u.PrintPanel.Visible Then
-                                     u.Exportbut.PerformClick()
-                                 ElseIf u.formatPanel.Visible Then
-                                     CType(u.formatPanel.Controls("Htmlbut"), Button).PerformClick()
-                                 End If
-                                 Return
-                             End If
-                             Dim bf = TryCast(d, barcodeForm)
-                             If bf IsNot Nothing Then
-                                 Shot("setup")
-                                 Log("pending " & bf.pendingLabel.Text & " sc=" & stickercount)
-                                 bf.BeginInvoke(Sub() bf.texitbut.PerformClick())
-                                 Return
-                             End If
-                             d.Close()
                          End Sub
             Frm.ordTopForm.barcodebut.PerformClick()
             Pump(300)
-            For Each t In ans.Texts : Log("MSG " & t) : Next
+            Return ans.Texts
         End Using
-        Dim dir = Path.Combine(CurDir(), "documents", "computer" & computer)
-        If Directory.Exists(dir) Then
-            For Each f In Directory.GetFiles(dir)
-                Log("FILE " & f)
-                File.Copy(f, "/tmp/bc-" & Path.GetFileName(f), True)
-            Next
-        End If
+    End Function
+
+    ' The symbols zbarimg reads on the exported sticker pages (150 dpi), one sticker at a time
+    ' (zbarimg reports equal symbols of one picture once), sorted.
+    Private Function Decoded() As List(Of String)
+        Dim found As New List(Of String)
+        For Each png In Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer), "page_*.png")
+            Using page As New Bitmap(png)
+                Dim row As Integer = 0
+                Do While (stkPageTop + (row + 1) * stkHeight) * 1.5 <= page.Height
+                    For col = 0 To NumColumns - 1
+                        Dim cell As New Rectangle(CInt((stkPageLeft + col * stkWidth) * 1.5), CInt((stkPageTop + row * stkHeight) * 1.5), CInt(stkWidth * 1.5), CInt(stkHeight * 1.5))
+                        page.Clone(cell, page.PixelFormat).Save("cell.png", Imaging.ImageFormat.Png)
+                        found.AddRange(Zbar("cell.png"))
+                    Next
+                    row += 1
+                Loop
+            End Using
+        Next
+        found.Sort()
+        Return found
+    End Function
+
+    Private Function Zbar(ByVal png As String) As String()
+        Dim p = Process.Start(New ProcessStartInfo("zbarimg", "-q """ & png & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim text = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ' A saved layout (as Save in the layout window writes it): the given symbology, stickers
+    ' 64 mm wide and 33.9 mm high, 3 across.
+    Private Sub SavedLayout(ByVal symbology As Integer)
+        priceSetup0 = New PriceSetup
+        priceSetup0.barcodeType0 = CStr(symbology) : priceSetup0.stkWidth0 = "64" : priceSetup0.Vgap0 = "33.9" : priceSetup0.colAcross0 = "3"
+        saveone("StkSetup" & computer & ".fil", 0, 1, 27, priceSetupln)
+    End Sub
+
+    Private Sub SelectRows(ByVal b As barListForm, ByVal ParamArray rows() As Integer)
+        b.barList.SelectedIndices.Clear()
+        For Each r In rows
+            b.barList.Items(r).Selected = True
+        Next
+        b.barList.Items(rows(0)).Focused = True
+    End Sub
+
+    ' Job 1: the order's parts with their quantities; select all; Quick Print gives 2 + 3
+    ' stickers, each a Code 39 (the first symbology) of its part number.
+    <Fact>
+    Public Sub OrderQuickPrintGivesFiveStickers()
+        StartWithOrder()
+        SavedLayout(0)
+        Dim rows As New List(Of String)
+        Barcodes(Sub(b)
+                     For Each it As ListViewItem In b.barList.Items
+                         rows.Add(it.SubItems(1).Text & "=" & it.SubItems(4).Text)
+                     Next
+                     b.selectallBut.PerformClick()
+                     b.PrintBut.PerformClick()
+                 End Sub)
+        Assert.Equal({"BOLT10=2", "NUT10=3"}, rows)
+        Assert.Equal({"CODE-39:BOLT10", "CODE-39:BOLT10", "CODE-39:NUT10", "CODE-39:NUT10", "CODE-39:NUT10"}, Decoded())
+        CloseAll()
+    End Sub
+
+    ' Job 1, the quantity: Change Quantity asks once for all highlighted rows; a cancelled (blank)
+    ' answer leaves no stickers and Quick Print refuses.
+    <Fact>
+    Public Sub QuantityChangeAppliesToHighlightedRows()
+        StartWithOrder()
+        Dim qty As New List(Of String)
+        Dim said = Barcodes(Sub(b)
+                                b.selectallBut.PerformClick()
+                                b.QtyBut.PerformClick()
+                                qty.Add(Trim(bartemp0(1).Stock0) & "," & Trim(bartemp0(2).Stock0))
+                                b.PrintBut.PerformClick()
+                            End Sub, answer:="")
+        Assert.Equal({"0,0"}, qty)
+        Assert.Equal(0, stickercount)
+        Assert.Contains("Number of stickers to print is 0 OR > 1000", said)
+        CloseAll()
+    End Sub
+
+    ' The list opens on the order window's current part, found by its record number.
+    <Fact>
+    Public Sub ListOpensOnCurrentPart()
+        StartWithOrder()
+        partrecnum = 2
+        Dim focused As String = ""
+        Barcodes(Sub(b) focused = b.barList.FocusedItem.SubItems(1).Text)
+        Assert.Equal("NUT10", focused)
+        CloseAll()
+    End Sub
+
+    ' Job 2: the layout is set on the form, the preview follows, Save writes
+    ' StkSetup<computer>.fil, and after a restart (a new window, nothing loaded) the same
+    ' layout comes back; Load Last Saved undoes an unsaved change.
+    <Fact>
+    Public Sub LayoutSavedAndLoadedAgain()
+        StartWithOrder()
+        Dim seen As New List(Of String)
+        Barcodes(Sub(b)
+                     SelectRows(b, 0)
+                     b.setupBut.PerformClick()
+                 End Sub,
+                 Sub(f)
+                     f.ComboBox_Symbology.SelectedIndex = 4
+                     f.WidthBox.Text = "64" : f.VgapBox.Text = "33.9" : f.NumColumnsBox.Text = "3"
+                     f.leftMarginBox.Text = "2" : f.RightMarginBox.Text = "10" : f.barHeightBox.Text = "10"
+                     f.noteBox.Text = "sale"
+                     f.binCk.Checked = True : f.catlogCk.Checked = True : f.PriceCk.Checked = True
+                     f.setsetings()
+                     seen.Add(f.bcodeBox.SymbologyID.ToString())
+                     seen.Add(f.DescripionLabel.Text & "|" & f.noteLabel.Text.Trim() & "|" & f.PriceLabel.Visible)
+                     seen.Add(f.DescripionLabel.Width.ToString())
+                     f.SaveBut.PerformClick()
+                 End Sub)
+        Assert.Equal({"Code128_Auto", "BOLT10 part # B1|Sale / CAT1|False", CStr(CInt(3.935 * (64 - 2 - 10)))}, seen)
+        Assert.True(File.Exists("StkSetup" & computer & ".fil"))
+
+        ' Restart: a new layout window and nothing loaded yet.
+        Frm.barcodeForm = Nothing
+        settingsLoaded = 0
+        priceSetup0 = New PriceSetup
+        seen.Clear()
+        Barcodes(Sub(b) b.setupBut.PerformClick(),
+                 Sub(f)
+                     seen.Add(f.ComboBox_Symbology.Text & "|" & f.WidthBox.Text & "|" & f.VgapBox.Text & "|" & f.NumColumnsBox.Text & "|" & f.RightMarginBox.Text & "|" & f.barHeightBox.Text & "|" & f.noteBox.Text & "|" & f.binCk.Checked & f.catlogCk.Checked & f.PriceCk.Checked)
+                     f.WidthBox.Text = "50"
+                     f.NumColumnsBox.Text = "1"
+                     f.loadlastsaveBut.PerformClick()
+                     seen.Add(f.WidthBox.Text & "|" & f.NumColumnsBox.Text)
+                 End Sub)
+        Assert.Equal({"CODE 128|64|33.9|3|10|10|sale|TrueTrueTrue", "64|3"}, seen)
+        CloseAll()
+    End Sub
+
+    ' Each name in the symbology list draws that symbology; a check digit the symbology can't
+    ' take is refused and the box cleared, one it can take is added to the code and its text.
+    <Fact>
+    Public Sub SymbologyNamesAndCheckDigit()
+        StartWithOrder()
+        Dim names As New List(Of String)
+        Dim check As New List(Of String)
+        Barcodes(Sub(b) b.setupBut.PerformClick(),
+                 Sub(f)
+                     For i = 0 To f.ComboBox_Symbology.Items.Count - 1
+                         f.ComboBox_Symbology.SelectedIndex = i
+                         names.Add(f.ComboBox_Symbology.Text.ToUpper().Replace(" ", "").Replace("-", "") & "=" & f.bcodeBox.SymbologyID.ToString().ToUpper().Replace("_AUTO", "").Replace("_", ""))
+                     Next
+                     f.ComboBox_Symbology.SelectedIndex = 4
+                     f.addchecksumCk.Checked = True
+                     check.Add(f.addchecksumCk.Checked.ToString())
+                     f.ComboBox_Symbology.SelectedIndex = 0
+                     f.addchecksumCk.Checked = True
+                     check.Add(f.addchecksumCk.Checked.ToString())
+                     f.bcodeBox.TextToEncode = "BOLT10"
+                     f.bcodeBox.Picture.Save("check.png", Imaging.ImageFormat.Png)
+                 End Sub)
+        For Each n In names
+            Dim pair = n.Split("="c)
+            Assert.Equal(pair(0), pair(1))
+        Next
+        Assert.Equal({"False", "True"}, check)
+        ' BOLT10 with its mod-43 check character: 11+24+21+29+1+0 = 86, 86 mod 43 = 0, "0".
+        Assert.Equal({"CODE-39:BOLT100"}, Zbar("check.png"))
+        CloseAll()
+    End Sub
+
+    ' Job 3: queue the highlighted row by its quantity and a run of numbers, clear, queue again
+    ' and print: the stickers are NUT10 x 3, 500 and 501 in Code 128.
+    <Fact>
+    Public Sub QueueRowsAndSequenceThenPrint()
+        StartWithOrder()
+        Dim pending As New List(Of String)
+        Barcodes(Sub(b)
+                     SelectRows(b, 1)
+                     b.setupBut.PerformClick()
+                 End Sub,
+                 Sub(f)
+                     f.ComboBox_Symbology.SelectedIndex = 4
+                     f.WidthBox.Text = "64" : f.VgapBox.Text = "33.9" : f.NumColumnsBox.Text = "3"
+                     f.setsetings()
+                     f.AddToPrintBut.PerformClick()
+                     pending.Add(f.pendingLabel.Text)
+                     f.seqPartNumBox.Text = "500" : f.seqcountbox.Text = "2" : f.SeqDescripBox.Text = "tag" : f.SeqPriceBox.Text = "1"
+                     f.addseqBut.PerformClick()
+                     pending.Add(f.pendingLabel.Text)
+                     f.clearBut.PerformClick()
+                     pending.Add(f.pendingLabel.Text)
+                     f.AddToPrintBut.PerformClick()
+                     f.addseqBut.PerformClick()
+                     f.PrintBut.PerformClick()
+                 End Sub)
+        Assert.Equal({"3", "5", "0"}, pending)
+        Assert.Equal({"CODE-128:500", "CODE-128:501", "CODE-128:NUT10", "CODE-128:NUT10", "CODE-128:NUT10"}, Decoded())
+        CloseAll()
+    End Sub
+
+    ' The queue holds 1000 stickers: a row quantity or a run that would pass it is refused
+    ' and nothing is added.
+    <Fact>
+    Public Sub QueueStopsAtThousand()
+        StartWithOrder()
+        Dim counts As New List(Of Integer)
+        Dim said = Barcodes(Sub(b)
+                                SelectRows(b, 0, 1)
+                                bartemp0(1).Stock0 = "600" : bartemp0(2).Stock0 = "400"
+                                b.setupBut.PerformClick()
+                            End Sub,
+                            Sub(f)
+                                f.AddToPrintBut.PerformClick()
+                                counts.Add(stickercount)
+                                f.AddToPrintBut.PerformClick()
+                                counts.Add(stickercount)
+                                f.seqPartNumBox.Text = "1" : f.seqcountbox.Text = "1"
+                                f.addseqBut.PerformClick()
+                                counts.Add(stickercount)
+                                f.clearBut.PerformClick()
+                                bartemp0(2).Stock0 = "401"
+                                f.AddToPrintBut.PerformClick()
+                                counts.Add(stickercount)
+                            End Sub)
+        Assert.Equal({1000, 1000, 1000, 0}, counts)
+        Assert.Equal(3, said.Where(Function(t) t.Contains("1000")).Count())
         CloseAll()
     End Sub
 

@@ -143,11 +143,9 @@ Public Class FillTests
                                  DirectCast(d, PricesDialog).OK_Button.PerformClick()
                              End If
                          End Sub
-            Console.WriteLine("CLICK " & but.Name & " vis=" & but.FindForm().Visible & " en=" & but.FindForm().Enabled & " cs=" & but.CanSelect & " panel=" & but.Parent.Visible & " inv=" & IvTopRec0.Stat0 & InvNumber)
             but.PerformClick()
             Pump(300)
             For Each t In ans.Texts : Console.WriteLine("MSG " & t) : Next
-            Console.WriteLine("AFTER en=" & but.FindForm().Enabled & " open=" & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & ":" & f.Visible & ":" & f.Enabled)))
             Return ans.Texts
         End Using
     End Function
@@ -190,8 +188,6 @@ Public Class FillTests
     Public Sub FillSavesToCreditors()
         Dim o = NewOrder()
         Lines(o, "20", "BOLT10=2", "NUT10=1")
-        For r = 1 To 4 : Console.WriteLine("L" & r & ": [" & ivlist0(r).FileName0 & "][" & ivlist0(r).recordNum0 & "][" & ivlist0(r).partnum0 & "][" & ivlist0(r).Qty0 & "][" & ivlist0(r).cost0 & "]") : Next
-        Console.WriteLine("stat=" & IvTopRec0.Stat0 & " tot=" & IvTopRec0.invTotal0 & " files=" & String.Join(",", Directory.GetFiles(".")))
         Assert.Equal(2, CInt(Val(PartOf(1).OnOrder0)))
         Dim shown As String = ""
         Dim said = Finalise(o.PayInvBut, Sub(p)
@@ -202,6 +198,7 @@ Public Class FillTests
                                              Enter(p.bsbNoBox, "062000")
                                              p.acctBox.Text = "987654321"
                                              p.bsbnameBox.Text = "Acme Supplies Pty"
+                                             Console.WriteLine("OK cs=" & p.okbut.CanSelect & " en=" & p.Enabled & " vis=" & p.okbut.Visible & " mp=" & p.mainpanel.Enabled & " amt=" & p.amtbox.Text)
                                              p.okbut.PerformClick()
                                          End Sub, 4, "Yes")
         Assert.Equal("5|55.00|5.00", shown)
@@ -362,35 +359,6 @@ Public Class FillTests
         Assert.Equal("N", IvTopRec0.Stat0)
         Assert.Equal("0", IvTopRec0.locktag0)
         Assert.Equal(1, CInt(Val(PartOf(2).OnOrder0)))
-        CloseAll()
-    End Sub
-
-    <Fact>
-    Public Sub Scratch()
-        Dim o = NewOrder()
-        Lines(o, "", "NUT10=1")
-        Console.WriteLine("S0 en=" & o.Enabled)
-        Using ans As New Answerer()
-            MsgBox("hello")
-            Pump(200)
-        End Using
-        Console.WriteLine("S1 msgbox en=" & o.Enabled)
-        o.Enabled = True
-        Using ans As New Answerer()
-            ans.OnForm = Sub(d As Form) d.Close()
-            Dim f As New Form
-            f.ShowDialog()
-            Pump(200)
-        End Using
-        Console.WriteLine("S2 newform close en=" & o.Enabled)
-        o.Enabled = True
-        Using ans As New Answerer()
-            ans.OnForm = Sub(d As Form) d.Hide()
-            Dim f As New Form
-            f.ShowDialog()
-            Pump(200)
-        End Using
-        Console.WriteLine("S3 newform hide en=" & o.Enabled)
         CloseAll()
     End Sub
 

@@ -248,12 +248,9 @@ Public Class MainTests
         Using ans As New Answerer()
             ans.OnForm = NumberAnswer("A1")
             f.copyBut.PerformClick()
-            Console.WriteLine("DBGE1 " & f.Enabled)
             Pump(300)
-            Console.WriteLine("DBGE2 " & f.Enabled & " " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.Name & ":" & x.Visible & ":" & x.Enabled)))
         End Using
         Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
-        Console.WriteLine("DBGE3 " & f.Enabled)
         Assert.Equal(2, InvNumber)
         Assert.Equal("Acme", OrderName("A", 2))
         Assert.Equal("N", IvTopRec0.Stat0)
@@ -261,11 +258,8 @@ Public Class MainTests
 
         Using ans As New Answerer()
             ans.OnForm = NumberAnswer("A1")
-            Console.WriteLine("DBGV " & f.Enabled & " " & f.mainpanel.Enabled & " " & f.loadoldBut.Enabled & " " & f.loadoldBut.Visible & " " & f.Visible & " " & f.loadoldBut.CanSelect & " " & f.mainpanel.Visible & " " & (f Is Main) & " " & Global.Order.My.MyProject.Forms.ordTopForm.Visible)
             f.loadoldBut.PerformClick()
-            Console.WriteLine("DBG0 net=" & NetPath & " cur=" & CurDir() & " Inv=" & InvNumber & " H=" & H & " endi=" & InvEndi & " top=" & Global.Order.My.MyProject.Forms.ordTopForm.Visible & " ret=" & invreturn)
             Pump(300)
-            Console.WriteLine("DBG Rub=" & Rub & " Pre=" & Pre & " Inv=" & InvNumber & " texts=" & String.Join("|", ans.Texts))
         End Using
         Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
         Assert.Equal(1, InvNumber)
@@ -275,6 +269,8 @@ Public Class MainTests
         Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
         Assert.Equal(2, InvNumber)
 
+        ' Delete sits on the setup panel.
+        f.setupBut.PerformClick()
         Using ans As New Answerer("Yes", "No")
             ans.OnForm = NumberAnswer("A2")
             f.DelLastInvbut.PerformClick()
@@ -282,6 +278,7 @@ Public Class MainTests
         End Using
         Assert.Equal("* DELETED *", OrderName("A", 2))
         ' The next copy takes the deleted number again.
+        f.mainbut.PerformClick()
         Using ans As New Answerer()
             ans.OnForm = NumberAnswer("A1")
             f.copyBut.PerformClick()

@@ -110,6 +110,7 @@ Public Class PartsTests
         Assert.Equal(27.5, Val(saw.Retail0))         ' 20 + 25% + 10% tax
         Assert.Equal(2, Val(saw.Stock0))
         Assert.Equal(3, top.PartsList.VirtualListSize)
+        Assert.True(top.Enabled)                     ' the closed card leaves the order window usable
     End Sub
 
     Private Shared Sub SelectPart(top As ordTopForm, partnum As String)
