@@ -85,8 +85,9 @@ Public Class CatExpform
         If e.KeyData = Keys.Enter Then okbut_Click(0, e) : Exit Sub
         ' Space clears the search text and, being below 48, adds nothing.
         If e.KeyData = Keys.Space Then keysfind = ""
-        If e.KeyValue < 48 Or e.KeyValue > 122 Then Exit Sub
-        keysfind = UCase(keysfind & Chr(e.KeyValue))
+        ' KeyCode, not KeyValue: under Mono KeyValue also carries Shift, so capitals were dropped.
+        If e.KeyCode < 48 Or e.KeyCode > 122 Then Exit Sub
+        keysfind = UCase(keysfind & Chr(e.KeyCode))
         Dim beepc%, J%
         beepc = 0
         ' Keeps the ListView's own type-to-find from moving the selection.
@@ -106,7 +107,7 @@ Public Class CatExpform
         listcats.Focus()
         listcats.EnsureVisible(J)
         ' On a miss, beep and search once more with only the last key; beepc stops a second retry.
-        If H = -1 And beepc = 0 Then keysfind = Chr(e.KeyValue) : beepc = 1 : Beep() : GoTo 100
+        If H = -1 And beepc = 0 Then keysfind = Chr(e.KeyCode) : beepc = 1 : Beep() : GoTo 100
     End Sub
     Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
         listindex = listcats.FocusedItem.Index

@@ -215,7 +215,7 @@ Partial Class EmailForm
         Me.AcceptButton = Me.sendBut
         Me.CancelButton = Me.cancelBut
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(544, 468)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ToTxt)

@@ -117,15 +117,15 @@ Partial Public Class EmailForm
     End Function
 
     ''' <summary>
-    ''' Builds a MailMessage with an HTML body; with attachLHeadFile, each picture the body takes
-    ''' from a local file goes with the mail as a linked resource.
+    ''' Builds a MailMessage with an HTML body; with attachLHeadFile or the letterhead ticked, each
+    ''' picture the body takes from a local file goes with the mail as a linked resource.
     ''' </summary>
-    Private Function MakeMail(ByVal body As String, ByVal from As String, ByVal sendTo As String, ByVal cc As String, ByVal subject As String, ByVal files() As String) As MailMessage
+    Private Function MakeMail(ByVal text As String, ByVal body As String, ByVal from As String, ByVal sendTo As String, ByVal cc As String, ByVal subject As String, ByVal files() As String) As MailMessage
         Dim mail As New MailMessage(Trim(from), Trim(sendTo))
         If Trim(cc) <> "" Then mail.CC.Add(Replace(Trim(cc), ", ", ","))
         mail.Subject = Trim(subject)
         Dim links As New List(Of LinkedResource)
-        If attachLHeadFile Then
+        If attachLHeadFile Or lheadCk.Checked Then
             For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(body, "src=""([^""]+)""", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                 Dim pic As String = m.Groups(1).Value
                 Dim path As String = pic
@@ -143,6 +143,9 @@ Partial Public Class EmailForm
         For Each link As LinkedResource In links
             view.LinkedResources.Add(link)
         Next
+        ' A plain text part first, so the HTML part travels with its pictures (multipart).
+        mail.Body = text & ""
+        mail.BodyEncoding = System.Text.Encoding.UTF8
         mail.AlternateViews.Add(view)
         If ReadreceiptCk.Checked Then mail.Headers.Add("Disposition-Notification-To", Trim(from))
         If files IsNot Nothing Then
@@ -163,7 +166,7 @@ Partial Public Class EmailForm
         mailSent = False
         sendError = Nothing
         Try
-            mail = MakeMail(MakeBody(text, html), from, sendTo, cc, subject, files)
+            mail = MakeMail(text, MakeBody(text, html), from, sendTo, cc, subject, files)
             Dim client As New SmtpClient(Trim(host))
             If Val(pinSetup0.port0) > 0 Then client.Port = Val(pinSetup0.port0)
             client.EnableSsl = (pinSetup0.SSL0 = "1")
@@ -259,7 +262,7 @@ OUTLOOKERR:
         Dim emlName As String = ""
         Try
             Directory.CreateDirectory(folder)
-            mail = MakeMail(MakeBody(Message, HTMLMessage), IIf(Trim(From) = "", "nobody@localhost", From), [To], "", Subject, Attachments)
+            mail = MakeMail(Message, MakeBody(Message, HTMLMessage), IIf(Trim(From) = "", "nobody@localhost", From), [To], "", Subject, Attachments)
             mail.Headers.Add("X-Unsent", "1")
             Dim client As New SmtpClient()
             client.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory

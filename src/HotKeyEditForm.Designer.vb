@@ -244,7 +244,7 @@ Partial Class HotKeyEditForm
         '
         Me.AcceptButton = Me.okbut
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.cancelbut
         Me.ClientSize = New System.Drawing.Size(364, 342)
         Me.Controls.Add(Me.Label1)

@@ -291,7 +291,7 @@ Partial Class ImportForm
         'ImportForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(477, 202)
         Me.ControlBox = False
         Me.Controls.Add(Me.exportPanel)

@@ -76,7 +76,7 @@ Partial Class PasswordForm
         '
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.Cancel_Button
         Me.ClientSize = New System.Drawing.Size(284, 126)
         Me.Controls.Add(Me.Cancel_Button)

@@ -357,7 +357,7 @@ Partial Class barListForm
         'barListForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(768, 578)
         Me.ControlBox = False
         Me.Controls.Add(Me.barList)

@@ -615,8 +615,6 @@ Partial Public Class listForm
 
     Public Sub npaidBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles npaidBut.Click
         InvNumber = 0
-        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
-        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -630,8 +628,6 @@ Partial Public Class listForm
 
     Private Sub paidBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paidBut.Click
         InvNumber = 0
-        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
-        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -644,8 +640,6 @@ Partial Public Class listForm
 
     Public Sub AllBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllBut.Click
         InvNumber = 0
-        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
-        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         FormAllCk.CheckState = CheckState.Checked
         findBox.Text = ""
@@ -655,8 +649,6 @@ Partial Public Class listForm
 
     Private Sub PABut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PABut.Click
         InvNumber = 0
-        ' A quick list is for all suppliers: the supplier filter and heading are reset first.
-        custrecnum = 0 : toptext = "List All Orders" : FindTopLabel.Text = toptext
         SalesCk.Checked = True
         PandACk_Click(Nothing, Nothing)
         PayAllCk_Click(Nothing, Nothing)

@@ -1968,7 +1968,7 @@ Partial Class listForm
         'listForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 684)
         Me.ControlBox = False
         Me.Controls.Add(Me.newIvListPanel)

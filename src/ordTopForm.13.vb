@@ -502,7 +502,7 @@ Partial Public Class ordTopForm
         Pre = VB.Mid(Rub, 1, 1)
         InvNumber = Val(VB.Mid(Rub, 2, VB.Len(Rub) - 1))
         H = 0
-        Fi = New System.IO.FileInfo(NetPath + Pre + "ordtop.iv3")
+        Fi = New System.IO.FileInfo(NetPath + Pre + "Ordtop.iv3")
         If Fi.Exists = True Then loadone(Pre + "ordtop.iv3", H, 1, 0, IvTopLn)
         ' If the typed prefix has no book, or the number is past that book's last order (H), the
         ' whole entry is retried as a plain number in the current book. For example, "125" first

@@ -2170,7 +2170,7 @@ Partial Class partInputForm
         'partInputForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(752, 666)
         Me.ControlBox = False
         Me.Controls.Add(Me.savenote)

@@ -111,7 +111,7 @@ Partial Class salesForm
         'salesForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.exitbut
         Me.ClientSize = New System.Drawing.Size(884, 562)
         Me.Controls.Add(Me.salesList)

@@ -14,10 +14,10 @@ Public Class BarcodeTests
     ' order window.
     Private Sub StartWithOrder()
         NewWorkFolder()
-        ' The program plays its sounds from the data folder.
-        For Each w In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
-            File.Copy(w, Path.GetFileName(w))
-        Next
+        ' As at a program start: no sticker queue, no layout read, fresh sticker windows.
+        stickercount = 0 : settingsLoaded = 0 : partrecnum = 0
+        Frm.barListForm = Nothing
+        Frm.barcodeForm = Nothing
         Using New Answerer("Yes")
             Frm.ordform.Show()
             Pump(1500)
@@ -26,7 +26,7 @@ Public Class BarcodeTests
             saveone("SNamedata.bw3", 0, 2, 10, custln)
         End Using
         Dim parts() As String = {"BOLT10", "NUT10"}
-        For n = 1 To 2
+        For n As Integer = 1 To 2
             partrec0 = New Partrec
             partrec0.partnum0 = parts(n - 1) : partrec0.partname0 = parts(n - 1) & " part"
             partrec0.Retail0 = CStr(5 * n) : partrec0.cost0 = "2" : partrec0.tax0 = "10"
@@ -36,10 +36,10 @@ Public Class BarcodeTests
         Pre = "A"
         cleanInvTop(IvTopRec0)
         IvTopRec0.Stat0 = "N" : IvTopRec0.PageLen0 = "2" : IvTopRec0.Actnum0 = "2" : IvTopRec0.name0 = "Acme Supplies"
-        For n = 1 To 80
+        For n As Integer = 1 To 80
             cleanInvline(ivlist0(n))
         Next
-        For n = 1 To 2
+        For n As Integer = 1 To 2
             ivlist0(n).Qty0 = CStr(n + 1) : ivlist0(n).partnum0 = parts(n - 1) : ivlist0(n).partname0 = parts(n - 1)
             ivlist0(n).cost0 = "2" : ivlist0(n).tax0 = "10"
             ivlist0(n).FileName0 = "Stock" : ivlist0(n).recordNum0 = CStr(n)
@@ -49,6 +49,7 @@ Public Class BarcodeTests
         loadOrder("A", 1)
         Frm.ordTopForm.Show()
         Pump(500)
+        File.AppendAllText("/tmp/bc-log.txt", "NetPath=" & NetPath & " cur=" & CurDir() & " computer=" & computer & vbLf)
     End Sub
 
     Private Sub CloseAll()
@@ -69,14 +70,14 @@ Public Class BarcodeTests
                              If TypeOf d Is barListForm Then
                                  If listDone Then Return
                                  listDone = True
-                                 d.BeginInvoke(Sub()
+                                 Later(Sub()
                                                    onList(CType(d, barListForm))
                                                    d.Close()
                                                End Sub)
                              ElseIf TypeOf d Is barcodeForm Then
                                  If setupDone Then Return
                                  setupDone = True
-                                 d.BeginInvoke(Sub()
+                                 Later(Sub()
                                                    If onSetup IsNot Nothing Then onSetup(CType(d, barcodeForm))
                                                    CType(d, barcodeForm).texitbut.PerformClick()
                                                End Sub)
@@ -97,6 +98,17 @@ Public Class BarcodeTests
         End Using
     End Function
 
+    ' Runs act from a timer of its own, so the answering timer goes on while act waits on dialogs.
+    Private Sub Later(ByVal act As Action)
+        Dim t As New Timer With {.Interval = 10}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               t.Dispose()
+                               act()
+                           End Sub
+        t.Start()
+    End Sub
+
     ' The symbols zbarimg reads on the exported sticker pages (150 dpi), one sticker at a time
     ' (zbarimg reports equal symbols of one picture once), sorted.
     Private Function Decoded() As List(Of String)
@@ -105,7 +117,7 @@ Public Class BarcodeTests
             Using page As New Bitmap(png)
                 Dim row As Integer = 0
                 Do While (stkPageTop + (row + 1) * stkHeight) * 1.5 <= page.Height
-                    For col = 0 To NumColumns - 1
+                    For col As Integer = 0 To NumColumns - 1
                         Dim cell As New Rectangle(CInt((stkPageLeft + col * stkWidth) * 1.5), CInt((stkPageTop + row * stkHeight) * 1.5), CInt(stkWidth * 1.5), CInt(stkHeight * 1.5))
                         page.Clone(cell, page.PixelFormat).Save("cell.png", Imaging.ImageFormat.Png)
                         found.AddRange(Zbar("cell.png"))
@@ -149,8 +161,8 @@ Public Class BarcodeTests
         SavedLayout(0)
         Dim rows As New List(Of String)
         Barcodes(Sub(b)
-                     For Each it As ListViewItem In b.barList.Items
-                         rows.Add(it.SubItems(1).Text & "=" & it.SubItems(4).Text)
+                     For i As Integer = 0 To b.barList.Items.Count - 1
+                         rows.Add(b.barList.Items(i).SubItems(1).Text & "=" & b.barList.Items(i).SubItems(4).Text)
                      Next
                      b.selectallBut.PerformClick()
                      b.PrintBut.PerformClick()
@@ -241,7 +253,7 @@ Public Class BarcodeTests
         Dim check As New List(Of String)
         Barcodes(Sub(b) b.setupBut.PerformClick(),
                  Sub(f)
-                     For i = 0 To f.ComboBox_Symbology.Items.Count - 1
+                     For i As Integer = 0 To f.ComboBox_Symbology.Items.Count - 1
                          f.ComboBox_Symbology.SelectedIndex = i
                          names.Add(f.ComboBox_Symbology.Text.ToUpper().Replace(" ", "").Replace("-", "") & "=" & f.bcodeBox.SymbologyID.ToString().ToUpper().Replace("_AUTO", "").Replace("_", ""))
                      Next
@@ -254,8 +266,8 @@ Public Class BarcodeTests
                      f.bcodeBox.TextToEncode = "BOLT10"
                      f.bcodeBox.Picture.Save("check.png", Imaging.ImageFormat.Png)
                  End Sub)
-        For Each n In names
-            Dim pair = n.Split("="c)
+        For Each nm As String In names
+            Dim pair = nm.Split("="c)
             Assert.Equal(pair(0), pair(1))
         Next
         Assert.Equal({"False", "True"}, check)

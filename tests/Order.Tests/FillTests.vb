@@ -6,14 +6,15 @@ Imports System.Reflection
 ' the expense category (CatExpform), freight and stock, and Payinputform posting to creditors
 ' (credrec.led) or to the ledger (<MM>-<YYYY>.LG3, bank.fil, ABA\BANK-<n>-<reel>.ABA).
 Public Class FillTests
+    Implements IDisposable
 
     Private Function Forms() As Order.My.MyProject.MyForms
         Return Order.My.MyProject.Forms
     End Function
 
-    ' Fresh start; categories 3 "Stock Purchases" and 7 "Bank Fees" (50% personal); parts BOLT10 and NUT10
-    ' (buy 10.00, tax 10) in Stock.Pbr; supplier "Acme Supplies" added on the supplier list,
-    ' then Select and New Order: the order window in Edit mode.
+    ' Fresh start; categories 3 "Stock Purchases" and 7 "Bank Fees" (50% personal); parts BOLT10
+    ' and NUT10 (buy 10.00, tax 10) in Stock.Pbr; supplier "Acme Supplies" added on the supplier
+    ' list, then Select and New Order: the order window in Edit mode.
     Private Function NewOrder() As ordTopForm
         NewWorkFolder()
         tagCompany = 0 : Utilfile0 = New Utilfil
@@ -21,6 +22,7 @@ Public Class FillTests
         Using New Answerer("Yes")
             m.Show()
             Pump(1500)
+            AllSetup0.taxdefault0 = "10" : saveone("AllSetup.fil", 0, 1, 6, allSUln)
             LOADFile("catnames.fil", 150, 2, catln)
             LOADFile("catnames.fil", 150, 2, catln)
             cat0(3).catnam0 = "Stock Purchases" : saveone("catnames.fil", 0, 3, 2, catln)
@@ -52,6 +54,7 @@ Public Class FillTests
             cf.addbut.PerformClick()
             Pump(200)
         End Using
+        ' The supplier card ends its dialog with Hide, which under Mono leaves the main window disabled.
         m.Enabled = True
         Return OrderFromList()
     End Function
@@ -112,7 +115,7 @@ Public Class FillTests
     End Sub
 
     Private Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        Dim m = GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim m = c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
         m.Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
@@ -123,20 +126,16 @@ Public Class FillTests
         Raise(b, "OnLeave")
     End Sub
 
-    ' Clicks a fill button and answers its dialogs: category row catRow (sorted by number),
-    ' Payinputform filled by pay (which ends by clicking a button), the price dialog OK.
-    ' Message boxes take the answers in turn; returns what they said.
-    Private Function Finalise(ByVal but As Button, ByVal pay As Action(Of Payinputform), ByVal catRow As Integer, ByVal ParamArray answers() As String) As List(Of String)
+    ' Clicks a fill button and answers its dialogs: the category list by pick, Payinputform by
+    ' pay (which ends with one of its buttons), the price dialog with OK. Message boxes take the
+    ' answers in turn; returns what they said.
+    Private Function Finalise(ByVal but As Button, ByVal pick As Action(Of CatExpform), ByVal pay As Action(Of Payinputform), ByVal ParamArray answers() As String) As List(Of String)
         Dim paid As Boolean
         Using ans As New Answerer(answers)
             ans.OnForm = Sub(d As Form)
-                             Console.WriteLine("FORM " & d.GetType().Name)
                              If TypeOf d Is CatExpform Then
-                                 Dim c = DirectCast(d, CatExpform)
-                                 c.listcats.Items(catRow).Focused = True
-                                 c.okbut.PerformClick()
-                             ElseIf TypeOf d Is Payinputform Then
-                                 If paid Then Return
+                                 pick(DirectCast(d, CatExpform))
+                             ElseIf TypeOf d Is Payinputform And Not paid Then
                                  paid = True
                                  d.BeginInvoke(New Action(Sub() pay(DirectCast(d, Payinputform))))
                              ElseIf TypeOf d Is PricesDialog Then
@@ -145,15 +144,26 @@ Public Class FillTests
                          End Sub
             but.PerformClick()
             Pump(300)
-            For Each t In ans.Texts : Console.WriteLine("MSG " & t) : Next
             Return ans.Texts
         End Using
     End Function
 
-    Private Sub CloseAll()
+    ' The category on row n of the list (sorted by number, so row 2 is category 3), then Ok.
+    Private Function Row(ByVal n As Integer) As Action(Of CatExpform)
+        Return Sub(c)
+                   c.listcats.Items(n).Focused = True
+                   c.okbut.PerformClick()
+               End Sub
+    End Function
+
+    ' After each test: closes the open windows and drops the hidden ones, so the next start is a
+    ' fresh one.
+    Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
         Next
+        Forms.ordform = Nothing : Forms.custForm = Nothing : Forms.custInputForm = Nothing : Forms.ordTopForm = Nothing
+        Forms.CatExpform = Nothing : Forms.Payinputform = Nothing : Forms.PricesDialog = Nothing
         Pump(100)
     End Sub
 
@@ -181,34 +191,42 @@ Public Class FillTests
         saveone("bank.fil", 0, 1, 8, bkln)
     End Sub
 
-    ' Job 1: two stock lines and freight, Finalise Order, category 5, invoice and bank details,
-    ' Ok & Save to Creditors: credrec.led, the supplier's balance and bank details, the order
-    ' finalised with its stock received and the freight spread into the part cost.
+    ' Job 1: two stock lines and freight, Finalise Order; the category list sorted by name and
+    ' found by typing "ST"; invoice, description and bank details, Ok & Save to Creditors:
+    ' credrec.led, the supplier's balance and bank details, the order finalised with its stock
+    ' received and the freight spread into the part cost; the order window usable again.
     <Fact>
     Public Sub FillSavesToCreditors()
         Dim o = NewOrder()
         Lines(o, "20", "BOLT10=2", "NUT10=1")
         Assert.Equal(2, CInt(Val(PartOf(1).OnOrder0)))
-        Dim shown As String = ""
-        Dim said = Finalise(o.PayInvBut, Sub(p)
-                                             shown = p.catnumlabel.Text.Trim() & "|" & p.amtbox.Text & "|" & p.taxbox.Text
-                                             Enter(p.desbox, "Bolts and nuts")
-                                             Enter(p.invbox, "INV100")
-                                             Enter(p.cqhbox, "D")
-                                             Enter(p.bsbNoBox, "062000")
-                                             p.acctBox.Text = "987654321"
-                                             p.bsbnameBox.Text = "Acme Supplies Pty"
-                                             Console.WriteLine("OK cs=" & p.okbut.CanSelect & " en=" & p.Enabled & " vis=" & p.okbut.Visible & " mp=" & p.mainpanel.Enabled & " amt=" & p.amtbox.Text)
-                                             p.okbut.PerformClick()
-                                         End Sub, 4, "Yes")
-        Assert.Equal("5|55.00|5.00", shown)
+        Dim shown As New List(Of String)
+        Dim said = Finalise(o.PayInvBut, Sub(c)
+                                             Raise(c.listcats, "OnColumnClick", New ColumnClickEventArgs(1))
+                                             shown.Add(c.listcats.Items(0).SubItems(1).Text & "," & c.listcats.Items(1).SubItems(1).Text)
+                                             Key(c.listcats, Keys.Shift Or Keys.S)
+                                             Key(c.listcats, Keys.Shift Or Keys.T)
+                                             shown.Add(c.Labelfind.Text)
+                                             c.okbut.PerformClick()
+                                         End Sub,
+                            Sub(p)
+                                shown.Add(p.catnumlabel.Text.Trim() & "|" & p.amtbox.Text & "|" & p.taxbox.Text)
+                                Enter(p.desbox, "Bolts and nuts")
+                                Enter(p.invbox, "INV100")
+                                Enter(p.cqhbox, "D")
+                                Enter(p.bsbNoBox, "062000")
+                                p.acctBox.Text = "987654321"
+                                p.bsbnameBox.Text = "Acme Supplies Pty"
+                                p.okbut.PerformClick()
+                            End Sub, "Yes")
+        Assert.Equal({"Bank Fees,Stock Purchases", "ST", "3|55.00|5.00"}, shown.ToArray())
         Assert.Contains(said, Function(t) t.Contains("Freight"))
         Dim rec = File.ReadAllText("credrec.led")
         Assert.Equal(256, rec.Length)
-        Assert.StartsWith("1    005" & Format(Month(Now), "00") & Year(Now), rec)
+        Assert.StartsWith("1    003" & Format(Month(Now), "00") & Year(Now), rec)
         Assert.Contains("INV100      DDeposit  01000000055.00 00000000.00 A1 ", rec)
         Assert.Equal(CDec(55), CDec(Val(Supplier().pointBAL0)))
-        Assert.Equal("5", Trim(custrec0.ccat0))
+        Assert.Equal("3", Trim(custrec0.ccat0))
         loadone("SNamebank.bw1", 0, 2, 14, 128)
         Assert.Equal("Bolts And Nuts", Trim(custbank0.description0))
         Assert.Equal("062-000987654321", Trim(custbank0.BsbAcct0))
@@ -220,7 +238,7 @@ Public Class FillTests
         Assert.Equal(0, CInt(Val(PartOf(1).OnOrder0)))
         ' Freight 22.00 with tax over 3 part units is 7.33 a unit on top of the buy price.
         Assert.Equal(CDec(17.33), CDec(Val(PartOf(1).cost0)))
-        CloseAll()
+        Assert.True(o.Enabled)
     End Sub
 
     ' Job 2: Part Fill (Edit mode) of 1 of 2 received adds its value to PartPaid0 and keeps the
@@ -233,29 +251,27 @@ Public Class FillTests
                                                 Enter(p.invbox, "INV" & p.amtbox.Text)
                                                 p.okbut.PerformClick()
                                             End Sub
-        Using New Answerer()
-            Key(o, Keys.F4)
-            Type(o, Box(o, 321), "1")
-        End Using
-        Finalise(o.partpayBut, ok, 4)
-        loadOrder("A", 1)
-        Assert.Equal("N", IvTopRec0.Stat0)
-        Assert.Equal(CDec(11), CDec(Val(IvTopRec0.PartPaid0)))
-        Assert.Equal(1, CInt(Val(PartOf(1).Stock0)))
-        Assert.Equal(1, CInt(Val(PartOf(1).OnOrder0)))
-        Using New Answerer()
-            Key(o, Keys.F4)
-            Type(o, Box(o, 321), "1")
-        End Using
-        Dim said = Finalise(o.partpayBut, ok, 4, "Yes")
-        Assert.Contains(said, Function(t) t.Contains("Order is Fully Paid"))
-        loadOrder("A", 1)
-        Assert.Equal("P", IvTopRec0.Stat0)
-        Assert.Equal(2, CInt(Val(PartOf(1).Stock0)))
-        Assert.Equal(0, CInt(Val(PartOf(1).OnOrder0)))
+        For Each answer In {"", "Yes"}
+            Using New Answerer()
+                Key(o, Keys.F4)
+                Type(o, Box(o, 321), "1")
+            End Using
+            Dim said = Finalise(o.partpayBut, Row(2), ok, answer)
+            loadOrder("A", 1)
+            If answer = "" Then
+                Assert.Equal("N", IvTopRec0.Stat0)
+                Assert.Equal(CDec(11), CDec(Val(IvTopRec0.PartPaid0)))
+                Assert.Equal(1, CInt(Val(PartOf(1).Stock0)))
+                Assert.Equal(1, CInt(Val(PartOf(1).OnOrder0)))
+            Else
+                Assert.Contains(said, Function(t) t.Contains("Order is Fully Paid"))
+                Assert.Equal("P", IvTopRec0.Stat0)
+                Assert.Equal(2, CInt(Val(PartOf(1).Stock0)))
+                Assert.Equal(0, CInt(Val(PartOf(1).OnOrder0)))
+            End If
+        Next
         Assert.Equal(CDec(22), CDec(Val(Supplier().pointBAL0)))
         Assert.Equal(512, File.ReadAllText("credrec.led").Length)
-        CloseAll()
     End Sub
 
     ' Job 3: Pay To Ledger by cheque: N gives the bank's next cheque number, kept in bank.fil;
@@ -265,13 +281,13 @@ Public Class FillTests
         Dim o = NewOrder()
         Bank1()
         Lines(o, "", "NUT10=1")
-        Finalise(o.PayInvBut, Sub(p)
-                                  Enter(p.invbox, "INV300")
-                                  Raise(p.cqhbox, "OnEnter")
-                                  Key(p.cqhbox, Keys.N)
-                                  Raise(p.cqhbox, "OnLeave")
-                                  p.Paybut.PerformClick()
-                              End Sub, 2)
+        Finalise(o.PayInvBut, Row(2), Sub(p)
+                                          Enter(p.invbox, "INV300")
+                                          Raise(p.cqhbox, "OnEnter")
+                                          Key(p.cqhbox, Keys.N)
+                                          Raise(p.cqhbox, "OnLeave")
+                                          p.Paybut.PerformClick()
+                                      End Sub)
         LOADFile("bank.fil", 40, 8, bkln)
         Assert.Equal("101", Trim(bank0(1).banklastchq0))
         Dim led = File.ReadAllText(LedgerFile())
@@ -281,7 +297,6 @@ Public Class FillTests
         Assert.Equal(CDec(11), CDec(Val(Supplier().pointBAL0)))
         loadOrder("A", 1)
         Assert.Equal("P", IvTopRec0.Stat0)
-        CloseAll()
     End Sub
 
     ' Job 3: Pay To Ledger by direct deposit with the ABA box ticked writes the bulk file for
@@ -291,16 +306,16 @@ Public Class FillTests
         Dim o = NewOrder()
         Bank1()
         Lines(o, "", "NUT10=1")
-        Dim said = Finalise(o.PayInvBut, Sub(p)
-                                             Enter(p.invbox, "INV200")
-                                             Enter(p.amtbox, "4.35")
-                                             Enter(p.cqhbox, "D")
-                                             Enter(p.bsbNoBox, "062000")
-                                             p.acctBox.Text = "987654321"
-                                             p.bsbnameBox.Text = "Acme Supplies Pty"
-                                             p.ABAck.Checked = True
-                                             p.Paybut.PerformClick()
-                                         End Sub, 2, "OK", "Yes")
+        Dim said = Finalise(o.PayInvBut, Row(2), Sub(p)
+                                                     Enter(p.invbox, "INV200")
+                                                     Enter(p.amtbox, "4.35")
+                                                     Enter(p.cqhbox, "D")
+                                                     Enter(p.bsbNoBox, "062000")
+                                                     p.acctBox.Text = "987654321"
+                                                     p.bsbnameBox.Text = "Acme Supplies Pty"
+                                                     p.ABAck.Checked = True
+                                                     p.Paybut.PerformClick()
+                                                 End Sub, "OK", "Yes")
         Assert.Contains(said, Function(t) t.Contains("new ABA File No.1"))
         Dim aba = File.ReadAllLines(Path.Combine("ABA", "BANK-1-1.ABA"))
         Assert.Equal(3, aba.Length)
@@ -310,21 +325,21 @@ Public Class FillTests
         Assert.Contains("INV200      DDeposit  01000000004.35", File.ReadAllText(LedgerFile()))
         LOADFile("bank.fil", 40, 8, bkln)
         Assert.Equal("1", Trim(bank0(1).bankreelNo0))
-        CloseAll()
     End Sub
 
-    ' Job 4: the cheque box keys and the Calc / Zero buttons do what their help texts say; an
-    ' invoice number already in the ledger this month is warned of; Esc then leaves without
-    ' writing: no creditor, the order still open and its stock still on order.
+    ' Job 4: an invoice number already in this month's ledger is warned of; the cheque box keys,
+    ' the Calc / Zero buttons and the invoice year box do what their help texts say; Change
+    ' Category leaves the form usable; Esc then leaves without writing: no creditor, no second
+    ' ledger record, the order still open and its stock still on order.
     <Fact>
     Public Sub PaymentFormKeysWarnAndEscWritesNothing()
         Dim o = NewOrder()
         Bank1()
         Lines(o, "", "NUT10=1")
-        Finalise(o.PayInvBut, Sub(p)
-                                  Enter(p.invbox, "INV300")
-                                  p.Paybut.PerformClick()
-                              End Sub, 2)
+        Finalise(o.PayInvBut, Row(2), Sub(p)
+                                          Enter(p.invbox, "INV300")
+                                          p.Paybut.PerformClick()
+                                      End Sub)
         Using New Answerer()
             o.NewBut.PerformClick()
             Pump(200)
@@ -332,26 +347,31 @@ Public Class FillTests
         o = OrderFromList()
         Lines(o, "", "NUT10=1")
         Dim seen As New List(Of String)
-        Dim said = Finalise(o.PayInvBut, Sub(p)
-                                             Enter(p.invbox, "inv300")
-                                             Raise(p.cqhbox, "OnEnter")
-                                             For Each k In {Keys.S, Keys.Add, Keys.Add, Keys.Subtract}
-                                                 Key(p.cqhbox, k)
-                                             Next
-                                             seen.Add(p.cqhbox.Text)
-                                             For Each c In {"C", "E", "B", "", "D"}
-                                                 Enter(p.cqhbox, c)
-                                                 seen.Add(p.cqhbox.Text)
-                                             Next
-                                             Enter(p.amtbox, "110")
-                                             p.tZeroBut.PerformClick() : seen.Add(p.taxbox.Text)
-                                             p.tCalcBut.PerformClick() : seen.Add(p.taxbox.Text)
-                                             p.pCalcBut.PerformClick() : seen.Add(p.personbox.Text)
-                                             p.pZeroBut.PerformClick() : seen.Add(p.personbox.Text)
-                                             Key(p, Keys.Escape)
-                                         End Sub, 6)
+        Dim said = Finalise(o.PayInvBut, Row(6), Sub(p)
+                                                     Enter(p.invbox, "inv300")
+                                                     Raise(p.cqhbox, "OnEnter")
+                                                     For Each k In {Keys.S, Keys.Add, Keys.Add, Keys.Subtract}
+                                                         Key(p.cqhbox, k)
+                                                     Next
+                                                     seen.Add(p.cqhbox.Text)
+                                                     For Each c In {"C", "E", "B", "", "D"}
+                                                         Enter(p.cqhbox, c)
+                                                         seen.Add(p.cqhbox.Text)
+                                                     Next
+                                                     Enter(p.amtbox, "110")
+                                                     p.tZeroBut.PerformClick() : seen.Add(p.taxbox.Text)
+                                                     p.tCalcBut.PerformClick() : seen.Add(p.taxbox.Text)
+                                                     p.pCalcBut.PerformClick() : seen.Add(p.personbox.Text)
+                                                     p.pZeroBut.PerformClick() : seen.Add(p.personbox.Text)
+                                                     For Each y In {"26", "2025"}
+                                                         Enter(p.invyearbox, y) : seen.Add(p.invyearbox.Text)
+                                                     Next
+                                                     p.catbut.PerformClick() : seen.Add(p.Enabled.ToString())
+                                                     Key(p, Keys.Escape)
+                                                 End Sub)
         Assert.Contains(said, Function(t) t.Contains("An Invoice of the same number was found"))
-        Assert.Equal({"101", "Card", "EFTPOS", "BPAY", "Cash", "DDeposit", "0.00", "10.00", "55.00", "0.00"}, seen.ToArray())
+        Assert.Equal({"101", "Card", "EFTPOS", "BPAY", "Cash", "DDeposit", "0.00", "10.00", "55.00", "0.00",
+                      CStr(Year(Now)), "2025", "True"}, seen.ToArray())
         Assert.Equal(0, catnum)
         Assert.False(File.Exists("credrec.led"))
         Assert.Equal(320, File.ReadAllText(LedgerFile()).Length)
@@ -359,7 +379,29 @@ Public Class FillTests
         Assert.Equal("N", IvTopRec0.Stat0)
         Assert.Equal("0", IvTopRec0.locktag0)
         Assert.Equal(1, CInt(Val(PartOf(2).OnOrder0)))
-        CloseAll()
+        Assert.True(o.Enabled)
+    End Sub
+
+    ' Part Fill of the freight line alone: no part units to spread it over, so no freight
+    ' question and no division by zero; its value is still paid and the parts stay on order.
+    <Fact>
+    Public Sub PartFillOfFreightAloneLeavesPartCosts()
+        Dim o = NewOrder()
+        Lines(o, "20", "BOLT10=2")
+        Using New Answerer()
+            Key(o, Keys.F4)
+            Type(o, Box(o, 322), "1")
+        End Using
+        Dim said = Finalise(o.partpayBut, Row(2), Sub(p)
+                                                      Enter(p.invbox, "FRT1")
+                                                      p.okbut.PerformClick()
+                                                  End Sub)
+        Assert.DoesNotContain(said, Function(t) t.Contains("Freight"))
+        loadOrder("A", 1)
+        Assert.Equal("N", IvTopRec0.Stat0)
+        Assert.Equal(CDec(22), CDec(Val(IvTopRec0.PartPaid0)))
+        Assert.Equal(CDec(10), CDec(Val(PartOf(1).cost0)))
+        Assert.Equal(2, CInt(Val(PartOf(1).OnOrder0)))
     End Sub
 
 End Class

@@ -35,17 +35,38 @@ Public Class MainTests
         Using ans As New Answerer()
             ans.OnForm = onForm
             Main.Show()
-            Pump(1200)
+            ' Until the first paint has asked the PIN and loaded the suppliers.
+            Dim stopAt = Now.AddSeconds(10)
+            Do
+                Pump(100)
+            Loop Until loadtest = 1 Or Now > stopAt
+            Pump(300)
         End Using
         Return Main
     End Function
 
+    ' Disposes every form of the run, owned ones (the PIN prompt) before their owners, so the
+    ' next test starts the program afresh.
     Private Sub CloseAll()
-        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        Dim myForms = Global.Order.My.MyProject.Forms
+        Dim all = Application.OpenForms.Cast(Of Form)().ToList()
+        For Each fi In myForms.GetType().GetFields()
+            Dim frm = TryCast(fi.GetValue(myForms), Form)
+            If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
+        Next
+        For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
             frm.Hide()
             frm.Dispose()
         Next
+        GC.Collect() : GC.WaitForPendingFinalizers()
     End Sub
+
+    ' A new data folder that the module's file routines (NetPath) already point at.
+    Private Function NewDataFolder() As String
+        Dim dir = NewWorkFolder()
+        NetPath = dir & "\"
+        Return dir
+    End Function
 
     Private Sub SetPins(ByVal openPin As String, ByVal changePin As String, ByVal stockPin As String)
         pinSetup0 = New pinSetup
@@ -105,7 +126,7 @@ Public Class MainTests
     ' program's (4th) record of pup.fil; the last order number of the current book shows.
     <Fact>
     Public Sub StartWithPinOpensAndRunsTrialCheck()
-        Dim dir = NewWorkFolder()
+        Dim dir = NewDataFolder()
         MakeOrder("A", 1, "Acme", 1, "N", 10)
         MakeOrder("A", 2, "Acme", 1, "N", 10)
         SetPins("1234", "", "")
@@ -205,7 +226,7 @@ Public Class MainTests
     ' The setup is behind the change PIN: a wrong one keeps the panel shut.
     <Fact>
     Public Sub SetupAsksTheChangePin()
-        Dim dir = NewWorkFolder()
+        Dim dir = NewDataFolder()
         SetPins("", "2222", "")
         Dim f = StartMain(dir)
         Dim asked As New List(Of String)
@@ -320,6 +341,7 @@ Public Class MainTests
     <Fact>
     Public Sub TotalsPanelKeepsItsListsRight()
         Dim f = StartMain()
+        MakeOrder("A", 1, "Acme", 1, "N", 10)
         f.totalBut.PerformClick()
         f.mainbut.PerformClick()
         f.totalBut.PerformClick()
@@ -340,30 +362,33 @@ Public Class MainTests
         MakeOrder("A", 1, "Acme", 1, "N", 100, 30)
         MakeOrder("A", 2, "Acme", 1, "P", 50, 50)
         MakeOrder("A", 3, "Bolt", 2, "N", 20)
+        MakeOrder("A", 4, "Acme", 1, "C", 10, 10)
         f.listAllInvBut.PerformClick()
         Pump(300)
         Dim l = List
-        Assert.Equal(3, l.Listall.Items.Count)
+        Assert.Equal(4, l.Listall.Items.Count)
+        ' Paid: 30 part paid + 50 finalised, less the 10 credited.
+        Assert.Equal(Format(70D, "currency"), l.PaidLabel.Text)
 
-        ' One supplier (as the supplier picker leaves it), pending only.
+        ' One supplier's pending orders: the panel as the supplier button opens it for supplier 1,
+        ' then its quick list.
         l.AllActBut.PerformClick()
         custrecnum = 1
-        l.NotPaidCk.Checked = False
-        l.PayAllCk.Checked = False
-        l.NotPaidCk.Checked = True
-        l.OkTopBut.PerformClick()
+        l.npaidBut.PerformClick()
         Assert.Equal(1, l.Listall.Items.Count)
+        Assert.Equal("A1", Trim(IvAray0(1).IPre0) & Val(IvAray0(1).recordnum0))
 
-        ' A quick list drops the supplier filter.
+        ' Then all orders of all suppliers.
+        l.AllActBut.PerformClick()
         l.AllBut.PerformClick()
-        Assert.Equal(3, l.Listall.Items.Count)
-        Assert.Equal("List All Orders", l.toplabel.Text.Trim())
+        Assert.Equal(4, l.Listall.Items.Count)
 
-        ' Tagged totals of two selected orders.
-        l.Listall.Items(0).Selected = True
-        l.Listall.Items(1).Selected = True
+        ' Tagged totals of the selected orders: the credit comes off.
+        For n As Integer = 0 To l.Listall.Items.Count - 1
+            l.Listall.Items(n).Selected = True
+        Next
         l.taggedbut.PerformClick()
-        Assert.NotEqual("", l.totLabel.Text)
+        Assert.Equal(Format(160D, "currency"), l.totLabel.Text)
 
         ' Sales of all listed orders.
         l.Listall.SelectedIndices.Clear()
@@ -371,8 +396,8 @@ Public Class MainTests
         Pump(200)
         Dim s = Global.Order.My.MyProject.Forms.salesForm
         Assert.True(s.Visible)
-        Assert.Equal(3, s.salesList.Items.Count)
-        Assert.Contains("170.00", s.totLabel.Text)
+        Assert.Equal(4, s.salesList.Items.Count)
+        Assert.Contains("180.00", s.totLabel.Text)
         s.exitbut.PerformClick()
         Assert.True(l.Visible)
         CloseAll()
@@ -381,7 +406,7 @@ Public Class MainTests
     ' Deleting from the list is behind the change PIN; the record reads "* DELETED *".
     <Fact>
     Public Sub ListDeleteAsksPinAndMarksRecordDeleted()
-        Dim dir = NewWorkFolder()
+        Dim dir = NewDataFolder()
         SetPins("", "2222", "")
         Dim f = StartMain(dir)
         MakeOrder("A", 1, "Acme", 1, "N", 100)
@@ -416,12 +441,6 @@ Public Class MainTests
         End Using
         Assert.EndsWith("ormain.htm", Rub)
         Assert.Contains("Orders - Main Window", File.ReadAllText(Rub))
-        f.listAllInvBut.PerformClick()
-        Using New Answerer()
-            List.helpBut.PerformClick()
-        End Using
-        Assert.Contains("Orders - Order List", File.ReadAllText(Rub))
-
         Using ans As New Answerer()
             f.abkbut.PerformClick()
             Assert.Contains(ans.Texts, Function(t) t.Contains("COULD NOT LOAD") And t.EndsWith("Ledger.exe"))
@@ -434,6 +453,12 @@ Public Class MainTests
             Assert.Empty(ans.Texts)
         End Using
         Assert.True(File.Exists("started"))
+
+        f.listAllInvBut.PerformClick()
+        Using New Answerer()
+            List.helpBut.PerformClick()
+        End Using
+        Assert.Contains("Orders - Order List", File.ReadAllText(Rub))
         CloseAll()
     End Sub
 

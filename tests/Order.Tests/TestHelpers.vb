@@ -7,11 +7,14 @@ Imports System.Reflection
 
 Public Module TestHelpers
 
-    ' Makes a new empty folder, makes it the current folder (the program's data folder is
-    ' CurDir) and returns it.
+    ' Makes a new folder holding only the program's sounds (played from CurDir), makes it the
+    ' current folder (the program's data folder is CurDir) and returns it.
     Public Function NewWorkFolder() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ordtest-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Directory.CreateDirectory(dir)
+        For Each wav In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
+            File.Copy(wav, Path.Combine(dir, Path.GetFileName(wav)))
+        Next
         Directory.SetCurrentDirectory(dir)
         Return dir
     End Function
