@@ -42,12 +42,12 @@ Partial Public Class MemoNewForm
         Dim endi, rcnum As Integer
         rwmod.FindEmptyMemoRecAndSave(MemoFile, endi, rcnum, memoLn)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub exitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitbut.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub MemoNewForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -84,7 +84,7 @@ Partial Public Class contactform
         If contactList.SelectedIndex > -1 Then cindex = contactList.SelectedIndex
         If custrecnum > 0 Then rwmod.saveone("SNamecont.bw1", 0, custrecnum, 13, 750)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub contactform_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -225,7 +225,7 @@ Partial Public Class custForm
         ElseIf custlisttype = 3 Then
             custrecnum = 0
             listForm.Show()
-            Me.Hide()
+            Me.Close()
         Else
             ordform.Show()
             Me.Hide()

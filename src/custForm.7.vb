@@ -399,7 +399,7 @@ Partial Public Class custForm
         End If
 
         If custlisttype = 3 Then ' account file
-            Me.Hide()
+            Me.Close()
             Exit Sub
         End If
 

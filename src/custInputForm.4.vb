@@ -2,6 +2,12 @@ Partial Public Class custInputForm
     Inherits System.Windows.Forms.Form
 
     Private Sub Contactlabel_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Contactlabel.Click, Contactbox.Enter, contactNumbox.Enter, mobBox.Enter, EmailBox.Enter, Faxbox.Enter, phbox.Enter, contactsBut.Click
+        ' The picker opens once the click or focus change that raised this has finished, so the
+        ' focus is not put back on the contact box after it (which would open it again).
+        BeginInvoke(New MethodInvoker(Sub() contactsub(Sender)))
+    End Sub
+
+    Private Sub contactsub(ByVal Sender As Object)
 
         contactform.okbut.Visible = False
         contactform.exitbut.Visible = True

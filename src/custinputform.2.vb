@@ -213,7 +213,7 @@ Partial Public Class custInputForm
     End Sub
     Private Sub exitsub()
         custForm.Enabled = True
-        ' Errors while refreshing the list window must not stop this form from hiding.
+        ' Errors while refreshing the list window must not stop this form from closing.
         On Error Resume Next
         ' A new account reloads the whole list, while an edit only redraws its own row.
         If CUSTNEW = 1 Then
@@ -223,7 +223,7 @@ Partial Public Class custInputForm
         End If
         custForm.Timer1.Enabled = True
         custForm.custlist.Focus()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub exitbut_Click(sender As Object, e As EventArgs) Handles exitbut.Click

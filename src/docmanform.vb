@@ -113,7 +113,7 @@ failed:
     End Sub
 
     Private Sub exitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitbut.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub docmanform_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -1472,7 +1472,7 @@ Module ordModule
         If timer1 IsNot Nothing Then timer1.Enabled = False              'set ex do event
         keyrept = 1
         list.Focus()
-        My.Computer.Keyboard.SendKeys(keystr, True)
+        listKey(keystr, list)
         Dim sw As New Stopwatch                         'delay 1/2 sec
         sw.Start()
         ' Elapsed.Milliseconds is only the millisecond part, 0 to 999. That is enough for a 500 ms
@@ -1484,13 +1484,30 @@ Module ordModule
         sw.Reset()
         Application.DoEvents()
         While keyrept
-            My.Computer.Keyboard.SendKeys(keystr, True)
+            listKey(keystr, list)
             For i As Integer = 1 To 20000000 : Next
             Application.DoEvents()
             list.Focus()
         End While
         If timer1 IsNot Nothing Then timer1.Enabled = True              'set ex do event
 
+    End Sub
+    ' Moves the list's focused row as the key would: Up/Down one row, PgUp/PgDn one page
+    ' (keys sent with SendKeys reach no window under Mono).
+    Private Sub listKey(ByVal keystr As String, ByVal list As ListView)
+        If list.Items.Count = 0 Then Exit Sub
+        Dim I As Integer = 0
+        If list.FocusedItem IsNot Nothing Then I = list.FocusedItem.Index
+        Dim page As Integer = Math.Max(1, list.ClientSize.Height \ Math.Max(1, list.Items(0).Bounds.Height) - 1)
+        If keystr = "{UP}" Then I = I - 1
+        If keystr = "{DOWN}" Then I = I + 1
+        If keystr = "{PGUP}" Then I = I - page
+        If keystr = "{PGDN}" Then I = I + page
+        I = Math.Max(0, Math.Min(list.Items.Count - 1, I))
+        list.SelectedIndices.Clear()
+        list.SelectedIndices.Add(I)
+        list.Items(I).Focused = True
+        list.EnsureVisible(I)
     End Sub
     Public Sub panborder(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs, ByVal redn As Integer, ByVal Greenn As Integer, ByVal Bluen As Integer)
         Dim myPen As System.Drawing.Pen
@@ -1542,6 +1559,8 @@ L0:
         On Error GoTo L0
         Dim Process1 As New Process()
         Process1.StartInfo.FileName = Rub
+        ' Mono opens no document with its default program: there the page goes to xdg-open.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process1.StartInfo.FileName = "xdg-open" : Process1.StartInfo.Arguments = Replace(Rub, "\", "/")
         Process1.StartInfo.WindowStyle = ProcessWindowStyle.Maximized
         Process1.Start()
         ' Dispose frees only the Process object, and the started program keeps running.

@@ -9,17 +9,19 @@ Public Class BarcodeTests
         Return Order.My.MyProject.Forms
     End Function
 
-    ' First start in a fresh folder; supplier 2; stock book Stock.Pbr with BOLT10 (bin B1,
-    ' CAT1, $5) and NUT10 (bin B2, CAT2, $10); order A1 with BOLT10 x 2 and NUT10 x 3 in the
-    ' order window.
+    ' First start in a fresh folder (a new main window sets the data folder); supplier 2;
+    ' stock book Stock.Pbr with BOLT10 (bin B1, CAT1, $5) and NUT10 (bin B2, CAT2, $10);
+    ' order A1 with BOLT10 x 2 and NUT10 x 3 in the order window.
     Private Sub StartWithOrder()
         NewWorkFolder()
-        ' As at a program start: no sticker queue, no layout read, fresh sticker windows.
+        ' As at a program start: no data folder or sticker queue, no layout read, fresh windows.
+        tagCompany = 0 : Utilfile0 = New Utilfil : NetPath = ""
         stickercount = 0 : settingsLoaded = 0 : partrecnum = 0
         Frm.barListForm = Nothing
         Frm.barcodeForm = Nothing
         Using New Answerer("Yes")
-            Frm.ordform.Show()
+            Dim main As New ordform
+            main.Show()
             Pump(1500)
             custrec0 = New cust
             custrec0.name0 = "Acme Supplies" : custrec0.pointBAL0 = "0" : custrec0.LINK0 = "0"
@@ -49,7 +51,6 @@ Public Class BarcodeTests
         loadOrder("A", 1)
         Frm.ordTopForm.Show()
         Pump(500)
-        File.AppendAllText("/tmp/bc-log.txt", "NetPath=" & NetPath & " cur=" & CurDir() & " computer=" & computer & vbLf)
     End Sub
 
     Private Sub CloseAll()
@@ -71,22 +72,21 @@ Public Class BarcodeTests
                                  If listDone Then Return
                                  listDone = True
                                  Later(Sub()
-                                                   onList(CType(d, barListForm))
-                                                   d.Close()
-                                               End Sub)
+                                           onList(CType(d, barListForm))
+                                           d.Close()
+                                       End Sub)
                              ElseIf TypeOf d Is barcodeForm Then
                                  If setupDone Then Return
                                  setupDone = True
                                  Later(Sub()
-                                                   If onSetup IsNot Nothing Then onSetup(CType(d, barcodeForm))
-                                                   CType(d, barcodeForm).texitbut.PerformClick()
-                                               End Sub)
+                                           If onSetup IsNot Nothing Then onSetup(CType(d, barcodeForm))
+                                           CType(d, barcodeForm).texitbut.PerformClick()
+                                       End Sub)
                              ElseIf TypeOf d Is utilform Then
                                  Dim u = CType(d, utilform)
                                  If u.PrintPanel.Visible Then u.Exportbut.PerformClick()
                                  If u.formatPanel.Visible Then u.Htmlbut.PerformClick()
                              Else
-                                 File.AppendAllText("/tmp/bc-log.txt", d.GetType().FullName & " " & String.Join(",", d.Controls.Cast(Of Control)().Select(Function(c) c.GetType().Name & ":" & c.Text)) & vbLf)
                                  Dim box = d.Controls.OfType(Of TextBox)().FirstOrDefault()
                                  If box IsNot Nothing Then box.Text = answer
                                  d.AcceptButton.PerformClick()
@@ -109,23 +109,18 @@ Public Class BarcodeTests
         t.Start()
     End Sub
 
-    ' The symbols zbarimg reads on the exported sticker pages (150 dpi), one sticker at a time
-    ' (zbarimg reports equal symbols of one picture once), sorted.
+    ' The symbols zbarimg reads on the queued stickers of the exported page (150 dpi), one
+    ' sticker at a time (zbarimg reports equal symbols of one picture once), sorted.
     Private Function Decoded() As List(Of String)
         Dim found As New List(Of String)
-        For Each png In Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer), "page_*.png")
-            Using page As New Bitmap(png)
-                Dim row As Integer = 0
-                Do While (stkPageTop + (row + 1) * stkHeight) * 1.5 <= page.Height
-                    For col As Integer = 0 To NumColumns - 1
-                        Dim cell As New Rectangle(CInt((stkPageLeft + col * stkWidth) * 1.5), CInt((stkPageTop + row * stkHeight) * 1.5), CInt(stkWidth * 1.5), CInt(stkHeight * 1.5))
-                        page.Clone(cell, page.PixelFormat).Save("cell.png", Imaging.ImageFormat.Png)
-                        found.AddRange(Zbar("cell.png"))
-                    Next
-                    row += 1
-                Loop
-            End Using
-        Next
+        Using page As New Bitmap(Path.Combine(CurDir(), "documents", "computer" & computer, "page_1.png"))
+            For k As Integer = 0 To stickercount - 1
+                Dim x As Integer = stkPageLeft + (k Mod NumColumns) * stkWidth
+                Dim y As Integer = stkPageTop + (k \ NumColumns) * stkHeight
+                page.Clone(New Rectangle(CInt(x * 1.5), CInt(y * 1.5), CInt(stkWidth * 1.5), CInt(stkHeight * 1.5)), page.PixelFormat).Save("cell.png", Imaging.ImageFormat.Png)
+                found.AddRange(Zbar("cell.png"))
+            Next
+        End Using
         found.Sort()
         Return found
     End Function
@@ -276,20 +271,20 @@ Public Class BarcodeTests
         CloseAll()
     End Sub
 
-    ' Job 3: queue the highlighted row by its quantity and a run of numbers, clear, queue again
-    ' and print: the stickers are NUT10 x 3, 500 and 501 in Code 128.
+    ' Job 3: in the layout window queue the highlighted row by its quantity and a run of
+    ' numbers, clear, queue again and leave (the queue stays); its Print (as Quick Print calls
+    ' it) gives NUT10 x 3, 500 and 501 in Code 128.
     <Fact>
     Public Sub QueueRowsAndSequenceThenPrint()
         StartWithOrder()
+        SavedLayout(4)
         Dim pending As New List(Of String)
         Barcodes(Sub(b)
                      SelectRows(b, 1)
                      b.setupBut.PerformClick()
+                     Frm.barcodeForm.PrintBut_Click(Nothing, Nothing)
                  End Sub,
                  Sub(f)
-                     f.ComboBox_Symbology.SelectedIndex = 4
-                     f.WidthBox.Text = "64" : f.VgapBox.Text = "33.9" : f.NumColumnsBox.Text = "3"
-                     f.setsetings()
                      f.AddToPrintBut.PerformClick()
                      pending.Add(f.pendingLabel.Text)
                      f.seqPartNumBox.Text = "500" : f.seqcountbox.Text = "2" : f.SeqDescripBox.Text = "tag" : f.SeqPriceBox.Text = "1"
@@ -299,7 +294,6 @@ Public Class BarcodeTests
                      pending.Add(f.pendingLabel.Text)
                      f.AddToPrintBut.PerformClick()
                      f.addseqBut.PerformClick()
-                     f.PrintBut.PerformClick()
                  End Sub)
         Assert.Equal({"3", "5", "0"}, pending)
         Assert.Equal({"CODE-128:500", "CODE-128:501", "CODE-128:NUT10", "CODE-128:NUT10", "CODE-128:NUT10"}, Decoded())

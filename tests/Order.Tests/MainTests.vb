@@ -21,15 +21,6 @@ Public Class MainTests
     ' Nothing); the first-start questions are answered Yes / OK.
     Private Function StartMain(Optional ByVal dir As String = Nothing, Optional ByVal onForm As Action(Of Form) = Nothing) As ordform
         If dir Is Nothing Then NewWorkFolder() Else Directory.SetCurrentDirectory(dir)
-        ' The sounds and help pages lie in the working folder, as the start command lays them.
-        Dim binDir = AppDomain.CurrentDomain.BaseDirectory
-        For Each fp As String In Directory.GetFiles(binDir, "*.wav")
-            File.Copy(fp, Path.GetFileName(fp), True)
-        Next
-        Directory.CreateDirectory("help")
-        For Each fp As String In Directory.GetFiles(Path.Combine(binDir, "help"))
-            File.Copy(fp, Path.Combine("help", Path.GetFileName(fp)), True)
-        Next
         tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
         pinSetup0 = New pinSetup
         Using ans As New Answerer()

@@ -10,10 +10,6 @@ Public Class PrintingTests
     ' (A1). Call it inside an Answerer.
     Private Function StartWithOrder() As ordform
         NewWorkFolder()
-        ' The sounds lie in the working folder, as the start command lays them.
-        For Each fp As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
-            File.Copy(fp, Path.GetFileName(fp), True)
-        Next
         tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
         pinSetup0 = New pinSetup
         Dim f = Order.My.MyProject.Forms.ordform

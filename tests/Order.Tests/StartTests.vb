@@ -6,6 +6,7 @@ Public Class StartTests
     ' answers Yes, and the main window comes up with its setup files made and book A's last order.
     <Fact>
     Public Sub FirstStartMakesSetupFilesAndShowsLastOrder()
+        ResetProgram()
         Dim dir = NewWorkFolder()
         Using ans As New Answerer("Yes")
             Dim f As New ordform

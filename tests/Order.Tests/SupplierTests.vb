@@ -8,32 +8,46 @@ Public Class SupplierTests
         Return Order.My.MyProject.Forms
     End Function
 
-    ' First start in a fresh folder, then the supplier list from the main window's button 1.
+    ' First start in a fresh folder with module state as a new start has it (ordform's Load and
+    ' first paint set the rest), then the supplier list from the main window's button 1.
     Private Function StartList() As custForm
         NewWorkFolder()
-        ' The module's lists outlive a test; a fresh start has none.
-        custendi = 0 : custtempendi = 0 : subfind = 0 : CUSTfindList = 0 : custdelnum = 0 : custrecnum = 0
-        ReDim custaray0(500) : ReDim custtemparay0(500)
-        Utilfile0 = New Utilfil : NetPath = "" : memoPath = ""
-        Dim f As New ordform
+        tagCompany = 0 : loadtest = 0 : NetPath = "" : memoPath = "" : password = 0
+        Utilfile0 = New Utilfil : pinSetup0 = New pinSetup
+        custtempendi = 0 : subfind = 0 : CUSTfindList = 0 : custdelnum = 0 : custrecnum = 0 : FILENAME = ""
         Using New Answerer("Yes")
-            f.Show()
-            Pump(1500)
-            f.addbut.PerformClick()
+            Forms.ordform.Show()
+            Dim stopAt = Now.AddSeconds(10)
+            Do
+                Pump(100)
+            Loop Until loadtest = 1 Or Now > stopAt
+            Forms.ordform.addbut.PerformClick()
             Pump(300)
         End Using
         Return Forms.custForm
     End Function
 
+    ' Disposes every form of the run, owned ones first, so the next test starts afresh.
     Private Sub CloseAll()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
+        Dim all = Application.OpenForms.Cast(Of Form)().ToList()
+        For Each fi In Forms.GetType().GetFields()
+            Dim frm = TryCast(fi.GetValue(Forms), Form)
+            If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
         Next
-        With Forms()
-            .custForm = Nothing : .custInputForm = Nothing : .contactform = Nothing
-            .MemoNewForm = Nothing : .docmanform = Nothing : .listForm = Nothing : .ordform = Nothing
-        End With
+        For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
+            frm.Hide()
+            frm.Dispose()
+        Next
         Pump(100)
+    End Sub
+
+    ' Until the list's detail timer has ticked: it reads the memo file, which must not happen
+    ' while a message box of a save has the data file open.
+    Private Sub Settle(ByVal cf As custForm)
+        Dim stopAt = Now.AddSeconds(2)
+        Do
+            Pump(50)
+        Loop While cf.Timer1.Enabled And Now < stopAt
     End Sub
 
     ' Add Supplier on the list; the card is filled and saved with Ok Save.
@@ -50,7 +64,7 @@ Public Class SupplierTests
                              c.okbut.PerformClick()
                          End Sub
             cf.addbut.PerformClick()
-            Pump(200)
+            Settle(cf)
         End Using
     End Sub
 
@@ -67,7 +81,7 @@ Public Class SupplierTests
                              c.okbut.PerformClick()
                          End Sub
             cf.changebut.PerformClick()
-            Pump(200)
+            Settle(cf)
         End Using
     End Sub
 
@@ -124,7 +138,7 @@ Public Class SupplierTests
     End Sub
 
     ' Job 2: add, change, delete and undelete; every change is in SNamedata.bw3.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub AddChangeDeleteUndeleteSupplier()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
@@ -134,23 +148,29 @@ Public Class SupplierTests
         Assert.Equal("99 New Road", Trim(custrec0.add0))
 
         SelectRow(cf, "Bolt World")
+        ' Delete asks, then the save asks to blank the name; undelete's save asks to put it back.
         Using New Answerer("OK", "OK")
             cf.deletebut.PerformClick()
-            Pump(200)
+            Settle(cf)
         End Using
         Assert.Equal({"Acme Hardware"}, Names(cf).ToArray())
         Using New Answerer("OK")
             cf.undeletebut.PerformClick()
-            Pump(200)
+            Settle(cf)
         End Using
         Assert.Equal(2, cf.custlist.Items.Count)
         loadone("SNamedata.bw3", 0, 3, 10, custln)
         Assert.Equal("Bolt World", Trim(custrec0.name0))
+        ' The card and the message boxes have closed: the list and then the main window answer.
+        Assert.True(cf.Enabled)
+        cf.exitbut.PerformClick()
+        Pump(100)
+        Assert.True(Forms.ordform.Visible And Forms.ordform.Enabled)
         CloseAll()
     End Sub
 
     ' Job 2: a reportable contractor needs an 11-digit ABN; with 10 digits the option is refused.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub ContractorOptionRefusesShortAbn()
         Dim cf = StartList()
         Dim said As List(Of String) = Nothing
@@ -186,14 +206,16 @@ Public Class SupplierTests
 
     ' Job 3: contacts are picked and edited in contactform; the chosen one fills the card and
     ' all five are kept in SNamecont.bw1.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub ContactPickedFillsCardAndIsSaved()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
         SelectRow(cf, "Acme Hardware")
-        Dim card As custInputForm = Nothing
         Dim shown As String = ""
+        Dim stage As Integer = 0
         Using ans As New Answerer()
+            ' Each tick: Contacts on the card, then the picker is answered, then (a tick after the
+            ' picker has gone) the card is read and saved.
             ans.OnForm = Sub(d As Form)
                              Dim k = TryCast(d, contactform)
                              If k IsNot Nothing Then
@@ -201,17 +223,19 @@ Public Class SupplierTests
                                  k.nameBox.Text = "Jane Doe" : k.phBox.Text = "0299990000"
                                  k.emailBox.Text = "Jane@Acme.example"
                                  k.exitbut.PerformClick()
-                             ElseIf TypeOf d Is custInputForm AndAlso card Is Nothing Then
-                                 card = DirectCast(d, custInputForm)
-                                 card.BeginInvoke(New MethodInvoker(Sub()
-                                                                        card.contactsBut.PerformClick()
-                                                                        shown = card.contactNumbox.Text & "|" & card.Contactbox.Text & "|" & card.EmailBox.Text
-                                                                        card.okbut.PerformClick()
-                                                                    End Sub))
+                                 stage = 2
+                             ElseIf TypeOf d Is custInputForm Then
+                                 Dim card = DirectCast(d, custInputForm)
+                                 If stage = 0 Then stage = 1 : card.contactsBut.PerformClick()
+                                 If stage >= 2 Then stage += 1
+                                 If stage = 4 Then
+                                     shown = card.contactNumbox.Text & "|" & card.Contactbox.Text & "|" & card.EmailBox.Text
+                                     card.okbut.PerformClick()
+                                 End If
                              End If
                          End Sub
             cf.changebut.PerformClick()
-            Pump(200)
+            Settle(cf)
         End Using
         Assert.Equal("2|Jane Doe|jane@acme.example", shown)
         ReDim contactaray0.cLine0(4)
@@ -269,7 +293,7 @@ Public Class SupplierTests
     End Sub
 
     ' Job 5: Documents on the list: a file is added, listed, copied and the supplier is flagged.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub DocumentIsAddedListedAndFlagged()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
@@ -302,7 +326,7 @@ Public Class SupplierTests
     End Sub
 
     ' Job 6: Spelling on the card offers the misspelt note word and puts in the change.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub SpellingCorrectsNotes()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW", "Good suplier of bolts")
@@ -336,7 +360,7 @@ Public Class SupplierTests
 
     ' Job 7: with a part book holding a part below its reorder level, Parts Needed lists only
     ' that part's supplier; Back Orders lists only suppliers of back-ordered parts.
-    <Fact(Skip:="Unfinished: fails when run after other supplier tests (state left between tests); passes the steps by hand")>
+    <Fact>
     Public Sub ReorderListsSuppliersOfNeededParts()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
@@ -353,11 +377,12 @@ Public Class SupplierTests
             partrec0.NormHeld0 = rows(n - 1)(4) : partrec0.OnOrder0 = "0"
             saveone("Stock.Pbr", 0, n, 1, partln)
         Next
+        cf.findBut.PerformClick()
         cf.stockfindbut.PerformClick()
         cf.fileBox.Text = "Stock"
-        FILENAME = ""
         cf.needBut.PerformClick()
         Assert.Equal({"Acme Hardware"}, Names(cf).ToArray())
+        cf.findBut.PerformClick()
         cf.stockfindbut.PerformClick()
         cf.fBOrderBut.PerformClick()
         Assert.Equal({"Nut House"}, Names(cf).ToArray())

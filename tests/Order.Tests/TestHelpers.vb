@@ -7,17 +7,30 @@ Imports System.Reflection
 
 Public Module TestHelpers
 
-    ' Makes a new folder holding only the program's sounds (played from CurDir), makes it the
-    ' current folder (the program's data folder is CurDir) and returns it.
+    ' Makes a new folder holding only the program's sounds and help pages (both read from
+    ' CurDir, as the start command lays them), makes it the current folder (the program's data
+    ' folder is CurDir) and returns it.
     Public Function NewWorkFolder() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ordtest-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        Directory.CreateDirectory(dir)
-        For Each wav In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.wav")
-            File.Copy(wav, Path.Combine(dir, Path.GetFileName(wav)))
+        Dim binDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(Path.Combine(dir, "help"))
+        For Each fp In Directory.GetFiles(binDir, "*.wav").Concat(Directory.GetFiles(Path.Combine(binDir, "help")))
+            File.Copy(fp, Path.Combine(dir, fp.Substring(binDir.Length).TrimStart("/"c)))
         Next
         Directory.SetCurrentDirectory(dir)
         Return dir
     End Function
+
+    ' Module state as a new start of the program has it, with no window left from a test before.
+    Public Sub ResetProgram()
+        Dim myForms = Global.Order.My.MyProject.Forms
+        For Each fi In myForms.GetType().GetFields()
+            Dim frm = TryCast(fi.GetValue(myForms), Form)
+            If frm IsNot Nothing Then frm.Dispose()
+        Next
+        tagCompany = 0 : loadtest = 0 : password = 0 : NetPath = ""
+        Utilfile0 = New Utilfil : pinSetup0 = New pinSetup
+    End Sub
 
     ' Lets queued window messages (Load, Shown, timers) run for a while.
     Public Sub Pump(Optional ByVal ms As Integer = 200)
