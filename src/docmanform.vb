@@ -37,6 +37,8 @@ Partial Public Class docmanform
     End Function
 
     Private Sub docmanform_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' The supplier list sets its row's document flag from custrec0 when this closes.
+        If DocManType = 0 Then rwmod.loadone("SNamedata.bw3", 0, custrecnum, 10, custln)
         loadlist()
         docList.Focus()
     End Sub

@@ -13,12 +13,10 @@ Public Class BarcodeTests
     ' stock book Stock.Pbr with BOLT10 (bin B1, CAT1, $5) and NUT10 (bin B2, CAT2, $10);
     ' order A1 with BOLT10 x 2 and NUT10 x 3 in the order window.
     Private Sub StartWithOrder()
+        ResetProgram()
         NewWorkFolder()
-        ' As at a program start: no data folder or sticker queue, no layout read, fresh windows.
-        tagCompany = 0 : Utilfile0 = New Utilfil : NetPath = ""
+        ' As at a program start: no sticker queue, no layout read.
         stickercount = 0 : settingsLoaded = 0 : partrecnum = 0
-        Frm.barListForm = Nothing
-        Frm.barcodeForm = Nothing
         Using New Answerer("Yes")
             Dim main As New ordform
             main.Show()
@@ -53,12 +51,6 @@ Public Class BarcodeTests
         Pump(500)
     End Sub
 
-    Private Sub CloseAll()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
-        Pump(100)
-    End Sub
 
     ' Clicks the order window's Barcodes button. onList runs on the parts list once it shows,
     ' then onSetup on the layout window if onList opens it; both are posted, so they may open

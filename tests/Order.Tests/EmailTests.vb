@@ -14,9 +14,8 @@ Public Class EmailTests
     ' First start in a new folder, the mail setup pointed at this machine, supplier 2 (e-mail
     ' sales@acme.example, contact 1 orders@acme.example) and orders A1 and A2 of one line each.
     Private Sub MakeData()
-        CloseAll()
+        ResetProgram()
         NewWorkFolder()
-        tagCompany = 0 : Utilfile0 = New Utilfil : NetPath = ""
         Using New Answerer("Yes")
             Frm.ordform.Show()
             Pump(1500)
@@ -46,15 +45,6 @@ Public Class EmailTests
         End Using
     End Sub
 
-    Private Sub CloseAll()
-        ' Disposed, so the next test's start makes new forms (with their Load run again).
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-            f.Dispose()
-        Next
-        Frm.EmailForm = Nothing
-        Pump(100)
-    End Sub
 
     Private Function SavedOrder(ByVal n As Integer) As InvTop
         loadOrder("A", n)

@@ -16,8 +16,8 @@ Public Class FillTests
     ' and NUT10 (buy 10.00, tax 10) in Stock.Pbr; supplier "Acme Supplies" added on the supplier
     ' list, then Select and New Order: the order window in Edit mode.
     Private Function NewOrder() As ordTopForm
+        ResetProgram()
         NewWorkFolder()
-        tagCompany = 0 : Utilfile0 = New Utilfil
         Dim m = Forms.ordform
         Using New Answerer("Yes")
             m.Show()

@@ -21,8 +21,7 @@ Public Class MainTests
     ' Nothing); the first-start questions are answered Yes / OK.
     Private Function StartMain(Optional ByVal dir As String = Nothing, Optional ByVal onForm As Action(Of Form) = Nothing) As ordform
         If dir Is Nothing Then NewWorkFolder() Else Directory.SetCurrentDirectory(dir)
-        tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
-        pinSetup0 = New pinSetup
+        ResetProgram()
         Using ans As New Answerer()
             ans.OnForm = onForm
             Main.Show()
@@ -36,21 +35,6 @@ Public Class MainTests
         Return Main
     End Function
 
-    ' Disposes every form of the run, owned ones (the PIN prompt) before their owners, so the
-    ' next test starts the program afresh.
-    Private Sub CloseAll()
-        Dim myForms = Global.Order.My.MyProject.Forms
-        Dim all = Application.OpenForms.Cast(Of Form)().ToList()
-        For Each fi In myForms.GetType().GetFields()
-            Dim frm = TryCast(fi.GetValue(myForms), Form)
-            If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
-        Next
-        For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
-            frm.Hide()
-            frm.Dispose()
-        Next
-        GC.Collect() : GC.WaitForPendingFinalizers()
-    End Sub
 
     ' A new data folder that the module's file routines (NetPath) already point at.
     Private Function NewDataFolder() As String

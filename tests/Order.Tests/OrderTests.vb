@@ -10,10 +10,8 @@ Public Class OrderTests
     ' First start in a fresh folder, a new supplier added on the supplier list, then Select and
     ' New Order for it: the order window opens in Edit mode.
     Private Function NewOrder(Optional ByVal notes As String = "") As ordTopForm
+        ResetProgram()
         NewWorkFolder()
-        ' A fresh start: the main window reads the company and its data path (Util.fil) only when
-        ' these are unset, as at a program start.
-        tagCompany = 0 : Utilfile0 = New Utilfil
         Dim m = Forms.ordform
         Using New Answerer("Yes")
             m.Show()
@@ -59,12 +57,6 @@ Public Class OrderTests
         Return Forms.ordTopForm
     End Function
 
-    Private Sub CloseAll()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
-        Pump(100)
-    End Sub
 
     ' A key pressed on a control: the form sees it first (KeyPreview), then the control.
     Private Sub Key(ByVal c As Control, ByVal k As Keys)

@@ -9,9 +9,8 @@ Public Class PrintingTests
     ' First start in a fresh folder with supplier 2 and book A holding one order of three lines
     ' (A1). Call it inside an Answerer.
     Private Function StartWithOrder() As ordform
+        ResetProgram()
         NewWorkFolder()
-        tagCompany = 0 : loadtest = 0 : NetPath = "" : password = 0
-        pinSetup0 = New pinSetup
         Dim f = Order.My.MyProject.Forms.ordform
         f.Show()
         Pump(1500)
@@ -47,12 +46,6 @@ Public Class PrintingTests
         Return f
     End Function
 
-    Private Sub CloseAll()
-        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            frm.Hide()
-            frm.Dispose()
-        Next
-    End Sub
 
     ' Answers utilform: Export on the print panel, then the given format button.
     Private Function ExportAnswer(ByVal format As String) As Action(Of Form)
@@ -83,7 +76,7 @@ Public Class PrintingTests
             For Each fmt In {"pdfbut", "Jpegbut"}
                 ans.OnForm = ExportAnswer(fmt)
                 Order.My.MyProject.Forms.ordTopForm.PrnBut.PerformClick()
-                Pump(300)
+                WaitUntil(Function() File.Exists(Path.Combine(ExportFolder(), If(fmt = "pdfbut", "Page.PDF", "page.JPG"))))
                 Dim files = Directory.GetFiles(ExportFolder())
                 Assert.Equal(1, files.Length)
                 If fmt = "pdfbut" Then

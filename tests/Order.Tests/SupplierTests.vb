@@ -301,6 +301,7 @@ Public Class SupplierTests
         Dim src As String = Path.Combine(CurDir(), "quote.txt")
         File.WriteAllText(src, "Quote for bolts")
         Dim listed As New List(Of String)
+        Dim flagged As New List(Of Boolean)
         For Each who In {"Acme Hardware", "Bolt World"}
             SelectRow(cf, who)
             Dim added As Boolean = False
@@ -314,9 +315,12 @@ Public Class SupplierTests
                                  m.exitbut.PerformClick()
                              End Sub
                 cf.DocBut.PerformClick()
-                Pump(200)
+                Settle(cf)
             End Using
+            flagged.Add(cf.DocBut.BackColor = Color.DeepSkyBlue)
         Next
+        ' The Documents button shows blue only for the supplier that has documents.
+        Assert.Equal({True, False}, flagged.ToArray())
         Assert.EndsWith("quote.txt", listed(0))
         Assert.Equal("Bolt World:", listed(1))
         Assert.True(File.Exists(Path.Combine(CurDir(), "documents", "S2-quote.txt")))
@@ -409,6 +413,31 @@ Public Class SupplierTests
         Assert.False(cf.Visible)
         Assert.True(Forms.listForm.Visible)
         Assert.Equal("List Orders For Account 2", Forms.listForm.FindTopLabel.Text)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ZProbe()
+        Dim cf = StartList()
+        AddSupplier(cf, "Acme Hardware", "Sydney NSW")
+        cf.exitbut.PerformClick() : Pump(200)
+        Forms.ordform.listallbut.PerformClick() : Pump(500)
+        Dim lf = Forms.listForm
+        Dim xp = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim isEn = xp.GetMethod("IsEnabled", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        Using ans As New Answerer()
+            Dim n = 0
+            ans.OnForm = Sub(d As Form)
+                             n += 1
+                             If n = 3 Then
+                                 Console.WriteLine("DBG modal " & d.Name & " en=" & d.Enabled & " x=" & isEn.Invoke(Nothing, {d.Handle}) & " top=" & cf.toppanel.Enabled & " list=" & cf.listPanel.Enabled & " lst=" & cf.custlist.Enabled)
+                                 cf.exitbut.PerformClick()
+                             End If
+                         End Sub
+            lf.OneActBut.PerformClick()
+            Pump(300)
+        End Using
+        Console.WriteLine("DBG after lf x=" & isEn.Invoke(Nothing, {lf.Handle}) & " vis=" & lf.Visible & " cf=" & cf.Visible)
         CloseAll()
     End Sub
 

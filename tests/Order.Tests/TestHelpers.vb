@@ -21,15 +21,35 @@ Public Module TestHelpers
         Return dir
     End Function
 
-    ' Module state as a new start of the program has it, with no window left from a test before.
-    Public Sub ResetProgram()
+    ' Disposes every window of the run, owned ones (the PIN prompt) before their owners, so the
+    ' next start makes its windows afresh (their Load runs again).
+    Public Sub CloseAll()
         Dim myForms = Global.Order.My.MyProject.Forms
+        Dim all = Application.OpenForms.Cast(Of Form)().ToList()
         For Each fi In myForms.GetType().GetFields()
             Dim frm = TryCast(fi.GetValue(myForms), Form)
-            If frm IsNot Nothing Then frm.Dispose()
+            If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
         Next
+        For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
+            frm.Hide()
+            frm.Dispose()
+        Next
+        Pump(100)
+    End Sub
+
+    ' Module state as a new start of the program has it, with no window left from a test before.
+    Public Sub ResetProgram()
+        CloseAll()
         tagCompany = 0 : loadtest = 0 : password = 0 : NetPath = ""
         Utilfile0 = New Utilfil : pinSetup0 = New pinSetup
+    End Sub
+
+    ' Lets window messages run until done() holds, for ten seconds at the most.
+    Public Sub WaitUntil(ByVal done As Func(Of Boolean))
+        Dim stopAt As Date = Now.AddSeconds(10)
+        Do
+            Pump(100)
+        Loop Until done() OrElse Now > stopAt
     End Sub
 
     ' Lets queued window messages (Load, Shown, timers) run for a while.
