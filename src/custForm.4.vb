@@ -8,6 +8,9 @@ Partial Public Class custForm
 
     Sub custForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         If Me.Visible = False Then Exit Sub
+        ' Shown as a dialog (listForm's 1 Supplier) after an earlier Show, Mono leaves the list
+        ' disabled and under the window that opened it.
+        If Modal Then Enabled = True : BringToFront()
         listPanel.Enabled = False
         loadone("SNamedata.bw3", H, 0, 0, custLN)
 

@@ -159,12 +159,7 @@ Public Class FillTests
     ' After each test: closes the open windows and drops the hidden ones, so the next start is a
     ' fresh one.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
-        Forms.ordform = Nothing : Forms.custForm = Nothing : Forms.custInputForm = Nothing : Forms.ordTopForm = Nothing
-        Forms.CatExpform = Nothing : Forms.Payinputform = Nothing : Forms.PricesDialog = Nothing
-        Pump(100)
+        CloseAll()
     End Sub
 
     Private Function PartOf(ByVal n As Integer) As Partrec
@@ -202,6 +197,11 @@ Public Class FillTests
         Assert.Equal(2, CInt(Val(PartOf(1).OnOrder0)))
         Dim shown As New List(Of String)
         Dim said = Finalise(o.PayInvBut, Sub(c)
+                                             ' Holding the down button scrolls on until it is let go.
+                                             c.listcats.Items(0).Focused = True
+                                             Threading.Tasks.Task.Delay(800).ContinueWith(Sub(t) keyrept = 0)
+                                             Raise(c.DnBut, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                             shown.Add(If(c.listcats.FocusedItem.Index > 1, "held", "one step"))
                                              Raise(c.listcats, "OnColumnClick", New ColumnClickEventArgs(1))
                                              shown.Add(c.listcats.Items(0).SubItems(1).Text & "," & c.listcats.Items(1).SubItems(1).Text)
                                              Key(c.listcats, Keys.Shift Or Keys.S)
@@ -219,7 +219,7 @@ Public Class FillTests
                                 p.bsbnameBox.Text = "Acme Supplies Pty"
                                 p.okbut.PerformClick()
                             End Sub, "Yes")
-        Assert.Equal({"Bank Fees,Stock Purchases", "ST", "3|55.00|5.00"}, shown.ToArray())
+        Assert.Equal({"held", "Bank Fees,Stock Purchases", "ST", "3|55.00|5.00"}, shown.ToArray())
         Assert.Contains(said, Function(t) t.Contains("Freight"))
         Dim rec = File.ReadAllText("credrec.led")
         Assert.Equal(256, rec.Length)

@@ -416,28 +416,31 @@ Public Class SupplierTests
         CloseAll()
     End Sub
 
+    ' Job 8 the other way: the order list's 1 Supplier opens the supplier list as a dialog (after
+    ' it was shown before); it can be used, and Select returns the pick to the order list.
     <Fact>
-    Public Sub ZProbe()
+    Public Sub OneSupplierFromOrderListPicksSupplier()
         Dim cf = StartList()
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
-        cf.exitbut.PerformClick() : Pump(200)
-        Forms.ordform.listallbut.PerformClick() : Pump(500)
-        Dim lf = Forms.listForm
-        Dim xp = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
-        Dim isEn = xp.GetMethod("IsEnabled", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        AddSupplier(cf, "Bolt World", "Perth WA")
+        cf.exitbut.PerformClick()
+        Forms.ordform.listallbut.PerformClick()
+        Pump(300)
+        Dim usable As Boolean
         Using ans As New Answerer()
-            Dim n = 0
             ans.OnForm = Sub(d As Form)
-                             n += 1
-                             If n = 3 Then
-                                 Console.WriteLine("DBG modal " & d.Name & " en=" & d.Enabled & " x=" & isEn.Invoke(Nothing, {d.Handle}) & " top=" & cf.toppanel.Enabled & " list=" & cf.listPanel.Enabled & " lst=" & cf.custlist.Enabled)
-                                 cf.exitbut.PerformClick()
-                             End If
+                             If d IsNot cf Then Return
+                             ' Enabled again after the note, so a failing run still ends.
+                             usable = cf.Enabled : cf.Enabled = True
+                             SelectRow(cf, "Bolt World")
+                             cf.Selectbut.PerformClick()
                          End Sub
-            lf.OneActBut.PerformClick()
-            Pump(300)
+            Forms.listForm.OneActBut.PerformClick()
+            Pump(200)
         End Using
-        Console.WriteLine("DBG after lf x=" & isEn.Invoke(Nothing, {lf.Handle}) & " vis=" & lf.Visible & " cf=" & cf.Visible)
+        Assert.True(usable)
+        Assert.False(cf.Visible)
+        Assert.Equal("List Orders For Bolt World", Forms.listForm.FindTopLabel.Text)
         CloseAll()
     End Sub
 

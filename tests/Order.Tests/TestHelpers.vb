@@ -41,7 +41,9 @@ Public Module TestHelpers
     Public Sub ResetProgram()
         CloseAll()
         tagCompany = 0 : loadtest = 0 : password = 0 : NetPath = ""
-        Utilfile0 = New Utilfil : pinSetup0 = New pinSetup
+        Utilfile0 = New Utilfil : pinSetup0 = New pinSetup : AllSetup0 = New AllSetup
+        CompSetup0 = New CompSetup : priceSetup0 = New PriceSetup
+        ReDim HEAD0(18) : ReDim bank0(40)
     End Sub
 
     ' Lets window messages run until done() holds, for ten seconds at the most.
