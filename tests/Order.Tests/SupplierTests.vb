@@ -11,35 +11,17 @@ Public Class SupplierTests
     ' First start in a fresh folder with module state as a new start has it (ordform's Load and
     ' first paint set the rest), then the supplier list from the main window's button 1.
     Private Function StartList() As custForm
+        ResetProgram()
         NewWorkFolder()
-        tagCompany = 0 : loadtest = 0 : NetPath = "" : memoPath = "" : password = 0
-        Utilfile0 = New Utilfil : pinSetup0 = New pinSetup
-        custtempendi = 0 : subfind = 0 : CUSTfindList = 0 : custdelnum = 0 : custrecnum = 0 : FILENAME = ""
+        memoPath = "" : custtempendi = 0 : subfind = 0 : CUSTfindList = 0 : custdelnum = 0 : custrecnum = 0 : FILENAME = ""
         Using New Answerer("Yes")
             Forms.ordform.Show()
-            Dim stopAt = Now.AddSeconds(10)
-            Do
-                Pump(100)
-            Loop Until loadtest = 1 Or Now > stopAt
+            WaitUntil(Function() loadtest = 1)
             Forms.ordform.addbut.PerformClick()
             Pump(300)
         End Using
         Return Forms.custForm
     End Function
-
-    ' Disposes every form of the run, owned ones first, so the next test starts afresh.
-    Private Sub CloseAll()
-        Dim all = Application.OpenForms.Cast(Of Form)().ToList()
-        For Each fi In Forms.GetType().GetFields()
-            Dim frm = TryCast(fi.GetValue(Forms), Form)
-            If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
-        Next
-        For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
-            frm.Hide()
-            frm.Dispose()
-        Next
-        Pump(100)
-    End Sub
 
     ' Until the list's detail timer has ticked: it reads the memo file, which must not happen
     ' while a message box of a save has the data file open.
@@ -50,39 +32,42 @@ Public Class SupplierTests
         Loop While cf.Timer1.Enabled And Now < stopAt
     End Sub
 
-    ' Add Supplier on the list; the card is filled and saved with Ok Save.
-    Private Sub AddSupplier(ByVal cf As custForm, ByVal name As String, ByVal city As String, Optional ByVal notes As String = "")
-        Dim done As Boolean
+    ' Opens the card with a button of the list and runs work on it once; other modal forms go to
+    ' other. The card fills its boxes after a DoEvents in its VisibleChanged, where the answerer
+    ' may already see it, so work waits for its second tick. Returns what message boxes said.
+    Private Function OnCard(ByVal cf As custForm, ByVal but As Button, ByVal work As Action(Of custInputForm),
+                            Optional ByVal other As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As Integer
         Using ans As New Answerer()
             ans.OnForm = Sub(d As Form)
                              Dim c = TryCast(d, custInputForm)
-                             If c Is Nothing OrElse done Then Return
-                             done = True
-                             c.namebox.Text = name : c.Contactbox.Text = "Bob Smith"
-                             c.Addressbox1.Text = "1 Main St" : c.citybox1.Text = city : c.Pcodebox1.Text = "6000"
-                             c.notesbox.Text = notes
-                             c.okbut.PerformClick()
+                             If c Is Nothing And other IsNot Nothing Then other(d)
+                             If c IsNot Nothing Then seen += 1
+                             If seen = 2 And c IsNot Nothing Then work(c)
                          End Sub
-            cf.addbut.PerformClick()
+            but.PerformClick()
             Settle(cf)
+            Return ans.Texts
         End Using
+    End Function
+
+    ' Add Supplier on the list; the card is filled and saved with Ok Save.
+    Private Sub AddSupplier(ByVal cf As custForm, ByVal name As String, ByVal city As String, Optional ByVal notes As String = "")
+        OnCard(cf, cf.addbut, Sub(c)
+                                  c.namebox.Text = name : c.Contactbox.Text = "Bob Smith"
+                                  c.Addressbox1.Text = "1 Main St" : c.citybox1.Text = city : c.Pcodebox1.Text = "6000"
+                                  c.notesbox.Text = notes
+                                  c.okbut.PerformClick()
+                              End Sub)
     End Sub
 
     ' Change on the list for the named supplier; edit is done to the card, then Ok Save.
     Private Sub ChangeSupplier(ByVal cf As custForm, ByVal name As String, ByVal edit As Action(Of custInputForm))
         SelectRow(cf, name)
-        Dim done As Boolean
-        Using ans As New Answerer()
-            ans.OnForm = Sub(d As Form)
-                             Dim c = TryCast(d, custInputForm)
-                             If c Is Nothing OrElse done Then Return
-                             done = True
-                             edit(c)
-                             c.okbut.PerformClick()
-                         End Sub
-            cf.changebut.PerformClick()
-            Settle(cf)
-        End Using
+        OnCard(cf, cf.changebut, Sub(c)
+                                     edit(c)
+                                     c.okbut.PerformClick()
+                                 End Sub)
     End Sub
 
     ' The list is a virtual ListView: rows are reached by index.
@@ -173,30 +158,20 @@ Public Class SupplierTests
     <Fact>
     Public Sub ContractorOptionRefusesShortAbn()
         Dim cf = StartList()
-        Dim said As List(Of String) = Nothing
         Dim refused As Boolean
-        Using ans As New Answerer()
-            Dim done As Boolean
-            ans.OnForm = Sub(d As Form)
-                             Dim c = TryCast(d, custInputForm)
-                             If c Is Nothing OrElse done Then Return
-                             done = True
-                             c.namebox.Text = "Sparky" : c.Contactbox.Text = "Sam"
-                             c.Addressbox1.Text = "2 High St" : c.citybox1.Text = "Hobart TAS" : c.Pcodebox1.Text = "7000"
-                             c.taxbox.Text = "5100000000"
-                             ' Later steps open message boxes, so they run after this tick.
-                             c.BeginInvoke(New MethodInvoker(Sub()
-                                                                 c.optContr.Checked = True
-                                                                 refused = c.optStd.Checked
-                                                                 c.taxbox.Text = "51 000 000 000"
-                                                                 c.optContr.Checked = True
-                                                                 c.okbut.PerformClick()
-                                                             End Sub))
-                         End Sub
-            cf.addbut.PerformClick()
-            Pump(200)
-            said = ans.Texts
-        End Using
+        Dim said = OnCard(cf, cf.addbut, Sub(c)
+                                             c.namebox.Text = "Sparky" : c.Contactbox.Text = "Sam"
+                                             c.Addressbox1.Text = "2 High St" : c.citybox1.Text = "Hobart TAS" : c.Pcodebox1.Text = "7000"
+                                             c.taxbox.Text = "5100000000"
+                                             ' Later steps open message boxes, so they run after this tick.
+                                             c.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 c.optContr.Checked = True
+                                                                                 refused = c.optStd.Checked
+                                                                                 c.taxbox.Text = "51 000 000 000"
+                                                                                 c.optContr.Checked = True
+                                                                                 c.okbut.PerformClick()
+                                                                             End Sub))
+                                         End Sub)
         Assert.True(refused)
         Assert.Contains(said, Function(t) t.Contains("11 number ABN"))
         loadone("SNamedata.bw3", 0, 2, 10, custln)
@@ -212,10 +187,10 @@ Public Class SupplierTests
         AddSupplier(cf, "Acme Hardware", "Sydney NSW")
         SelectRow(cf, "Acme Hardware")
         Dim shown As String = ""
-        Dim stage As Integer = 0
+        Dim stage As Integer = -1
         Using ans As New Answerer()
-            ' Each tick: Contacts on the card, then the picker is answered, then (a tick after the
-            ' picker has gone) the card is read and saved.
+            ' Each tick: (from the card's second, see OnCard) Contacts on the card, then the picker
+            ' is answered, then (a tick after the picker has gone) the card is read and saved.
             ans.OnForm = Sub(d As Form)
                              Dim k = TryCast(d, contactform)
                              If k IsNot Nothing Then
@@ -227,6 +202,7 @@ Public Class SupplierTests
                              ElseIf TypeOf d Is custInputForm Then
                                  Dim card = DirectCast(d, custInputForm)
                                  If stage = 0 Then stage = 1 : card.contactsBut.PerformClick()
+                                 If stage = -1 Then stage = 0
                                  If stage >= 2 Then stage += 1
                                  If stage = 4 Then
                                      shown = card.contactNumbox.Text & "|" & card.Contactbox.Text & "|" & card.EmailBox.Text
@@ -337,24 +313,15 @@ Public Class SupplierTests
         SelectRow(cf, "Acme Hardware")
         Dim asked As String = ""
         Dim notes As String = ""
-        Using ans As New Answerer()
-            ans.OnForm = Sub(d As Form)
-                             If d.Name = "SpellCheckDialog" Then
-                                 asked = d.Controls("wordLabel").Text
-                                 CType(d.Controls("changeButton"), Button).PerformClick()
-                             ElseIf TypeOf d Is custInputForm AndAlso notes = "" Then
-                                 Dim c = DirectCast(d, custInputForm)
-                                 notes = "-"
-                                 c.BeginInvoke(New MethodInvoker(Sub()
-                                                                     c.spellnoteBut.PerformClick()
-                                                                     notes = c.notesbox.Text
-                                                                     c.okbut.PerformClick()
-                                                                 End Sub))
-                             End If
-                         End Sub
-            cf.changebut.PerformClick()
-            Pump(200)
-        End Using
+        OnCard(cf, cf.changebut, Sub(c) c.BeginInvoke(New MethodInvoker(Sub()
+                                                                          c.spellnoteBut.PerformClick()
+                                                                          notes = c.notesbox.Text
+                                                                          c.okbut.PerformClick()
+                                                                      End Sub)),
+               Sub(d)
+                   asked = d.Controls("wordLabel").Text
+                   CType(d.Controls("changeButton"), Button).PerformClick()
+               End Sub)
         Assert.Contains("suplier", asked)
         Assert.Equal("Good supplier of bolts", notes)
         loadone("SNameNote.bw1", 0, 2, 12, 2000)
