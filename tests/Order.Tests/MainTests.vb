@@ -145,18 +145,17 @@ Public Class MainTests
         End Using
     End Sub
 
-    ' The trial check: a trial keeps its first day and counts from it; any other serial is
-    ' left alone (nothing written, no day count).
+    ' The trial check: every serial runs as a trial; the first day is written once and kept
+    ' through a change of serial, and the days count from it.
     <Fact>
-    Public Sub TrialCheckCountsFromFirstDayAndLeavesOtherSerials()
+    Public Sub TrialCheckCountsFromFirstDayWhateverTheSerial()
         NewWorkFolder()
         Dim d As String = "x"
         PUP("ABC", d, 4)
-        Assert.Equal("", d)
-        Assert.False(File.Exists("pup.fil"))
+        Assert.Equal("Trial day 1", d)
         pupfile0.serial0 = "Tri" : pupfile0.startDate0 = Format(Today.AddDays(-9), "yyyy/MM/dd")
         saveNoPath("pup.fil", 0, 4, 30, pupln)
-        PUP("Tri", d, 4)
+        PUP("XYZ", d, 4)
         Assert.Equal("Trial day 10", d)
         Dim endi As Integer
         loadNoPath("pup.fil", endi, 4, 30, pupln)

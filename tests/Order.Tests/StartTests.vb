@@ -40,4 +40,39 @@ Public Class StartTests
         CloseAll()
     End Sub
 
+    ' Trial ended: started as the user starts it, in a folder whose pup.fil keeps a first day 31
+    ' days back, the program answers the first start, says the trial has ended and ends its process
+    ' without showing the main window.
+    <Fact>
+    Public Sub TrialPastItsDaysEndsTheProgram()
+        Dim dir = NewWorkFolder()
+        pupfile0.serial0 = "Tri" : pupfile0.startDate0 = Format(Today.AddDays(-31), "yyyy/MM/dd")
+        saveNoPath("pup.fil", 0, 4, 30, pupln)
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Order.exe")
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.WorkingDirectory = dir, .UseShellExecute = False})
+        Dim sawEnd = False, sawMain = False
+        Dim stopAt As Date = Now.AddSeconds(60)
+        Do Until p.HasExited OrElse Now > stopAt
+            Threading.Thread.Sleep(300)
+            If Xdo("search --onlyvisible --name ""Orders - """) <> "" Then sawMain = True
+            If Xdo("search --onlyvisible --name ""^Trial Ended$""") <> "" Then sawEnd = True
+            ' The user answers Yes to the missing files, OK to each message.
+            For Each w In (Xdo("search --onlyvisible --name ""^Yes$""") & " " & Xdo("search --onlyvisible --name ""^OK$""")).Split({" "c, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                Xdo("mousemove --window " & w & " 5 5 click 1")
+            Next
+        Loop
+        Dim ended = p.WaitForExit(5000)
+        If Not ended Then p.Kill()
+        Assert.True(ended)
+        Assert.True(sawEnd)
+        Assert.False(sawMain)
+    End Sub
+
+    Private Function Xdo(ByVal args As String) As String
+        Dim x = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim o = x.StandardOutput.ReadToEnd()
+        x.WaitForExit()
+        Return o.Trim()
+    End Function
+
 End Class
