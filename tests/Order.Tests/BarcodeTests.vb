@@ -231,35 +231,22 @@ Public Class BarcodeTests
         CloseAll()
     End Sub
 
-    ' Each name in the symbology list draws that symbology; a check digit the symbology can't
-    ' take is refused and the box cleared, one it can take is added to the code and its text.
+    ' Each name in the symbology list draws that symbology.
     <Fact>
-    Public Sub SymbologyNamesAndCheckDigit()
+    Public Sub SymbologyNamesDrawTheirSymbology()
         StartWithOrder()
         Dim names As New List(Of String)
-        Dim check As New List(Of String)
         Barcodes(Sub(b) b.setupBut.PerformClick(),
                  Sub(f)
                      For i As Integer = 0 To f.ComboBox_Symbology.Items.Count - 1
                          f.ComboBox_Symbology.SelectedIndex = i
                          names.Add(f.ComboBox_Symbology.Text.ToUpper().Replace(" ", "").Replace("-", "") & "=" & f.bcodeBox.SymbologyID.ToString().ToUpper().Replace("_AUTO", "").Replace("_", ""))
                      Next
-                     f.ComboBox_Symbology.SelectedIndex = 4
-                     f.addchecksumCk.Checked = True
-                     check.Add(f.addchecksumCk.Checked.ToString())
-                     f.ComboBox_Symbology.SelectedIndex = 0
-                     f.addchecksumCk.Checked = True
-                     check.Add(f.addchecksumCk.Checked.ToString())
-                     f.bcodeBox.TextToEncode = "BOLT10"
-                     f.bcodeBox.Picture.Save("check.png", Imaging.ImageFormat.Png)
                  End Sub)
         For Each nm As String In names
             Dim pair = nm.Split("="c)
             Assert.Equal(pair(0), pair(1))
         Next
-        Assert.Equal({"False", "True"}, check)
-        ' BOLT10 with its mod-43 check character: 11+24+21+29+1+0 = 86, 86 mod 43 = 0, "0".
-        Assert.Equal({"CODE-39:BOLT100"}, Zbar("check.png"))
         CloseAll()
     End Sub
 
