@@ -123,6 +123,7 @@ Partial Class EmailForm
         '
         'MessageTxt
         '
+        Me.MessageTxt.AcceptsReturn = True
         Me.MessageTxt.Location = New System.Drawing.Point(88, 124)
         Me.MessageTxt.Multiline = True
         Me.MessageTxt.Name = "MessageTxt"

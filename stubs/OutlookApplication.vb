@@ -1,7 +1,7 @@
 ' Stand-in for the Outlook host program (the "Outlook.Application" COM server), reached late bound
 ' with CreateObject("Outlook.Application"). CreateItem(0) gives a mail item; Send and Display write
 ' the message as a .eml file into the folder named by ORDERS_OUTLOOK_DIR, else "outlook-sent"
-' under the current folder.
+' under the current folder. As Outlook does, Send refuses a message with no recipient.
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Net.Mail
@@ -27,8 +27,9 @@ Namespace OutlookStandIn
         Public Property HTMLBody As String = ""
         Public ReadOnly Property Attachments As New Attachments()
 
-        ''' <summary>Writes the message as a .eml file.</summary>
+        ''' <summary>Writes the message as a .eml file; with no recipient it is refused.</summary>
         Public Sub Send()
+            If (If([To], "") & If(CC, "")).Trim(" "c, ";"c, ","c) = "" Then Throw New InvalidOperationException("The message has no recipient.")
             Write(False)
         End Sub
 

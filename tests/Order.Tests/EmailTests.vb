@@ -148,6 +148,37 @@ Public Class EmailTests
         CloseAll()
     End Sub
 
+    ' Return in the message box starts a new line: a message typed on two lines goes on two lines.
+    <Fact>
+    Public Sub MessageTypedOnTwoLinesGoesOnTwoLines()
+        MakeData()
+        Using smtp As New SmtpSink(), ans As New Answerer()
+            Dim typed = False
+            ans.OnForm = Sub(f As Form)
+                             Dim ef = TryCast(f, EmailForm)
+                             If ef Is Nothing Then Return
+                             If Not typed Then
+                                 typed = True
+                                 ef.MessageTxt.Text = ""
+                                 ef.MessageTxt.Focus()
+                                 Xdo("type --delay 30 ""Line one""") : Xdo("key Return") : Xdo("type --delay 30 ""Line two""")
+                             ElseIf ef.MessageTxt.Text.EndsWith("two") Then
+                                 ef.sendBut.PerformClick()
+                             End If
+                         End Sub
+            Pre = "A" : InvNumber = 1
+            Frm.ordTopForm.Show()
+            Pump()
+            Frm.ordTopForm.editBut.PerformClick()
+            Pump()
+            Frm.ordTopForm.CEmailBut.PerformClick()
+            Pump()
+            Assert.Equal(1, smtp.Messages.Count)
+            Assert.Contains("Line one<BR>Line two", smtp.Messages(0))
+        End Using
+        CloseAll()
+    End Sub
+
     ' Job 2: two orders selected on the list go as two messages without the dialog, each with a
     ' read receipt and a copy to the sender, and both show as e-mailed.
     <Fact>
@@ -233,6 +264,29 @@ Public Class EmailTests
         Assert.Contains("To: orders@acme.example", text)
         Assert.Contains("Subject: Order A0001", text)
         Assert.Equal("2", SavedOrder(1).sentEmail0)
+        pinSetup0.useOutlook0 = "0"
+        CloseAll()
+    End Sub
+
+    ' Outlook with no address: Outlook refuses the mail, the program's Outlook error shows and the
+    ' order stays not e-mailed.
+    <Fact>
+    Public Sub OutlookRefusesOrderWithNoAddress()
+        MakeData()
+        ReDim contactaray0.cLine0(4)
+        saveone("SNamecont.bw1", 0, custrecnum, 13, 750)
+        pinSetup0.useOutlook0 = "1"
+        Using ans As New Answerer()
+            ans.OnForm = Answers("EmHtmlBut")
+            Pre = "A" : InvNumber = 1
+            Frm.ordTopForm.Show()
+            Pump()
+            Frm.ordTopForm.EmailBut.PerformClick()
+            Pump()
+            Assert.Contains(ans.Texts, Function(t) t.Contains("ERROR in sending email through Outlook"))
+        End Using
+        Assert.False(Directory.Exists(Path.Combine(CurDir(), "outlook-sent")) AndAlso Directory.GetFiles(Path.Combine(CurDir(), "outlook-sent")).Any())
+        Assert.Equal("0", SavedOrder(1).sentEmail0)
         pinSetup0.useOutlook0 = "0"
         CloseAll()
     End Sub

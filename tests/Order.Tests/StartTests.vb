@@ -68,11 +68,4 @@ Public Class StartTests
         Assert.False(sawMain)
     End Sub
 
-    Private Function Xdo(ByVal args As String) As String
-        Dim x = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-        Dim o = x.StandardOutput.ReadToEnd()
-        x.WaitForExit()
-        Return o.Trim()
-    End Function
-
 End Class

@@ -63,6 +63,14 @@ Public Module TestHelpers
         Loop While Now < stopAt
     End Sub
 
+    ' Runs xdotool (as a user's keys and clicks reach the program's windows) and returns what it prints.
+    Public Function Xdo(ByVal args As String) As String
+        Dim x = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim o = x.StandardOutput.ReadToEnd()
+        x.WaitForExit()
+        Return o.Trim()
+    End Function
+
 End Module
 
 ' Answers modal dialogs while it lives: a message box gets the next button of the queue (else
