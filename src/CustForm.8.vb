@@ -452,8 +452,10 @@ TRYAGAIN:
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub fileBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles fileBox.Enter, fileBox.Click
-        rwmod.fileFillList(FileListBox1, NetPath, "*.PBR", 0)
+    ' Opened by a click only: opened from Enter on the press, the disabled box kept the mouse
+    ' under Mono, so the pick's own clicks went to the box and opened the list again.
+    Private Sub fileBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles fileBox.Click
+        rwmod.fileFillList(FileListBox1, NetPath, "*.Pbr", 0)
         ' fileBox stays disabled while the file list covers it.
         fileBox.Enabled = False
         FileListBox1.Height = 228

@@ -63,8 +63,9 @@ Public Class ImportForm
         End If
         LoadPDAdata(fileTextBox.Text, dataendi, 2, seindex)
         holdresults = ""
-        ' unfound.txt goes in the same folder as the import file.
-        unfoundfile = fileTextBox.Text.Substring(0, fileTextBox.Text.LastIndexOf("\") + 1) & "unfound.txt"
+        ' unfound.txt goes in the same folder as the import file, so the later Rename stays in
+        ' that folder.
+        unfoundfile = fileTextBox.Text.Substring(0, fileTextBox.Text.Replace("/", "\").LastIndexOf("\") + 1) & "unfound.txt"
         loadfiletext(unfoundfile, " ", False, 1)
 
         For i = 1 To dataendi
@@ -86,9 +87,9 @@ Public Class ImportForm
         ' Errors from Kill and Rename are skipped, so the form is always enabled again and closed.
         On Error Resume Next
         If Not Trim$(holdresults) = "" Then
-            ' The not-found parts stay in unfound.txt and replace the import file.
+            ' Rename cannot replace an existing file, so the import file must be deleted first.
             Kill(fileTextBox.Text)
-            FileCopy(unfoundfile, fileTextBox.Text)
+            Rename(unfoundfile, fileTextBox.Text)
             If MsgBox("ALL NOT-FOUND PARTS ARE RESAVED TO THE FILE - " & _
                             fileTextBox.Text & vbCr & "Do you wish to open file to view?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 

@@ -44,7 +44,7 @@ Partial Public Class custForm
         If recentList.Items.Count < 2 Then
             recentList.Items.Clear()
             For I = 1 To 20
-                loadone("recentsupp" & computer & ".bw1", 20, I, 32, 35)
+                loadone("recentSupp" & computer & ".bw1", 20, I, 32, 35)
                 recentList.Items.Add(rcb0.recentcust0 & " ")
             Next
         End If

@@ -108,7 +108,8 @@ failed:
             Exit Sub
         End If
         Try
-            Process.Start(Path1)
+            ' Mono starts the file itself ("Access denied"): there it goes to xdg-open, as help pages do.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & Replace(Path1, "\", "/") & """") Else Process.Start(Path1)
         Catch ex As Exception
             MsgBox(Path1 & " could not be opened " & ex.Message, MsgBoxStyle.Exclamation)
         End Try

@@ -606,7 +606,7 @@ Partial Public Class listForm
         CompSetup0.ordprelist0 = agebooks & " "
         Dim fname As String
         If EnteredBkCk.Checked Then
-            fname = "ordSetup" & computer & ".fil"
+            fname = "OrdSetup" & computer & ".fil"
             saveone(fname, 0, 1, 7, compsetupln)
         End If
 
@@ -662,7 +662,7 @@ Partial Public Class listForm
         If BookAllCk.Checked = True Then CompSetup0.listbooktype0 = "0"
         If CurrentBkCk.Checked = True Then CompSetup0.listbooktype0 = "1"
         If EnteredBkCk.Checked = True Then CompSetup0.listbooktype0 = "2"
-        filename = "ordSetup" & computer & ".fil"
+        filename = "OrdSetup" & computer & ".fil"
         saveone(filename, 0, 1, 7, compsetupln)
     End Sub
 

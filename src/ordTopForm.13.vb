@@ -263,7 +263,7 @@ Partial Public Class ordTopForm
 
         Dim pth As String
 
-        pth = Pre + "ordtop.iv3"
+        pth = Pre + "Ordtop.iv3"
         ' The top record is re-read from file so the lock tag is the one currently stored, not the
         ' one loaded with the form.
         loadone(pth, 0, InvNumber, 20, IvTopLn)
@@ -298,7 +298,7 @@ Partial Public Class ordTopForm
     Private Sub EmailBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailBut.Click
         Dim pth As String
 
-        pth = Pre + "ordtop.iv3"
+        pth = Pre + "Ordtop.iv3"
         loadone(pth, 0, InvNumber, 20, IvTopLn)
 
         If IvTopRec0.locktag0 = "1" Then
@@ -503,7 +503,7 @@ Partial Public Class ordTopForm
         InvNumber = Val(VB.Mid(Rub, 2, VB.Len(Rub) - 1))
         H = 0
         Fi = New System.IO.FileInfo(NetPath + Pre + "Ordtop.iv3")
-        If Fi.Exists = True Then loadone(Pre + "ordtop.iv3", H, 1, 0, IvTopLn)
+        If Fi.Exists = True Then loadone(Pre + "Ordtop.iv3", H, 1, 0, IvTopLn)
         ' If the typed prefix has no book, or the number is past that book's last order (H), the
         ' whole entry is retried as a plain number in the current book. For example, "125" first
         ' reads as prefix "1" and number 25, then as order 125 in the current book.
@@ -512,7 +512,7 @@ Partial Public Class ordTopForm
                 Pre = PreT
                 InvNumber = Val(Rub)
 
-                loadone(Pre + "ordtop.iv3", H, 1, 0, IvTopLn)
+                loadone(Pre + "Ordtop.iv3", H, 1, 0, IvTopLn)
                 ' H of 0 means the current book has no orders, so the old order is restored.
                 If H = 0 Then
                     Pre = PreT

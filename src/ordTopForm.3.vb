@@ -519,8 +519,8 @@ Partial Public Class ordTopForm
         Me.TSuppCk.Checked = 0
         Me.allPartsOpt.Checked = True
         Me.AllSuppCk.Checked = 1
-        ' Fills the file list with *.PBR files found under NetPath.
-        fileFillList(FileListBox1, NetPath, "*.PBR", 0)
+        ' Fills the file list with *.Pbr files found under NetPath.
+        fileFillList(FileListBox1, NetPath, "*.Pbr", 0)
         Me.EditTopPanel.Visible = True
         ' The first order line is current at load. stockBut_Click walks forward from here.
         Row = 1

@@ -341,7 +341,7 @@ Partial Public Class ordform
     Private Sub mainExitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mainExitbut.Click
         If setupPanel.Visible Or invsetupPanel.Visible Then savesetups()
         ' Always writes the shared settings file on exit, even when no setup panel was open.
-        saveone("ordSetup.fil", 0, 1, 7, compsetupln)
+        saveone("OrdSetup.fil", 0, 1, 7, compsetupln)
         ' From here on errors are ignored, so a failed or empty wildcard delete does not stop the
         ' exit.
         On Error Resume Next

@@ -243,8 +243,8 @@ Loadit:
         Try
             FontCombo.Font = New Font( _
            Trim(CompSetup0.PrintFont0), 11, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-            ' The setup file is named per computer, so computer "2" saves to "ordSetup2.fil".
-            d = "ordSetup" & computer & ".fil"
+            ' The setup file is named per computer, so computer "2" saves to "OrdSetup2.fil".
+            d = "OrdSetup" & computer & ".fil"
             saveone(d, 0, 1, 7, compsetupln)
         Catch ex As Exception
             MsgBox("Can't load Font Select Another" & vbCrLf & ex.Message)

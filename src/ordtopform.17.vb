@@ -347,7 +347,7 @@ Partial Public Class ordTopForm
         MobBox.Text = Trim(contactaray0.cLine0(s).cMOB0)
 
         IvTopRec0.emailIv0 = contactaray0.cLine0(s).cemail0
-        Dim FILENAME1 As String = "snamedata.bw3"
+        Dim FILENAME1 As String = "SNamedata.bw3"
         ' The customer record is reloaded first so the fields not touched here are saved as they
         ' stand on file.
         loadone(FILENAME1, 0, Val(IvTopRec0.Actnum0), 10, custln)
@@ -389,7 +389,7 @@ Partial Public Class ordTopForm
                 Exit For
             End If
         Next
-        Dim FILENAME As String = "Snamedata.bw3"
+        Dim FILENAME As String = "SNamedata.bw3"
         saveone(FILENAME, 0, Val(IvTopRec0.Actnum0), 10, custln)
 
         FILENAME = "SNamecont.bw1" 'saving name file

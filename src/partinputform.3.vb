@@ -305,7 +305,7 @@ Partial Public Class partInputForm
         ''''picture'''''
         PictPath1 = CurDir() & "\"
         ' Pictures are kept under NetPath when it is set, otherwise under the current folder.
-        PictPath = IIf(Trim(NetPath) = "", CurDir() & "\pictures\", NetPath & "pictures\")
+        PictPath = IIf(Trim(NetPath) = "", CurDir() & "\Pictures\", NetPath & "Pictures\")
         MkDir(NetPath & "Pictures")
         docmanform.OpenFileDialog1.InitialDirectory = PictPath
         docmanform.OpenFileDialog1.FileName = ""
@@ -317,7 +317,7 @@ Partial Public Class partInputForm
         Me.BringToFront()
 
         ' Get the name of the file from the Common Dialog and strip out file name
-        Dim FileName As String = docmanform.OpenFileDialog1.FileName
+        Dim FileName As String = Replace(docmanform.OpenFileDialog1.FileName, "/", "\")
 
         ' The current folder is restored because the file dialog can change it.
         ChDir(PictPath1)
@@ -327,7 +327,7 @@ Partial Public Class partInputForm
 
         ' A file already in the pictures folder is not copied again. Only its bare name is stored
         ' in the record.
-        If (Trim(UCase(FileName)) = UCase((PictPath & FileName.Substring(FileName.LastIndexOf("\") + 1)))) Then
+        If (Trim(UCase(FileName)) = UCase(Replace(PictPath & FileName.Substring(FileName.LastIndexOf("\") + 1), "/", "\"))) Then
             Rub = FileName.Substring(FileName.LastIndexOf("\") + 1)
         Else
             Rub = FileName.Substring(FileName.LastIndexOf("\") + 1)   'save rub as picture name in ass

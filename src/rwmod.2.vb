@@ -163,7 +163,7 @@ NEXT1:
             ' The zero-based index of the last backslash plus 2 is the one-based Mid start just
             ' after it. For "C:\d\a.dat" the backslash is at 4, so Mid starts at 6 and returns
             ' "a.dat".
-            rrr = filename.ToString.LastIndexOf("\") + 2
+            rrr = filename.ToString.Replace("/", "\").LastIndexOf("\") + 2
             listtofill.Items.Add(Mid(filename, rrr))
         Next
 

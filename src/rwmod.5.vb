@@ -42,8 +42,8 @@ Partial Module rwmod
 		
 		saveone((prefix & "OrdBot2.iv4"), 0, 0, 100, Ivbot2Ln)
 		' File numbers 1 and 2 are locked against other users until both exit paths close them.
-		FileOpen(1, (NetPath & prefix) & "ordbot.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  IvbotLn)
-		FileOpen(2, (NetPath & prefix) & "ordbot2.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  Ivbot2Ln)
+		FileOpen(1, (NetPath & prefix) & "OrdBot.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  IvbotLn)
+		FileOpen(2, (NetPath & prefix) & "OrdBot2.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  Ivbot2Ln)
         sr = New StreamReader(fs)
 		' Bk has IvTopLn + 1 elements. Only the first IvTopLn are filled, so dat ends with one
 		' unused character.

@@ -378,6 +378,22 @@ Public Class MainTests
         CloseAll()
     End Sub
 
+    ' Find in Top & First 20 Lines finds an order by a word of one of its lines (OrdBot.iv4).
+    <Fact>
+    Public Sub OrderListFindsOrderByLineWord()
+        Dim f = StartMain()
+        MakeOrder("A", 1, "Acme", 1, "N", 100)
+        MakeOrder("A", 2, "Bolt", 2, "N", 20)
+        f.listAllInvBut.PerformClick()
+        Pump(300)
+        List.AllActBut.PerformClick()
+        List.findBox.Text = "PA2"
+        List.Ok20But.PerformClick()
+        Assert.Equal(1, List.Listall.Items.Count)
+        Assert.Equal("A2", Trim(IvAray0(1).IPre0) & Val(IvAray0(1).recordnum0))
+        CloseAll()
+    End Sub
+
     ' Deleting from the list is behind the change PIN; the record reads "* DELETED *".
     <Fact>
     Public Sub ListDeleteAsksPinAndMarksRecordDeleted()

@@ -296,6 +296,29 @@ Public Class OrderTests
         CloseAll()
     End Sub
 
+    ' Contacts changed from the order window (the Mobile box, then Save & Exit) are saved into
+    ' the supplier's record in SNamedata.bw3, and no file of that name in another case appears.
+    <Fact>
+    Public Sub ContactsFromOrderWindowLandInSupplierRecord()
+        Dim o = NewOrder()
+        Using ans As New Answerer()
+            ans.OnForm = Sub(d As Form)
+                             Dim c = TryCast(d, contactform)
+                             If c Is Nothing Then Return
+                             c.mobBox.Text = "0499888777"
+                             c.exitbut.PerformClick()
+                         End Sub
+            o.MobBox.Focus()
+            Pump(300)
+            o.TextBox1.Focus()
+            Pump(200)
+        End Using
+        loadone("SNamedata.bw3", 0, Val(IvTopRec0.Actnum0), 10, custln)
+        Assert.Equal("0499888777", Trim(custrec0.MOB0))
+        Assert.Equal({"SNamedata.bw3"}, Directory.GetFiles(".", "*.bw3").Select(Function(f) Path.GetFileName(f)).ToArray())
+        CloseAll()
+    End Sub
+
     ' Job 5: the picture panel shows the picture (NetPath\Pictures) of the current line's part;
     ' Down steps to the next line's part, Close hides the panel.
     <Fact>
@@ -325,9 +348,6 @@ Public Class OrderTests
         StockPart(1, "KIT", build:="1")
         StockPart(2, "BOLT")
         ' Build list of record 1: 4 of part record 2 per kit.
-        ' Sounds off: under Mono SoundPlayer("posdone.wav").Play() fails on a worker thread (relative
-        ' name, UriFormatException) and ends the process.
-        CompSetup0.Osoundoff0 = "1"
         File.WriteAllText("Stock-1.Bld", "2".PadRight(5) & "BOLT".PadRight(15) & "".PadRight(20) & "Part BOLT".PadRight(45) & "4".PadRight(6) & "2".PadRight(5))
         Using New Answerer("Yes")
             Import(o, "KIT=3")

@@ -19,8 +19,6 @@ Public Class PartsTests
         Using ans As New Answerer()
             Frm.ordform.Show() : Pump(1500)
             Frm.ordTopForm.Show() : Pump(800)
-            ' No sounds: the test folder holds no .wav files.
-            CompSetup0.Osoundoff0 = "1"
             Frm.ordTopForm.fileBox.Text = "Tools"
             Frm.ordTopForm.StockBut.PerformClick() : Pump(300)
         End Using
@@ -170,6 +168,36 @@ Public Class PartsTests
         Return Nothing
     End Function
 
+    ' Find Picture on the card: the file dialog gives a "/" path; the picture is copied into
+    ' Pictures, the card keeps its bare name and shows it.
+    <Fact>
+    Public Sub FindPictureWithSlashPathShowsPicture()
+        Dim top = OpenStock()
+        Dim dir = CurDir()
+        Directory.CreateDirectory("pics")
+        Using b As New Bitmap(40, 30) : b.Save(dir & "/pics/drill.png", Imaging.ImageFormat.Png) : End Using
+        Dim name As String = "", shown As Size
+        Using ans As New Answerer()
+            OnDialogs(ans, Sub(f)
+                               If TypeOf f Is partInputForm Then
+                                   Dim p = DirectCast(f, partInputForm)
+                                   CallPrivate(p, "PictBut_Click", p.PictBut, EventArgs.Empty)
+                                   name = p.PictureBox.Text : Pump(500)    ' the picture loads in the background
+                                   If p.Pictureview.Image IsNot Nothing Then shown = p.Pictureview.Image.Size
+                                   CallPrivate(p, "exitbut_Click", p.exitbut, EventArgs.Empty)
+                               Else
+                                   ' The file dialog: its file name box is its one editable combo box.
+                                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = dir & "/pics/drill.png"
+                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                               End If
+                           End Sub)
+            CallPrivate(top, "PAddBut_Click", top.PAddBut, EventArgs.Empty)
+        End Using
+        Assert.Equal("drill.png", name)
+        Assert.True(File.Exists(dir & "/Pictures/drill.png"))
+        Assert.Equal(New Size(40, 30), shown)
+    End Sub
+
     ' Job 3: the category picker fills the card's category; a group is renamed and kept in
     ' partgroup.fil; a name not among the groups is refused.
     <Fact>
@@ -208,11 +236,13 @@ Public Class PartsTests
         Assert.Contains("Bolts", File.ReadAllText("partgroup.fil"))
     End Sub
 
-    ' Job 4: find lists the matching parts; one is added to the order with the quantity asked.
+    ' Job 4: find lists the matching parts; one is added to the order with the quantity asked,
+    ' its sound (POSQUT.WAV) on as a first start sets it.
     <Fact>
     Public Sub FindAndPickPartIntoOrder()
         Dim top = OpenStock()
         AddThreeParts(top)
+        Assert.NotEqual("1", CompSetup0.Osoundoff0)
         top.FindCk.Checked = True
         top.ScanBox.Text = "hamm"
         CallPrivate(top, "OkScanBut_Click", top.OkScanBut, EventArgs.Empty)
@@ -313,17 +343,19 @@ Public Class PartsTests
         Assert.Equal(11, Val(ReadPart(1).buy0))         ' (5 * 10 + 5 * 12) / 10
     End Sub
 
-    ' Job 7: a PDA file adds its known parts to the order; the unknown one goes to unfound.txt.
+    ' Job 7: a PDA file, named with "/" as the file dialog gives it, adds its known parts to the
+    ' order; the unknown one is resaved to the import file (unfound.txt beside it, renamed).
     <Fact>
     Public Sub PdaImportAddsLinesAndKeepsUnfound()
         Dim top = OpenStock()
         AddThreeParts(top)
         Dim dir = CurDir()
-        File.WriteAllText("pda.csv", "HAMMER1,2" & vbCrLf & "NOSUCH99,1" & vbCrLf)
+        Directory.CreateDirectory("pda")
+        File.WriteAllText("pda/pda.csv", "HAMMER1,2" & vbCrLf & "NOSUCH99,1" & vbCrLf)
         Using ans As New Answerer("No")
             OnDialogs(ans, Sub(f)
                                Dim i = DirectCast(f, ImportForm)
-                               i.fileTextBox.Text = dir & "\pda.csv"
+                               i.fileTextBox.Text = dir & "/pda/pda.csv"
                                i.doimportBut.PerformClick()
                            End Sub)
             CallPrivate(top, "PDABut_Click", top.PDABut, EventArgs.Empty)
@@ -332,8 +364,9 @@ Public Class PartsTests
         Assert.True(ln > 0)
         Assert.Equal(2, Val(ivlist0(ln).Qty0))
         Assert.Equal(0, LineOf("NOSUCH99"))
-        Assert.Contains("NOSUCH99,1", File.ReadAllText("unfound.txt"))
-        Assert.DoesNotContain("HAMMER1", File.ReadAllText("pda.csv"))
+        Assert.Contains("NOSUCH99,1", File.ReadAllText("pda/pda.csv"))
+        Assert.DoesNotContain("HAMMER1", File.ReadAllText("pda/pda.csv"))
+        Assert.False(File.Exists("unfound.txt") Or File.Exists("pda/unfound.txt"))
     End Sub
 
     ' A file too small to import loads no rows, even after a larger import.

@@ -70,6 +70,11 @@ Public Class SupplierTests
                                  End Sub)
     End Sub
 
+    ' A control's event raised as its window raises it (a click, a double-click).
+    Private Sub Raise(ByVal c As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ' The list is a virtual ListView: rows are reached by index.
     Private Sub SelectRow(ByVal cf As custForm, ByVal name As String)
         cf.custlist.SelectedIndices.Clear()
@@ -348,9 +353,16 @@ Public Class SupplierTests
             partrec0.NormHeld0 = rows(n - 1)(4) : partrec0.OnOrder0 = "0"
             saveone("Stock.Pbr", 0, n, 1, partln)
         Next
+        ' The book is picked in the panel's list (a click on its box opens it) as a fresh start has it.
         cf.findBut.PerformClick()
         cf.stockfindbut.PerformClick()
-        cf.fileBox.Text = "Stock"
+        Raise(cf.fileBox, "OnClick")
+        Assert.Equal({"Stock.Pbr"}, cf.FileListBox1.Items.Cast(Of String)().ToArray())
+        cf.FileListBox1.SelectedIndex = 0
+        Raise(cf.FileListBox1, "OnDoubleClick")
+        Pump(100)
+        Assert.False(cf.FileListBox1.Visible)
+        Assert.Equal("Stock", cf.fileBox.Text)
         cf.needBut.PerformClick()
         Assert.Equal({"Acme Hardware"}, Names(cf).ToArray())
         cf.findBut.PerformClick()

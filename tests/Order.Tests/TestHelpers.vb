@@ -14,7 +14,7 @@ Public Module TestHelpers
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ordtest-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Dim binDir As String = AppDomain.CurrentDomain.BaseDirectory
         Directory.CreateDirectory(Path.Combine(dir, "help"))
-        For Each fp In Directory.GetFiles(binDir, "*.wav").Concat(Directory.GetFiles(Path.Combine(binDir, "help")))
+        For Each fp In Directory.GetFiles(binDir).Where(Function(f) f.ToLower().EndsWith(".wav")).Concat(Directory.GetFiles(Path.Combine(binDir, "help")))
             File.Copy(fp, Path.Combine(dir, fp.Substring(binDir.Length).TrimStart("/"c)))
         Next
         Directory.SetCurrentDirectory(dir)
