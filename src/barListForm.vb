@@ -94,6 +94,8 @@ Public Class barListForm
     End Sub
 
     Private Sub Donebut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Donebut.Click, texitbut.Click
+        ' A DialogResult as well as Hide lets Mono enable the order window again.
+        Me.DialogResult = DialogResult.OK
         Me.Hide()
     End Sub
 

@@ -278,14 +278,15 @@ Partial Public Class barcodeForm
         ' The printer name is swapped only for the length of printtype() and then restored, so
         ' other printing keeps its own printer.
         listForm.PrintDocument1.PrinterSettings.PrinterName = Trim(Ostring)
-
+        ' A DialogResult as well as Hide lets Mono enable the sticker list again.
+        Me.DialogResult = DialogResult.OK
         Me.Hide()
     End Sub
 
     Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texitbut.Click
         ' Pending stickers survive closing the form; the queue is dropped only when it is empty.
         If stickercount = 0 Then ReDim barcode0(0)
-
+        Me.DialogResult = DialogResult.OK
         Me.Hide()
 
 

@@ -10,7 +10,9 @@ Partial Public Class ordTopForm
             sender.readonly = False
         Else
             sender.readonly = True
-            contactsBut_Click(sender, e)
+            ' As in custInputForm: opened once the click that raised this has finished, so under Mono
+            ' that click does not enter the box again (nor keep the mouse) and reopen the contacts.
+            BeginInvoke(New MethodInvoker(Sub() contactsBut_Click(sender, e)))
         End If
     End Sub
 

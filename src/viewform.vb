@@ -563,6 +563,8 @@ ProcessError:
     Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texitbut.Click
         ' Detaching the document stops the hidden form from rendering pages.
         PrintPreviewControl1.Document = Nothing
+        ' A DialogResult as well as Hide lets Mono enable the window that opened the preview again.
+        DialogResult = DialogResult.OK
         Hide()
     End Sub
 
