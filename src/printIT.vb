@@ -50,8 +50,9 @@ Namespace Printing
         Private Function PageOf(ByVal e As Object) As System.Drawing.Graphics
             If TypeOf e Is System.Drawing.Graphics Then Return e
             Dim g As System.Drawing.Graphics = e.Graphics
-            ' A printer page draws in 1/100 inch, but under Mono (a page with no clip area) in
-            ' points whatever its unit: scaled once by 0.72 it takes 1/100 inch too.
+            ' A printer page draws in 1/100 inch, but under Mono (a page with no clip area) text in
+            ' points whatever its unit: scaled once by 0.72 it takes 1/100 inch too (images do not:
+            ' listForm.PrintImage undoes the scale).
             If TypeOf e Is PrintPageEventArgs AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso _
                 g.VisibleClipBounds.Width = 0 AndAlso g.Transform.Elements(0) = 1 Then g.ScaleTransform(0.72F, 0.72F)
             Return g

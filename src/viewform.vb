@@ -228,6 +228,11 @@ Public Class viewform
         aliney = Val(CompSetup0.TOPaline0) * 3.935
         ' The sales graph prints in colour, or in black with hatched bars on a printer without colour.
         If Not PrintPreviewControl1.Document.PrinterSettings.SupportsColor Then grafstyle = 1
+        ' Mono's preview leaves its own print controller on the document, which only redraws the
+        ' preview: print through the printer's (the next preview puts its own back).
+        PrintPreviewControl1.Document.PrintController = New Drawing.Printing.StandardPrintController
+        ' As listForm's PRINT: no copy count set yet (stickers) prints one.
+        If copys = 0 Then copys = 1
         If doctype < 4 Or doctype > 9 Then
             For L = 1 To copys
                 J = 0
