@@ -152,7 +152,8 @@ Public Class barListForm
         ReDim barcode0(1000)
 
         barcodeForm.AddToPrintBut_Click(Nothing, Nothing)
-        barcodeForm.PrintBut_Click(Nothing, Nothing)
+        ' Nothing queued (the add refused it): nothing to print.
+        If stickercount > 0 Then barcodeForm.PrintBut_Click(Nothing, Nothing)
     End Sub
 
     Private Sub selectallBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles selectallBut.Click

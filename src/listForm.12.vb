@@ -216,7 +216,7 @@ Partial Public Class listForm
         totalPanel.Enabled = True
         toppanel.Enabled = True
         Listall.Enabled = True
-        totTax = 0
+        listTax = 0
         listtot = 0
         listpaid = 0
         listNPaid = 0

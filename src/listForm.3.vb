@@ -147,9 +147,9 @@ Partial Public Class listForm
 
         NotPaidLabel.Text = Format(listNPaid, "currency")
         PaidLabel.Text = Format(listpaid, "currency")
-        taxLabel.Text = Format(totTax, "currency")
+        taxLabel.Text = Format(listTax, "currency")
         ' The ex-tax total is the total minus tax. For example, 110 - 10 gives 100.
-        extotLabel.Text = Format((listtot - totTax), "currency")
+        extotLabel.Text = Format((listtot - listTax), "currency")
         totLabel.Text = Format(listtot, "currency")
 
         Me.Cursor = Cursors.Default

@@ -349,10 +349,10 @@ r1:
                 PrintText(e, Text, 485, T, False)
                 Text = "Finalised =  " + Format(listpaid, "currency")
                 PrintText(e, Text, 10, T, True)
-                Text = "Ex-Tax Total =  " + Format(listtot - totTax, "currency")
+                Text = "Ex-Tax Total =  " + Format(listtot - listTax, "currency")
                 PrintText(e, Text, 763, T, False)
                 T = T + 12
-                Text = "Tax Total =  " + Format(totTax, "currency")
+                Text = "Tax Total =  " + Format(listTax, "currency")
                 PrintText(e, Text, 763, T, False)
                 T = T + 12
                 Text = "Total =  " + Format(listtot, "currency")

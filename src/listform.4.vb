@@ -83,9 +83,9 @@ Partial Public Class listForm
         totLabel.BackColor = Color.Lavender
         NotPaidLabel.Text = Format(listNPaid, "currency")
         PaidLabel.Text = Format(listpaid, "currency")
-        taxLabel.Text = Format(totTax, "currency")
+        taxLabel.Text = Format(listTax, "currency")
         ' The amount excluding tax is total minus tax (115 with 15 tax shows 100).
-        extotLabel.Text = Format(listtot - totTax, "currency")
+        extotLabel.Text = Format(listtot - listTax, "currency")
         totLabel.Text = Format(listtot, "currency")
         Listall.Focus()
 

@@ -86,7 +86,8 @@ Module ordModule
                             ' from 0 to 2: neither, one or both.
                             Return (Val(printStat0) + Val(sentEmail0)).ToString + ArayRecNum0
                         Case Is = 9
-                            Return invTotal0
+                            ' The total zero-padded, so that it sorts by amount ("00000066.00" before "00000110.00").
+                            Return Format(Val(invTotal0), "00000000.00")
                         Case Is = 10
                             Return job0
                         Case Is = 11
@@ -972,7 +973,9 @@ Module ordModule
     Public pgroup0(100) As pgroup     'part group
     Public pgroupln As Integer = 20
     Public group0(5) As String
-    Public colorbut(9) As Color
+    ' Line colours, indexes 0 to 9, set from the start (the order list prints with them before any
+    ' order window opens). Entry 0 is a near-black RGB value rather than a named colour.
+    Public colorbut() As Color = {RGB(32, 32, 32), Color.Goldenrod, Color.RoyalBlue, Color.LimeGreen, Color.DodgerBlue, Color.Gray, Color.Red, Color.SlateBlue, Color.DarkOrange, Color.DeepPink}
     Public depln As Integer = 32
     Public deposit0(500) As depositnumfile
     Public bkln As Integer = 96
@@ -1314,6 +1317,8 @@ Module ordModule
     Public finddata As String
     Public toptext As String         ' list
     Public listtot As Decimal
+    ' The order list's tax (totTax is the order window's).
+    Public listTax As Decimal
     Public sublisttot As Decimal
     Public subtotTax As Decimal
     Public listpaid As Decimal

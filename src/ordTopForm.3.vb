@@ -529,17 +529,6 @@ Partial Public Class ordTopForm
         ' 172 still applies.
         Me.StockPanel.Dock = DockStyle.Top
         Loadhotkeys("hotkeys.fil", 0, hotln)
-        ' Palette indexes 0 to 9. Entry 0 is a near-black RGB value rather than a named colour.
-        colorbut(0) = RGB(32, 32, 32)
-        colorbut(1) = Color.Goldenrod
-        colorbut(2) = Color.RoyalBlue
-        colorbut(3) = Color.LimeGreen
-        colorbut(4) = Color.DodgerBlue
-        colorbut(5) = Color.Gray
-        colorbut(6) = Color.Red
-        colorbut(7) = Color.SlateBlue
-        colorbut(8) = Color.DarkOrange
-        colorbut(9) = Color.DeepPink
         ' Hotkey records 161 to 164 caption slots 41 to 44, which are buttons m1 to m4. Changing
         ' either range breaks the pairing.
         For x As Integer = 161 To 164

@@ -218,7 +218,7 @@ prefindok:
 			' 40 part-paid adds 40 paid and 60 unpaid.
 			If IvAray0(ivcount).Stat0 = "R" Or IvAray0(ivcount).Stat0 = "C" Then
 				listtot = listtot - CDec(Val(IvAray0(ivcount).invTotal0))
-				totTax = totTax - CDec(Val(IvAray0(ivcount).invtaxtot0))
+				listTax = listTax - CDec(Val(IvAray0(ivcount).invtaxtot0))
 				
 				
 				If IvAray0(ivcount).Stat0 = "C" Then
@@ -230,7 +230,7 @@ prefindok:
 			ElseIf IvAray0(ivcount).Stat0 = "Q" Then ' nothing
 			Else
 				listtot = listtot + CDec(Val(IvAray0(ivcount).invTotal0))
-				totTax = totTax + CDec(Val(IvAray0(ivcount).invtaxtot0))
+				listTax = listTax + CDec(Val(IvAray0(ivcount).invtaxtot0))
 				
 				
 				If IvAray0(ivcount).Stat0 = "P" Then
