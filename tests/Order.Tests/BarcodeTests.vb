@@ -174,6 +174,69 @@ Public Class BarcodeTests
         Assert.Equal({"0,0"}, qty)
         Assert.Equal(0, stickercount)
         Assert.Contains("Number of stickers to print is 0 OR > 1000", said)
+        ' Nothing queued, so no print dialog (whose Export the answerer would take) follows.
+        Assert.False(Directory.Exists(Path.Combine(CurDir(), "documents", "computer" & computer)))
+        CloseAll()
+    End Sub
+
+    ' Issue 14: the layout window's Exit, the sticker list's Done Exit and the print preview's
+    ' close each give the window under them back (under Mono a dialog that only hides leaves it
+    ' disabled).
+    <Fact>
+    Public Sub WindowsTakeClicksAgainAfterStickerListAndPreview()
+        StartWithOrder()
+        Dim listEnabled As Boolean
+        Barcodes(Sub(b)
+                     b.setupBut.PerformClick()
+                     listEnabled = b.Enabled
+                     b.Donebut.PerformClick()
+                 End Sub)
+        Assert.True(listEnabled)
+        Assert.True(Frm.ordTopForm.Enabled)
+        Using ans As New Answerer()
+            ans.OnForm = Sub(d As Form)
+                             If TypeOf d Is utilform Then CType(d, utilform).viewbut.PerformClick()
+                             If TypeOf d Is viewform Then CType(d, viewform).texitbut.PerformClick()
+                         End Sub
+            Frm.ordTopForm.PrnBut.PerformClick()
+            Pump(300)
+        End Using
+        Assert.True(Frm.ordTopForm.Enabled)
+        CloseAll()
+    End Sub
+
+    ' Issue 14: two stickers on a printer page that printIT has scaled for its text (a Mono
+    ' printer page, by 0.72) are drawn at their own places and sizes, as on an unscaled page:
+    ' in each sticker's own cell the barcode's ink starts and ends at the same offsets.
+    <Fact>
+    Public Sub TwoStickersOnAScaledPrinterPageKeepTheirPlacesAndSizes()
+        StartWithOrder()
+        SavedLayout(0)
+        Barcodes(Sub(b)
+                     SelectRows(b, 0)
+                     b.setupBut.PerformClick()
+                 End Sub,
+                 Sub(f)
+                     f.bNameCk.Checked = True : f.PriceCk.Checked = True : f.DescripCk.Checked = True : f.bnoteCk.Checked = True
+                     f.AddToPrintBut.PerformClick()
+                 End Sub)
+        Assert.Equal(2, stickercount)
+        Dim ink As New List(Of String)
+        For Each scale As Single In {1, 0.72}
+            Using page As New Bitmap(850, 400), g = Graphics.FromImage(page)
+                g.Clear(Color.White)
+                g.ScaleTransform(scale, scale)
+                J = 0 : pageNum = 1
+                Frm.listForm.barcodeprint(New System.Drawing.Printing.PrintPageEventArgs(g, Rectangle.Empty, Rectangle.Empty, Nothing))
+                For k As Integer = 0 To 1
+                    Dim left As Integer = stkPageLeft + k * stkWidth
+                    Dim cols = Enumerable.Range(left, stkWidth).Where(Function(x) Enumerable.Range(stkPageTop, stkHeight).Any(Function(y) page.GetPixel(x, y).GetBrightness() < 0.5)).ToList()
+                    ink.Add(If(cols.Any(), (cols.First() - left) & "-" & (cols.Last() - left), "none"))
+                Next
+            End Using
+        Next
+        Assert.NotEqual("none", ink(0))
+        Assert.Equal({ink(0), ink(0), ink(0), ink(0)}, ink)
         CloseAll()
     End Sub
 

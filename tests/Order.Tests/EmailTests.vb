@@ -185,6 +185,37 @@ Public Class EmailTests
         CloseAll()
     End Sub
 
+    ' Issue 14: from a fresh start (module state as a new run has it, no order window opened),
+    ' the list's selected orders are drawn with their lines: the PDF that its selected-orders
+    ' send makes (the printer-less way through the same page routine) shows ink on line 1.
+    <Fact>
+    Public Sub SelectedOrdersPrintTheirLinesFromAFreshStart()
+        GetType(ordModule).TypeInitializer.Invoke(Nothing, Nothing)
+        MakeData()
+        Using smtp As New SmtpSink(), ans As New Answerer()
+            ans.OnForm = Answers("EmPdfBut")
+            Frm.ordform.listallbut.PerformClick()
+            Pump(500)
+            Dim lf = Frm.listForm
+            lf.AllBut_Click(Nothing, Nothing)
+            Pump(300)
+            lf.Listall.SelectedIndices.Clear()
+            lf.Listall.Items(0).Selected = True
+            lf.printEmailSelbut.PerformClick()
+            lf.emailSelBut.PerformClick()
+            Pump()
+        End Using
+        Dim pdf = Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer), "*.PDF").Single()
+        Using doc = PdfSharp.Pdf.IO.PdfReader.Open(pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Dim img = CType(CType(doc.Pages(0).Resources.Elements.GetDictionary("/XObject").Elements.Values.First(), PdfSharp.Pdf.Advanced.PdfReference).Value, PdfSharp.Pdf.PdfDictionary)
+            Dim w As Integer = img.Elements.GetInteger("/Width"), rgb = img.Stream.UnfilteredValue
+            ' Line 1 at 3.85 in down, its text from 1 in across (150 dpi): dark pixels there.
+            Dim dark = From y In Enumerable.Range(578, 22), x In Enumerable.Range(150, 150) Where rgb((y * w + x) * 3) < 128
+            Assert.True(dark.Count() > 50, "line 1 drew " & dark.Count() & " dark pixels")
+        End Using
+        CloseAll()
+    End Sub
+
     ' Job 3: the supplier list's Email button mails the supplier's own address, the letterhead
     ' picture first and carried inside the mail.
     <Fact>

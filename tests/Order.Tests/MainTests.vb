@@ -378,6 +378,47 @@ Public Class MainTests
         CloseAll()
     End Sub
 
+    ' Issue 14: the list's tax and ex-tax stay the list's own after an order is opened from the
+    ' list and closed again (the order window totals its own tax).
+    <Fact>
+    Public Sub ListTaxStaysAfterAnOrderIsOpenedFromIt()
+        Dim f = StartMain()
+        MakeOrder("A", 1, "Acme", 1, "N", 1100)
+        IvTopRec0.invtaxtot0 = "100.00" : saveOrder("A", 1)
+        f.listAllInvBut.PerformClick()
+        Pump(300)
+        Dim l = List
+        l.Listall.Items(0).Selected = True
+        l.Listall.FocusedItem = l.Listall.Items(0)
+        Using New Answerer()
+            l.showbut.PerformClick()
+            Pump(500)
+            Global.Order.My.MyProject.Forms.ordTopForm.FormExitBut.PerformClick()
+            Pump(300)
+        End Using
+        l.nottagbut.PerformClick()
+        Assert.Equal(Format(100D, "currency"), l.taxLabel.Text)
+        Assert.Equal(Format(1000D, "currency"), l.extotLabel.Text)
+        CloseAll()
+    End Sub
+
+    ' Issue 14: a click on the Total heading sorts the list by amount.
+    <Fact>
+    Public Sub SortByTotalIsByAmount()
+        Dim f = StartMain()
+        Dim totals() As Decimal = {110, 132, 66, 726}
+        For n As Integer = 1 To 4
+            MakeOrder("A", n, "Acme", 1, "N", totals(n - 1))
+        Next
+        f.listAllInvBut.PerformClick()
+        Pump(300)
+        Dim l = List
+        l.Listall.FocusedItem = l.Listall.Items(0)
+        GetType(ListView).GetMethod("OnColumnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.Listall, {New ColumnClickEventArgs(l.TotalCol.Index)})
+        Assert.Equal({66D, 110D, 132D, 726D}, Enumerable.Range(1, 4).Select(Function(n) CDec(Val(IvAray0(n).invTotal0))))
+        CloseAll()
+    End Sub
+
     ' Deleting from the list is behind the change PIN; the record reads "* DELETED *".
     <Fact>
     Public Sub ListDeleteAsksPinAndMarksRecordDeleted()

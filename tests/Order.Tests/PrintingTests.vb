@@ -183,6 +183,29 @@ Public Class PrintingTests
         End Using
     End Sub
 
+    ' Issue 14: PRINT in the preview goes the printer's way, not through the print controller
+    ' the preview leaves on the document (which only draws the preview again). The print is
+    ' stopped at its start, so no printer is needed.
+    <Fact>
+    Public Sub PreviewPrintGoesToThePrinter()
+        Using ans As New Answerer()
+            StartWithOrder()
+            loadOrder("A", 1)
+            viewtype = 0 : doctype = 0
+            Dim v = Order.My.MyProject.Forms.viewform
+            v.Show()
+            Pump(300)
+            Dim used As System.Drawing.Printing.PrintController = Nothing
+            AddHandler v.totalreport.BeginPrint, Sub(sender, e)
+                                                     used = CType(sender, System.Drawing.Printing.PrintDocument).PrintController
+                                                     e.Cancel = True
+                                                 End Sub
+            v.printreportbut.PerformClick()
+            Assert.IsType(Of System.Drawing.Printing.StandardPrintController)(used)
+            CloseAll()
+        End Using
+    End Sub
+
     ' Job 6: the part sales graph (viewtype 8) in the preview window, exported as JPEG.
     <Fact>
     Public Sub PartSalesGraphExportsThreeYears()
