@@ -130,9 +130,10 @@ fault:
         ' A failed draw is skipped and the page carries on; alinex and aliney are added to the
         ' position.
         On Error Resume Next
-        ' Sub to print a graphic on a printer graphic object. A page that printIT scaled for its text
-        ' (a printer page under Mono) would shrink the image too: the scale is undone for it.
-        Dim s As Single = PrintArgs.Graphics.Transform.Elements(0)
+        ' Sub to print a graphic on a printer graphic object. A printer page that printIT scaled for
+        ' its text (under Mono) would shrink the image too: that scale is undone for it.
+        Dim s As Single = 1
+        If TypeOf PrintArgs Is System.Drawing.Printing.PrintPageEventArgs Then s = PrintArgs.Graphics.Transform.Elements(0)
         PrintArgs.Graphics.DrawImage(Image, (LeftPos + alinex) / s, (TopPos + aliney) / s, Width / s, Height / s)
 
     End Sub
