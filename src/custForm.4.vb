@@ -7,8 +7,6 @@ Partial Public Class custForm
     Inherits System.Windows.Forms.Form
 
     Sub custForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
-        ' Hidden as a dialog (listForm's 1 Supplier), a DialogResult lets Mono enable the list again.
-        If Me.Visible = False And Modal Then DialogResult = DialogResult.OK
         If Me.Visible = False Then Exit Sub
         ' Shown as a dialog (listForm's 1 Supplier) after an earlier Show, Mono leaves the list
         ' disabled and under the window that opened it.
