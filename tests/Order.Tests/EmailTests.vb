@@ -55,6 +55,21 @@ Public Class EmailTests
         CType(f.Controls.Find(name, True)(0), Button).PerformClick()
     End Sub
 
+    ' From the main window's order list, e-mails the first listed order through the list's
+    ' Selected Orders Email.
+    Private Sub EmailFirstListedOrder()
+        Frm.ordform.listallbut.PerformClick()
+        Pump(500)
+        Dim lf = Frm.listForm
+        lf.AllBut_Click(Nothing, Nothing)
+        Pump(300)
+        lf.Listall.SelectedIndices.Clear()
+        lf.Listall.Items(0).Selected = True
+        lf.printEmailSelbut.PerformClick()
+        lf.emailSelBut.PerformClick()
+        Pump()
+    End Sub
+
     ' Answers utilform with the given e-mail button, the mail dialog with Send and an InputBox
     ' with "1".
     Private Shared Function Answers(ByVal emailChoice As String) As Action(Of Form)
@@ -225,16 +240,7 @@ Public Class EmailTests
         MakeData()
         Using smtp As New SmtpSink(), ans As New Answerer()
             ans.OnForm = Answers("EmPdfBut")
-            Frm.ordform.listallbut.PerformClick()
-            Pump(500)
-            Dim lf = Frm.listForm
-            lf.AllBut_Click(Nothing, Nothing)
-            Pump(300)
-            lf.Listall.SelectedIndices.Clear()
-            lf.Listall.Items(0).Selected = True
-            lf.printEmailSelbut.PerformClick()
-            lf.emailSelBut.PerformClick()
-            Pump()
+            EmailFirstListedOrder()
         End Using
         Dim pdf = Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer), "*.PDF").Single()
         Using doc = PdfSharp.Pdf.IO.PdfReader.Open(pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
@@ -330,16 +336,7 @@ Public Class EmailTests
         Call New SmtpSink().Dispose()   ' a port no one listens on
         Using ans As New Answerer("No")
             ans.OnForm = Answers("EmHtmlBut")
-            Frm.ordform.listallbut.PerformClick()
-            Pump(500)
-            Dim lf = Frm.listForm
-            lf.AllBut_Click(Nothing, Nothing)
-            Pump(300)
-            lf.Listall.SelectedIndices.Clear()
-            lf.Listall.Items(0).Selected = True
-            lf.printEmailSelbut.PerformClick()
-            lf.emailSelBut.PerformClick()
-            Pump()
+            EmailFirstListedOrder()
             Assert.Contains(ans.Texts, Function(t) t.Contains("ERROR in sending email"))
         End Using
         Assert.Equal("0", SavedOrder(1).sentEmail0)
