@@ -130,11 +130,8 @@ fault:
         ' A failed draw is skipped and the page carries on; alinex and aliney are added to the
         ' position.
         On Error Resume Next
-        ' Sub to print a graphic on a printer graphic object. A printer page that printIT scaled for
-        ' its text (under Mono) would shrink the image too: that scale is undone for it.
-        Dim s As Single = 1
-        If TypeOf PrintArgs Is System.Drawing.Printing.PrintPageEventArgs Then s = PrintArgs.Graphics.Transform.Elements(0)
-        PrintArgs.Graphics.DrawImage(Image, (LeftPos + alinex) / s, (TopPos + aliney) / s, Width / s, Height / s)
+        ' Sub to print a graphic on a printer graphic object
+        PrintArgs.Graphics.DrawImage(Image, LeftPos + alinex, TopPos + aliney, Width, Height)
 
     End Sub
 

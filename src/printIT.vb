@@ -49,13 +49,16 @@ Namespace Printing
 
         Private Function PageOf(ByVal e As Object) As System.Drawing.Graphics
             If TypeOf e Is System.Drawing.Graphics Then Return e
-            Dim g As System.Drawing.Graphics = e.Graphics
-            ' A printer page draws in 1/100 inch, but under Mono (a page with no clip area) text in
-            ' points whatever its unit: scaled once by 0.72 it takes 1/100 inch too (images do not:
-            ' listForm.PrintImage undoes the scale).
+            Return e.Graphics
+        End Function
+
+        ' A printer page draws lines, boxes and images in 1/100 inch, but under Mono (a page with
+        ' no clip area) text in points whatever its unit: for text alone it is scaled by 0.72,
+        ' until g.Restore with the state returned here.
+        Private Function TextScale(ByVal e As Object, ByVal g As System.Drawing.Graphics) As GraphicsState
+            TextScale = g.Save()
             If TypeOf e Is PrintPageEventArgs AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso _
-                g.VisibleClipBounds.Width = 0 AndAlso g.Transform.Elements(0) = 1 Then g.ScaleTransform(0.72F, 0.72F)
-            Return g
+                g.VisibleClipBounds.Width = 0 Then g.ScaleTransform(0.72F, 0.72F)
         End Function
 
         Private Function PFont() As Font
@@ -79,9 +82,12 @@ Namespace Printing
         ''' <summary>Width of s in the current font.</summary>
         Public Function TextWidth(ByVal e As Object, ByVal s As String) As Single
             If s Is Nothing OrElse s = "" Then Return 0
+            Dim g As System.Drawing.Graphics = PageOf(e)
+            Dim st As GraphicsState = TextScale(e, g)
             Using f As Font = PFont(), sf As StringFormat = TextFormat()
-                Return PageOf(e).MeasureString(s, f, New PointF(0, 0), sf).Width
+                TextWidth = g.MeasureString(s, f, New PointF(0, 0), sf).Width
             End Using
+            g.Restore(st)
         End Function
 
         ''' <summary>
@@ -91,10 +97,12 @@ Namespace Printing
         Public Sub PrintText(ByVal e As Object, ByVal s As String, ByVal x As Single, ByVal y As Single, Optional ByVal left As Boolean = False)
             If s Is Nothing OrElse s = "" Then Exit Sub
             Dim g As System.Drawing.Graphics = PageOf(e)
+            Dim st As GraphicsState = TextScale(e, g)
             Using f As Font = PFont(), sf As StringFormat = TextFormat(), b As New SolidBrush(PForeColor)
                 If Not left Then x = x - g.MeasureString(s, f, New PointF(0, 0), sf).Width
                 g.DrawString(s, f, b, x + alinex, y + aliney, sf)
             End Using
+            g.Restore(st)
         End Sub
 
         ''' <summary>
@@ -106,6 +114,7 @@ Namespace Printing
         Public Sub TextLongprint(ByVal e As Object, ByVal text As String, ByVal width As Single, ByVal x As Single, ByRef y As Single, Optional ByVal maxLines As Integer = 0, Optional ByVal lineHeight As Single = 0, Optional ByVal indent As Single = 0)
             If text Is Nothing Then Exit Sub
             Dim g As System.Drawing.Graphics = PageOf(e)
+            Dim st As GraphicsState = TextScale(e, g)
             Dim lines As New List(Of String)
             Dim lx As Single = x
             Dim w As Single = width
@@ -116,7 +125,7 @@ Namespace Printing
                 For Each para As String In paras
                     Dim rest As String = RTrim(para)
                     Do
-                        If maxLines > 0 And count >= maxLines Then Exit Sub
+                        If maxLines > 0 And count >= maxLines Then Exit For
                         Dim cut As Integer = FitLength(g, rest, f, sf, w)
                         g.DrawString(RTrim(rest.Substring(0, cut)), f, b, lx + alinex, y + aliney, sf)
                         rest = LTrim(rest.Substring(cut))
@@ -129,6 +138,7 @@ Namespace Printing
                     Loop While rest <> ""
                 Next
             End Using
+            g.Restore(st)
         End Sub
 
         ' Characters of s that fit w, ending at a space when there is one; at least one.

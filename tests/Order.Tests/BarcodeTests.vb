@@ -1,4 +1,7 @@
 Imports System.IO
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports System.Runtime.InteropServices
 
 ' Barcode stickers (issue 8): the order window's Barcodes button (barListForm), the sticker
 ' layout window (barcodeForm) and its print (listForm.printtype, doctype 15) through the export
@@ -205,11 +208,40 @@ Public Class BarcodeTests
         CloseAll()
     End Sub
 
-    ' Issue 14: two stickers on a printer page that printIT has scaled for its text (a Mono
-    ' printer page, by 0.72) are drawn at their own places and sizes, as on an unscaled page:
-    ' in each sticker's own cell the barcode's ink starts and ends at the same offsets.
+    <DllImport("gdiplus")>
+    Private Shared Function GdipGetPostScriptGraphicsContext(ByVal file As String, ByVal width As Integer, ByVal height As Integer, ByVal dpiX As Double, ByVal dpiY As Double, ByRef graphics As IntPtr) As Integer
+    End Function
+    <DllImport("gdiplus")>
+    Private Shared Function GdipGetPostScriptSavePage(ByVal graphics As IntPtr) As Integer
+    End Function
+
+    ' An A4 page as Mono's print controller makes one for a printer (libgdiplus's PostScript page,
+    ' which takes text in points and lines, boxes and images in 1/100 inch), drawn by draw and
+    ' read back with Ghostscript at 100 dpi, a pixel a unit.
+    Private Function MonoPrinterPage(ByVal draw As Action(Of PrintPageEventArgs)) As Bitmap
+        Dim h As IntPtr
+        GdipGetPostScriptGraphicsContext(Path.GetFullPath("page.ps"), 595, 842, 300, 300, h)
+        Using g = CType(Activator.CreateInstance(GetType(Graphics), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {h}, Nothing), Graphics)
+            draw(New PrintPageEventArgs(g, Rectangle.Empty, Rectangle.Empty, Nothing))
+            GdipGetPostScriptSavePage(h)
+        End Using
+        Process.Start("gs", "-q -sDEVICE=png16m -r100 -o page.png page.ps").WaitForExit()
+        Return New Bitmap("page.png")
+    End Function
+
+    ' The bounds of the dark pixels of page inside r (empty when there are none).
+    Private Function InkIn(ByVal page As Bitmap, ByVal r As Rectangle) As Rectangle
+        r.Intersect(New Rectangle(Point.Empty, page.Size))
+        Dim dark = (From x In Enumerable.Range(r.X, r.Width), y In Enumerable.Range(r.Y, r.Height) Where page.GetPixel(x, y).GetBrightness() < 0.5 Select New Point(x, y)).ToList()
+        If dark.Count = 0 Then Return Rectangle.Empty
+        Return Rectangle.FromLTRB(dark.Min(Function(p) p.X), dark.Min(Function(p) p.Y), dark.Max(Function(p) p.X), dark.Max(Function(p) p.Y))
+    End Function
+
+    ' Issues 14 and 20: on a Mono printer page the two stickers' boxes (drawn after their
+    ' descriptions' text) and barcodes, and a line and a box of printIT, land within a pixel or
+    ' two of where they do on an unscaled page.
     <Fact>
-    Public Sub TwoStickersOnAScaledPrinterPageKeepTheirPlacesAndSizes()
+    Public Sub StickersLinesAndBoxesOnAMonoPrinterPageLandAsOnAnUnscaledPage()
         StartWithOrder()
         SavedLayout(0)
         Barcodes(Sub(b)
@@ -217,26 +249,38 @@ Public Class BarcodeTests
                      b.setupBut.PerformClick()
                  End Sub,
                  Sub(f)
-                     f.bNameCk.Checked = True : f.PriceCk.Checked = True : f.DescripCk.Checked = True : f.bnoteCk.Checked = True
+                     f.bNameCk.Checked = True : f.PriceCk.Checked = True : f.DescripCk.Checked = False : f.bnoteCk.Checked = True
+                     f.showboxCk.Checked = True
                      f.AddToPrintBut.PerformClick()
                  End Sub)
         Assert.Equal(2, stickercount)
-        Dim ink As New List(Of String)
-        For Each scale As Single In {1, 0.72}
-            Using page As New Bitmap(850, 400), g = Graphics.FromImage(page)
-                g.Clear(Color.White)
-                g.ScaleTransform(scale, scale)
-                J = 0 : pageNum = 1
-                Frm.listForm.barcodeprint(New System.Drawing.Printing.PrintPageEventArgs(g, Rectangle.Empty, Rectangle.Empty, Nothing))
-                For k As Integer = 0 To 1
-                    Dim left As Integer = stkPageLeft + k * stkWidth
-                    Dim cols = Enumerable.Range(left, stkWidth).Where(Function(x) Enumerable.Range(stkPageTop, stkHeight).Any(Function(y) page.GetPixel(x, y).GetBrightness() < 0.5)).ToList()
-                    ink.Add(If(cols.Any(), (cols.First() - left) & "-" & (cols.Last() - left), "none"))
-                Next
-            End Using
+        Dim draw = Sub(e As PrintPageEventArgs)
+                       J = 0 : pageNum = 1
+                       Frm.listForm.barcodeprint(e)
+                       Global.Order.Printing.printIT.PrintLine(e, 100, 600, 700, 600)
+                       Global.Order.Printing.printIT.PrintRectangle(e, 100, 700, 600, 100, 0, 1)
+                   End Sub
+        ' Each sticker's box (around its cell) and barcode (inside it), the line, the box.
+        Dim areas As New List(Of Rectangle)
+        For k As Integer = 0 To 1
+            areas.Add(New Rectangle(stkPageLeft + k * stkWidth - 3, stkPageTop - 3, stkWidth + 6, stkHeight + 6))
+            areas.Add(New Rectangle(stkPageLeft + k * stkWidth + 3, stkPageTop + 3, stkWidth - 6, stkHeight - 6))
         Next
-        Assert.NotEqual("none", ink(0))
-        Assert.Equal({ink(0), ink(0), ink(0), ink(0)}, ink)
+        areas.Add(New Rectangle(90, 590, 620, 20)) : areas.Add(New Rectangle(90, 690, 620, 120))
+        Dim ink As New List(Of Rectangle())
+        Using page As New Bitmap(827, 1169), g = Graphics.FromImage(page)
+            g.Clear(Color.White)
+            draw(New PrintPageEventArgs(g, Rectangle.Empty, Rectangle.Empty, Nothing))
+            ink.Add(areas.Select(Function(r) InkIn(page, r)).ToArray())
+        End Using
+        Using page = MonoPrinterPage(draw)
+            ink.Add(areas.Select(Function(r) InkIn(page, r)).ToArray())
+        End Using
+        For n As Integer = 0 To areas.Count - 1
+            Dim a = ink(0)(n), b = ink(1)(n)
+            Assert.False(a.IsEmpty, "nothing drawn in area " & n)
+            Assert.True({a.Left - b.Left, a.Top - b.Top, a.Right - b.Right, a.Bottom - b.Bottom}.All(Function(d) Math.Abs(d) <= 2), "area " & n & ": " & a.ToString() & " unscaled, " & b.ToString() & " on the printer page")
+        Next
         CloseAll()
     End Sub
 
