@@ -129,8 +129,10 @@ Partial Public Class listForm
                 Next
                 copyNum = 0
                 ' This copies the reloaded record back into the list array so it shows the new
-                ' status.
+                ' status; the entry keeps its own array number.
+                Rub = IvAray0(x).ArayRecNum0
                 IvAray0(x) = IvTopRec0
+                IvAray0(x).ArayRecNum0 = Rub
             End If
             x = x + 1
         Loop
@@ -255,7 +257,9 @@ Partial Public Class listForm
                     IvTopRec0.sentEmail0 = "2"
                     saveOrder(IvTopRec0.IPre0, Val(IvTopRec0.recordnum0))
                 End If
+                Rub = IvAray0(x).ArayRecNum0
                 IvAray0(x) = IvTopRec0
+                IvAray0(x).ArayRecNum0 = Rub
             End If
             x = x + 1
         Loop

@@ -34,6 +34,8 @@ Partial Public Class partInputForm
         ' catlistType 0 makes the same dialog list suppliers, returning the choice in custnum.
         catlistType = 0
         custnum = Val(supplierbox.Text)
+        ' custrec0 is the open order's supplier: the pick only names the part's supplier.
+        Dim orderSupplier As cust = custrec0
         catsuppform.ShowDialog()
         Activate()
         BringToFront()
@@ -47,6 +49,7 @@ Partial Public Class partInputForm
             Call loadone(path, filnum, custnum, 10, custln)
             supLabel.Text = custrec0.name0
         End If
+        custrec0 = orderSupplier
     End Sub
 
     Private Sub groupChangeBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles groupChangeBut.Click

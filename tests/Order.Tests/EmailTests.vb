@@ -55,16 +55,16 @@ Public Class EmailTests
         CType(f.Controls.Find(name, True)(0), Button).PerformClick()
     End Sub
 
-    ' From the main window's order list, e-mails the first listed order through the list's
+    ' From the main window's order list, e-mails the order on the given row through the list's
     ' Selected Orders Email.
-    Private Sub EmailFirstListedOrder()
+    Private Sub EmailListedOrder(ByVal row As Integer)
         Frm.ordform.listallbut.PerformClick()
         Pump(500)
         Dim lf = Frm.listForm
         lf.AllBut_Click(Nothing, Nothing)
         Pump(300)
         lf.Listall.SelectedIndices.Clear()
-        lf.Listall.Items(0).Selected = True
+        lf.Listall.Items(row).Selected = True
         lf.printEmailSelbut.PerformClick()
         lf.emailSelBut.PerformClick()
         Pump()
@@ -240,7 +240,7 @@ Public Class EmailTests
         MakeData()
         Using smtp As New SmtpSink(), ans As New Answerer()
             ans.OnForm = Answers("EmPdfBut")
-            EmailFirstListedOrder()
+            EmailListedOrder(0)
         End Using
         Dim pdf = Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer), "*.PDF").Single()
         Using doc = PdfSharp.Pdf.IO.PdfReader.Open(pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
@@ -250,6 +250,22 @@ Public Class EmailTests
             Dim dark = From y In Enumerable.Range(578, 22), x In Enumerable.Range(150, 150) Where rgb((y * w + x) * 3) < 128
             Assert.True(dark.Count() > 50, "line 1 drew " & dark.Count() & " dark pixels")
         End Using
+        CloseAll()
+    End Sub
+
+    ' Issue 21: an order e-mailed from the list keeps its place: sorted by Order again, the list
+    ' runs A1, A2 with A2 the one e-mailed.
+    <Fact>
+    Public Sub ListSortsByOrderAfterSelectedOrdersEmail()
+        MakeData()
+        Using smtp As New SmtpSink(), ans As New Answerer()
+            ans.OnForm = Answers("EmHtmlBut")
+            EmailListedOrder(1)
+        End Using
+        Dim lf = Frm.listForm
+        lf.Listall.FocusedItem = lf.Listall.Items(0)
+        GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lf.Listall, {New ColumnClickEventArgs(lf.InvNumcol.Index)})
+        Assert.Equal({"1 0", "2 2"}, {Val(IvAray0(1).recordnum0) & " " & IvAray0(1).sentEmail0, Val(IvAray0(2).recordnum0) & " " & IvAray0(2).sentEmail0})
         CloseAll()
     End Sub
 
@@ -336,7 +352,7 @@ Public Class EmailTests
         Call New SmtpSink().Dispose()   ' a port no one listens on
         Using ans As New Answerer("No")
             ans.OnForm = Answers("EmHtmlBut")
-            EmailFirstListedOrder()
+            EmailListedOrder(0)
             Assert.Contains(ans.Texts, Function(t) t.Contains("ERROR in sending email"))
         End Using
         Assert.Equal("0", SavedOrder(1).sentEmail0)

@@ -236,6 +236,37 @@ Public Class PartsTests
         Assert.Contains("Bolts", File.ReadAllText("partgroup.fil"))
     End Sub
 
+    ' Issue 21: the card's supplier List names the picked supplier (Beta Saws) on the card and
+    ' leaves the open order's supplier record (Acme Tools) as it was.
+    <Fact>
+    Public Sub SupplierPickKeepsTheOrdersSupplier()
+        Dim top = OpenStock()
+        Dim picked As String = ""
+        Using ans As New Answerer()
+            For n As Integer = 2 To 3
+                custrec0 = New cust
+                custrec0.custnum0 = CStr(n) : custrec0.name0 = If(n = 2, "Acme Tools", "Beta Saws")
+                saveone("SNamedata.bw3", 0, n, 10, custln)
+            Next
+            loadone("SNamedata.bw3", 0, 2, 10, custln)
+            OnDialogs(ans, Sub(f)
+                               If TypeOf f Is catsuppform Then
+                                   Dim c = DirectCast(f, catsuppform)
+                                   c.listcats.Items(Enumerable.Range(0, c.listcats.VirtualListSize).First(Function(i) Trim(c.listcats.Items(i).SubItems(1).Text) = "Beta Saws")).Focused = True
+                                   CallPrivate(c, "okbut_Click", c.okbut, EventArgs.Empty)
+                               ElseIf TypeOf f Is partInputForm Then
+                                   Dim p = DirectCast(f, partInputForm)
+                                   CallPrivate(p, "listsuppBut_Click", p.listsuppBut, EventArgs.Empty)
+                                   picked = p.supLabel.Text
+                                   CallPrivate(p, "exitbut_Click", p.exitbut, EventArgs.Empty)
+                               End If
+                           End Sub)
+            CallPrivate(top, "PAddBut_Click", top.PAddBut, EventArgs.Empty)
+        End Using
+        Assert.Equal("Beta Saws", Trim(picked))
+        Assert.Equal("Acme Tools", Trim(custrec0.name0))
+    End Sub
+
     ' Job 4: find lists the matching parts; one is added to the order with the quantity asked,
     ' its sound (POSQUT.WAV) on as a first start sets it.
     <Fact>
