@@ -55,6 +55,19 @@ Public Class EmailTests
         CType(f.Controls.Find(name, True)(0), Button).PerformClick()
     End Sub
 
+    ' Opens order A<n> in the order window, in edit when asked, and clicks button there.
+    Private Sub OrderWindowClick(ByVal n As Integer, ByVal edit As Boolean, ByVal button As Button)
+        Pre = "A" : InvNumber = n
+        Frm.ordTopForm.Show()
+        Pump()
+        If edit Then
+            Frm.ordTopForm.editBut.PerformClick()
+            Pump()
+        End If
+        button.PerformClick()
+        Pump()
+    End Sub
+
     ' From the main window's order list, e-mails the order on the given row through the list's
     ' Selected Orders Email.
     Private Sub EmailListedOrder(ByVal row As Integer)
@@ -91,11 +104,7 @@ Public Class EmailTests
         MakeData()
         Using smtp As New SmtpSink(), ans As New Answerer()
             ans.OnForm = Answers("EmHtmlBut")
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.EmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
             Assert.Equal(1, smtp.Messages.Count)
             Dim m = smtp.Messages(0)
             Assert.Contains("RCPT TO:<orders@acme.example>", m)
@@ -115,13 +124,7 @@ Public Class EmailTests
         MakeData()
         Using smtp As New SmtpSink(), ans As New Answerer()
             ans.OnForm = Answers("EmPdfBut")
-            Pre = "A" : InvNumber = 2
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.editBut.PerformClick()
-            Pump()
-            Frm.ordTopForm.emailsaveBut.PerformClick()
-            Pump()
+            OrderWindowClick(2, True, Frm.ordTopForm.emailsaveBut)
             Assert.Equal(1, smtp.Messages.Count)
             Dim m = smtp.Messages(0)
             Assert.Contains("is Attached as a PDF File", m)
@@ -145,13 +148,7 @@ Public Class EmailTests
                              ef.MessageTxt.Text = "Please call us"
                              ef.sendBut.PerformClick()
                          End Sub
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.editBut.PerformClick()
-            Pump()
-            Frm.ordTopForm.CEmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, True, Frm.ordTopForm.CEmailBut)
             Assert.Equal(1, smtp.Messages.Count)
             Dim m = smtp.Messages(0)
             Assert.Contains("RCPT TO:<orders@acme.example>", m)
@@ -181,13 +178,7 @@ Public Class EmailTests
                                  ef.sendBut.PerformClick()
                              End If
                          End Sub
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.editBut.PerformClick()
-            Pump()
-            Frm.ordTopForm.CEmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, True, Frm.ordTopForm.CEmailBut)
             Assert.Equal(1, smtp.Messages.Count)
             Assert.Contains("Line one<BR>Line two", smtp.Messages(0))
         End Using
@@ -305,11 +296,7 @@ Public Class EmailTests
         pinSetup0.useOutlook0 = "1"
         Using ans As New Answerer()
             ans.OnForm = Answers("EmHtmlBut")
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.EmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
         End Using
         Dim eml = Directory.GetFiles(Path.Combine(CurDir(), "outlook-sent"), "*.eml")
         Assert.Equal(1, eml.Length)
@@ -331,11 +318,7 @@ Public Class EmailTests
         pinSetup0.useOutlook0 = "1"
         Using ans As New Answerer()
             ans.OnForm = Answers("EmHtmlBut")
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.EmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
             Assert.Contains(ans.Texts, Function(t) t.Contains("ERROR in sending email through Outlook"))
         End Using
         Assert.False(Directory.Exists(Path.Combine(CurDir(), "outlook-sent")) AndAlso Directory.GetFiles(Path.Combine(CurDir(), "outlook-sent")).Any())
@@ -369,11 +352,7 @@ Public Class EmailTests
                              If TypeOf f Is utilform Then Click(f, "EmHtmlBut")
                              If TypeOf f Is EmailForm Then Click(f, "cancelBut")
                          End Sub
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.EmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
             Assert.Empty(smtp.Messages)
             Assert.False(Frm.ordTopForm.YesEmailedCk.Checked)
             Assert.Equal("0", SavedOrder(1).sentEmail0)
@@ -388,11 +367,7 @@ Public Class EmailTests
         MakeData()
         Using ans As New Answerer()
             ans.OnForm = Answers("defBut")
-            Pre = "A" : InvNumber = 1
-            Frm.ordTopForm.Show()
-            Pump()
-            Frm.ordTopForm.EmailBut.PerformClick()
-            Pump()
+            OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
             Assert.Contains(ans.Texts, Function(t) t.Contains("default email program could not be opened"))
         End Using
         Dim eml = Directory.GetFiles(Path.Combine(CurDir(), "documents", "computer" & computer, "mail"), "*.eml")
