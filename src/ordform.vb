@@ -196,7 +196,8 @@ Partial Public Class ordform
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim worker As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
 
-        ordTopForm.Activate()
+        ' No ordTopForm here: My.Forms gives this worker thread a second ordTopForm of its own,
+        ' built off the window thread, which Mono's drawing library does not survive.
         ordtopformloaded = 1
 
         Me.Cursor = Cursors.Default
