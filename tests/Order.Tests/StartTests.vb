@@ -4,14 +4,22 @@ Public Class StartTests
 
     ' First start in an empty folder: the program asks about the missing data files, the user
     ' answers Yes, and the main window comes up with its setup files made and book A's last order.
+    ' The start's background worker builds no order window on its own thread (My.Forms gives each
+    ' thread its own; under Mono one built off the window thread corrupts libgdiplus's heap).
     <Fact>
     Public Sub FirstStartMakesSetupFilesAndShowsLastOrder()
         ResetProgram()
         Dim dir = NewWorkFolder()
         Using ans As New Answerer("Yes")
             Dim f = Global.Order.My.MyProject.Forms.ordform
+            Dim workerForm As Object = "not run"
+            AddHandler f.BackgroundWorker1.DoWork, Sub(s, e)
+                                                       Dim forms = Global.Order.My.MyProject.Forms
+                                                       workerForm = forms.GetType().GetField("m_ordTopForm").GetValue(forms)
+                                                   End Sub
             f.Show()
             Pump(1500)
+            Assert.Null(workerForm)
             Assert.Contains(ans.Texts, Function(t) t.Contains("Files were not found"))
             Assert.True(File.Exists(Path.Combine(dir, "OrdSetup1.fil")))
             Assert.True(File.Exists(Path.Combine(dir, "AllSetup.fil")))
