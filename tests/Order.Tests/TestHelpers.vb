@@ -22,7 +22,9 @@ Public Module TestHelpers
     End Function
 
     ' Disposes every window of the run, owned ones (the PIN prompt) before their owners, so the
-    ' next start makes its windows afresh (their Load runs again).
+    ' next start makes its windows afresh (their Load runs again). Their fonts are finalized here,
+    ' not on Mono's finalizer thread beside the next test's drawing (libgdiplus's font cache is
+    ' not thread-safe: it crashed the test process now and then).
     Public Sub CloseAll()
         Dim myForms = Global.Order.My.MyProject.Forms
         Dim all = Application.OpenForms.Cast(Of Form)().ToList()
@@ -35,6 +37,8 @@ Public Module TestHelpers
             frm.Dispose()
         Next
         Pump(100)
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ' Module state as a new start of the program has it, with no window left from a test before.
