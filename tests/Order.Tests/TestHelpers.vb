@@ -31,6 +31,7 @@ Public Module TestHelpers
         For Each fi In myForms.GetType().GetFields()
             Dim frm = TryCast(fi.GetValue(myForms), Form)
             If frm IsNot Nothing AndAlso Not all.Contains(frm) Then all.Add(frm)
+            If frm IsNot Nothing Then fi.SetValue(myForms, Nothing)
         Next
         For Each frm In all.OrderBy(Function(x) If(x.Owner Is Nothing, 1, 0)).ToList()
             frm.Hide()
