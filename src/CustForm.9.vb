@@ -50,6 +50,9 @@ Partial Public Class custForm
             Me.Cursor = Cursors.WaitCursor
             ' The extension stripped when the file was picked is added back here.
             rwmod.LOADpartFile(FILENAME & ".Pbr", partarayENDI, 448)
+            ' LOADpartFile tells of a failed load itself. FILENAME is cleared so that the same
+            ' file can be picked again.
+            If partarayENDI = 0 Then FILENAME = ""
             Me.Cursor = Cursors.Default
         End If
     End Sub
@@ -338,7 +341,7 @@ Partial Public Class custForm
         Else
             DeactivateCK.BackColor = Color.Transparent
         End If
-
+        refreshBut_Click(Nothing, e)
 
     End Sub
 End Class
