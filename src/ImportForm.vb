@@ -88,9 +88,13 @@ Public Class ImportForm
         On Error Resume Next
         If Not Trim$(holdresults) = "" Then
             ' Rename cannot replace an existing file, so the import file must be deleted first.
+            Err.Clear()
             Kill(fileTextBox.Text)
             Rename(unfoundfile, fileTextBox.Text)
-            If MsgBox("ALL NOT-FOUND PARTS ARE RESAVED TO THE FILE - " & _
+            If Err.Number <> 0 Then
+                MsgBox("The import file could not be replaced. Not-found parts are in - " & _
+                            unfoundfile, MsgBoxStyle.Critical)
+            ElseIf MsgBox("ALL NOT-FOUND PARTS ARE RESAVED TO THE FILE - " & _
                             fileTextBox.Text & vbCr & "Do you wish to open file to view?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
                 loadprogram("notepad.exe ", 1, fileTextBox.Text)
