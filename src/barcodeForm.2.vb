@@ -75,7 +75,7 @@ Partial Public Class barcodeForm
         noteFontcombo.Text = Trim(priceSetup0.fontBNote0)
         bNameCombo.Text = Trim(priceSetup0.fontBusName0)
         PriceCombo.Text = Trim(priceSetup0.fontPrice0)
-        DescriptionCombo.Text = priceSetup0.fontDescription0
+        DescriptionCombo.Text = Trim(priceSetup0.fontDescription0)
 
         lcfBox.Text = Val(priceSetup0.lcfmod0).ToString
         setsetings()
