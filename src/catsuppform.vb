@@ -195,8 +195,9 @@ Public Class catsuppform
         If e.KeyData = Keys.Space Then
             keysfind = ""
         End If
-        ' Key codes outside 48 to 122 do not add to the search text.
-        If e.KeyValue < 48 Or e.KeyValue > 122 Then Exit Sub
+        ' Key codes outside 48 to 90 do not add to the search text.
+        If e.KeyValue < 48 Or e.KeyValue > 90 Then Exit Sub
+        If listcats.Items.Count = 0 Then Exit Sub
         keysfind = UCase(keysfind & Chr(e.KeyValue))
         Dim incx As Integer
 
@@ -247,6 +248,7 @@ nextchar:
     End Sub
 
     Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
+        If listcats.FocusedItem Is Nothing Then Exit Sub
         listindex = listcats.FocusedItem.Index
         If catlistType = 0 Then
             listrecnum = Val(custaray0(listindex + 1).custnum0)
