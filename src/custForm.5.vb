@@ -67,7 +67,7 @@ SETPRINTER:
             If I = 5 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Excel      'xls
             ddc.SilentMode = False
             ddc.ShowPropertiesDialog = True
-            ' From here to the end of the Sub a failing statement is skipped, so Kill finding no
+            ' While old files are cleared a failing statement is skipped, so Kill finding no
             ' files does not stop the export.
             On Error Resume Next
             ' A result of 6 is vbYes.
@@ -75,6 +75,7 @@ SETPRINTER:
                           "Press Yes to Clear Files", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Export") = 6 Then
                 Kill(NetPath + "documents\computer" + computer + "\*.*")
             End If
+            On Error GoTo exportError
             ddc.DOCProperties.Save.FileName = NetPath + "documents\computer" + computer + "\page.DOC"
             ddc.DOCProperties.Save.ViewCreatedFile = False
             ddc.DOCProperties.Save.OpenFolder = True
@@ -120,6 +121,10 @@ SETPRINTER:
             ddc.EndDoc()
         End If
         Me.Cursor = Cursors.Default
+        Exit Sub
+exportError:
+        Me.Cursor = Cursors.Default
+        MsgBox("Export failed " + Str(Err.Number) + " " + Err.Description, MsgBoxStyle.Critical, "Export")
     End Sub
 
     'Normal/class print
@@ -321,6 +326,7 @@ SETPRINTER:
         Exit Sub
 errorOld:
         MsgBox("line" + Str(J) + " Error in document " + Str(Err.Number) + Err.Description)
+        pageNum = 0
     End Sub
 
     Sub printlist(ByVal e As Object)
