@@ -270,8 +270,7 @@ RepBeep:
             custlist.Columns(csort).Text = Mid(custlist.Columns(csort).Text, 2, Len(custlist.Columns(csort).Text) - 1)
             csort = 1
             custlist.Columns(csort).Text = "*" + custlist.Columns(csort).Text
-            custlistindex = custlist.FocusedItem.Index
-            If custlist.Items.Count < 1 Then
+            If custlist.Items.Count < 1 OrElse custlist.FocusedItem Is Nothing Then
                 Beep()
                 Exit Sub
             End If
