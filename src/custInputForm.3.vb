@@ -50,7 +50,7 @@ notesbox.Focus()
         If e.KeyData = Keys.Escape Or e.KeyData = Keys.Tab Then
             e.SuppressKeyPress = True
             namebox.Focus()
-            Notepanel.Left = 489
+            Notepanel.Left = 549
             Notepanel.Width = 265
             Notepanel.Height = 235
         End If
