@@ -235,6 +235,8 @@ Partial Public Class custInputForm
             custrec0.locktag0 = "0" : ClearcustRecord()
         Else
             If MsgBox("You are about to Abort changes" + Chr(13) + "Press Yes to Abort Changes", vbQuestion + vbYesNo) = vbNo Then Exit Sub
+            ' Aborting restores the record as last saved, so nothing entered on this form is kept.
+            loadone("SNamedata.bw3", 0, custrecnum, 10, custln)
             custrec0.locktag0 = "0"
         End If
         ' Writes the record back with locktag "0", so it is no longer marked as locked.
