@@ -207,9 +207,9 @@ Partial Public Class listForm
         printGraphics.SilentMode = False
         printGraphics.ShowPropertiesDialog = False
 
-        ' From here to the end, any error is skipped and the next statement runs, so a failed
-        ' delete or save does not stop the export.
-        On Error Resume Next
+        ' From here to the end, any error stops the export with a message, so a failed delete or
+        ' save does not leave a missing or old file to be mailed unseen.
+        On Error GoTo EXPORTFAIL
         Dim loc As FileInfo
         ' This name must match the attachment path built in emailRemit. Val drops leading zeros,
         ' so a record number of "00012" gives "...12.PDF".
@@ -266,6 +266,12 @@ Partial Public Class listForm
         printGraphics.EndDoc()
         exportBoxs = 0
         Cursor = Cursors.Default
+        Exit Sub
+
+EXPORTFAIL:
+        exportBoxs = 0
+        Cursor = Cursors.Default
+        MsgBox("The order could not be exported for e-mail " & Str(Err.Number) & " " & Err.Description, MsgBoxStyle.Critical, "Export")
 
     End Sub ' end sub
 
