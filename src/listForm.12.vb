@@ -6,6 +6,8 @@ Imports System.Media
 Partial Public Class listForm
     Inherits System.Windows.Forms.Form
 
+    Private topBase, topLast As String
+
     Private Sub salesbut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles salesbut.Click
 
         Dim LoadingCount As Integer
@@ -166,6 +168,7 @@ Partial Public Class listForm
     Private Sub OkListSetupBut(ByVal bot1 As Integer, ByVal bot2 As Integer)
 
         LoadingLabel.Visible = True
+        If toptext <> topLast Then topBase = toptext Else toptext = topBase
         newIvListPanel.Visible = False
         Refresh()
         Cursor = Cursors.WaitCursor
@@ -245,6 +248,7 @@ Partial Public Class listForm
             End If
         Next
 
+        topLast = toptext
         toplabel.Text = toptext
         countLabel.Text = IvArayEndi.ToString
         resetlistall()
