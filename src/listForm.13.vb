@@ -344,6 +344,7 @@ Partial Public Class listForm
                     Activate()
                     ' Cancel or Ignore leaves this order unsent.
                     If .DialogResult = DialogResult.Cancel Or .DialogResult = DialogResult.Ignore Then
+                        eSentOkTag = 0
                         .Attachments = Nothing
                         emailsendlable.Visible = False
                         Me.Cursor = Cursors.Default
