@@ -163,8 +163,9 @@ Partial Public Class listForm
                 TextLongprint(e, barcode0(J).Bpartname0, stkWidth - LeftMargin - rightMargin, PageX + LeftMargin, N + DescriptionTop, 2, PFontSize * 1.5)
             End If
             If barcodeForm.showboxCk.Checked Then
-                Dim thinpen As New System.Drawing.Pen(Color.Black, 0.2F)
-                e.Graphics.DrawRectangle(thinpen, PageX + alinex, N + aliney, stkWidth, stkHeight)
+                Using thinpen As New System.Drawing.Pen(Color.Black, 0.2F)
+                    e.Graphics.DrawRectangle(thinpen, PageX + alinex, N + aliney, stkWidth, stkHeight)
+                End Using
             End If
 
 
