@@ -170,10 +170,12 @@ retry:
             Listall.Columns(sort).Text = Mid$(Listall.Columns(sort).Text, 2, Len(Listall.Columns(sort).Text) - 1)
             sort = 1
             Listall.Columns(sort).Text = "*" & Listall.Columns(sort).Text
-            listallindex = Listall.FocusedItem.Index
-            listallnum = listallindex + 1
-            InvNumber = Val(IvAray0(listallnum).recordnum0)
-            Pre = IvAray0(listallnum).IPre0
+            If Listall.FocusedItem IsNot Nothing Then
+                listallindex = Listall.FocusedItem.Index
+                listallnum = listallindex + 1
+                InvNumber = Val(IvAray0(listallnum).recordnum0)
+                Pre = IvAray0(listallnum).IPre0
+            End If
             resetlistall()
             Listall.Focus()
         End If
@@ -357,7 +359,7 @@ start2:
             utilform.ShowDialog()
             Me.Activate()
             Me.BringToFront()
-            If I = 0 Then Exit Sub
+            If I = 0 Then Me.Cursor = Cursors.Default : Exit Sub
             Me.Cursor = Cursors.WaitCursor
             Dim exportpath As String = CurDir() & "\"
             Dim ddc As New RareFind.DigitalDocumentCreation.Graphics()
@@ -370,11 +372,11 @@ start2:
             If I = 5 Then ddc.SelectedFormat = RareFind.DigitalDocumentCreation.DocumentFormats.Excel
             ddc.SilentMode = False
             ddc.ShowPropertiesDialog = True
-            ' From here on, run-time errors are skipped. That includes Kill finding no files in
-            ' the folder.
-            On Error Resume Next
+            ' From here on, a run-time error ends the export with a message. Kill runs only when
+            ' the folder has files.
+            On Error GoTo exporterr
             If MsgBox("It is recommended to clear all old export files before doing a new Export" & vbCrLf & vbCrLf & "Press Yes to Clear Files", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Export") = MsgBoxResult.Yes Then
-                Kill(NetPath & "documents\computer" & computer & "\*.*")
+                If Dir(NetPath & "documents\computer" & computer & "\*.*") <> "" Then Kill(NetPath & "documents\computer" & computer & "\*.*")
             End If
             ddc.DOCProperties.Save.FileName = NetPath & "documents\computer" & computer & "\page.DOC"
             ddc.DOCProperties.Save.ViewCreatedFile = False : ddc.DOCProperties.Save.OpenFolder = True
@@ -427,6 +429,11 @@ start2:
 
         End If
         Me.Cursor = Cursors.Default
+        Exit Sub
+exporterr:
+        exportboxs = 0
+        Me.Cursor = Cursors.Default
+        MsgBox("The export could not be completed: " & Err.Description, MsgBoxStyle.Exclamation, "Export")
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' For documents with a positive numeric fax0, the fax number plus a space is copied to the
