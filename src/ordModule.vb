@@ -344,7 +344,7 @@ Module ordModule
                         Case Is = 9
                             Return email0
                         Case Is = 10
-                            Return Format(actrecnum0, "00000")
+                            Return Format(Val(actrecnum0), "00000")
                     End Select
                 Case Else
                     Return actnam0
@@ -1484,7 +1484,7 @@ Module ordModule
         ' wait.
         While sw.Elapsed.Milliseconds < 500
             Application.DoEvents()
-            If keyrept = 0 Then Exit Sub
+            If keyrept = 0 Then Exit While
         End While
         sw.Reset()
         Application.DoEvents()
@@ -1523,6 +1523,7 @@ Module ordModule
         rect.Height = rect.Height - 1
         rect.Width = rect.Width - 1
         e.Graphics.DrawRectangle(myPen, rect)
+        myPen.Dispose()
     End Sub
 
 #Region "Dial Out"
@@ -1552,6 +1553,7 @@ Module ordModule
         port0.WriteLine("ATH" & vbCrLf)
 ' Any error from opening or writing jumps here, so the port is closed on both paths.
 L0:
+        If Err.Number <> 0 Then MsgBox("Phone Dialing could not use " & Portnum & vbCr & Err.Description, MsgBoxStyle.Critical)
         port0.Close()
     End Sub
 #End Region
