@@ -80,7 +80,7 @@ Partial Public Class ordTopForm
             e.SuppressKeyPress = True
             ' The pasted text is trimmed, so leading and trailing spaces and line breaks are not
             ' pasted.
-            If Clipboard.ContainsText = True Then Rub = Trim(Clipboard.GetText())
+            If Clipboard.ContainsText = True Then Rub = Trim(Clipboard.GetText()) Else Rub = ""
             ' Paste starts only on a line with no part number, name, cost or quantity.
             If Trim(ivlist0(Row).partnum0) <> "" Or Trim(ivlist0(Row).partname0) <> "" Or Val(ivlist0(Row).cost0) <> 0 Or Val(ivlist0(Row).CurrQtyRecv0) <> 0 Then
                 MsgBox("Line Must Be Blank To Paste Block Text. ", MsgBoxStyle.Exclamation, "EDIT KEYS") : Exit Sub
@@ -105,9 +105,11 @@ Partial Public Class ordTopForm
                         End If
                         Row = Row + 1
                         partbox(Row).Text = ""
-                        ' Both markers move to the line break, so a later cut measures from the
-                        ' start of this new line.
-                        sppt = rptr : Jptr = rptr
+                        ' A line feed after the break is skipped. The space marker moves to the
+                        ' line break and Jptr to the start of this new line, so a later cut
+                        ' measures from there.
+                        If Mid(Rub, rptr + 1, 1) = Chr(10) Then rptr = rptr + 1
+                        sppt = rptr : Jptr = rptr + 1
                     Else
                         If Mid(Rub, rptr, 1) = " " Then sppt = rptr
                         ' With MaxLength 10 and "RED BLUE GREEN", the box fills with "RED BLUE G".
@@ -121,7 +123,14 @@ Partial Public Class ordTopForm
                                     ivlist0(80 - K + 1) = ivlist0(80 - K) : IvListOrig0(80 - K + 1) = IvListOrig0(80 - K)
                                 Next K
                             End If
-                            partbox(Row).Text = Mid(Rub, Jptr, sppt - Jptr) : ivlist0(Row).partnum0 = partbox(Row).Text
+                            If sppt < Jptr Then
+                                ' No space since the line start: the full box is kept and
+                                ' scanning resumes at the current character.
+                                partbox(Row).Text = Mid(Rub, Jptr, rptr - Jptr) : sppt = rptr - 1
+                            Else
+                                partbox(Row).Text = Mid(Rub, Jptr, sppt - Jptr)
+                            End If
+                            ivlist0(Row).partnum0 = partbox(Row).Text
                             ivlist0(Row).partnum0 = Mid(partbox(Row).Text, 1, 15)
                             ' The box text is split across two fields: characters 1 to 15 go to
                             ' partnum0 and the rest to partname0. A 20-character line puts 5
@@ -214,6 +223,7 @@ Partial Public Class ordTopForm
                 For K = 1 To 80 - Row
                     ivlist0(80 - K + 1) = ivlist0(80 - K) : IvListOrig0(80 - K + 1) = IvListOrig0(80 - K)
                 Next K
+                cleanInvline(ivlist0(Row + 1)) : cleanInvline(IvListOrig0(Row + 1))
             End If
             ' This splits the line at its last space (N is zero-based, Mid is one-based). With
             ' MaxLength 10 and "ABCD EFGHI", N is 4, so Rub becomes "EFGHI" and the line keeps
