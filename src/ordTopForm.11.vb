@@ -134,6 +134,7 @@ Partial Public Class ordTopForm
                 partbox(Row).Text = RTrim(ivlist0(Row).partnum0 & ivlist0(Row).partname0)
                 partbox(Row).MaxLength = 60
             End If
+            partbox(Row).SelectAll()
         End If
     End Sub
     ''' <summary>
@@ -348,9 +349,8 @@ Partial Public Class ordTopForm
         ' calcBotLine and send focus back to the box.
         If InvMode = 0 Or IvTopRec0.Stat0 = "P" Or IvTopRec0.Stat0 = "C" Or IvTopRec0.Stat0 = "D" Then Exit Sub
         Row = sender.tag
-        ' The typed value is written to CurrQtyRecv0 before the checks below run, so a rejected
-        ' entry is already held in the line record when the message box appears.
-        ivlist0(Row).CurrQtyRecv0 = Trim(recvbox(Row).Text).PadRight(6)
+        ' The typed value is written to CurrQtyRecv0 only after the checks below pass, so a
+        ' rejected entry is not held in the line record when the message box appears.
         ' Only the part still outstanding can be received. With Qty0 = 10 and TotQtyRecv0 = 6,
         ' typing 5 is rejected because 5 > 10 - 6 = 4, while typing 4 is accepted.
         If Val(recvbox(Row).Text) > Val(ivlist0(Row).Qty0) - Val(ivlist0(Row).TotQtyRecv0) Then
@@ -365,6 +365,7 @@ Partial Public Class ordTopForm
             recvbox(Row).Select()
             Exit Sub
         End If
+        ivlist0(Row).CurrQtyRecv0 = Trim(recvbox(Row).Text).PadRight(6)
         ' After an accepted entry the box shows the received total, not the number just typed.
         ' With CurrQtyRecv0 = 3 and TotQtyRecv0 = 6 it shows "9". On re-entry it shows the current
         ' receipt again.
@@ -457,7 +458,10 @@ Partial Public Class ordTopForm
         ' The warning appears only for orders with status P, N, H or L when accrual GST is on.
         ' DefaultButton2 makes No the default answer.
         If InStr("PNHL", IvTopRec0.Stat0) > 0 And Val(AllSetup0.gstaccrual0) = 1 Then
-            If MsgBox("The Order date Should not be changed If using Accrual GST! " & vbCr & " This may change your GST Tax Form amounts!" & vbCr & "If need be it can only be changed to the Order date" & vbCr & "Press Yes To change", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DANGER DATE CHANGE") = MsgBoxResult.No Then Exit Sub
+            If MsgBox("The Order date Should not be changed If using Accrual GST! " & vbCr & " This may change your GST Tax Form amounts!" & vbCr & "If need be it can only be changed to the Order date" & vbCr & "Press Yes To change", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DANGER DATE CHANGE") = MsgBoxResult.No Then
+                SelectNextControl(CrDateBox, True, True, True, True)
+                Exit Sub
+            End If
         End If
     End Sub
 
