@@ -33,13 +33,13 @@ Partial Public Class ordTopForm
 
     End Sub
     Private Sub FindwebBut_Click(sender As System.Object, e As System.EventArgs) Handles FindwebBut.Click
-        Rub = Trim(namebox.Text) & "+" & Trim(addBox.Text) & "+" & Trim(CityBox.Text) & "+" & Trim(PostBox.Text)
+        Rub = Uri.EscapeDataString(Trim(namebox.Text)) & "+" & Uri.EscapeDataString(Trim(addBox.Text)) & "+" & Uri.EscapeDataString(Trim(CityBox.Text)) & "+" & Uri.EscapeDataString(Trim(PostBox.Text))
         loadprogramNoDir("https://www.google.com.au/?gws_rd=ssl#q=" & Rub)
 
     End Sub
     Private Sub MapBut1_Click(sender As System.Object, e As System.EventArgs) Handles MapBut1.Click
         ' The same search, but without the customer name.
-        Rub = Trim(addBox.Text) & "+" & Trim(CityBox.Text) & "+" & Trim(PostBox.Text)
+        Rub = Uri.EscapeDataString(Trim(addBox.Text)) & "+" & Uri.EscapeDataString(Trim(CityBox.Text)) & "+" & Uri.EscapeDataString(Trim(PostBox.Text))
         loadprogramNoDir("https://www.google.com.au/?gws_rd=ssl#q=" & Rub)
 
     End Sub
