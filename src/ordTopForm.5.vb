@@ -15,7 +15,10 @@ Partial Public Class ordTopForm
         ' doneok becomes 1 only when the part is placed and a free line follows it. Every early
         ' exit leaves it 0.
         doneok = 0
-        If Qty > 999999 Or Qty = 0 Then MsgBox("Quantity to big! or = 0 " & Qty.ToString & vbCr & part0(partrecnum).partnum0 & " " & part0(partrecnum).partname0, MsgBoxStyle.Critical, "QUANTITY ERROR") : Exit Sub
+        If Qty > 999999 Or Qty = 0 Then
+            MsgBox("Quantity to big! or = 0 " & Qty.ToString & vbCr & partnumber, MsgBoxStyle.Critical, "QUANTITY ERROR")
+            Exit Sub
+        End If
         partrecnum = 0
         Dim iz As Integer
         For iz = 1 To partarayENDI
@@ -361,6 +364,7 @@ NEXTpart2:
             Else
                 On Error Resume Next
                 If ScanCk.Checked = True Then
+                    If PartsList.FocusedItem Is Nothing Then Exit Sub
                     'check if Item is in list
                     plistindex = PartsList.FocusedItem.Index
                     plistnum = plistindex + 1
