@@ -214,11 +214,11 @@ SkipCostQty:
                     Rub = Trim(partrec0.recordNum0)
                 End If
                 ' A repeat line must have the same record number (the link target if the part is
-                ' linked), the same file and a cost equal to the catalog buy price. The cost
-                ' entered above is not part of this match.
+                ' linked), the same file and a cost equal to the cost being added. A different
+                ' cost goes on its own line.
                 If Trim(ivlist0(J).recordNum0) = Rub And _
                     Trim(UCase(ivlist0(J).FileName0)) = UCase(FILENAME) And _
-                    Val(ivlist0(J).cost0) = Val(partrec0.buy0) Then
+                    Val(ivlist0(J).cost0) = cost Then
                     If CompSetup0.Osoundoff0 <> "1" Then
                         On Error Resume Next
                         Dim Player As New System.Media.SoundPlayer("posrep.wav")
