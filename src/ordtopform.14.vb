@@ -102,6 +102,12 @@ Partial Public Class ordTopForm
 
         'check to see if Part fill part credit shouldnt been done
         If IvTopRec0.Stat0 = "D" Then
+            For i = 1 To 80
+                ivlist0(i).TotQtyRecv0 = (Val(ivlist0(i).TotQtyRecv0) + Val(ivlist0(i).CurrQtyRecv0)).ToString
+                ivlist0(i).CurrQtyRecv0 = " "
+                'save it over so we count it only once
+                IvListOrig0(i) = ivlist0(i)
+            Next i
         Else
 
 
