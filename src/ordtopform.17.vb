@@ -39,9 +39,11 @@ Partial Public Class ordTopForm
             PartsList.Columns(sort).Text = Mid(PartsList.Columns(sort).Text, 2, Len(PartsList.Columns(sort).Text) - 1)
             sort = 1
             PartsList.Columns(sort).Text = "*" + PartsList.Columns(sort).Text
-            plistindex = PartsList.FocusedItem.Index
-            plistnum = plistindex + 1
-            partrecnum = Val(parttemp0(plistnum).recordNum0)
+            If PartsList.FocusedItem IsNot Nothing Then
+                plistindex = PartsList.FocusedItem.Index
+                plistnum = plistindex + 1
+                partrecnum = Val(parttemp0(plistnum).recordNum0)
+            End If
             ' The list is re-sorted only when it has more than one item.
             If PartsList.Items.Count > 1 Then
                 resetStocklist()
@@ -278,11 +280,11 @@ Partial Public Class ordTopForm
                 sender.focus()
             End If
             Rub = InputBox("Add or Edit Email Address.. " & vbCr & "Note to empty address type a space only.", "EMAIL INPUT BOX", Trim(IvTopRec0.emailIv0))
-            W = Len(Rub)
+            W = Len(Trim(Rub))
             For I = 1 To W
-                If Mid(Rub, I, 1) = " " Then
+                If Mid(Trim(Rub), I, 1) = " " Then
                     MsgBox("Email address can not have a Space in it!  Please re-edit")
-
+                    Exit Sub
                 End If
             Next
             ' Empty or all-space input, including InputBox's empty result on Cancel, leaves the
