@@ -16,7 +16,7 @@ Partial Public Class partInputForm
             'CHECK IF PART ALRADY CHANGED IN A SALE
             loadone(FILENAME & ".Pbr", partarayENDI, partrecnum, 8, Len(partrec0))
             'check Save file
-            If CHECKPart0.partnum0 & CHECKPart0.cost0 & CHECKPart0.buy0 & CHECKPart0.Retail0 & CHECKPart0.Stock0 & CHECKPart0.OnOrder0 <> partrec0.partnum0 & partrec0.cost0 & partrec0.buy0 & partrec0.Retail0 & partrec0.Stock0 & partrec0.OnOrder0 Then MsgBox("Part has been changed by someone else selling or changing the item" & Chr(13) & "Please Redo the changes you have made!", MsgBoxStyle.Critical) : exitbut_Click(0, e) : Exit Sub
+            If CHECKPart0.partnum0 & CHECKPart0.cost0 & CHECKPart0.buy0 & CHECKPart0.Retail0 & CHECKPart0.Stock0 & CHECKPart0.OnOrder0 <> partrec0.partnum0 & partrec0.cost0 & partrec0.buy0 & partrec0.Retail0 & partrec0.Stock0 & partrec0.OnOrder0 Then MsgBox("Part has been changed by someone else selling or changing the item" & Chr(13) & "Please Redo the changes you have made!", MsgBoxStyle.Critical) : exitbut_Click(0, e) : nopartnum = 1 : Exit Sub
 
 
         End If
@@ -136,7 +136,7 @@ Partial Public Class partInputForm
                 ' call is treated as a failed save, and the method stops before the lists or sales
                 ' files are touched.
                 SaveNewRec(FILENAME & ".Pbr", partarayENDI, partrecnum, Len(partrec0))
-                If partarayENDI = 0 Then MsgBox("There was an error saving reccord file full or bad file") : Exit Sub
+                If partarayENDI = 0 Then MsgBox("There was an error saving reccord file full or bad file") : nopartnum = 1 : Exit Sub
                 partrec0.recordNum0 = Format(partrecnum, "####0")
             part0(partrecnum) = partrec0
             ' The new part is appended at the end of the temporary list.
@@ -242,8 +242,9 @@ Partial Public Class partInputForm
     Private Sub buyBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Taxbox.KeyDown, WSalebox.KeyDown, Pricebox.KeyDown, Retailbox.KeyDown, Tradebox.KeyDown, RetailPerBox.KeyDown, TradePerBox.KeyDown, WSalePerBox.KeyDown, BulkPerBox.KeyDown, bulkBox.KeyDown, buyBox.KeyDown
         If e.KeyData = Keys.Return Or e.KeyData = Keys.Down Then Me.SelectNextControl(sender, True, True, True, True) : e.SuppressKeyPress = True : Exit Sub
         If e.KeyData = Keys.Up Then Me.SelectNextControl(sender, False, True, True, True) : e.SuppressKeyPress = True : Exit Sub
-        ' Any other key in a price box stamps the current month and year as the price date.
-        dateBox.Text = Format(Month(Now), "00") & "-" & Mid(Trim(Str(Year(Now))), 3, 2)
+        ' Any other key in a price box stamps the current month and year as the price date; the
+        ' wholesale, bulk, trade and retail boxes are left to AmountBox_KeyDown.
+        If Not (sender Is WSalebox Or sender Is Retailbox Or sender Is Tradebox Or sender Is bulkBox) Then dateBox.Text = Format(Month(Now), "00") & "-" & Mid(Trim(Str(Year(Now))), 3, 2)
     End Sub
     Private Sub AmountBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WSalebox.KeyDown, Retailbox.KeyDown, Tradebox.KeyDown, bulkBox.KeyDown
         If e.KeyData = Keys.C Or e.KeyData = Keys.Add Then
@@ -331,7 +332,9 @@ Partial Public Class partInputForm
             Rub = FileName.Substring(FileName.LastIndexOf("\") + 1)
         Else
             Rub = FileName.Substring(FileName.LastIndexOf("\") + 1)   'save rub as picture name in ass
+            Err.Clear()
             FileCopy(FileName, PictPath & Rub)
+            If Err.Number <> 0 Then MsgBox("The picture could not be copied to the pictures folder", MsgBoxStyle.Critical) : Exit Sub
         End If
 
         PictureBox.Text = Trim(Rub)
