@@ -83,7 +83,7 @@ Partial Module rwmod
                 If PricesDialog.NoChangeCk.Checked Then GoTo nochange
                 CHECKPart0.PartDate0 = datemonth0 + "-" + Mid(dateyear0, 3, 2)
                 If PricesDialog.changepriceCk.Checked Then CHECKPart0.buy0 = invLinedata0.cost0 : CHECKPart0.cost0 = Val(invLinedata0.cost0) + freight
-                If PricesDialog.averageCk.Checked Then
+                If PricesDialog.averageCk.Checked AndAlso (StockQty + Val(CHECKPart0.Stock0)) <> 0 Then
                     ' Weighted average over current stock and received quantity: buy 10 on 5 in
                     ' stock plus 5 received at 12 gives 110 / 10 = 11.00. If changepriceCk is also
                     ' ticked, buy0 is already the supplier cost here. Freight is averaged the same
