@@ -17,9 +17,9 @@ Partial Module rwmod
       Dim textstr1 As String
       textstr = New String(texts)
       For counts = 0 To 19
-         ' Each 128-char slot is used when its text at 20 is not blank or the number at 66 is
+         ' Each 128-char slot is used when its text at 20 is not blank or the number at 81 is
          ' nonzero. For example, slot index 2 starts at 257 and its part number at 276.
-         If Trim(Mid(textstr, (128 * counts) + 20, 60)) <> "" Or Val(Mid(textstr, (128 * counts) + 66, 10)) <> 0 Then
+         If Trim(Mid(textstr, (128 * counts) + 20, 60)) <> "" Or Val(Mid(textstr, (128 * counts) + 81, 10)) <> 0 Then
             ' Total and sub-total label rows are skipped so only real lines reach plist0.
             If Mid(textstr, (128 * counts) + 20, 9) <> "- TOTAL -" And Mid(textstr, (128 * counts) + 20, 13) <> "- SUB-TOTAL -" Then
                ' lineAraycount is appended to, never reset, so lines follow on from the caller's
@@ -51,7 +51,7 @@ Partial Module rwmod
          Sr1.ReadBlock(texts1, 0, Ivbot2Ln)
          textstr1 = New String(texts1)
          For counts = 0 To 59
-            If Trim(Mid(textstr1, (128 * counts) + 20, 60)) <> "" Or Val(Mid(textstr1, (128 * counts) + 66, 10)) <> 0 Then
+            If Trim(Mid(textstr1, (128 * counts) + 20, 60)) <> "" Or Val(Mid(textstr1, (128 * counts) + 81, 10)) <> 0 Then
                If Mid(textstr1, (128 * counts) + 20, 9) <> "- TOTAL -" And Mid(textstr1, (128 * counts) + 20, 13) <> "- SUB-TOTAL -" Then
                   lineAraycount = lineAraycount + 1
                   plist0(lineAraycount).recordNum0 = Mid(textstr1, (128 * counts) + 1, 5)
