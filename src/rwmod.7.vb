@@ -164,10 +164,10 @@ PROC_ERR:
 
         endi = Format((LOF(1) / ln), "0")
 
-        ' With fewer than 150 records, all 150 slots are rewritten with defaults, overwriting
-        ' existing ones, and cat0 is left holding those defaults instead of the file's records.
+        ' With fewer than 150 records, the slots after the last record up to 150 are written with
+        ' defaults, and the existing records are read into cat0.
         If typ = 2 And endi < 150 Then 'cat file
-            For i = 1 To 150
+            For i = endi + 1 To 150
                 cat0(i).catrec0 = Right("000" & Trim(Str(i)), 3)
                 cat0(i).catnam0 = "XXX" & Space(22)
                 cat0(i).catgroup0 = "2"
@@ -182,6 +182,9 @@ PROC_ERR:
                 cat0(i).askPersonal0 = "0"
                 cat0(i).sparecat0 = Space(11)
                 FilePut(1, cat0(i), i)
+            Next i
+            For i = 1 To endi
+                FileGet(1, cat0(i), i)
             Next i
             FileClose(1)
             Exit Sub
@@ -204,7 +207,7 @@ PROC_ERR:
         End If
 
         ' A file with 20 to 39 records keeps its first 20; only slots 21 to 40 are rewritten, and
-        ' the sub returns before reading anything into bank0.
+        ' the first 20 are read into bank0 before the sub returns.
         If typ = 8 And endi < 40 Then
             For i = 21 To 40
                 bank0(i).bankname0 = "Bank"
@@ -216,6 +219,9 @@ PROC_ERR:
                 bank0(i).bankcode0 = "   "
                 bank0(i).cardname0 = " "
                 FilePut(1, bank0(i), i)
+            Next i
+            For i = 1 To 20
+                FileGet(1, bank0(i), i)
             Next i
             FileClose(1)
             Exit Sub
