@@ -102,7 +102,7 @@ reOpen:
         endi = 1
         Dim fsread1 As New System.IO.FileStream(NetPath & openname, IO.FileMode.Open, System.IO.FileAccess.Read, IO.FileShare.ReadWrite Or IO.FileShare.Read, ln)
         endi = Val((fsread1.Length)) / ln
-        Dim strread1 As New IO.StreamReader(fsread1)
+        Dim strread1 As New IO.StreamReader(fsread1, System.Text.Encoding.Default)
         ReDim custaray0(endi + 500)
         ReDim custtemparay0(endi + 500)
         Dim charbuffer(ln) As Char
@@ -332,15 +332,21 @@ reOpen:
         End If
         Dim fixedfont As New Font(Trim(HEAD0(rcnum).fontname0), 18, FontStyle.Regular)
         If HEAD0(rcnum).boldtype0.Equals("1") Then
-            fixedfont = New Font(fixedfont, fixedfont.Style Or FontStyle.Bold)
+            fixedfont = RestyleFont(fixedfont, FontStyle.Bold)
         End If
         If HEAD0(rcnum).ittype0.Equals("1") Then
-            fixedfont = New Font(fixedfont, fixedfont.Style Or FontStyle.Italic)
+            fixedfont = RestyleFont(fixedfont, FontStyle.Italic)
         End If
         If HEAD0(rcnum).underline0.Equals("1") Then
-            fixedfont = New Font(fixedfont, fixedfont.Style Or FontStyle.Underline)
+            fixedfont = RestyleFont(fixedfont, FontStyle.Underline)
         End If
         Return fixedfont
+    End Function
+
+    Private Function RestyleFont(ByVal oldfont As Font, ByVal addstyle As FontStyle) As Font
+        Dim newfont As New Font(oldfont, oldfont.Style Or addstyle)
+        oldfont.Dispose()
+        Return newfont
     End Function
 
     Sub LOADHEAD()
