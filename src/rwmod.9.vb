@@ -42,7 +42,9 @@ Partial Module rwmod
         Dim spcnt As Integer = 0 'space count when seprator terminated
 
         For datac = 1 To filelen
-            ts.Read(ch, 0, 1)
+            If ts.Read(ch, 0, 1) = 0 Then
+                Exit For
+            End If
             If New String(ch) = Nothing Then
                 Continue For
             End If
@@ -57,6 +59,11 @@ Partial Module rwmod
                 ' another row.
                 If itemn = fields Or New String(ch) = vbCr And itemn > 0 Or New String(ch) = vbLf And itemn > 0 Then
                     dataendi = dataendi + 1
+                    If dataendi >= UBound(data, 1) Then
+                        Dim olddata As Array = data
+                        ReDim data(UBound(data, 1) * 2, fields)
+                        Array.Copy(olddata, data, olddata.Length)
+                    End If
                     itemn = 0
 
                 End If
