@@ -51,10 +51,10 @@ there:
 
         Dim Counter As Integer = 0
 On Error GoTo there
-        ' Writes always replace the whole file in code page 1252. Reads do not name an encoding.
+        ' Writes always replace the whole file in code page 1252. Reads use the same code page.
         Dim Enc As System.Text.Encoding = System.Text.ASCIIEncoding.GetEncoding(1252)
         If rw = 0 Then
-            textstr = My.Computer.FileSystem.ReadAllText(openname)
+            textstr = My.Computer.FileSystem.ReadAllText(openname, Enc)
         Else
             My.Computer.FileSystem.WriteAllText(openname, textstr, False, Enc)
         End If
