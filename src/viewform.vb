@@ -140,12 +140,13 @@ Public Class viewform
         If I = 5 Then mgraph.SelectedFormat = DocumentFormats.Excel
         mgraph.SilentMode = False
         mgraph.ShowPropertiesDialog = True
-        ' From here to the end of the sub, errors are skipped. A Kill on an already empty folder
+        ' While old export files are cleared, errors are skipped. A Kill on an already empty folder
         ' therefore does not stop the export.
         On Error Resume Next
         If MsgBox("It is recommended to clear all old export files before doing a new Export" & vbCr & vbCr & "Press Yes to Clear Files", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Export") = MsgBoxResult.Yes Then
             Kill(NetPath & "documents\computer" & computer & "\*.*")
         End If
+        On Error GoTo ExportError
 
 
         mgraph.DOCProperties.Save.FileName = NetPath & "documents\computer" & computer & "\page.DOC"
@@ -214,6 +215,12 @@ Public Class viewform
         Me.Focus()
         mgraph.EndPage()
         mgraph.EndDoc()
+        exportboxs = 0
+        Cursor = Cursors.Default
+        Exit Sub
+
+ExportError:
+        MsgBox("Error in export " & Str(Err.Number) & " " & Err.Description)
         exportboxs = 0
         Cursor = Cursors.Default
 
