@@ -276,7 +276,7 @@ RETRY:
 
         filehandle = New System.IO.FileStream(NetPath & openname, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, BufferSize:=ln)
         Q = Val(filehandle.Length) / ln
-        ss3 = New StreamReader(filehandle)
+        ss3 = New StreamReader(filehandle, System.Text.Encoding.Default)
         Dim buffer0(ln) As Char
         For i = 1 To Q
             ss3.ReadBlock(buffer0, 0, ln)

@@ -13,7 +13,7 @@ Partial Module rwmod
         Dim fread As New System.IO.FileStream(NetPath + openname, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, ln)
         Length = Val(CStr(fread.Length))
         endi = CInt(Length / ln)
-        Dim reader As New System.IO.StreamReader(fread)
+        Dim reader As New System.IO.StreamReader(fread, System.Text.Encoding.Default)
         ReDim Buffer(ln)
 
         Dim i As Integer
@@ -192,7 +192,7 @@ L0:
         Dim fread As New System.IO.FileStream(NetPath + openname, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None, ln)
         Length = Val(CStr(fread.Length))
         endi = CInt(Length / ln)
-        Dim reader As New System.IO.StreamReader(fread)
+        Dim reader As New System.IO.StreamReader(fread, System.Text.Encoding.Default)
         ReDim Buffer(ln)
 
         Dim i As Integer
@@ -266,7 +266,7 @@ L0:
             If fread IsNot Nothing Then fread.Close()
             Exit Sub
         End If
-        Dim reader As New System.IO.StreamReader(fread)
+        Dim reader As New System.IO.StreamReader(fread, System.Text.Encoding.Default)
         ReDim Buffer(IvTopLn)
         CNT = 0
         For i = 1 To endi

@@ -44,7 +44,7 @@ Partial Module rwmod
 		' File numbers 1 and 2 are locked against other users until both exit paths close them.
 		FileOpen(1, (NetPath & prefix) & "OrdBot.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  IvbotLn)
 		FileOpen(2, (NetPath & prefix) & "OrdBot2.iv4", OpenMode.Random, OpenAccess.Default, OpenShare.LockReadWrite,  Ivbot2Ln)
-        sr = New StreamReader(fs)
+        sr = New StreamReader(fs, System.Text.Encoding.Default)
 		' Bk has IvTopLn + 1 elements. Only the first IvTopLn are filled, so dat ends with one
 		' unused character.
 		ReDim Bk(IvTopLn)

@@ -7,8 +7,8 @@ Partial Module rwmod
       On Error GoTo DiskErr
       Dim fs As New System.IO.FileStream(netPath & prefix & "OrdBot.iv4", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, ivbotLn)
       Dim fs1 As New System.IO.FileStream(netPath & prefix & "OrdBot2.iv4", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, Ivbot2Ln)
-      Dim Sr As New System.IO.StreamReader(fs)
-      Dim Sr1 As New System.IO.StreamReader(fs1)
+      Dim Sr As New System.IO.StreamReader(fs, System.Text.Encoding.Default)
+      Dim Sr1 As New System.IO.StreamReader(fs1, System.Text.Encoding.Default)
       Dim texts1(Ivbot2Ln) As Char
       Dim texts(ivbotLn) As Char
       fs.Seek(ivbotLn * (ivrecnum - 1), IO.SeekOrigin.Begin)
@@ -121,7 +121,7 @@ DiskErr:
       endi = 1
       Dim fs As New System.IO.FileStream(netPath & openname, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, ln)
       endi = Val(fs.Length) / ln
-      Dim Sr As New System.IO.StreamReader(fs)
+      Dim Sr As New System.IO.StreamReader(fs, System.Text.Encoding.Default)
       Dim textstr As System.String
       Dim texts(ln) As Char
       For raccount = 1 To endi
@@ -189,7 +189,7 @@ restart:
       End If
       Dim fs As New System.IO.FileStream(memopath & openname, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, ln)
       endi = Val(fs.Length) / ln
-      Dim Sr As New System.IO.StreamReader(fs)
+      Dim Sr As New System.IO.StreamReader(fs, System.Text.Encoding.Default)
       Dim texts(ln) As Char
       rcnum = 0
       For raccount = 1 To endi

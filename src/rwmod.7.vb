@@ -35,7 +35,7 @@ Partial Module rwmod
         ' Records are stored from index 1, with 500 spare entries after the last loaded part.
         ReDim part0(endi2 + 500)
         ReDim parttemp0(endi2 + 500)
-        Dim sr1 As New IO.StreamReader(fsl)
+        Dim sr1 As New IO.StreamReader(fsl, System.Text.Encoding.Default)
         ' The array has ln + 1 elements and ReadBlock fills only the first ln, so recline always
         ' ends in one Chr(0) after the record's ln characters.
         Dim buffer1(ln) As Char
@@ -302,7 +302,7 @@ PROC_ERR:
         Dim fss As New IO.FileStream(NetPath & openname, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None, ln)
         endi = Val(fss.Length) / ln
 
-        Dim sr As New IO.StreamReader(fss)
+        Dim sr As New IO.StreamReader(fss, System.Text.Encoding.Default)
         Dim buffer1(ln) As Char
         Dim recline As String
         Dim recno As Integer

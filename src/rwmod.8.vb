@@ -225,7 +225,7 @@ reOpen:
         endi = 1
         Dim fsread1 As New System.IO.FileStream(NetPath & openname, IO.FileMode.Open, System.IO.FileAccess.Read, IO.FileShare.ReadWrite Or IO.FileShare.Read, ln)
         endi = Val((fsread1.Length)) / ln
-        Dim strread1 As New IO.StreamReader(fsread1)
+        Dim strread1 As New IO.StreamReader(fsread1, System.Text.Encoding.Default)
         ReDim PartBuild0(endi + 100)
         recordnum = 0
         Dim charbuffer(ln) As Char
