@@ -86,7 +86,7 @@ Public Class CatExpform
         ' Space clears the search text and, being below 48, adds nothing.
         If e.KeyData = Keys.Space Then keysfind = ""
         ' KeyCode, not KeyValue: under Mono KeyValue also carries Shift, so capitals were dropped.
-        If e.KeyCode < 48 Or e.KeyCode > 122 Then Exit Sub
+        If e.KeyCode < 48 Or e.KeyCode > 90 Then Exit Sub
         keysfind = UCase(keysfind & Chr(e.KeyCode))
         Dim beepc%, J%
         beepc = 0
@@ -110,6 +110,7 @@ Public Class CatExpform
         If H = -1 And beepc = 0 Then keysfind = Chr(e.KeyCode) : beepc = 1 : Beep() : GoTo 100
     End Sub
     Private Sub okbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbut.Click
+        If listcats.FocusedItem Is Nothing Then Exit Sub
         listindex = listcats.FocusedItem.Index
         listrecnum = Val(expCat0(listindex + 1).catrec0)
         ' The chosen record number goes back to the caller in catnum.
