@@ -360,6 +360,24 @@ Public Class EmailTests
         CloseAll()
     End Sub
 
+    ' On the list, a send cancelled in the mail dialog after an order went leaves it not e-mailed.
+    <Fact>
+    Public Sub ListCancelAfterASentOrderLeavesItUnmarked()
+        MakeData()
+        Using smtp As New SmtpSink(), ans As New Answerer()
+            ans.OnForm = Answers("EmHtmlBut")
+            EmailListedOrder(0)
+            ans.OnForm = Sub(f As Form)
+                             If TypeOf f Is utilform Then Click(f, "EmHtmlBut")
+                             If TypeOf f Is EmailForm Then Click(f, "cancelBut")
+                         End Sub
+            EmailListedOrder(1)
+        End Using
+        Assert.Equal("2", SavedOrder(1).sentEmail0)
+        Assert.Equal("0", SavedOrder(2).sentEmail0)
+        CloseAll()
+    End Sub
+
     ' Default program choice: the order's PDF goes into an unsent .eml draft for the system's mail
     ' program; with none here to open it the user is told and the order stays not e-mailed.
     <Fact>

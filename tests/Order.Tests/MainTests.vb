@@ -197,6 +197,25 @@ Public Class MainTests
         CloseAll()
     End Sub
 
+    ' A category file of fewer than 150 records, as another program of the suite may keep it, is
+    ' filled up to 150 at the start and keeps its own categories.
+    <Fact>
+    Public Sub StartKeepsTheCategoriesOfAShortCategoryFile()
+        Dim dir = NewWorkFolder()
+        FileOpen(1, "catnames.fil", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, catln)
+        For i = 1 To 10
+            cat0(i).catrec0 = Format(i, "000") : cat0(i).catnam0 = "Cat " & i : cat0(i).catgroup0 = "2"
+            FilePut(1, cat0(i), i)
+        Next
+        FileClose(1)
+        ReDim cat0(155)
+        StartMain(dir)
+        Assert.Equal("Cat 3", Trim(cat0(3).catnam0))
+        Assert.Equal("XXX", Trim(cat0(11).catnam0))
+        Assert.Equal(150 * catln, New FileInfo("catnames.fil").Length)
+        CloseAll()
+    End Sub
+
     ' The setup is behind the change PIN: a wrong one keeps the panel shut.
     <Fact>
     Public Sub SetupAsksTheChangePin()

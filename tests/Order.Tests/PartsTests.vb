@@ -372,6 +372,20 @@ Public Class PartsTests
             AdjustStockAndSales(ln, "R", 0, 1, 0)
         End Using
         Assert.Equal(11, Val(ReadPart(1).buy0))         ' (5 * 10 + 5 * 12) / 10
+
+        ' With 5 received onto -5 in stock there is nothing to average over: the buy price stays.
+        OnePart()
+        partrec0.Stock0 = "-5" : saveone("Tools.Pbr", 0, 1, 1, 448)
+        ln = Received("12")
+        Using ans As New Answerer()
+            OnDialogs(ans, Sub(f)
+                               Dim d = DirectCast(f, PricesDialog)
+                               d.averageCk.Checked = True
+                               d.OK_Button.PerformClick()
+                           End Sub)
+            AdjustStockAndSales(ln, "R", 0, 1, 0)
+        End Using
+        Assert.Equal(10, Val(ReadPart(1).buy0))
     End Sub
 
     ' Job 7: a PDA file, named with "/" as the file dialog gives it, adds its known parts to the

@@ -181,6 +181,19 @@ Public Class SupplierTests
         Assert.Contains(said, Function(t) t.Contains("11 number ABN"))
         loadone("SNamedata.bw3", 0, 2, 10, custln)
         Assert.Equal("C", custrec0.employTag0)
+
+        ' A change that the contractor check refuses, then Exit and Abort: the card as saved stays.
+        SelectRow(cf, "Sparky")
+        said = OnCard(cf, cf.changebut, Sub(c)
+                                            c.namebox.Text = "Sparks Ltd" : c.Pcodebox1.Text = ""
+                                            c.BeginInvoke(New MethodInvoker(Sub()
+                                                                                c.okbut.PerformClick()
+                                                                                c.texitbut.PerformClick()
+                                                                            End Sub))
+                                        End Sub)
+        Assert.Contains(said, Function(t) t.Contains("Post code not entered"))
+        loadone("SNamedata.bw3", 0, 2, 10, custln)
+        Assert.Equal("Sparky", Trim(custrec0.name0))
         CloseAll()
     End Sub
 
