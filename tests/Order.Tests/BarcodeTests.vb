@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Imports System.Reflection
 Imports System.Runtime.InteropServices
 
-' Barcode stickers (issue 8): the order window's Barcodes button (barListForm), the sticker
+' Barcode stickers: the order window's Barcodes button (barListForm), the sticker
 ' layout window (barcodeForm) and its print (listForm.printtype, doctype 15) through the export
 ' path; the exported page is read back with zbarimg (Debian's zbar-tools).
 Public Class BarcodeTests
@@ -182,7 +182,7 @@ Public Class BarcodeTests
         CloseAll()
     End Sub
 
-    ' Issue 14: the layout window's Exit, the sticker list's Done Exit and the print preview's
+    ' The layout window's Exit, the sticker list's Done Exit and the print preview's
     ' close each give the window under them back (under Mono a dialog that only hides leaves it
     ' disabled).
     <Fact>
@@ -237,7 +237,7 @@ Public Class BarcodeTests
         Return Rectangle.FromLTRB(dark.Min(Function(p) p.X), dark.Min(Function(p) p.Y), dark.Max(Function(p) p.X), dark.Max(Function(p) p.Y))
     End Function
 
-    ' Issues 14 and 20: on a Mono printer page the two stickers' boxes (drawn after their
+    ' On a Mono printer page the two stickers' boxes (drawn after their
     ' descriptions' text) and barcodes, and a line and a box of printIT, land within a pixel or
     ' two of where they do on an unscaled page.
     <Fact>

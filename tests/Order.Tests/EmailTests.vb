@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 
-' E-mail (issue 5): orders and suppliers sent through EmailForm to a small SMTP listener on
+' E-mail: orders and suppliers sent through EmailForm to a small SMTP listener on
 ' 127.0.0.1, or through the Outlook stand-in, each from the program's own buttons. The listener
 ' takes a free port, set as the setup's SMTP port, so test runs side by side don't collide on 25.
 Public Class EmailTests
@@ -222,7 +222,7 @@ Public Class EmailTests
         CloseAll()
     End Sub
 
-    ' Issue 14: from a fresh start (module state as a new run has it, no order window opened),
+    ' From a fresh start (module state as a new run has it, no order window opened),
     ' the list's selected orders are drawn with their lines: the PDF that its selected-orders
     ' send makes (the printer-less way through the same page routine) shows ink on line 1.
     <Fact>
@@ -244,7 +244,7 @@ Public Class EmailTests
         CloseAll()
     End Sub
 
-    ' Issue 21: an order e-mailed from the list keeps its place: sorted by Order again, the list
+    ' An order e-mailed from the list keeps its place: sorted by Order again, the list
     ' runs A1, A2 with A2 the one e-mailed.
     <Fact>
     Public Sub ListSortsByOrderAfterSelectedOrdersEmail()

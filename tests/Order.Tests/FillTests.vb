@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 
-' Finalising an order (issue 9), from the program's start: a supplier added on the supplier
+' Finalising an order, from the program's start: a supplier added on the supplier
 ' list, a new order typed in the order window and saved (F2), then Finalise Order / Part Fill:
 ' the expense category (CatExpform), freight and stock, and Payinputform posting to creditors
 ' (credrec.led) or to the ledger (<MM>-<YYYY>.LG3, bank.fil, ABA\BANK-<n>-<reel>.ABA).

@@ -412,7 +412,7 @@ Public Class MainTests
         CloseAll()
     End Sub
 
-    ' Issue 14: the list's tax and ex-tax stay the list's own after an order is opened from the
+    ' The list's tax and ex-tax stay the list's own after an order is opened from the
     ' list and closed again (the order window totals its own tax).
     <Fact>
     Public Sub ListTaxStaysAfterAnOrderIsOpenedFromIt()
@@ -436,7 +436,7 @@ Public Class MainTests
         CloseAll()
     End Sub
 
-    ' Issue 14: a click on the Total heading sorts the list by amount.
+    ' A click on the Total heading sorts the list by amount.
     <Fact>
     Public Sub SortByTotalIsByAmount()
         Dim f = StartMain()

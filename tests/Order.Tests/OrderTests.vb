@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Order entry (issue 3): the order window ordTopForm, from the program's start.
+' Order entry: the order window ordTopForm, from the program's start.
 Public Class OrderTests
 
     Private Function Forms() As Order.My.MyProject.MyForms

@@ -1,4 +1,4 @@
-' Issue 7: the part card, stock picking, hotkeys, PricesDialog and PDA import, from the order
+' The part card, stock picking, hotkeys, PricesDialog and PDA import, from the order
 ' window's stock panel on a new part book "Tools".
 Imports System.IO
 Imports System.Reflection
@@ -236,7 +236,7 @@ Public Class PartsTests
         Assert.Contains("Bolts", File.ReadAllText("partgroup.fil"))
     End Sub
 
-    ' Issue 21: the card's supplier List names the picked supplier (Beta Saws) on the card and
+    ' The card's supplier List names the picked supplier (Beta Saws) on the card and
     ' leaves the open order's supplier record (Acme Tools) as it was.
     <Fact>
     Public Sub SupplierPickKeepsTheOrdersSupplier()

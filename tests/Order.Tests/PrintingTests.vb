@@ -1,7 +1,7 @@
 Imports Order.Printing.printIT
 Imports System.IO
 
-' Printing, print preview and export (issue 4). No printer here: each job goes through the
+' Printing, print preview and export. No printer here: each job goes through the
 ' export path (utilform's Export, then a format button) and the file written in
 ' NetPath\documents\computer<N>\ is checked.
 Public Class PrintingTests
@@ -183,7 +183,7 @@ Public Class PrintingTests
         End Using
     End Sub
 
-    ' Issue 14: PRINT in the preview goes the printer's way, not through the print controller
+    ' PRINT in the preview goes the printer's way, not through the print controller
     ' the preview leaves on the document (which only draws the preview again). The print is
     ' stopped at its start, so no printer is needed.
     <Fact>

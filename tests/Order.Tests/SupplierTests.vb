@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Suppliers (issue 6): the supplier list (custForm), the supplier card (custInputForm), contacts,
+' Suppliers: the supplier list (custForm), the supplier card (custInputForm), contacts,
 ' memos, documents and spelling, each through the program's own forms from its start.
 Public Class SupplierTests
 
