@@ -116,7 +116,6 @@ Partial Public Class ordTopForm
             Row = sender.tag
             sender.backcolor = Color.White
 
-            partbox(Row).SelectAll()
             helpbox.Text = "[Ctrl P]=PasteBlockText   [Ctrl G]=GetBlockText   [Ctrl][S] = Find Stock    [Ctrl][B] = Blank out line    [Ctrl][Del] = Del line    [Ctrl][Ins] = Insert line    [Ctrl][F] = Freight "
             ' InvReTotal runs only when focus moves to a different line, not on every column
             ' change within the same line. lastrow records the line it last ran for.
