@@ -83,14 +83,14 @@ Public Class EmailTests
         Pump()
     End Sub
 
-    ' Answers utilform with the given e-mail button, the mail dialog with Send and an InputBox
-    ' with "1".
-    Private Shared Function Answers(ByVal emailChoice As String) As Action(Of Form)
+    ' Answers utilform with the given e-mail button, the mail dialog with mailButton (Send unless
+    ' given) and an InputBox with "1".
+    Private Shared Function Answers(ByVal emailChoice As String, Optional ByVal mailButton As String = "sendBut") As Action(Of Form)
         Return Sub(f As Form)
                    If TypeOf f Is utilform Then
                        Click(f, emailChoice)
                    ElseIf TypeOf f Is EmailForm Then
-                       Click(f, "sendBut")
+                       Click(f, mailButton)
                    ElseIf f.Controls.OfType(Of TextBox).Any() Then
                        f.Controls.OfType(Of TextBox).First().Text = "1"
                        f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
@@ -348,10 +348,7 @@ Public Class EmailTests
     Public Sub CancelInMailDialogSendsNothing()
         MakeData()
         Using smtp As New SmtpSink(), ans As New Answerer()
-            ans.OnForm = Sub(f As Form)
-                             If TypeOf f Is utilform Then Click(f, "EmHtmlBut")
-                             If TypeOf f Is EmailForm Then Click(f, "cancelBut")
-                         End Sub
+            ans.OnForm = Answers("EmHtmlBut", "cancelBut")
             OrderWindowClick(1, False, Frm.ordTopForm.EmailBut)
             Assert.Empty(smtp.Messages)
             Assert.False(Frm.ordTopForm.YesEmailedCk.Checked)
@@ -367,10 +364,7 @@ Public Class EmailTests
         Using smtp As New SmtpSink(), ans As New Answerer()
             ans.OnForm = Answers("EmHtmlBut")
             EmailListedOrder(0)
-            ans.OnForm = Sub(f As Form)
-                             If TypeOf f Is utilform Then Click(f, "EmHtmlBut")
-                             If TypeOf f Is EmailForm Then Click(f, "cancelBut")
-                         End Sub
+            ans.OnForm = Answers("EmHtmlBut", "cancelBut")
             EmailListedOrder(1)
         End Using
         Assert.Equal("2", SavedOrder(1).sentEmail0)

@@ -361,30 +361,27 @@ Public Class PartsTests
         Assert.Equal(19.8, Val(p.Retail0))            ' 12 * 1.5 + 10% tax
         Assert.Equal(10, Val(p.Stock0))
 
+        ' Receives ln with "average" ticked in the PricesDialog.
+        Dim receiveAveraged = Sub()
+                                  Using ans As New Answerer()
+                                      OnDialogs(ans, Sub(f)
+                                                         Dim d = DirectCast(f, PricesDialog)
+                                                         d.averageCk.Checked = True
+                                                         d.OK_Button.PerformClick()
+                                                     End Sub)
+                                      AdjustStockAndSales(ln, "R", 0, 1, 0)
+                                  End Using
+                              End Sub
         OnePart()
         ln = Received("12")
-        Using ans As New Answerer()
-            OnDialogs(ans, Sub(f)
-                               Dim d = DirectCast(f, PricesDialog)
-                               d.averageCk.Checked = True
-                               d.OK_Button.PerformClick()
-                           End Sub)
-            AdjustStockAndSales(ln, "R", 0, 1, 0)
-        End Using
+        receiveAveraged()
         Assert.Equal(11, Val(ReadPart(1).buy0))         ' (5 * 10 + 5 * 12) / 10
 
         ' With 5 received onto -5 in stock there is nothing to average over: the buy price stays.
         OnePart()
         partrec0.Stock0 = "-5" : saveone("Tools.Pbr", 0, 1, 1, 448)
         ln = Received("12")
-        Using ans As New Answerer()
-            OnDialogs(ans, Sub(f)
-                               Dim d = DirectCast(f, PricesDialog)
-                               d.averageCk.Checked = True
-                               d.OK_Button.PerformClick()
-                           End Sub)
-            AdjustStockAndSales(ln, "R", 0, 1, 0)
-        End Using
+        receiveAveraged()
         Assert.Equal(10, Val(ReadPart(1).buy0))
     End Sub
 
