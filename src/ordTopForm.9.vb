@@ -21,6 +21,7 @@ Partial Public Class ordTopForm
                 totparts = totparts + (sell * qty) : Partscost = Partscost + (cost * qty)
             End If
             subtot = subtot + (sell * qty)
+            PointsTot = PointsTot + (sell * qty * Val(ivlist0(s).Points0))
             totsell = totsell + (sell * qty) : totcost = totcost + (cost * qty) : totTax = totTax + (tax * qty) : subtax = subtax + (tax * qty)
             If Trim(ivlist0(s).FileName0) <> "" Then
                 Me.partbox(s).Text = RTrim(ivlist0(s).partnum0 & " " & ivlist0(s).partname0)

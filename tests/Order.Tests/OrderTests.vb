@@ -136,10 +136,12 @@ Public Class OrderTests
     End Sub
 
     ' Job 2: header and 27 lines (past 20 in OrdBot2.iv4, and rows 45 and 63) are saved with F2 and
-    ' come back, with the totals, when the order is reopened from the main window.
+    ' come back, with the totals, when the order is reopened from the main window. With the
+    ' suite's setup giving 2 points a dollar, the order keeps 2 points for each dollar of its lines.
     <Fact>
     Public Sub OrderLinesSurviveSaveAndReopen()
         Dim o = NewOrder()
+        AllSetup0.PointsPerDoll0 = "2"
         Using New Answerer()
             Type(o, o.OrdBox, "PO-77") : Type(o, o.jobBox, "J12")
             For r = 1 To 25
@@ -169,6 +171,7 @@ Public Class OrderTests
         Assert.Equal("Nut", Box(o, 63).Text)
         Assert.Equal(CDec(25 * 11 + 2.2 + 3), CDec(Val(IvTopRec0.invTotal0)))
         Assert.Equal(Format(CDec(280.2), "c"), o.InvTotLabel.Text)
+        Assert.Equal("560", Trim(IvTopRec0.pointBAL0))
         CloseAll()
     End Sub
 
